@@ -1,0 +1,32 @@
+Imports Jalnorex.Ixvorio.Framework.BusinessLogic
+Imports Jalnorex.Ixvorio.Framework.Data
+Imports Jalnorex.Ixvorio.Shz.Data2005
+Imports Jalnorex.Ixvorio.Shz.DataAccess2005
+
+Public Class ShzVR030HonsokuInputHojinBusinessLogic
+    Inherits BusinessLogicBase
+
+    ''' <summary>
+    ''' 取得
+    ''' </summary>
+    ''' <param name="userContext">ユーザーコンテクスト情報</param>
+    Public Function GetData(ByVal userContext As UserContextData) As ShzCommonResultData
+        ' Same SelectData call as the V272 and VR051 corporate classes. Only the save method below
+        ' is version-specific.
+        Dim dac As New ShzHonsokuInputHojinDac()
+        Return dac.SelectData(userContext)
+
+    End Function
+
+    ''' <summary>
+    ''' 保存
+    ''' </summary>
+    ''' <param name="userContext">ユーザーコンテクスト情報</param>
+    ''' <param name="resultData">入力データ</param>
+    Public Sub SetData(ByVal userContext As UserContextData, ByVal resultData As ShzCommonResultData)
+        Dim dac As New ShzHonsokuInputHojinDac()
+        ' Saves with the VR030 method of the shared DAC.
+        dac.DeleteInsertVR030Data(userContext, resultData)
+    End Sub
+
+End Class

@@ -1,0 +1,533 @@
+Option Strict Off
+Option Explicit On
+
+Partial Public Class Shz10PerFhyo2_2IppanData
+    Inherits Global.System.Data.DataSet
+    
+    Partial Public Class T_Shz10PerFhyo2_2IppanDataTable
+        Inherits Global.System.Data.TypedTableBase(Of T_Shz10PerFhyo2_2IppanRow)
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Shared Function GetTypedTableSchema(ByVal xs As Global.System.Xml.Schema.XmlSchemaSet) As Global.System.Xml.Schema.XmlSchemaComplexType
+            Dim type As Global.System.Xml.Schema.XmlSchemaComplexType = New Global.System.Xml.Schema.XmlSchemaComplexType()
+            Dim sequence As Global.System.Xml.Schema.XmlSchemaSequence = New Global.System.Xml.Schema.XmlSchemaSequence()
+            Dim ds As Shz10PerFhyo2_2IppanData = New Shz10PerFhyo2_2IppanData()
+            Dim any1 As Global.System.Xml.Schema.XmlSchemaAny = New Global.System.Xml.Schema.XmlSchemaAny()
+            any1.MinOccurs = New Decimal(0)
+            any1.MaxOccurs = Decimal.MaxValue
+            any1.ProcessContents = Global.System.Xml.Schema.XmlSchemaContentProcessing.Lax
+            sequence.Items.Add(any1)
+            Dim any2 As Global.System.Xml.Schema.XmlSchemaAny = New Global.System.Xml.Schema.XmlSchemaAny()
+            any2.Namespace = "urn:schemas-microsoft-com:xml-diffgram-v1"
+            any2.MinOccurs = New Decimal(1)
+            any2.ProcessContents = Global.System.Xml.Schema.XmlSchemaContentProcessing.Lax
+            sequence.Items.Add(any2)
+            Dim attribute1 As Global.System.Xml.Schema.XmlSchemaAttribute = New Global.System.Xml.Schema.XmlSchemaAttribute()
+            attribute1.Name = "namespace"
+            attribute1.FixedValue = ds.Namespace
+            type.Attributes.Add(attribute1)
+            Dim attribute2 As Global.System.Xml.Schema.XmlSchemaAttribute = New Global.System.Xml.Schema.XmlSchemaAttribute()
+            attribute2.Name = "tableTypeName"
+            attribute2.FixedValue = "T_Shz10PerFhyo2_2IppanDataTable"
+            type.Attributes.Add(attribute2)
+            type.Particle = sequence
+            Dim dsSchema As Global.System.Xml.Schema.XmlSchema = ds.GetSchemaSerializable
+            If xs.Contains(dsSchema.TargetNamespace) Then
+                Dim s1 As Global.System.IO.MemoryStream = New Global.System.IO.MemoryStream()
+                Dim s2 As Global.System.IO.MemoryStream = New Global.System.IO.MemoryStream()
+                Try 
+                    Dim schema As Global.System.Xml.Schema.XmlSchema = Nothing
+                    dsSchema.Write(s1)
+                    Dim schemas As Global.System.Collections.IEnumerator = xs.Schemas(dsSchema.TargetNamespace).GetEnumerator
+                    Do While schemas.MoveNext
+                        schema = CType(schemas.Current,Global.System.Xml.Schema.XmlSchema)
+                        s2.SetLength(0)
+                        schema.Write(s2)
+                        If (s1.Length = s2.Length) Then
+                            s1.Position = 0
+                            s2.Position = 0
+                            
+                            Do While ((s1.Position <> s1.Length)  _
+                                        AndAlso (s1.ReadByte = s2.ReadByte))
+                                
+                                
+                            Loop
+                            If (s1.Position = s1.Length) Then
+                                Return type
+                            End If
+                        End If
+                        
+                    Loop
+                Finally
+                    If (Not (s1) Is Nothing) Then
+                        s1.Close
+                    End If
+                    If (Not (s2) Is Nothing) Then
+                        s2.Close
+                    End If
+                End Try
+            End If
+            xs.Add(dsSchema)
+            Return type
+        End Function
+    End Class
+    
+    '''<summary>
+    '''Represents strongly named DataRow class.
+    '''</summary>
+    Partial Public Class T_Shz10PerFhyo2_2IppanRow
+        Inherits Global.System.Data.DataRow
+        
+        Private tableT_Shz10PerFhyo2_2Ippan As T_Shz10PerFhyo2_2IppanDataTable
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+            Me.tableT_Shz10PerFhyo2_2Ippan = CType(Me.Table,T_Shz10PerFhyo2_2IppanDataTable)
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property NJimushoID() As Object
+            Get
+                Return Me(Me.tableT_Shz10PerFhyo2_2Ippan.JimushoIDColumn.ColumnName)
+            End Get
+            Set
+                Me(Me.tableT_Shz10PerFhyo2_2Ippan.JimushoIDColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        Public Property JimushoID() As String
+            Get
+                Return CType(Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableT_Shz10PerFhyo2_2Ippan.JimushoIDColumn.ColumnName)),String)
+            End Get
+            Set
+                Me(Me.tableT_Shz10PerFhyo2_2Ippan.JimushoIDColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property NNaibuID() As Object
+            Get
+                Return Me(Me.tableT_Shz10PerFhyo2_2Ippan.NaibuIDColumn.ColumnName)
+            End Get
+            Set
+                Me(Me.tableT_Shz10PerFhyo2_2Ippan.NaibuIDColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        Public Property NaibuID() As Integer
+            Get
+                Return CType(Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NInt(Me(Me.tableT_Shz10PerFhyo2_2Ippan.NaibuIDColumn.ColumnName)),Integer)
+            End Get
+            Set
+                Me(Me.tableT_Shz10PerFhyo2_2Ippan.NaibuIDColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property NFhyo2_2Kingaku1A() As Object
+            Get
+                Return Me(Me.tableT_Shz10PerFhyo2_2Ippan.Fhyo2_2Kingaku1AColumn.ColumnName)
+            End Get
+            Set
+                Me(Me.tableT_Shz10PerFhyo2_2Ippan.Fhyo2_2Kingaku1AColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        Public Property Fhyo2_2Kingaku1A() As Decimal
+            Get
+                Try 
+                    Return CType(Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableT_Shz10PerFhyo2_2Ippan.Fhyo2_2Kingaku1AColumn.ColumnName)),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'T_Shz10PerFhyo2_2Ippan' にある列 'Fhyo2_2Kingaku1A' の値は DBNull"& _ 
+                            " です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableT_Shz10PerFhyo2_2Ippan.Fhyo2_2Kingaku1AColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property NFhyo2_2Kingaku1AKbn() As Object
+            Get
+                Return Me(Me.tableT_Shz10PerFhyo2_2Ippan.Fhyo2_2Kingaku1AKbnColumn.ColumnName)
+            End Get
+            Set
+                Me(Me.tableT_Shz10PerFhyo2_2Ippan.Fhyo2_2Kingaku1AKbnColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        Public Property Fhyo2_2Kingaku1AKbn() As Boolean
+            Get
+                Try 
+                    Return CType(Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NBool(Me(Me.tableT_Shz10PerFhyo2_2Ippan.Fhyo2_2Kingaku1AKbnColumn.ColumnName)),Boolean)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'T_Shz10PerFhyo2_2Ippan' にある列 'Fhyo2_2Kingaku1AKbn' の値は DBNu"& _ 
+                            "ll です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableT_Shz10PerFhyo2_2Ippan.Fhyo2_2Kingaku1AKbnColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property NFhyo2_2Kingaku1B() As Object
+            Get
+                Return Me(Me.tableT_Shz10PerFhyo2_2Ippan.Fhyo2_2Kingaku1BColumn.ColumnName)
+            End Get
+            Set
+                Me(Me.tableT_Shz10PerFhyo2_2Ippan.Fhyo2_2Kingaku1BColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        Public Property Fhyo2_2Kingaku1B() As Decimal
+            Get
+                Try 
+                    Return CType(Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableT_Shz10PerFhyo2_2Ippan.Fhyo2_2Kingaku1BColumn.ColumnName)),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'T_Shz10PerFhyo2_2Ippan' にある列 'Fhyo2_2Kingaku1B' の値は DBNull"& _ 
+                            " です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableT_Shz10PerFhyo2_2Ippan.Fhyo2_2Kingaku1BColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property NFhyo2_2Kingaku1BKbn() As Object
+            Get
+                Return Me(Me.tableT_Shz10PerFhyo2_2Ippan.Fhyo2_2Kingaku1BKbnColumn.ColumnName)
+            End Get
+            Set
+                Me(Me.tableT_Shz10PerFhyo2_2Ippan.Fhyo2_2Kingaku1BKbnColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        Public Property Fhyo2_2Kingaku1BKbn() As Boolean
+            Get
+                Try 
+                    Return CType(Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NBool(Me(Me.tableT_Shz10PerFhyo2_2Ippan.Fhyo2_2Kingaku1BKbnColumn.ColumnName)),Boolean)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'T_Shz10PerFhyo2_2Ippan' にある列 'Fhyo2_2Kingaku1BKbn' の値は DBNu"& _ 
+                            "ll です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableT_Shz10PerFhyo2_2Ippan.Fhyo2_2Kingaku1BKbnColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property NFhyo2_2Kingaku1C() As Object
+            Get
+                Return Me(Me.tableT_Shz10PerFhyo2_2Ippan.Fhyo2_2Kingaku1CColumn.ColumnName)
+            End Get
+            Set
+                Me(Me.tableT_Shz10PerFhyo2_2Ippan.Fhyo2_2Kingaku1CColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        Public Property Fhyo2_2Kingaku1C() As Decimal
+            Get
+                Try 
+                    Return CType(Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableT_Shz10PerFhyo2_2Ippan.Fhyo2_2Kingaku1CColumn.ColumnName)),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'T_Shz10PerFhyo2_2Ippan' にある列 'Fhyo2_2Kingaku1C' の値は DBNull"& _ 
+                            " です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableT_Shz10PerFhyo2_2Ippan.Fhyo2_2Kingaku1CColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property NFhyo2_2Kingaku1CKbn() As Object
+            Get
+                Return Me(Me.tableT_Shz10PerFhyo2_2Ippan.Fhyo2_2Kingaku1CKbnColumn.ColumnName)
+            End Get
+            Set
+                Me(Me.tableT_Shz10PerFhyo2_2Ippan.Fhyo2_2Kingaku1CKbnColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        Public Property Fhyo2_2Kingaku1CKbn() As Boolean
+            Get
+                Try 
+                    Return CType(Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NBool(Me(Me.tableT_Shz10PerFhyo2_2Ippan.Fhyo2_2Kingaku1CKbnColumn.ColumnName)),Boolean)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'T_Shz10PerFhyo2_2Ippan' にある列 'Fhyo2_2Kingaku1CKbn' の値は DBNu"& _ 
+                            "ll です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableT_Shz10PerFhyo2_2Ippan.Fhyo2_2Kingaku1CKbnColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property NFhyo2_2Kingaku1X() As Object
+            Get
+                Return Me(Me.tableT_Shz10PerFhyo2_2Ippan.Fhyo2_2Kingaku1XColumn.ColumnName)
+            End Get
+            Set
+                Me(Me.tableT_Shz10PerFhyo2_2Ippan.Fhyo2_2Kingaku1XColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        Public Property Fhyo2_2Kingaku1X() As Decimal
+            Get
+                Try 
+                    Return CType(Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableT_Shz10PerFhyo2_2Ippan.Fhyo2_2Kingaku1XColumn.ColumnName)),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'T_Shz10PerFhyo2_2Ippan' にある列 'Fhyo2_2Kingaku1X' の値は DBNull"& _ 
+                            " です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableT_Shz10PerFhyo2_2Ippan.Fhyo2_2Kingaku1XColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property NFhyo2_2Kingaku4X() As Object
+            Get
+                Return Me(Me.tableT_Shz10PerFhyo2_2Ippan.Fhyo2_2Kingaku4XColumn.ColumnName)
+            End Get
+            Set
+                Me(Me.tableT_Shz10PerFhyo2_2Ippan.Fhyo2_2Kingaku4XColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        Public Property Fhyo2_2Kingaku4X() As Decimal
+            Get
+                Try 
+                    Return CType(Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableT_Shz10PerFhyo2_2Ippan.Fhyo2_2Kingaku4XColumn.ColumnName)),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'T_Shz10PerFhyo2_2Ippan' にある列 'Fhyo2_2Kingaku4X' の値は DBNull"& _ 
+                            " です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableT_Shz10PerFhyo2_2Ippan.Fhyo2_2Kingaku4XColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property NFhyo2_2Kingaku7X() As Object
+            Get
+                Return Me(Me.tableT_Shz10PerFhyo2_2Ippan.Fhyo2_2Kingaku7XColumn.ColumnName)
+            End Get
+            Set
+                Me(Me.tableT_Shz10PerFhyo2_2Ippan.Fhyo2_2Kingaku7XColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        Public Property Fhyo2_2Kingaku7X() As Decimal
+            Get
+                Try 
+                    Return CType(Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableT_Shz10PerFhyo2_2Ippan.Fhyo2_2Kingaku7XColumn.ColumnName)),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'T_Shz10PerFhyo2_2Ippan' にある列 'Fhyo2_2Kingaku7X' の値は DBNull"& _ 
+                            " です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableT_Shz10PerFhyo2_2Ippan.Fhyo2_2Kingaku7XColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property NKazeiUriageRate() As Object
+            Get
+                Return Me(Me.tableT_Shz10PerFhyo2_2Ippan.KazeiUriageRateColumn.ColumnName)
+            End Get
+            Set
+                Me(Me.tableT_Shz10PerFhyo2_2Ippan.KazeiUriageRateColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        Public Property KazeiUriageRate() As Decimal
+            Get
+                Try 
+                    Return CType(Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableT_Shz10PerFhyo2_2Ippan.KazeiUriageRateColumn.ColumnName)),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'T_Shz10PerFhyo2_2Ippan' にある列 'KazeiUriageRate' の値は DBNull"& _ 
+                            " です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableT_Shz10PerFhyo2_2Ippan.KazeiUriageRateColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property NKazeiUriageRateKbn() As Object
+            Get
+                Return Me(Me.tableT_Shz10PerFhyo2_2Ippan.KazeiUriageRateKbnColumn.ColumnName)
+            End Get
+            Set
+                Me(Me.tableT_Shz10PerFhyo2_2Ippan.KazeiUriageRateKbnColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        Public Property KazeiUriageRateKbn() As Boolean
+            Get
+                Try 
+                    Return CType(Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NBool(Me(Me.tableT_Shz10PerFhyo2_2Ippan.KazeiUriageRateKbnColumn.ColumnName)),Boolean)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'T_Shz10PerFhyo2_2Ippan' にある列 'KazeiUriageRateKbn' の値は DBNu"& _ 
+                            "ll です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableT_Shz10PerFhyo2_2Ippan.KazeiUriageRateKbnColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property NFhyo2_2Kingaku9A() As Object
+            Get
+                Return Me(Me.tableT_Shz10PerFhyo2_2Ippan.Fhyo2_2Kingaku9AColumn.ColumnName)
+            End Get
+            Set
+                Me(Me.tableT_Shz10PerFhyo2_2Ippan.Fhyo2_2Kingaku9AColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        Public Property Fhyo2_2Kingaku9A() As Decimal
+            Get
+                Try 
+                    Return CType(Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableT_Shz10PerFhyo2_2Ippan.Fhyo2_2Kingaku9AColumn.ColumnName)),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'T_Shz10PerFhyo2_2Ippan' にある列 'Fhyo2_2Kingaku9A' の値は DBNull"& _ 
+                            " です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableT_Shz10PerFhyo2_2Ippan.Fhyo2_2Kingaku9AColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property NFhyo2_2Kingaku9AKbn() As Object
+            Get
+                Return Me(Me.tableT_Shz10PerFhyo2_2Ippan.Fhyo2_2Kingaku9AKbnColumn.ColumnName)
+            End Get
+            Set
+                Me(Me.tableT_Shz10PerFhyo2_2Ippan.Fhyo2_2Kingaku9AKbnColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        Public Property Fhyo2_2Kingaku9AKbn() As Boolean
+            Get
+                Try 
+                    Return CType(Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NBool(Me(Me.tableT_Shz10PerFhyo2_2Ippan.Fhyo2_2Kingaku9AKbnColumn.ColumnName)),Boolean)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'T_Shz10PerFhyo2_2Ippan' にある列 'Fhyo2_2Kingaku9AKbn' の値は DBNu"& _ 
+                            "ll です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableT_Shz10PerFhyo2_2Ippan.Fhyo2_2Kingaku9AKbnColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property NFhyo2_2Kingaku9B() As Object
+            Get
+                Return Me(Me.tableT_Shz10PerFhyo2_2Ippan.Fhyo2_2Kingaku9BColumn.ColumnName)
+            End Get
+            Set
+                Me(Me.tableT_Shz10PerFhyo2_2Ippan.Fhyo2_2Kingaku9BColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        Public Property Fhyo2_2Kingaku9B() As Decimal
+            Get
+                Try 
+                    Return CType(Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableT_Shz10PerFhyo2_2Ippan.Fhyo2_2Kingaku9BColumn.ColumnName)),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'T_Shz10PerFhyo2_2Ippan' にある列 'Fhyo2_2Kingaku9B' の値は DBNull"& _ 
+                            " です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableT_Shz10PerFhyo2_2Ippan.Fhyo2_2Kingaku9BColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property NFhyo2_2Kingaku9BKbn() As Object
+            Get
+                Return Me(Me.tableT_Shz10PerFhyo2_2Ippan.Fhyo2_2Kingaku9BKbnColumn.ColumnName)
+            End Get
+            Set
+                Me(Me.tableT_Shz10PerFhyo2_2Ippan.Fhyo2_2Kingaku9BKbnColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        Public Property Fhyo2_2Kingaku9BKbn() As Boolean
+            Get
+                Try 
+                    Return CType(Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NBool(Me(Me.tableT_Shz10PerFhyo2_2Ippan.Fhyo2_2Kingaku9BKbnColumn.ColumnName)),Boolean)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'T_Shz10PerFhyo2_2Ippan' にある列 'Fhyo2_2Kingaku9BKbn' の値は DBNu"& _ 
+                            "ll です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableT_Shz10PerFhyo2_2Ippan.Fhyo2_2Kingaku9BKbnColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property NFhyo2_2Kingaku9C() As Object
+            Get
+                Return Me(Me.tableT_Shz10PerFhyo2_2Ippan.Fhyo2_2Kingaku9CColumn.ColumnName)
+            End Get
+            Set
+                Me(Me.tableT_Shz10PerFhyo2_2Ippan.Fhyo2_2Kingaku9CColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        Public Property Fhyo2_2Kingaku9C() As Decimal
+            Get
+                Try 
+                    Return CType(Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableT_Shz10PerFhyo2_2Ippan.Fhyo2_2Kingaku9CColumn.ColumnName)),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'T_Shz10PerFhyo2_2Ippan' にある列 'Fhyo2_2Kingaku9C' の値は DBNull"& _ 
+                            " です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableT_Shz10PerFhyo2_2Ippan.Fhyo2_2Kingaku9CColumn.ColumnName) = value
+            End Set
+        End Property
+        
+    End Class
+    
+End Class

@@ -1,0 +1,350 @@
+Partial Public Class Shz10PerShinkokushoIppanData
+    Inherits Global.System.Data.DataSet
+    
+    Partial Public Class T_Shz10PerShinkokushoIppanDataTable
+        Inherits Global.System.Data.TypedTableBase(Of T_Shz10PerShinkokushoIppanRow)
+        
+        Private columnJimushoID As Global.System.Data.DataColumn
+        
+        Private columnNaibuID As Global.System.Data.DataColumn
+        
+        Private columnShinkokushoSofuKbn As Global.System.Data.DataColumn
+        
+        Private columnShokan As Global.System.Data.DataColumn
+        
+        Private columnYohi As Global.System.Data.DataColumn
+        
+        Private columnZeimuShochoName As Global.System.Data.DataColumn
+        
+        Private columnZeimuShochoNameKbn As Global.System.Data.DataColumn
+        
+        Private columnNozeichiAddressInyoMotoKbn As Global.System.Data.DataColumn
+        
+        Private columnNozeichiAddress1 As Global.System.Data.DataColumn
+        
+        Private columnNozeichiAddress2 As Global.System.Data.DataColumn
+        
+        Private columnNozeichiAddressKbn As Global.System.Data.DataColumn
+        
+        Private columnNozeichiTel As Global.System.Data.DataColumn
+        
+        Private columnNozeichiTelKbn As Global.System.Data.DataColumn
+        
+        Private columnYagoFurigana As Global.System.Data.DataColumn
+        
+        Private columnYagoFuriganaKbn As Global.System.Data.DataColumn
+        
+        Private columnYago As Global.System.Data.DataColumn
+        
+        Private columnYagoKbn As Global.System.Data.DataColumn
+        
+        Private columnDaihyoshaFurigana As Global.System.Data.DataColumn
+        
+        Private columnDaihyoshaFuriganaKbn As Global.System.Data.DataColumn
+        
+        Private columnDaihyoshaName As Global.System.Data.DataColumn
+        
+        Private columnDaihyoshaNameKbn As Global.System.Data.DataColumn
+        
+        Private columnFromKazeiKikan As Global.System.Data.DataColumn
+        
+        Private columnToKazeiKikan As Global.System.Data.DataColumn
+        
+        Private columnShinkokushoKbn As Global.System.Data.DataColumn
+        
+        Private columnFromChukanShinkokuKikan As Global.System.Data.DataColumn
+        
+        Private columnToChukanShinkokuKikan As Global.System.Data.DataColumn
+        
+        Private columnIppanKingaku1 As Global.System.Data.DataColumn
+        
+        Private columnIppanKingaku1Kbn As Global.System.Data.DataColumn
+        
+        Private columnIppanKingaku2 As Global.System.Data.DataColumn
+        
+        Private columnIppanKingaku2Kbn As Global.System.Data.DataColumn
+        
+        Private columnIppanKingaku3 As Global.System.Data.DataColumn
+        
+        Private columnIppanKingaku3Kbn As Global.System.Data.DataColumn
+        
+        Private columnIppanKingaku4 As Global.System.Data.DataColumn
+        
+        Private columnIppanKingaku4Kbn As Global.System.Data.DataColumn
+        
+        Private columnIppanKingaku5 As Global.System.Data.DataColumn
+        
+        Private columnIppanKingaku5Kbn As Global.System.Data.DataColumn
+        
+        Private columnIppanKingaku6 As Global.System.Data.DataColumn
+        
+        Private columnIppanKingaku6Kbn As Global.System.Data.DataColumn
+        
+        Private columnIppanKingaku7 As Global.System.Data.DataColumn
+        
+        Private columnIppanKingaku8 As Global.System.Data.DataColumn
+        
+        Private columnIppanKingaku9 As Global.System.Data.DataColumn
+        
+        Private columnIppanKingaku10 As Global.System.Data.DataColumn
+        
+        Private columnIppanKingaku11 As Global.System.Data.DataColumn
+        
+        Private columnIppanKingaku12 As Global.System.Data.DataColumn
+        
+        Private columnIppanKingaku13 As Global.System.Data.DataColumn
+        
+        Private columnIppanKingaku14 As Global.System.Data.DataColumn
+        
+        Private columnIppanKingaku15 As Global.System.Data.DataColumn
+        
+        Private columnIppanKingaku15Kbn As Global.System.Data.DataColumn
+        
+        Private columnIppanKingaku16 As Global.System.Data.DataColumn
+        
+        Private columnIppanKingaku16Kbn As Global.System.Data.DataColumn
+        
+        Private columnIppanKingaku17 As Global.System.Data.DataColumn
+        
+        Private columnIppanKingaku17Kbn As Global.System.Data.DataColumn
+        
+        Private columnIppanKingaku18 As Global.System.Data.DataColumn
+        
+        Private columnIppanKingaku18Kbn As Global.System.Data.DataColumn
+        
+        Private columnIppanKingaku19 As Global.System.Data.DataColumn
+        
+        Private columnIppanKingaku20 As Global.System.Data.DataColumn
+        
+        Private columnIppanKingaku21 As Global.System.Data.DataColumn
+        
+        Private columnIppanKingaku22 As Global.System.Data.DataColumn
+        
+        Private columnIppanKingaku23 As Global.System.Data.DataColumn
+        
+        Private columnIppanKingaku24 As Global.System.Data.DataColumn
+        
+        Private columnIppanKingaku25 As Global.System.Data.DataColumn
+        
+        Private columnIppanKingaku26 As Global.System.Data.DataColumn
+        
+        Private columnIppanKingaku26Kbn As Global.System.Data.DataColumn
+        
+        Private columnKappuKijunYuko As Global.System.Data.DataColumn
+        
+        Private columnKappuKijunMuko As Global.System.Data.DataColumn
+        
+        Private columnNobebaraiKijunYuko As Global.System.Data.DataColumn
+        
+        Private columnNobebaraiKijunMuko As Global.System.Data.DataColumn
+        
+        Private columnKojiShinkoKijunYuko As Global.System.Data.DataColumn
+        
+        Private columnKojiShinkoKijunMuko As Global.System.Data.DataColumn
+        
+        Private columnGenkinShugiYuko As Global.System.Data.DataColumn
+        
+        Private columnGenkinShugiMuko As Global.System.Data.DataColumn
+        
+        Private columnTokureiYuko As Global.System.Data.DataColumn
+        
+        Private columnTokureiMuko As Global.System.Data.DataColumn
+        
+        Private columnKoujoZeigakuCalc As Global.System.Data.DataColumn
+        
+        Private columnKijunkikanKazeiuriage As Global.System.Data.DataColumn
+        
+        Private columnBankName As Global.System.Data.DataColumn
+        
+        Private columnBankKbn As Global.System.Data.DataColumn
+        
+        Private columnShitenName As Global.System.Data.DataColumn
+        
+        Private columnShitenNameKbn As Global.System.Data.DataColumn
+        
+        Private columnShitenKbn As Global.System.Data.DataColumn
+        
+        Private columnYokinName As Global.System.Data.DataColumn
+        
+        Private columnKozaBango As Global.System.Data.DataColumn
+        
+        Private columnKozaBangoKbn As Global.System.Data.DataColumn
+        
+        Private columnYubinkyokuName As Global.System.Data.DataColumn
+        
+        Private columnYokinNo1 As Global.System.Data.DataColumn
+        
+        Private columnYokinNo2 As Global.System.Data.DataColumn
+        
+        Private columnZeirishiho30Jo As Global.System.Data.DataColumn
+        
+        Private columnZeirishiho30JoKbn As Global.System.Data.DataColumn
+        
+        Private columnZeirishiho33Jo2 As Global.System.Data.DataColumn
+        
+        Private columnZeirishiho33Jo2Kbn As Global.System.Data.DataColumn
+        
+        Private columnRangaiUpper1 As Global.System.Data.DataColumn
+        
+        Private columnRangaiUpper2 As Global.System.Data.DataColumn
+        
+        Private columnRangaiLower1 As Global.System.Data.DataColumn
+        
+        Private columnRangaiLower2 As Global.System.Data.DataColumn
+        
+        Private columnCoronaKbn As Global.System.Data.DataColumn
+        
+        Private columnShinkokushoYoshiki2Kbn As Global.System.Data.DataColumn
+        
+        Private columnFurikaeKeizokuKbn As Global.System.Data.DataColumn
+        
+        Private columnKozaDoiKbn As Global.System.Data.DataColumn
+        
+        Private columnTsuchiKiboKbn As Global.System.Data.DataColumn
+        
+        Private columnRowVersion As Global.System.Data.DataColumn
+        
+        Private columnLastUpdateUserID As Global.System.Data.DataColumn
+        
+        Private columnLastUpdateTime As Global.System.Data.DataColumn
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Overloads Function AddT_Shz10PerShinkokushoIppanRow(ByVal JimushoID As String, ByVal NaibuID As Integer, ByVal ShinkokushoSofuKbn As Boolean, ByVal Shokan As String, ByVal Yohi As String, ByVal ZeimuShochoName As String, ByVal ZeimuShochoNameKbn As Boolean, ByVal NozeichiAddressInyoMotoKbn As String, ByVal NozeichiAddress1 As String, ByVal NozeichiAddress2 As String, ByVal NozeichiAddressKbn As Boolean, ByVal NozeichiTel As String, ByVal NozeichiTelKbn As Boolean, ByVal YagoFurigana As String, ByVal YagoFuriganaKbn As Boolean, ByVal Yago As String, ByVal YagoKbn As Boolean, ByVal DaihyoshaFurigana As String, ByVal DaihyoshaFuriganaKbn As Boolean, ByVal DaihyoshaName As String, ByVal DaihyoshaNameKbn As Boolean, ByVal FromKazeiKikan As Date, ByVal ToKazeiKikan As Date, ByVal ShinkokushoKbn As String, ByVal FromChukanShinkokuKikan As Date, ByVal ToChukanShinkokuKikan As Date, ByVal IppanKingaku1 As Decimal, ByVal IppanKingaku1Kbn As Boolean, ByVal IppanKingaku2 As Decimal, ByVal IppanKingaku2Kbn As Boolean, ByVal IppanKingaku3 As Decimal, ByVal IppanKingaku3Kbn As Boolean, ByVal IppanKingaku4 As Decimal, ByVal IppanKingaku4Kbn As Boolean, ByVal IppanKingaku5 As Decimal, ByVal IppanKingaku5Kbn As Boolean, ByVal IppanKingaku6 As Decimal, ByVal IppanKingaku6Kbn As Boolean, ByVal IppanKingaku7 As Decimal, ByVal IppanKingaku8 As Decimal, ByVal IppanKingaku9 As Decimal, ByVal IppanKingaku10 As Decimal, ByVal IppanKingaku11 As Decimal, ByVal IppanKingaku12 As Decimal, ByVal IppanKingaku13 As Decimal, ByVal IppanKingaku14 As Decimal, ByVal IppanKingaku15 As Decimal, ByVal IppanKingaku15Kbn As Boolean, ByVal IppanKingaku16 As Decimal, ByVal IppanKingaku16Kbn As Boolean, ByVal IppanKingaku17 As Decimal, ByVal IppanKingaku17Kbn As Boolean, ByVal IppanKingaku18 As Decimal, ByVal IppanKingaku18Kbn As Boolean, ByVal IppanKingaku19 As Decimal, ByVal IppanKingaku20 As Decimal, ByVal IppanKingaku21 As Decimal, ByVal IppanKingaku22 As Decimal, ByVal IppanKingaku23 As Decimal, ByVal IppanKingaku24 As Decimal, ByVal IppanKingaku25 As Decimal, ByVal IppanKingaku26 As Decimal, ByVal IppanKingaku26Kbn As Boolean, ByVal KappuKijunYuko As Boolean, ByVal KappuKijunMuko As Boolean, ByVal NobebaraiKijunYuko As Boolean, ByVal NobebaraiKijunMuko As Boolean, ByVal KojiShinkoKijunYuko As Boolean, ByVal KojiShinkoKijunMuko As Boolean, ByVal GenkinShugiYuko As Boolean, ByVal GenkinShugiMuko As Boolean, ByVal TokureiYuko As Boolean, ByVal TokureiMuko As Boolean, ByVal KoujoZeigakuCalc As String, ByVal KijunkikanKazeiuriage As Decimal, ByVal BankName As String, ByVal BankKbn As String, ByVal ShitenName As String, ByVal ShitenNameKbn As Boolean, ByVal ShitenKbn As String, ByVal YokinName As String, ByVal KozaBango As String, ByVal KozaBangoKbn As Boolean, ByVal YubinkyokuName As String, ByVal YokinNo1 As String, ByVal YokinNo2 As String, ByVal Zeirishiho30Jo As Boolean, ByVal Zeirishiho30JoKbn As Boolean, ByVal Zeirishiho33Jo2 As Boolean, ByVal Zeirishiho33Jo2Kbn As Boolean, ByVal RangaiUpper1 As String, ByVal RangaiUpper2 As String, ByVal RangaiLower1 As String, ByVal RangaiLower2 As String, ByVal CoronaKbn As Boolean, ByVal ShinkokushoYoshiki2Kbn As String, ByVal FurikaeKeizokuKbn As Boolean, ByVal KozaDoiKbn As Boolean, ByVal TsuchiKiboKbn As Boolean, ByVal RowVersion() As Byte, ByVal LastUpdateUserID As String, ByVal LastUpdateTime As Date) As T_Shz10PerShinkokushoIppanRow
+            Dim rowT_Shz10PerShinkokushoIppanRow As T_Shz10PerShinkokushoIppanRow = CType(Me.NewRow,T_Shz10PerShinkokushoIppanRow)
+            Dim columnValuesArray() As Object = New Object() {JimushoID, NaibuID, ShinkokushoSofuKbn, Shokan, Yohi, ZeimuShochoName, ZeimuShochoNameKbn, NozeichiAddressInyoMotoKbn, NozeichiAddress1, NozeichiAddress2, NozeichiAddressKbn, NozeichiTel, NozeichiTelKbn, YagoFurigana, YagoFuriganaKbn, Yago, YagoKbn, DaihyoshaFurigana, DaihyoshaFuriganaKbn, DaihyoshaName, DaihyoshaNameKbn, FromKazeiKikan, ToKazeiKikan, ShinkokushoKbn, FromChukanShinkokuKikan, ToChukanShinkokuKikan, IppanKingaku1, IppanKingaku1Kbn, IppanKingaku2, IppanKingaku2Kbn, IppanKingaku3, IppanKingaku3Kbn, IppanKingaku4, IppanKingaku4Kbn, IppanKingaku5, IppanKingaku5Kbn, IppanKingaku6, IppanKingaku6Kbn, IppanKingaku7, IppanKingaku8, IppanKingaku9, IppanKingaku10, IppanKingaku11, IppanKingaku12, IppanKingaku13, IppanKingaku14, IppanKingaku15, IppanKingaku15Kbn, IppanKingaku16, IppanKingaku16Kbn, IppanKingaku17, IppanKingaku17Kbn, IppanKingaku18, IppanKingaku18Kbn, IppanKingaku19, IppanKingaku20, IppanKingaku21, IppanKingaku22, IppanKingaku23, IppanKingaku24, IppanKingaku25, IppanKingaku26, IppanKingaku26Kbn, KappuKijunYuko, KappuKijunMuko, NobebaraiKijunYuko, NobebaraiKijunMuko, KojiShinkoKijunYuko, KojiShinkoKijunMuko, GenkinShugiYuko, GenkinShugiMuko, TokureiYuko, TokureiMuko, KoujoZeigakuCalc, KijunkikanKazeiuriage, BankName, BankKbn, ShitenName, ShitenNameKbn, ShitenKbn, YokinName, KozaBango, KozaBangoKbn, YubinkyokuName, YokinNo1, YokinNo2, Zeirishiho30Jo, Zeirishiho30JoKbn, Zeirishiho33Jo2, Zeirishiho33Jo2Kbn, RangaiUpper1, RangaiUpper2, RangaiLower1, RangaiLower2, CoronaKbn, ShinkokushoYoshiki2Kbn, FurikaeKeizokuKbn, KozaDoiKbn, TsuchiKiboKbn, RowVersion, LastUpdateUserID, LastUpdateTime}
+            rowT_Shz10PerShinkokushoIppanRow.ItemArray = columnValuesArray
+            Me.Rows.Add(rowT_Shz10PerShinkokushoIppanRow)
+            Return rowT_Shz10PerShinkokushoIppanRow
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function FindByJimushoIDNaibuID(ByVal JimushoID As String, ByVal NaibuID As Integer) As T_Shz10PerShinkokushoIppanRow
+            Return CType(Me.Rows.Find(New Object() {JimushoID, NaibuID}),T_Shz10PerShinkokushoIppanRow)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Overrides Function Clone() As Global.System.Data.DataTable
+            Dim cln As T_Shz10PerShinkokushoIppanDataTable = CType(MyBase.Clone,T_Shz10PerShinkokushoIppanDataTable)
+            cln.InitVars
+            Return cln
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Protected Overrides Function CreateInstance() As Global.System.Data.DataTable
+            Return New T_Shz10PerShinkokushoIppanDataTable()
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Friend Sub InitVars()
+            Me.columnJimushoID = MyBase.Columns("JimushoID")
+            Me.columnNaibuID = MyBase.Columns("NaibuID")
+            Me.columnShinkokushoSofuKbn = MyBase.Columns("ShinkokushoSofuKbn")
+            Me.columnShokan = MyBase.Columns("Shokan")
+            Me.columnYohi = MyBase.Columns("Yohi")
+            Me.columnZeimuShochoName = MyBase.Columns("ZeimuShochoName")
+            Me.columnZeimuShochoNameKbn = MyBase.Columns("ZeimuShochoNameKbn")
+            Me.columnNozeichiAddressInyoMotoKbn = MyBase.Columns("NozeichiAddressInyoMotoKbn")
+            Me.columnNozeichiAddress1 = MyBase.Columns("NozeichiAddress1")
+            Me.columnNozeichiAddress2 = MyBase.Columns("NozeichiAddress2")
+            Me.columnNozeichiAddressKbn = MyBase.Columns("NozeichiAddressKbn")
+            Me.columnNozeichiTel = MyBase.Columns("NozeichiTel")
+            Me.columnNozeichiTelKbn = MyBase.Columns("NozeichiTelKbn")
+            Me.columnYagoFurigana = MyBase.Columns("YagoFurigana")
+            Me.columnYagoFuriganaKbn = MyBase.Columns("YagoFuriganaKbn")
+            Me.columnYago = MyBase.Columns("Yago")
+            Me.columnYagoKbn = MyBase.Columns("YagoKbn")
+            Me.columnDaihyoshaFurigana = MyBase.Columns("DaihyoshaFurigana")
+            Me.columnDaihyoshaFuriganaKbn = MyBase.Columns("DaihyoshaFuriganaKbn")
+            Me.columnDaihyoshaName = MyBase.Columns("DaihyoshaName")
+            Me.columnDaihyoshaNameKbn = MyBase.Columns("DaihyoshaNameKbn")
+            Me.columnFromKazeiKikan = MyBase.Columns("FromKazeiKikan")
+            Me.columnToKazeiKikan = MyBase.Columns("ToKazeiKikan")
+            Me.columnShinkokushoKbn = MyBase.Columns("ShinkokushoKbn")
+            Me.columnFromChukanShinkokuKikan = MyBase.Columns("FromChukanShinkokuKikan")
+            Me.columnToChukanShinkokuKikan = MyBase.Columns("ToChukanShinkokuKikan")
+            Me.columnIppanKingaku1 = MyBase.Columns("IppanKingaku1")
+            Me.columnIppanKingaku1Kbn = MyBase.Columns("IppanKingaku1Kbn")
+            Me.columnIppanKingaku2 = MyBase.Columns("IppanKingaku2")
+            Me.columnIppanKingaku2Kbn = MyBase.Columns("IppanKingaku2Kbn")
+            Me.columnIppanKingaku3 = MyBase.Columns("IppanKingaku3")
+            Me.columnIppanKingaku3Kbn = MyBase.Columns("IppanKingaku3Kbn")
+            Me.columnIppanKingaku4 = MyBase.Columns("IppanKingaku4")
+            Me.columnIppanKingaku4Kbn = MyBase.Columns("IppanKingaku4Kbn")
+            Me.columnIppanKingaku5 = MyBase.Columns("IppanKingaku5")
+            Me.columnIppanKingaku5Kbn = MyBase.Columns("IppanKingaku5Kbn")
+            Me.columnIppanKingaku6 = MyBase.Columns("IppanKingaku6")
+            Me.columnIppanKingaku6Kbn = MyBase.Columns("IppanKingaku6Kbn")
+            Me.columnIppanKingaku7 = MyBase.Columns("IppanKingaku7")
+            Me.columnIppanKingaku8 = MyBase.Columns("IppanKingaku8")
+            Me.columnIppanKingaku9 = MyBase.Columns("IppanKingaku9")
+            Me.columnIppanKingaku10 = MyBase.Columns("IppanKingaku10")
+            Me.columnIppanKingaku11 = MyBase.Columns("IppanKingaku11")
+            Me.columnIppanKingaku12 = MyBase.Columns("IppanKingaku12")
+            Me.columnIppanKingaku13 = MyBase.Columns("IppanKingaku13")
+            Me.columnIppanKingaku14 = MyBase.Columns("IppanKingaku14")
+            Me.columnIppanKingaku15 = MyBase.Columns("IppanKingaku15")
+            Me.columnIppanKingaku15Kbn = MyBase.Columns("IppanKingaku15Kbn")
+            Me.columnIppanKingaku16 = MyBase.Columns("IppanKingaku16")
+            Me.columnIppanKingaku16Kbn = MyBase.Columns("IppanKingaku16Kbn")
+            Me.columnIppanKingaku17 = MyBase.Columns("IppanKingaku17")
+            Me.columnIppanKingaku17Kbn = MyBase.Columns("IppanKingaku17Kbn")
+            Me.columnIppanKingaku18 = MyBase.Columns("IppanKingaku18")
+            Me.columnIppanKingaku18Kbn = MyBase.Columns("IppanKingaku18Kbn")
+            Me.columnIppanKingaku19 = MyBase.Columns("IppanKingaku19")
+            Me.columnIppanKingaku20 = MyBase.Columns("IppanKingaku20")
+            Me.columnIppanKingaku21 = MyBase.Columns("IppanKingaku21")
+            Me.columnIppanKingaku22 = MyBase.Columns("IppanKingaku22")
+            Me.columnIppanKingaku23 = MyBase.Columns("IppanKingaku23")
+            Me.columnIppanKingaku24 = MyBase.Columns("IppanKingaku24")
+            Me.columnIppanKingaku25 = MyBase.Columns("IppanKingaku25")
+            Me.columnIppanKingaku26 = MyBase.Columns("IppanKingaku26")
+            Me.columnIppanKingaku26Kbn = MyBase.Columns("IppanKingaku26Kbn")
+            Me.columnKappuKijunYuko = MyBase.Columns("KappuKijunYuko")
+            Me.columnKappuKijunMuko = MyBase.Columns("KappuKijunMuko")
+            Me.columnNobebaraiKijunYuko = MyBase.Columns("NobebaraiKijunYuko")
+            Me.columnNobebaraiKijunMuko = MyBase.Columns("NobebaraiKijunMuko")
+            Me.columnKojiShinkoKijunYuko = MyBase.Columns("KojiShinkoKijunYuko")
+            Me.columnKojiShinkoKijunMuko = MyBase.Columns("KojiShinkoKijunMuko")
+            Me.columnGenkinShugiYuko = MyBase.Columns("GenkinShugiYuko")
+            Me.columnGenkinShugiMuko = MyBase.Columns("GenkinShugiMuko")
+            Me.columnTokureiYuko = MyBase.Columns("TokureiYuko")
+            Me.columnTokureiMuko = MyBase.Columns("TokureiMuko")
+            Me.columnKoujoZeigakuCalc = MyBase.Columns("KoujoZeigakuCalc")
+            Me.columnKijunkikanKazeiuriage = MyBase.Columns("KijunkikanKazeiuriage")
+            Me.columnBankName = MyBase.Columns("BankName")
+            Me.columnBankKbn = MyBase.Columns("BankKbn")
+            Me.columnShitenName = MyBase.Columns("ShitenName")
+            Me.columnShitenNameKbn = MyBase.Columns("ShitenNameKbn")
+            Me.columnShitenKbn = MyBase.Columns("ShitenKbn")
+            Me.columnYokinName = MyBase.Columns("YokinName")
+            Me.columnKozaBango = MyBase.Columns("KozaBango")
+            Me.columnKozaBangoKbn = MyBase.Columns("KozaBangoKbn")
+            Me.columnYubinkyokuName = MyBase.Columns("YubinkyokuName")
+            Me.columnYokinNo1 = MyBase.Columns("YokinNo1")
+            Me.columnYokinNo2 = MyBase.Columns("YokinNo2")
+            Me.columnZeirishiho30Jo = MyBase.Columns("Zeirishiho30Jo")
+            Me.columnZeirishiho30JoKbn = MyBase.Columns("Zeirishiho30JoKbn")
+            Me.columnZeirishiho33Jo2 = MyBase.Columns("Zeirishiho33Jo2")
+            Me.columnZeirishiho33Jo2Kbn = MyBase.Columns("Zeirishiho33Jo2Kbn")
+            Me.columnRangaiUpper1 = MyBase.Columns("RangaiUpper1")
+            Me.columnRangaiUpper2 = MyBase.Columns("RangaiUpper2")
+            Me.columnRangaiLower1 = MyBase.Columns("RangaiLower1")
+            Me.columnRangaiLower2 = MyBase.Columns("RangaiLower2")
+            Me.columnCoronaKbn = MyBase.Columns("CoronaKbn")
+            Me.columnShinkokushoYoshiki2Kbn = MyBase.Columns("ShinkokushoYoshiki2Kbn")
+            Me.columnFurikaeKeizokuKbn = MyBase.Columns("FurikaeKeizokuKbn")
+            Me.columnKozaDoiKbn = MyBase.Columns("KozaDoiKbn")
+            Me.columnTsuchiKiboKbn = MyBase.Columns("TsuchiKiboKbn")
+            Me.columnRowVersion = MyBase.Columns("RowVersion")
+            Me.columnLastUpdateUserID = MyBase.Columns("LastUpdateUserID")
+            Me.columnLastUpdateTime = MyBase.Columns("LastUpdateTime")
+        End Sub
+        
+    End Class
+    
+End Class

@@ -1,0 +1,545 @@
+Option Strict Off
+Option Explicit On
+
+Imports Jalnorex.Ixvorio.Framework.Library
+
+Partial Public Class ShzVR060KazeiJigyoData
+    Inherits Global.System.Data.DataSet
+    
+    Partial Public Class T_ShzVR060KazeiJigyoDataTable
+        Inherits Global.System.Data.TypedTableBase(Of T_ShzVR060KazeiJigyoRow)
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function NewT_ShzVR060KazeiJigyoRow() As T_ShzVR060KazeiJigyoRow
+            Return CType(Me.NewRow,T_ShzVR060KazeiJigyoRow)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
+            Return New T_ShzVR060KazeiJigyoRow(builder)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Protected Overrides Function GetRowType() As Global.System.Type
+            Return GetType(T_ShzVR060KazeiJigyoRow)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Protected Overrides Sub OnRowChanged(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowChanged(e)
+            If (Not (Me.T_ShzVR060KazeiJigyoRowChangedEvent) Is Nothing) Then
+                RaiseEvent T_ShzVR060KazeiJigyoRowChanged(Me, New T_ShzVR060KazeiJigyoRowChangeEvent(CType(e.Row,T_ShzVR060KazeiJigyoRow), e.Action))
+            End If
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Protected Overrides Sub OnRowChanging(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowChanging(e)
+            If (Not (Me.T_ShzVR060KazeiJigyoRowChangingEvent) Is Nothing) Then
+                RaiseEvent T_ShzVR060KazeiJigyoRowChanging(Me, New T_ShzVR060KazeiJigyoRowChangeEvent(CType(e.Row,T_ShzVR060KazeiJigyoRow), e.Action))
+            End If
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Protected Overrides Sub OnRowDeleted(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowDeleted(e)
+            If (Not (Me.T_ShzVR060KazeiJigyoRowDeletedEvent) Is Nothing) Then
+                RaiseEvent T_ShzVR060KazeiJigyoRowDeleted(Me, New T_ShzVR060KazeiJigyoRowChangeEvent(CType(e.Row,T_ShzVR060KazeiJigyoRow), e.Action))
+            End If
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowDeleting(e)
+            If (Not (Me.T_ShzVR060KazeiJigyoRowDeletingEvent) Is Nothing) Then
+                RaiseEvent T_ShzVR060KazeiJigyoRowDeleting(Me, New T_ShzVR060KazeiJigyoRowChangeEvent(CType(e.Row,T_ShzVR060KazeiJigyoRow), e.Action))
+            End If
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub RemoveT_ShzVR060KazeiJigyoRow(ByVal row As T_ShzVR060KazeiJigyoRow)
+            Me.Rows.Remove(row)
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Shared Function GetTypedTableSchema(ByVal xs As Global.System.Xml.Schema.XmlSchemaSet) As Global.System.Xml.Schema.XmlSchemaComplexType
+            Dim type As Global.System.Xml.Schema.XmlSchemaComplexType = New Global.System.Xml.Schema.XmlSchemaComplexType()
+            Dim sequence As Global.System.Xml.Schema.XmlSchemaSequence = New Global.System.Xml.Schema.XmlSchemaSequence()
+            Dim ds As ShzVR060KazeiJigyoData = New ShzVR060KazeiJigyoData()
+            Dim any1 As Global.System.Xml.Schema.XmlSchemaAny = New Global.System.Xml.Schema.XmlSchemaAny()
+            any1.MinOccurs = New Decimal(0)
+            any1.MaxOccurs = Decimal.MaxValue
+            any1.ProcessContents = Global.System.Xml.Schema.XmlSchemaContentProcessing.Lax
+            sequence.Items.Add(any1)
+            Dim any2 As Global.System.Xml.Schema.XmlSchemaAny = New Global.System.Xml.Schema.XmlSchemaAny()
+            any2.Namespace = "urn:schemas-microsoft-com:xml-diffgram-v1"
+            any2.MinOccurs = New Decimal(1)
+            any2.ProcessContents = Global.System.Xml.Schema.XmlSchemaContentProcessing.Lax
+            sequence.Items.Add(any2)
+            Dim attribute1 As Global.System.Xml.Schema.XmlSchemaAttribute = New Global.System.Xml.Schema.XmlSchemaAttribute()
+            attribute1.Name = "namespace"
+            attribute1.FixedValue = ds.Namespace
+            type.Attributes.Add(attribute1)
+            Dim attribute2 As Global.System.Xml.Schema.XmlSchemaAttribute = New Global.System.Xml.Schema.XmlSchemaAttribute()
+            attribute2.Name = "tableTypeName"
+            attribute2.FixedValue = "T_ShzVR060KazeiJigyoDataTable"
+            type.Attributes.Add(attribute2)
+            type.Particle = sequence
+            Dim dsSchema As Global.System.Xml.Schema.XmlSchema = ds.GetSchemaSerializable
+            If xs.Contains(dsSchema.TargetNamespace) Then
+                Dim s1 As Global.System.IO.MemoryStream = New Global.System.IO.MemoryStream()
+                Dim s2 As Global.System.IO.MemoryStream = New Global.System.IO.MemoryStream()
+                Try 
+                    Dim schema As Global.System.Xml.Schema.XmlSchema = Nothing
+                    dsSchema.Write(s1)
+                    Dim schemas As Global.System.Collections.IEnumerator = xs.Schemas(dsSchema.TargetNamespace).GetEnumerator
+                    Do While schemas.MoveNext
+                        schema = CType(schemas.Current,Global.System.Xml.Schema.XmlSchema)
+                        s2.SetLength(0)
+                        schema.Write(s2)
+                        If (s1.Length = s2.Length) Then
+                            s1.Position = 0
+                            s2.Position = 0
+                            
+                            Do While ((s1.Position <> s1.Length)  _
+                                        AndAlso (s1.ReadByte = s2.ReadByte))
+                                
+                                
+                            Loop
+                            If (s1.Position = s1.Length) Then
+                                Return type
+                            End If
+                        End If
+                        
+                    Loop
+                Finally
+                    If (Not (s1) Is Nothing) Then
+                        s1.Close
+                    End If
+                    If (Not (s2) Is Nothing) Then
+                        s2.Close
+                    End If
+                End Try
+            End If
+            xs.Add(dsSchema)
+            Return type
+        End Function
+    End Class
+    
+    '''<summary>
+    '''Represents strongly named DataRow class.
+    '''</summary>
+    Partial Public Class T_ShzVR060KazeiJigyoRow
+        Inherits Global.System.Data.DataRow
+        
+        Private tableT_ShzVR060KazeiJigyo As T_ShzVR060KazeiJigyoDataTable
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+            Me.tableT_ShzVR060KazeiJigyo = CType(Me.Table,T_ShzVR060KazeiJigyoDataTable)
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property NJimushoID() As Object
+            Get
+                Return Me(Me.tableT_ShzVR060KazeiJigyo.JimushoIDColumn.ColumnName)
+            End Get
+            Set
+                Me(Me.tableT_ShzVR060KazeiJigyo.JimushoIDColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        Public Property JimushoID() As String
+            Get
+                Return NullReplace.NStr(Me(Me.tableT_ShzVR060KazeiJigyo.JimushoIDColumn.ColumnName))
+            End Get
+            Set
+                Me(Me.tableT_ShzVR060KazeiJigyo.JimushoIDColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property NNaibuID() As Object
+            Get
+                Return Me(Me.tableT_ShzVR060KazeiJigyo.NaibuIDColumn.ColumnName)
+            End Get
+            Set
+                Me(Me.tableT_ShzVR060KazeiJigyo.NaibuIDColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        Public Property NaibuID() As Integer
+            Get
+                Return NullReplace.NInt(Me(Me.tableT_ShzVR060KazeiJigyo.NaibuIDColumn.ColumnName))
+            End Get
+            Set
+                Me(Me.tableT_ShzVR060KazeiJigyo.NaibuIDColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property NJigyoKazei1A() As Object
+            Get
+                Return Me(Me.tableT_ShzVR060KazeiJigyo.JigyoKazei1AColumn.ColumnName)
+            End Get
+            Set
+                Me(Me.tableT_ShzVR060KazeiJigyo.JigyoKazei1AColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        Public Property JigyoKazei1A() As Decimal
+            Get
+                Try 
+                    Return NullReplace.NDec(Me(Me.tableT_ShzVR060KazeiJigyo.JigyoKazei1AColumn.ColumnName))
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'T_ShzVR060KazeiJigyo' にある列 'JigyoKazei1A' の値は DBNull です。"& _ 
+                            "",e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableT_ShzVR060KazeiJigyo.JigyoKazei1AColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property NJigyoKazei1B() As Object
+            Get
+                Return Me(Me.tableT_ShzVR060KazeiJigyo.JigyoKazei1BColumn.ColumnName)
+            End Get
+            Set
+                Me(Me.tableT_ShzVR060KazeiJigyo.JigyoKazei1BColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        Public Property JigyoKazei1B() As Decimal
+            Get
+                Try 
+                    Return NullReplace.NDec(Me(Me.tableT_ShzVR060KazeiJigyo.JigyoKazei1BColumn.ColumnName))
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'T_ShzVR060KazeiJigyo' にある列 'JigyoKazei1B' の値は DBNull です。"& _ 
+                            "",e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableT_ShzVR060KazeiJigyo.JigyoKazei1BColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property NJigyoKazei1C() As Object
+            Get
+                Return Me(Me.tableT_ShzVR060KazeiJigyo.JigyoKazei1CColumn.ColumnName)
+            End Get
+            Set
+                Me(Me.tableT_ShzVR060KazeiJigyo.JigyoKazei1CColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        Public Property JigyoKazei1C() As Decimal
+            Get
+                Try 
+                    Return NullReplace.NDec(Me(Me.tableT_ShzVR060KazeiJigyo.JigyoKazei1CColumn.ColumnName))
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'T_ShzVR060KazeiJigyo' にある列 'JigyoKazei1C' の値は DBNull です。"& _ 
+                            "",e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableT_ShzVR060KazeiJigyo.JigyoKazei1CColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property NJigyoKazei1D() As Object
+            Get
+                Return Me(Me.tableT_ShzVR060KazeiJigyo.JigyoKazei1DColumn.ColumnName)
+            End Get
+            Set
+                Me(Me.tableT_ShzVR060KazeiJigyo.JigyoKazei1DColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        Public Property JigyoKazei1D() As Decimal
+            Get
+                Try 
+                    Return NullReplace.NDec(Me(Me.tableT_ShzVR060KazeiJigyo.JigyoKazei1DColumn.ColumnName))
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'T_ShzVR060KazeiJigyo' にある列 'JigyoKazei1D' の値は DBNull です。"& _ 
+                            "",e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableT_ShzVR060KazeiJigyo.JigyoKazei1DColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property NJigyoKazei1F() As Object
+            Get
+                Return Me(Me.tableT_ShzVR060KazeiJigyo.JigyoKazei1FColumn.ColumnName)
+            End Get
+            Set
+                Me(Me.tableT_ShzVR060KazeiJigyo.JigyoKazei1FColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        Public Property JigyoKazei1F() As Decimal
+            Get
+                Try 
+                    Return NullReplace.NDec(Me(Me.tableT_ShzVR060KazeiJigyo.JigyoKazei1FColumn.ColumnName))
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'T_ShzVR060KazeiJigyo' にある列 'JigyoKazei1F' の値は DBNull です。"& _ 
+                            "",e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableT_ShzVR060KazeiJigyo.JigyoKazei1FColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property NJigyoKazei2A() As Object
+            Get
+                Return Me(Me.tableT_ShzVR060KazeiJigyo.JigyoKazei2AColumn.ColumnName)
+            End Get
+            Set
+                Me(Me.tableT_ShzVR060KazeiJigyo.JigyoKazei2AColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        Public Property JigyoKazei2A() As Decimal
+            Get
+                Try 
+                    Return NullReplace.NDec(Me(Me.tableT_ShzVR060KazeiJigyo.JigyoKazei2AColumn.ColumnName))
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'T_ShzVR060KazeiJigyo' にある列 'JigyoKazei2A' の値は DBNull です。"& _ 
+                            "",e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableT_ShzVR060KazeiJigyo.JigyoKazei2AColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property NJigyoKazei3A() As Object
+            Get
+                Return Me(Me.tableT_ShzVR060KazeiJigyo.JigyoKazei3AColumn.ColumnName)
+            End Get
+            Set
+                Me(Me.tableT_ShzVR060KazeiJigyo.JigyoKazei3AColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        Public Property JigyoKazei3A() As Decimal
+            Get
+                Try 
+                    Return NullReplace.NDec(Me(Me.tableT_ShzVR060KazeiJigyo.JigyoKazei3AColumn.ColumnName))
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'T_ShzVR060KazeiJigyo' にある列 'JigyoKazei3A' の値は DBNull です。"& _ 
+                            "",e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableT_ShzVR060KazeiJigyo.JigyoKazei3AColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property NJigyoKazei3B() As Object
+            Get
+                Return Me(Me.tableT_ShzVR060KazeiJigyo.JigyoKazei3BColumn.ColumnName)
+            End Get
+            Set
+                Me(Me.tableT_ShzVR060KazeiJigyo.JigyoKazei3BColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        Public Property JigyoKazei3B() As Decimal
+            Get
+                Try 
+                    Return NullReplace.NDec(Me(Me.tableT_ShzVR060KazeiJigyo.JigyoKazei3BColumn.ColumnName))
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'T_ShzVR060KazeiJigyo' にある列 'JigyoKazei3B' の値は DBNull です。"& _ 
+                            "",e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableT_ShzVR060KazeiJigyo.JigyoKazei3BColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property NJigyoKazei3C() As Object
+            Get
+                Return Me(Me.tableT_ShzVR060KazeiJigyo.JigyoKazei3CColumn.ColumnName)
+            End Get
+            Set
+                Me(Me.tableT_ShzVR060KazeiJigyo.JigyoKazei3CColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        Public Property JigyoKazei3C() As Decimal
+            Get
+                Try 
+                    Return NullReplace.NDec(Me(Me.tableT_ShzVR060KazeiJigyo.JigyoKazei3CColumn.ColumnName))
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'T_ShzVR060KazeiJigyo' にある列 'JigyoKazei3C' の値は DBNull です。"& _ 
+                            "",e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableT_ShzVR060KazeiJigyo.JigyoKazei3CColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property NJigyoKazei3D() As Object
+            Get
+                Return Me(Me.tableT_ShzVR060KazeiJigyo.JigyoKazei3DColumn.ColumnName)
+            End Get
+            Set
+                Me(Me.tableT_ShzVR060KazeiJigyo.JigyoKazei3DColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        Public Property JigyoKazei3D() As Decimal
+            Get
+                Try 
+                    Return NullReplace.NDec(Me(Me.tableT_ShzVR060KazeiJigyo.JigyoKazei3DColumn.ColumnName))
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'T_ShzVR060KazeiJigyo' にある列 'JigyoKazei3D' の値は DBNull です。"& _ 
+                            "",e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableT_ShzVR060KazeiJigyo.JigyoKazei3DColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property NJigyoKazei3E() As Object
+            Get
+                Return Me(Me.tableT_ShzVR060KazeiJigyo.JigyoKazei3EColumn.ColumnName)
+            End Get
+            Set
+                Me(Me.tableT_ShzVR060KazeiJigyo.JigyoKazei3EColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        Public Property JigyoKazei3E() As Decimal
+            Get
+                Try 
+                    Return NullReplace.NDec(Me(Me.tableT_ShzVR060KazeiJigyo.JigyoKazei3EColumn.ColumnName))
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'T_ShzVR060KazeiJigyo' にある列 'JigyoKazei3E' の値は DBNull です。"& _ 
+                            "",e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableT_ShzVR060KazeiJigyo.JigyoKazei3EColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property NJigyoKazei3F() As Object
+            Get
+                Return Me(Me.tableT_ShzVR060KazeiJigyo.JigyoKazei3FColumn.ColumnName)
+            End Get
+            Set
+                Me(Me.tableT_ShzVR060KazeiJigyo.JigyoKazei3FColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        Public Property JigyoKazei3F() As Decimal
+            Get
+                Try 
+                    Return NullReplace.NDec(Me(Me.tableT_ShzVR060KazeiJigyo.JigyoKazei3FColumn.ColumnName))
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'T_ShzVR060KazeiJigyo' にある列 'JigyoKazei3F' の値は DBNull です。"& _ 
+                            "",e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableT_ShzVR060KazeiJigyo.JigyoKazei3FColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property NJigyoKazei3G() As Object
+            Get
+                Return Me(Me.tableT_ShzVR060KazeiJigyo.JigyoKazei3GColumn.ColumnName)
+            End Get
+            Set
+                Me(Me.tableT_ShzVR060KazeiJigyo.JigyoKazei3GColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        Public Property JigyoKazei3G() As Decimal
+            Get
+                Try 
+                    Return NullReplace.NDec(Me(Me.tableT_ShzVR060KazeiJigyo.JigyoKazei3GColumn.ColumnName))
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'T_ShzVR060KazeiJigyo' にある列 'JigyoKazei3G' の値は DBNull です。"& _ 
+                            "",e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableT_ShzVR060KazeiJigyo.JigyoKazei3GColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property NJigyoKazei4A() As Object
+            Get
+                Return Me(Me.tableT_ShzVR060KazeiJigyo.JigyoKazei4AColumn.ColumnName)
+            End Get
+            Set
+                Me(Me.tableT_ShzVR060KazeiJigyo.JigyoKazei4AColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        Public Property JigyoKazei4A() As Decimal
+            Get
+                Try 
+                    Return NullReplace.NDec(Me(Me.tableT_ShzVR060KazeiJigyo.JigyoKazei4AColumn.ColumnName))
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'T_ShzVR060KazeiJigyo' にある列 'JigyoKazei4A' の値は DBNull です。"& _ 
+                            "",e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableT_ShzVR060KazeiJigyo.JigyoKazei4AColumn.ColumnName) = value
+            End Set
+        End Property
+        
+    End Class
+    
+End Class

@@ -1,0 +1,2 @@
+Partial Class ShzVR060KazeiUriageData
+End Class

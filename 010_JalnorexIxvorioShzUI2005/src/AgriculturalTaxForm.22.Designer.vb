@@ -1,0 +1,4 @@
+Partial Class AgriculturalTaxForm
+    Inherits frmShz8PerTreePageBase
+
+End Class

@@ -1,0 +1,306 @@
+Option Strict Off
+Option Explicit On
+Partial Public Class AgriculturalTaxForm2
+    Inherits Shz.UI2005.frmShz8PerTreePageBase
+
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponentPart17()
+        Me.txtNogyoKazei15G.Shortcuts = New GrapeCity.Win.Input.ShortcutCollection(New String() {"Ctrl+Add", "Ctrl+Subtract", "Ctrl+Multiply", "Ctrl+Divide", "Enter", "Shift+Enter"}, New GrapeCity.Win.Input.KeyActions() {CType(1024, GrapeCity.Win.Input.KeyActions), CType(1024, GrapeCity.Win.Input.KeyActions), CType(1024, GrapeCity.Win.Input.KeyActions), CType(1024, GrapeCity.Win.Input.KeyActions), GrapeCity.Win.Input.KeyActions.NextControl, GrapeCity.Win.Input.KeyActions.PreviousControl})
+        Me.txtNogyoKazei15G.Size = New System.Drawing.Size(138, 24)
+        Me.txtNogyoKazei15G.Spin = New GrapeCity.Win.Input.Spin(0, 1, True, True, GrapeCity.Win.Input.ButtonPosition.RightMiddle, False, GrapeCity.Win.Input.Visibility.Auto, System.Windows.Forms.FlatStyle.System)
+        Me.txtNogyoKazei15G.TabIndex = 72
+        DirectCast(Me.txtNogyoKazei15G, GrapeCity.Win.Input.EditBase).TextHAlign = GrapeCity.Win.Input.AlignHorizontal.Right
+        DirectCast(Me.txtNogyoKazei15G, GrapeCity.Win.Input.EditBase).TextVAlign = GrapeCity.Win.Input.AlignVertical.Center
+        Me.txtNogyoKazei15G.Value = Nothing
+
+        Me.txtNogyoKazei14G.CalculateValue = New Decimal(New Integer() {0, 0, 0, 0})
+        Me.txtNogyoKazei14G.ClearAction = GrapeCity.Win.Input.ClearAction.Value
+        Me.txtNogyoKazei14G.DisplayFormat = New GrapeCity.Win.Input.NumberDisplayFormat("##,###,###,###,###", "", "", "-", "", "", "")
+        Me.txtNogyoKazei14G.DropDown = New GrapeCity.Win.Input.DropDown(GrapeCity.Win.Input.ButtonPosition.RightMiddle, False, GrapeCity.Win.Input.Visibility.Auto, System.Windows.Forms.FlatStyle.System)
+        Me.txtNogyoKazei14G.Font = New System.Drawing.Font("ＭＳ ゴシック", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Me.txtNogyoKazei14G.Format = New GrapeCity.Win.Input.NumberFormat("##,###,###,###,###", "", "", "-", "", "", "")
+        Me.txtNogyoKazei14G.Location = New System.Drawing.Point(1035, 345)
+        Me.txtNogyoKazei14G.MaxValue = New Decimal(New Integer() {276447231, 23283, 0, 0})
+        Me.txtNogyoKazei14G.MinValue = New Decimal(New Integer() {276447231, 23283, 0, -2147483648})
+        Me.txtNogyoKazei14G.Name = "txtNogyoKazei14G"
+        Me.txtNogyoKazei14G.Shortcuts = New GrapeCity.Win.Input.ShortcutCollection(New String() {"Ctrl+Add", "Ctrl+Subtract", "Ctrl+Multiply", "Ctrl+Divide", "Enter", "Shift+Enter"}, New GrapeCity.Win.Input.KeyActions() {CType(1024, GrapeCity.Win.Input.KeyActions), CType(1024, GrapeCity.Win.Input.KeyActions), CType(1024, GrapeCity.Win.Input.KeyActions), CType(1024, GrapeCity.Win.Input.KeyActions), GrapeCity.Win.Input.KeyActions.NextControl, GrapeCity.Win.Input.KeyActions.PreviousControl})
+        Me.txtNogyoKazei14G.Size = New System.Drawing.Size(138, 24)
+        Me.txtNogyoKazei14G.Spin = New GrapeCity.Win.Input.Spin(0, 1, True, True, GrapeCity.Win.Input.ButtonPosition.RightMiddle, False, GrapeCity.Win.Input.Visibility.Auto, System.Windows.Forms.FlatStyle.System)
+        Me.txtNogyoKazei14G.TabIndex = 68
+        DirectCast(Me.txtNogyoKazei14G, GrapeCity.Win.Input.EditBase).TextHAlign = GrapeCity.Win.Input.AlignHorizontal.Right
+        DirectCast(Me.txtNogyoKazei14G, GrapeCity.Win.Input.EditBase).TextVAlign = GrapeCity.Win.Input.AlignVertical.Center
+        Me.txtNogyoKazei14G.Value = Nothing
+
+        Me.txtNogyoKazei13G.CalculateValue = New Decimal(New Integer() {0, 0, 0, 0})
+        Me.txtNogyoKazei13G.ClearAction = GrapeCity.Win.Input.ClearAction.Value
+        Me.txtNogyoKazei13G.DisplayFormat = New GrapeCity.Win.Input.NumberDisplayFormat("##,###,###,###,###", "", "", "-", "", "", "")
+        Me.txtNogyoKazei13G.DropDown = New GrapeCity.Win.Input.DropDown(GrapeCity.Win.Input.ButtonPosition.RightMiddle, False, GrapeCity.Win.Input.Visibility.Auto, System.Windows.Forms.FlatStyle.System)
+        Me.txtNogyoKazei13G.Font = New System.Drawing.Font("ＭＳ ゴシック", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Me.txtNogyoKazei13G.Format = New GrapeCity.Win.Input.NumberFormat("##,###,###,###,###", "", "", "-", "", "", "")
+        Me.txtNogyoKazei13G.Location = New System.Drawing.Point(1035, 304)
+        Me.txtNogyoKazei13G.MaxValue = New Decimal(New Integer() {276447231, 23283, 0, 0})
+        Me.txtNogyoKazei13G.MinValue = New Decimal(New Integer() {276447231, 23283, 0, -2147483648})
+        Me.txtNogyoKazei13G.Name = "txtNogyoKazei13G"
+        Me.txtNogyoKazei13G.Shortcuts = New GrapeCity.Win.Input.ShortcutCollection(New String() {"Ctrl+Add", "Ctrl+Subtract", "Ctrl+Multiply", "Ctrl+Divide", "Enter", "Shift+Enter"}, New GrapeCity.Win.Input.KeyActions() {CType(1024, GrapeCity.Win.Input.KeyActions), CType(1024, GrapeCity.Win.Input.KeyActions), CType(1024, GrapeCity.Win.Input.KeyActions), CType(1024, GrapeCity.Win.Input.KeyActions), GrapeCity.Win.Input.KeyActions.NextControl, GrapeCity.Win.Input.KeyActions.PreviousControl})
+        Me.txtNogyoKazei13G.Size = New System.Drawing.Size(138, 24)
+        Me.txtNogyoKazei13G.Spin = New GrapeCity.Win.Input.Spin(0, 1, True, True, GrapeCity.Win.Input.ButtonPosition.RightMiddle, False, GrapeCity.Win.Input.Visibility.Auto, System.Windows.Forms.FlatStyle.System)
+        Me.txtNogyoKazei13G.TabIndex = 64
+        DirectCast(Me.txtNogyoKazei13G, GrapeCity.Win.Input.EditBase).TextHAlign = GrapeCity.Win.Input.AlignHorizontal.Right
+        DirectCast(Me.txtNogyoKazei13G, GrapeCity.Win.Input.EditBase).TextVAlign = GrapeCity.Win.Input.AlignVertical.Center
+        Me.txtNogyoKazei13G.Value = Nothing
+
+        Me.txtNogyoKazei12G.CalculateValue = New Decimal(New Integer() {0, 0, 0, 0})
+        Me.txtNogyoKazei12G.ClearAction = GrapeCity.Win.Input.ClearAction.Value
+        Me.txtNogyoKazei12G.DisplayFormat = New GrapeCity.Win.Input.NumberDisplayFormat("##,###,###,###,###", "", "", "-", "", "", "")
+        Me.txtNogyoKazei12G.DropDown = New GrapeCity.Win.Input.DropDown(GrapeCity.Win.Input.ButtonPosition.RightMiddle, False, GrapeCity.Win.Input.Visibility.Auto, System.Windows.Forms.FlatStyle.System)
+        Me.txtNogyoKazei12G.Font = New System.Drawing.Font("ＭＳ ゴシック", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Me.txtNogyoKazei12G.Format = New GrapeCity.Win.Input.NumberFormat("##,###,###,###,###", "", "", "-", "", "", "")
+        Me.txtNogyoKazei12G.Location = New System.Drawing.Point(1035, 263)
+        Me.txtNogyoKazei12G.MaxValue = New Decimal(New Integer() {276447231, 23283, 0, 0})
+        Me.txtNogyoKazei12G.MinValue = New Decimal(New Integer() {276447231, 23283, 0, -2147483648})
+        Me.txtNogyoKazei12G.Name = "txtNogyoKazei12G"
+        Me.txtNogyoKazei12G.Shortcuts = New GrapeCity.Win.Input.ShortcutCollection(New String() {"Ctrl+Add", "Ctrl+Subtract", "Ctrl+Multiply", "Ctrl+Divide", "Enter", "Shift+Enter"}, New GrapeCity.Win.Input.KeyActions() {CType(1024, GrapeCity.Win.Input.KeyActions), CType(1024, GrapeCity.Win.Input.KeyActions), CType(1024, GrapeCity.Win.Input.KeyActions), CType(1024, GrapeCity.Win.Input.KeyActions), GrapeCity.Win.Input.KeyActions.NextControl, GrapeCity.Win.Input.KeyActions.PreviousControl})
+        Me.txtNogyoKazei12G.Size = New System.Drawing.Size(138, 24)
+        Me.txtNogyoKazei12G.Spin = New GrapeCity.Win.Input.Spin(0, 1, True, True, GrapeCity.Win.Input.ButtonPosition.RightMiddle, False, GrapeCity.Win.Input.Visibility.Auto, System.Windows.Forms.FlatStyle.System)
+        Me.txtNogyoKazei12G.TabIndex = 60
+        DirectCast(Me.txtNogyoKazei12G, GrapeCity.Win.Input.EditBase).TextHAlign = GrapeCity.Win.Input.AlignHorizontal.Right
+        DirectCast(Me.txtNogyoKazei12G, GrapeCity.Win.Input.EditBase).TextVAlign = GrapeCity.Win.Input.AlignVertical.Center
+        Me.txtNogyoKazei12G.Value = Nothing
+
+        Me.txtNogyoKazei11G.CalculateValue = New Decimal(New Integer() {0, 0, 0, 0})
+        Me.txtNogyoKazei11G.ClearAction = GrapeCity.Win.Input.ClearAction.Value
+        Me.txtNogyoKazei11G.DisplayFormat = New GrapeCity.Win.Input.NumberDisplayFormat("##,###,###,###,###", "", "", "-", "", "", "")
+        Me.txtNogyoKazei11G.DropDown = New GrapeCity.Win.Input.DropDown(GrapeCity.Win.Input.ButtonPosition.RightMiddle, False, GrapeCity.Win.Input.Visibility.Auto, System.Windows.Forms.FlatStyle.System)
+        Me.txtNogyoKazei11G.Font = New System.Drawing.Font("ＭＳ ゴシック", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Me.txtNogyoKazei11G.Format = New GrapeCity.Win.Input.NumberFormat("##,###,###,###,###", "", "", "-", "", "", "")
+        Me.txtNogyoKazei11G.Location = New System.Drawing.Point(1035, 222)
+        Me.txtNogyoKazei11G.MaxValue = New Decimal(New Integer() {276447231, 23283, 0, 0})
+        Me.txtNogyoKazei11G.MinValue = New Decimal(New Integer() {276447231, 23283, 0, -2147483648})
+        Me.txtNogyoKazei11G.Name = "txtNogyoKazei11G"
+        Me.txtNogyoKazei11G.Shortcuts = New GrapeCity.Win.Input.ShortcutCollection(New String() {"Ctrl+Add", "Ctrl+Subtract", "Ctrl+Multiply", "Ctrl+Divide", "Enter", "Shift+Enter"}, New GrapeCity.Win.Input.KeyActions() {CType(1024, GrapeCity.Win.Input.KeyActions), CType(1024, GrapeCity.Win.Input.KeyActions), CType(1024, GrapeCity.Win.Input.KeyActions), CType(1024, GrapeCity.Win.Input.KeyActions), GrapeCity.Win.Input.KeyActions.NextControl, GrapeCity.Win.Input.KeyActions.PreviousControl})
+        Me.txtNogyoKazei11G.Size = New System.Drawing.Size(138, 24)
+        Me.txtNogyoKazei11G.Spin = New GrapeCity.Win.Input.Spin(0, 1, True, True, GrapeCity.Win.Input.ButtonPosition.RightMiddle, False, GrapeCity.Win.Input.Visibility.Auto, System.Windows.Forms.FlatStyle.System)
+        Me.txtNogyoKazei11G.TabIndex = 53
+        DirectCast(Me.txtNogyoKazei11G, GrapeCity.Win.Input.EditBase).TextHAlign = GrapeCity.Win.Input.AlignHorizontal.Right
+        DirectCast(Me.txtNogyoKazei11G, GrapeCity.Win.Input.EditBase).TextVAlign = GrapeCity.Win.Input.AlignVertical.Center
+        Me.txtNogyoKazei11G.Value = Nothing
+
+        Me.txtNogyoKazei10G.CalculateValue = New Decimal(New Integer() {0, 0, 0, 0})
+        Me.txtNogyoKazei10G.ClearAction = GrapeCity.Win.Input.ClearAction.Value
+        Me.txtNogyoKazei10G.DisplayFormat = New GrapeCity.Win.Input.NumberDisplayFormat("##,###,###,###,###", "", "", "-", "", "", "")
+        Me.txtNogyoKazei10G.DropDown = New GrapeCity.Win.Input.DropDown(GrapeCity.Win.Input.ButtonPosition.RightMiddle, False, GrapeCity.Win.Input.Visibility.Auto, System.Windows.Forms.FlatStyle.System)
+        Me.txtNogyoKazei10G.Font = New System.Drawing.Font("ＭＳ ゴシック", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Me.txtNogyoKazei10G.Format = New GrapeCity.Win.Input.NumberFormat("##,###,###,###,###", "", "", "-", "", "", "")
+        Me.txtNogyoKazei10G.Location = New System.Drawing.Point(1035, 181)
+        Me.txtNogyoKazei10G.MaxValue = New Decimal(New Integer() {276447231, 23283, 0, 0})
+        Me.txtNogyoKazei10G.MinValue = New Decimal(New Integer() {276447231, 23283, 0, -2147483648})
+        Me.txtNogyoKazei10G.Name = "txtNogyoKazei10G"
+        Me.txtNogyoKazei10G.Shortcuts = New GrapeCity.Win.Input.ShortcutCollection(New String() {"Ctrl+Add", "Ctrl+Subtract", "Ctrl+Multiply", "Ctrl+Divide", "Enter", "Shift+Enter"}, New GrapeCity.Win.Input.KeyActions() {CType(1024, GrapeCity.Win.Input.KeyActions), CType(1024, GrapeCity.Win.Input.KeyActions), CType(1024, GrapeCity.Win.Input.KeyActions), CType(1024, GrapeCity.Win.Input.KeyActions), GrapeCity.Win.Input.KeyActions.NextControl, GrapeCity.Win.Input.KeyActions.PreviousControl})
+        Me.txtNogyoKazei10G.Size = New System.Drawing.Size(138, 24)
+        Me.txtNogyoKazei10G.Spin = New GrapeCity.Win.Input.Spin(0, 1, True, True, GrapeCity.Win.Input.ButtonPosition.RightMiddle, False, GrapeCity.Win.Input.Visibility.Auto, System.Windows.Forms.FlatStyle.System)
+        Me.txtNogyoKazei10G.TabIndex = 46
+        DirectCast(Me.txtNogyoKazei10G, GrapeCity.Win.Input.EditBase).TextHAlign = GrapeCity.Win.Input.AlignHorizontal.Right
+        DirectCast(Me.txtNogyoKazei10G, GrapeCity.Win.Input.EditBase).TextVAlign = GrapeCity.Win.Input.AlignVertical.Center
+        Me.txtNogyoKazei10G.Value = Nothing
+
+        Me.txtNogyoKazei8G.CalculateValue = New Decimal(New Integer() {0, 0, 0, 0})
+        Me.txtNogyoKazei8G.ClearAction = GrapeCity.Win.Input.ClearAction.Value
+        Me.txtNogyoKazei8G.DisplayFormat = New GrapeCity.Win.Input.NumberDisplayFormat("##,###,###,###,###", "", "", "-", "", "", "")
+        Me.txtNogyoKazei8G.DropDown = New GrapeCity.Win.Input.DropDown(GrapeCity.Win.Input.ButtonPosition.RightMiddle, False, GrapeCity.Win.Input.Visibility.Auto, System.Windows.Forms.FlatStyle.System)
+        Me.txtNogyoKazei8G.Font = New System.Drawing.Font("ＭＳ ゴシック", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Me.txtNogyoKazei8G.Format = New GrapeCity.Win.Input.NumberFormat("##,###,###,###,###", "", "", "-", "", "", "")
+        Me.txtNogyoKazei8G.Location = New System.Drawing.Point(1035, 99)
+        Me.txtNogyoKazei8G.MaxValue = New Decimal(New Integer() {276447231, 23283, 0, 0})
+        Me.txtNogyoKazei8G.MinValue = New Decimal(New Integer() {276447231, 23283, 0, -2147483648})
+        Me.txtNogyoKazei8G.Name = "txtNogyoKazei8G"
+        Me.txtNogyoKazei8G.Shortcuts = New GrapeCity.Win.Input.ShortcutCollection(New String() {"Ctrl+Add", "Ctrl+Subtract", "Ctrl+Multiply", "Ctrl+Divide", "Enter", "Shift+Enter"}, New GrapeCity.Win.Input.KeyActions() {CType(1024, GrapeCity.Win.Input.KeyActions), CType(1024, GrapeCity.Win.Input.KeyActions), CType(1024, GrapeCity.Win.Input.KeyActions), CType(1024, GrapeCity.Win.Input.KeyActions), GrapeCity.Win.Input.KeyActions.NextControl, GrapeCity.Win.Input.KeyActions.PreviousControl})
+        Me.txtNogyoKazei8G.Size = New System.Drawing.Size(138, 24)
+        Me.txtNogyoKazei8G.Spin = New GrapeCity.Win.Input.Spin(0, 1, True, True, GrapeCity.Win.Input.ButtonPosition.RightMiddle, False, GrapeCity.Win.Input.Visibility.Auto, System.Windows.Forms.FlatStyle.System)
+        Me.txtNogyoKazei8G.TabIndex = 34
+        DirectCast(Me.txtNogyoKazei8G, GrapeCity.Win.Input.EditBase).TextHAlign = GrapeCity.Win.Input.AlignHorizontal.Right
+        DirectCast(Me.txtNogyoKazei8G, GrapeCity.Win.Input.EditBase).TextVAlign = GrapeCity.Win.Input.AlignVertical.Center
+        Me.txtNogyoKazei8G.Value = Nothing
+
+        Me.txtNogyoKazei22G.CalculateValue = New Decimal(New Integer() {0, 0, 0, 0})
+        Me.txtNogyoKazei22G.ClearAction = GrapeCity.Win.Input.ClearAction.Value
+        Me.txtNogyoKazei22G.DisplayFormat = New GrapeCity.Win.Input.NumberDisplayFormat("##,###,###,###,###", "", "", "-", "", "", "")
+        Me.txtNogyoKazei22G.DropDown = New GrapeCity.Win.Input.DropDown(GrapeCity.Win.Input.ButtonPosition.RightMiddle, False, GrapeCity.Win.Input.Visibility.Auto, System.Windows.Forms.FlatStyle.System)
+        Me.txtNogyoKazei22G.Font = New System.Drawing.Font("ＭＳ ゴシック", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Me.txtNogyoKazei22G.Format = New GrapeCity.Win.Input.NumberFormat("##,###,###,###,###", "", "", "-", "", "", "")
+        Me.txtNogyoKazei22G.Location = New System.Drawing.Point(1035, 673)
+        Me.txtNogyoKazei22G.MaxValue = New Decimal(New Integer() {276447231, 23283, 0, 0})
+        Me.txtNogyoKazei22G.MinValue = New Decimal(New Integer() {276447231, 23283, 0, -2147483648})
+        Me.txtNogyoKazei22G.Name = "txtNogyoKazei22G"
+        Me.txtNogyoKazei22G.Shortcuts = New GrapeCity.Win.Input.ShortcutCollection(New String() {"Ctrl+Add", "Ctrl+Subtract", "Ctrl+Multiply", "Ctrl+Divide", "Enter", "Shift+Enter"}, New GrapeCity.Win.Input.KeyActions() {CType(1024, GrapeCity.Win.Input.KeyActions), CType(1024, GrapeCity.Win.Input.KeyActions), CType(1024, GrapeCity.Win.Input.KeyActions), CType(1024, GrapeCity.Win.Input.KeyActions), GrapeCity.Win.Input.KeyActions.NextControl, GrapeCity.Win.Input.KeyActions.PreviousControl})
+        Me.txtNogyoKazei22G.Size = New System.Drawing.Size(138, 24)
+        Me.txtNogyoKazei22G.Spin = New GrapeCity.Win.Input.Spin(0, 1, True, True, GrapeCity.Win.Input.ButtonPosition.RightMiddle, False, GrapeCity.Win.Input.Visibility.Auto, System.Windows.Forms.FlatStyle.System)
+        Me.txtNogyoKazei22G.TabIndex = 100
+        DirectCast(Me.txtNogyoKazei22G, GrapeCity.Win.Input.EditBase).TextHAlign = GrapeCity.Win.Input.AlignHorizontal.Right
+        DirectCast(Me.txtNogyoKazei22G, GrapeCity.Win.Input.EditBase).TextVAlign = GrapeCity.Win.Input.AlignVertical.Center
+        Me.txtNogyoKazei22G.Value = Nothing
+
+        Me.txtNogyoKazei21G.CalculateValue = New Decimal(New Integer() {0, 0, 0, 0})
+        Me.txtNogyoKazei21G.ClearAction = GrapeCity.Win.Input.ClearAction.Value
+        Me.txtNogyoKazei21G.DisplayFormat = New GrapeCity.Win.Input.NumberDisplayFormat("##,###,###,###,###", "", "", "-", "", "", "")
+        Me.txtNogyoKazei21G.DropDown = New GrapeCity.Win.Input.DropDown(GrapeCity.Win.Input.ButtonPosition.RightMiddle, False, GrapeCity.Win.Input.Visibility.Auto, System.Windows.Forms.FlatStyle.System)
+        Me.txtNogyoKazei21G.Font = New System.Drawing.Font("ＭＳ ゴシック", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Me.txtNogyoKazei21G.Format = New GrapeCity.Win.Input.NumberFormat("##,###,###,###,###", "", "", "-", "", "", "")
+        Me.txtNogyoKazei21G.Location = New System.Drawing.Point(1035, 632)
+        Me.txtNogyoKazei21G.MaxValue = New Decimal(New Integer() {276447231, 23283, 0, 0})
+        Me.txtNogyoKazei21G.MinValue = New Decimal(New Integer() {276447231, 23283, 0, -2147483648})
+        Me.txtNogyoKazei21G.Name = "txtNogyoKazei21G"
+        Me.txtNogyoKazei21G.Shortcuts = New GrapeCity.Win.Input.ShortcutCollection(New String() {"Ctrl+Add", "Ctrl+Subtract", "Ctrl+Multiply", "Ctrl+Divide", "Enter", "Shift+Enter"}, New GrapeCity.Win.Input.KeyActions() {CType(1024, GrapeCity.Win.Input.KeyActions), CType(1024, GrapeCity.Win.Input.KeyActions), CType(1024, GrapeCity.Win.Input.KeyActions), CType(1024, GrapeCity.Win.Input.KeyActions), GrapeCity.Win.Input.KeyActions.NextControl, GrapeCity.Win.Input.KeyActions.PreviousControl})
+        Me.txtNogyoKazei21G.Size = New System.Drawing.Size(138, 24)
+        Me.txtNogyoKazei21G.Spin = New GrapeCity.Win.Input.Spin(0, 1, True, True, GrapeCity.Win.Input.ButtonPosition.RightMiddle, False, GrapeCity.Win.Input.Visibility.Auto, System.Windows.Forms.FlatStyle.System)
+        Me.txtNogyoKazei21G.TabIndex = 95
+        DirectCast(Me.txtNogyoKazei21G, GrapeCity.Win.Input.EditBase).TextHAlign = GrapeCity.Win.Input.AlignHorizontal.Right
+        DirectCast(Me.txtNogyoKazei21G, GrapeCity.Win.Input.EditBase).TextVAlign = GrapeCity.Win.Input.AlignVertical.Center
+        Me.txtNogyoKazei21G.Value = Nothing
+
+        Me.txtNogyoKazei25G.CalculateValue = New Decimal(New Integer() {0, 0, 0, 0})
+        Me.txtNogyoKazei25G.ClearAction = GrapeCity.Win.Input.ClearAction.Value
+        Me.txtNogyoKazei25G.DisplayFormat = New GrapeCity.Win.Input.NumberDisplayFormat("##,###,###,###,###", "", "", "-", "", "", "")
+        Me.txtNogyoKazei25G.DropDown = New GrapeCity.Win.Input.DropDown(GrapeCity.Win.Input.ButtonPosition.RightMiddle, False, GrapeCity.Win.Input.Visibility.Auto, System.Windows.Forms.FlatStyle.System)
+        Me.txtNogyoKazei25G.Font = New System.Drawing.Font("ＭＳ ゴシック", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Me.txtNogyoKazei25G.Format = New GrapeCity.Win.Input.NumberFormat("##,###,###,###,###", "", "", "-", "", "", "")
+        Me.txtNogyoKazei25G.Location = New System.Drawing.Point(1035, 796)
+        Me.txtNogyoKazei25G.MaxValue = New Decimal(New Integer() {276447231, 23283, 0, 0})
+        Me.txtNogyoKazei25G.MinValue = New Decimal(New Integer() {276447231, 23283, 0, -2147483648})
+        Me.txtNogyoKazei25G.Name = "txtNogyoKazei25G"
+        Me.txtNogyoKazei25G.Shortcuts = New GrapeCity.Win.Input.ShortcutCollection(New String() {"Ctrl+Add", "Ctrl+Subtract", "Ctrl+Multiply", "Ctrl+Divide", "Enter", "Shift+Enter"}, New GrapeCity.Win.Input.KeyActions() {CType(1024, GrapeCity.Win.Input.KeyActions), CType(1024, GrapeCity.Win.Input.KeyActions), CType(1024, GrapeCity.Win.Input.KeyActions), CType(1024, GrapeCity.Win.Input.KeyActions), GrapeCity.Win.Input.KeyActions.NextControl, GrapeCity.Win.Input.KeyActions.PreviousControl})
+        Me.txtNogyoKazei25G.Size = New System.Drawing.Size(138, 24)
+        Me.txtNogyoKazei25G.Spin = New GrapeCity.Win.Input.Spin(0, 1, True, True, GrapeCity.Win.Input.ButtonPosition.RightMiddle, False, GrapeCity.Win.Input.Visibility.Auto, System.Windows.Forms.FlatStyle.System)
+        Me.txtNogyoKazei25G.TabIndex = 112
+        DirectCast(Me.txtNogyoKazei25G, GrapeCity.Win.Input.EditBase).TextHAlign = GrapeCity.Win.Input.AlignHorizontal.Right
+        DirectCast(Me.txtNogyoKazei25G, GrapeCity.Win.Input.EditBase).TextVAlign = GrapeCity.Win.Input.AlignVertical.Center
+        Me.txtNogyoKazei25G.Value = Nothing
+
+        Me.txtNogyoKazei24G.CalculateValue = New Decimal(New Integer() {0, 0, 0, 0})
+        Me.txtNogyoKazei24G.ClearAction = GrapeCity.Win.Input.ClearAction.Value
+        Me.txtNogyoKazei24G.DisplayFormat = New GrapeCity.Win.Input.NumberDisplayFormat("##,###,###,###,###", "", "", "-", "", "", "")
+        Me.txtNogyoKazei24G.DropDown = New GrapeCity.Win.Input.DropDown(GrapeCity.Win.Input.ButtonPosition.RightMiddle, False, GrapeCity.Win.Input.Visibility.Auto, System.Windows.Forms.FlatStyle.System)
+        Me.txtNogyoKazei24G.Font = New System.Drawing.Font("ＭＳ ゴシック", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Me.txtNogyoKazei24G.Format = New GrapeCity.Win.Input.NumberFormat("##,###,###,###,###", "", "", "-", "", "", "")
+        Me.txtNogyoKazei24G.Location = New System.Drawing.Point(1035, 755)
+        Me.txtNogyoKazei24G.MaxValue = New Decimal(New Integer() {276447231, 23283, 0, 0})
+        Me.txtNogyoKazei24G.MinValue = New Decimal(New Integer() {276447231, 23283, 0, -2147483648})
+        Me.txtNogyoKazei24G.Name = "txtNogyoKazei24G"
+        Me.txtNogyoKazei24G.Shortcuts = New GrapeCity.Win.Input.ShortcutCollection(New String() {"Ctrl+Add", "Ctrl+Subtract", "Ctrl+Multiply", "Ctrl+Divide", "Enter", "Shift+Enter"}, New GrapeCity.Win.Input.KeyActions() {CType(1024, GrapeCity.Win.Input.KeyActions), CType(1024, GrapeCity.Win.Input.KeyActions), CType(1024, GrapeCity.Win.Input.KeyActions), CType(1024, GrapeCity.Win.Input.KeyActions), GrapeCity.Win.Input.KeyActions.NextControl, GrapeCity.Win.Input.KeyActions.PreviousControl})
+        Me.txtNogyoKazei24G.Size = New System.Drawing.Size(138, 24)
+        Me.txtNogyoKazei24G.Spin = New GrapeCity.Win.Input.Spin(0, 1, True, True, GrapeCity.Win.Input.ButtonPosition.RightMiddle, False, GrapeCity.Win.Input.Visibility.Auto, System.Windows.Forms.FlatStyle.System)
+        Me.txtNogyoKazei24G.TabIndex = 107
+        DirectCast(Me.txtNogyoKazei24G, GrapeCity.Win.Input.EditBase).TextHAlign = GrapeCity.Win.Input.AlignHorizontal.Right
+        DirectCast(Me.txtNogyoKazei24G, GrapeCity.Win.Input.EditBase).TextVAlign = GrapeCity.Win.Input.AlignVertical.Center
+        Me.txtNogyoKazei24G.Value = Nothing
+
+        Me.txtNogyoKazei27G.CalculateValue = New Decimal(New Integer() {0, 0, 0, 0})
+        Me.txtNogyoKazei27G.ClearAction = GrapeCity.Win.Input.ClearAction.Value
+        Me.txtNogyoKazei27G.DisplayFormat = New GrapeCity.Win.Input.NumberDisplayFormat("##,###,###,###,###", "", "", "-", "", "", "")
+        Me.txtNogyoKazei27G.DropDown = New GrapeCity.Win.Input.DropDown(GrapeCity.Win.Input.ButtonPosition.RightMiddle, False, GrapeCity.Win.Input.Visibility.Auto, System.Windows.Forms.FlatStyle.System)
+        Me.txtNogyoKazei27G.Font = New System.Drawing.Font("ＭＳ ゴシック", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Me.txtNogyoKazei27G.Format = New GrapeCity.Win.Input.NumberFormat("##,###,###,###,###", "", "", "-", "", "", "")
+        Me.txtNogyoKazei27G.Location = New System.Drawing.Point(1035, 879)
+        Me.txtNogyoKazei27G.MaxValue = New Decimal(New Integer() {276447231, 23283, 0, 0})
+        Me.txtNogyoKazei27G.MinValue = New Decimal(New Integer() {276447231, 23283, 0, -2147483648})
+        Me.txtNogyoKazei27G.Name = "txtNogyoKazei27G"
+        Me.txtNogyoKazei27G.Shortcuts = New GrapeCity.Win.Input.ShortcutCollection(New String() {"Ctrl+Add", "Ctrl+Subtract", "Ctrl+Multiply", "Ctrl+Divide", "Enter", "Shift+Enter"}, New GrapeCity.Win.Input.KeyActions() {CType(1024, GrapeCity.Win.Input.KeyActions), CType(1024, GrapeCity.Win.Input.KeyActions), CType(1024, GrapeCity.Win.Input.KeyActions), CType(1024, GrapeCity.Win.Input.KeyActions), GrapeCity.Win.Input.KeyActions.NextControl, GrapeCity.Win.Input.KeyActions.PreviousControl})
+        Me.txtNogyoKazei27G.Size = New System.Drawing.Size(138, 24)
+        Me.txtNogyoKazei27G.Spin = New GrapeCity.Win.Input.Spin(0, 1, True, True, GrapeCity.Win.Input.ButtonPosition.RightMiddle, False, GrapeCity.Win.Input.Visibility.Auto, System.Windows.Forms.FlatStyle.System)
+        Me.txtNogyoKazei27G.TabIndex = 122
+        DirectCast(Me.txtNogyoKazei27G, GrapeCity.Win.Input.EditBase).TextHAlign = GrapeCity.Win.Input.AlignHorizontal.Right
+        DirectCast(Me.txtNogyoKazei27G, GrapeCity.Win.Input.EditBase).TextVAlign = GrapeCity.Win.Input.AlignVertical.Center
+        Me.txtNogyoKazei27G.Value = Nothing
+
+        Me.txtNogyoKazei28G.CalculateValue = New Decimal(New Integer() {0, 0, 0, 0})
+        Me.txtNogyoKazei28G.ClearAction = GrapeCity.Win.Input.ClearAction.Value
+        Me.txtNogyoKazei28G.DisplayFormat = New GrapeCity.Win.Input.NumberDisplayFormat("##,###,###,###,###", "", "", "-", "", "", "")
+        Me.txtNogyoKazei28G.DropDown = New GrapeCity.Win.Input.DropDown(GrapeCity.Win.Input.ButtonPosition.RightMiddle, False, GrapeCity.Win.Input.Visibility.Auto, System.Windows.Forms.FlatStyle.System)
+        Me.txtNogyoKazei28G.Font = New System.Drawing.Font("ＭＳ ゴシック", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Me.txtNogyoKazei28G.Format = New GrapeCity.Win.Input.NumberFormat("##,###,###,###,###", "", "", "-", "", "", "")
+        Me.txtNogyoKazei28G.Location = New System.Drawing.Point(1035, 919)
+        Me.txtNogyoKazei28G.MaxValue = New Decimal(New Integer() {276447231, 23283, 0, 0})
+        Me.txtNogyoKazei28G.MinValue = New Decimal(New Integer() {276447231, 23283, 0, -2147483648})
+        Me.txtNogyoKazei28G.Name = "txtNogyoKazei28G"
+        Me.txtNogyoKazei28G.Shortcuts = New GrapeCity.Win.Input.ShortcutCollection(New String() {"Ctrl+Add", "Ctrl+Subtract", "Ctrl+Multiply", "Ctrl+Divide", "Enter", "Shift+Enter"}, New GrapeCity.Win.Input.KeyActions() {CType(1024, GrapeCity.Win.Input.KeyActions), CType(1024, GrapeCity.Win.Input.KeyActions), CType(1024, GrapeCity.Win.Input.KeyActions), CType(1024, GrapeCity.Win.Input.KeyActions), GrapeCity.Win.Input.KeyActions.NextControl, GrapeCity.Win.Input.KeyActions.PreviousControl})
+        Me.txtNogyoKazei28G.Size = New System.Drawing.Size(138, 24)
+        Me.txtNogyoKazei28G.Spin = New GrapeCity.Win.Input.Spin(0, 1, True, True, GrapeCity.Win.Input.ButtonPosition.RightMiddle, False, GrapeCity.Win.Input.Visibility.Auto, System.Windows.Forms.FlatStyle.System)
+        Me.txtNogyoKazei28G.TabIndex = 130
+        DirectCast(Me.txtNogyoKazei28G, GrapeCity.Win.Input.EditBase).TextHAlign = GrapeCity.Win.Input.AlignHorizontal.Right
+        DirectCast(Me.txtNogyoKazei28G, GrapeCity.Win.Input.EditBase).TextVAlign = GrapeCity.Win.Input.AlignVertical.Center
+        Me.txtNogyoKazei28G.Value = Nothing
+
+        Me.txtNogyoKazei29G.CalculateValue = New Decimal(New Integer() {0, 0, 0, 0})
+        Me.txtNogyoKazei29G.ClearAction = GrapeCity.Win.Input.ClearAction.Value
+        Me.txtNogyoKazei29G.DisplayFormat = New GrapeCity.Win.Input.NumberDisplayFormat("##,###,###,###,###", "", "", "-", "", "", "")
+        Me.txtNogyoKazei29G.DropDown = New GrapeCity.Win.Input.DropDown(GrapeCity.Win.Input.ButtonPosition.RightMiddle, False, GrapeCity.Win.Input.Visibility.Auto, System.Windows.Forms.FlatStyle.System)
+        Me.txtNogyoKazei29G.Font = New System.Drawing.Font("ＭＳ ゴシック", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Me.txtNogyoKazei29G.Format = New GrapeCity.Win.Input.NumberFormat("##,###,###,###,###", "", "", "-", "", "", "")
+        Me.txtNogyoKazei29G.Location = New System.Drawing.Point(1035, 960)
+        Me.txtNogyoKazei29G.MaxValue = New Decimal(New Integer() {276447231, 23283, 0, 0})
+        Me.txtNogyoKazei29G.MinValue = New Decimal(New Integer() {276447231, 23283, 0, -2147483648})
+        Me.txtNogyoKazei29G.Name = "txtNogyoKazei29G"
+        Me.txtNogyoKazei29G.Shortcuts = New GrapeCity.Win.Input.ShortcutCollection(New String() {"Ctrl+Add", "Ctrl+Subtract", "Ctrl+Multiply", "Ctrl+Divide", "Enter", "Shift+Enter"}, New GrapeCity.Win.Input.KeyActions() {CType(1024, GrapeCity.Win.Input.KeyActions), CType(1024, GrapeCity.Win.Input.KeyActions), CType(1024, GrapeCity.Win.Input.KeyActions), CType(1024, GrapeCity.Win.Input.KeyActions), GrapeCity.Win.Input.KeyActions.NextControl, GrapeCity.Win.Input.KeyActions.PreviousControl})
+        Me.txtNogyoKazei29G.Size = New System.Drawing.Size(138, 24)
+        Me.txtNogyoKazei29G.Spin = New GrapeCity.Win.Input.Spin(0, 1, True, True, GrapeCity.Win.Input.ButtonPosition.RightMiddle, False, GrapeCity.Win.Input.Visibility.Auto, System.Windows.Forms.FlatStyle.System)
+        Me.txtNogyoKazei29G.TabIndex = 138
+        DirectCast(Me.txtNogyoKazei29G, GrapeCity.Win.Input.EditBase).TextHAlign = GrapeCity.Win.Input.AlignHorizontal.Right
+        DirectCast(Me.txtNogyoKazei29G, GrapeCity.Win.Input.EditBase).TextVAlign = GrapeCity.Win.Input.AlignVertical.Center
+        Me.txtNogyoKazei29G.Value = Nothing
+
+        Me.txtNogyoKazei30G.CalculateValue = New Decimal(New Integer() {0, 0, 0, 0})
+        Me.txtNogyoKazei30G.ClearAction = GrapeCity.Win.Input.ClearAction.Value
+        Me.txtNogyoKazei30G.DisplayFormat = New GrapeCity.Win.Input.NumberDisplayFormat("##,###,###,###,###", "", "", "-", "", "", "")
+        Me.txtNogyoKazei30G.DropDown = New GrapeCity.Win.Input.DropDown(GrapeCity.Win.Input.ButtonPosition.RightMiddle, False, GrapeCity.Win.Input.Visibility.Auto, System.Windows.Forms.FlatStyle.System)
+        Me.txtNogyoKazei30G.Font = New System.Drawing.Font("ＭＳ ゴシック", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Me.txtNogyoKazei30G.Format = New GrapeCity.Win.Input.NumberFormat("##,###,###,###,###", "", "", "-", "", "", "")
+        Me.txtNogyoKazei30G.Location = New System.Drawing.Point(1035, 1001)
+        Me.txtNogyoKazei30G.MaxValue = New Decimal(New Integer() {276447231, 23283, 0, 0})
+        Me.txtNogyoKazei30G.MinValue = New Decimal(New Integer() {276447231, 23283, 0, -2147483648})
+        Me.txtNogyoKazei30G.Name = "txtNogyoKazei30G"
+        Me.txtNogyoKazei30G.Shortcuts = New GrapeCity.Win.Input.ShortcutCollection(New String() {"Ctrl+Add", "Ctrl+Subtract", "Ctrl+Multiply", "Ctrl+Divide", "Enter", "Shift+Enter"}, New GrapeCity.Win.Input.KeyActions() {CType(1024, GrapeCity.Win.Input.KeyActions), CType(1024, GrapeCity.Win.Input.KeyActions), CType(1024, GrapeCity.Win.Input.KeyActions), CType(1024, GrapeCity.Win.Input.KeyActions), GrapeCity.Win.Input.KeyActions.NextControl, GrapeCity.Win.Input.KeyActions.PreviousControl})
+        Me.txtNogyoKazei30G.Size = New System.Drawing.Size(138, 24)
+        Me.txtNogyoKazei30G.Spin = New GrapeCity.Win.Input.Spin(0, 1, True, True, GrapeCity.Win.Input.ButtonPosition.RightMiddle, False, GrapeCity.Win.Input.Visibility.Auto, System.Windows.Forms.FlatStyle.System)
+        Me.txtNogyoKazei30G.TabIndex = 145
+        DirectCast(Me.txtNogyoKazei30G, GrapeCity.Win.Input.EditBase).TextHAlign = GrapeCity.Win.Input.AlignHorizontal.Right
+        DirectCast(Me.txtNogyoKazei30G, GrapeCity.Win.Input.EditBase).TextVAlign = GrapeCity.Win.Input.AlignVertical.Center
+        Me.txtNogyoKazei30G.Value = Nothing
+
+        Me.JalnorexLine21.LineType = Jalnorex.Ixvorio.Framework.UI.JalnorexLine.LineTypes.Vertical
+        Me.JalnorexLine21.LineWidth = 2
+        Me.JalnorexLine21.Location = New System.Drawing.Point(1032, 1034)
+        Me.JalnorexLine21.Name = "JalnorexLine21"
+        Me.JalnorexLine21.Size = New System.Drawing.Size(2, 41)
+        Me.JalnorexLine21.TabIndex = 2014
+        Me.JalnorexLine21.TabStop = False
+
+        Me.JalnorexLine20.LineType = Jalnorex.Ixvorio.Framework.UI.JalnorexLine.LineTypes.Vertical
+        Me.JalnorexLine20.LineWidth = 2
+        Me.JalnorexLine20.Location = New System.Drawing.Point(888, 1034)
+        Me.JalnorexLine20.Name = "JalnorexLine20"
+        Me.JalnorexLine20.Size = New System.Drawing.Size(2, 41)
+        Me.JalnorexLine20.TabIndex = 2013
+        Me.JalnorexLine20.TabStop = False
+
+        Me.JalnorexLine19.LineType = Jalnorex.Ixvorio.Framework.UI.JalnorexLine.LineTypes.Vertical
+        Me.JalnorexLine19.LineWidth = 2
+        Me.JalnorexLine19.Location = New System.Drawing.Point(745, 1034)
+        Me.JalnorexLine19.Name = "JalnorexLine19"
+        Me.JalnorexLine19.Size = New System.Drawing.Size(2, 41)
+        Me.JalnorexLine19.TabIndex = 2012
+        Me.JalnorexLine19.TabStop = False
+
+        Me.JalnorexLine18.LineType = Jalnorex.Ixvorio.Framework.UI.JalnorexLine.LineTypes.Vertical
+        Me.JalnorexLine18.LineWidth = 2
+        Me.JalnorexLine18.Location = New System.Drawing.Point(603, 1034)
+        Me.JalnorexLine18.Name = "JalnorexLine18"
+        Me.JalnorexLine18.Size = New System.Drawing.Size(2, 41)
+        Me.JalnorexLine18.TabIndex = 2011
+        Me.JalnorexLine18.TabStop = False
+
+        Me.JalnorexLine17.LineType = Jalnorex.Ixvorio.Framework.UI.JalnorexLine.LineTypes.Vertical
+        Me.JalnorexLine17.LineWidth = 2
+        Me.JalnorexLine17.Location = New System.Drawing.Point(459, 1034)
+        Me.JalnorexLine17.Name = "JalnorexLine17"
+    End Sub
+
+End Class

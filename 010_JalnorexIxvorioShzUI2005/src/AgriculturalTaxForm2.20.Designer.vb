@@ -1,0 +1,4 @@
+Partial Class AgriculturalTaxForm2
+    Inherits frmShz8PerTreePageBase
+
+End Class

@@ -1,0 +1,4 @@
+Partial Class AgriculturalTaxForm2
+    Inherits Jalnorex.Ixvorio.Shz.UI2005.frmShz8PerTreePageBase
+
+End Class

@@ -1,0 +1,139 @@
+Partial Public Class AttachedSheetTwoTwoForm
+    Inherits frmShz8PerTreePageBase
+
+    'メモ: 以下のプロシージャは Windows フォーム デザイナーで必要です。
+    'Windows フォーム デザイナーを使用して変更できます。  
+    'コード エディターを使って変更しないでください。
+
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponentPart11()
+
+        'txtFhyo2_2Kingaku1C
+        '
+        Me.txtFhyo2_2Kingaku1C.MaxValue = New Decimal(New Integer() {276447231, 23283, 0, 0})
+        Me.txtFhyo2_2Kingaku1C.MinValue = New Decimal(New Integer() {276447231, 23283, 0, -2147483648})
+        Me.txtFhyo2_2Kingaku1C.Name = "txtFhyo2_2Kingaku1C"
+        Me.txtFhyo2_2Kingaku1C.ReadOnly = True
+        Me.txtFhyo2_2Kingaku1C.Shortcuts = New GrapeCity.Win.Input.ShortcutCollection(New String() {"Ctrl+Add", "Ctrl+Subtract", "Ctrl+Multiply", "Ctrl+Divide", "Enter", "Shift+Enter"}, New GrapeCity.Win.Input.KeyActions() {CType(1024, GrapeCity.Win.Input.KeyActions), CType(1024, GrapeCity.Win.Input.KeyActions), CType(1024, GrapeCity.Win.Input.KeyActions), CType(1024, GrapeCity.Win.Input.KeyActions), CType(1, GrapeCity.Win.Input.KeyActions), CType(2, GrapeCity.Win.Input.KeyActions)})
+        Me.txtFhyo2_2Kingaku1C.Size = New System.Drawing.Size(138, 24)
+        Me.txtFhyo2_2Kingaku1C.Spin = New GrapeCity.Win.Input.Spin(0, 1, True, True, GrapeCity.Win.Input.ButtonPosition.Default, False, GrapeCity.Win.Input.Visibility.Automatic, System.Windows.Forms.FlatStyle.System)
+        Me.txtFhyo2_2Kingaku1C.TabIndex = 2
+        Me.txtFhyo2_2Kingaku1C.TextVAlign = GrapeCity.Win.Input.AlignVertical.Middle
+        Me.txtFhyo2_2Kingaku1C.Value = Nothing
+
+        'txtFhyo2_2Kingaku9C
+        '
+        Me.txtFhyo2_2Kingaku9C.BackColor = System.Drawing.Color.FromArgb(CType(CType(216, Byte), Integer), CType(CType(228, Byte), Integer), CType(CType(248, Byte), Integer))
+        Me.txtFhyo2_2Kingaku9C.CalculateValue = New Decimal(New Integer() {0, 0, 0, 0})
+        Me.txtFhyo2_2Kingaku9C.ClearAction = GrapeCity.Win.Input.ClearAction.ClearText
+        Me.txtFhyo2_2Kingaku9C.DisplayFormat = New GrapeCity.Win.Input.NumberDisplayFormat("##,###,###,###,##0", "", "", "-", "", "0", "")
+        Me.txtFhyo2_2Kingaku9C.DropDown = New GrapeCity.Win.Input.DropDown(GrapeCity.Win.Input.ButtonPosition.Default, False, GrapeCity.Win.Input.Visibility.Automatic, System.Windows.Forms.FlatStyle.System)
+        Me.txtFhyo2_2Kingaku9C.Font = New System.Drawing.Font("ＭＳ ゴシック", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Me.txtFhyo2_2Kingaku9C.Format = New GrapeCity.Win.Input.NumberDisplayFormat("##,###,###,###,##0", "", "", "-", "", "0", "")
+        Me.txtFhyo2_2Kingaku9C.Location = New System.Drawing.Point(289, 379)
+        Me.txtFhyo2_2Kingaku9C.MaxValue = New Decimal(New Integer() {276447231, 23283, 0, 0})
+        Me.txtFhyo2_2Kingaku9C.MinValue = New Decimal(New Integer() {276447231, 23283, 0, -2147483648})
+        Me.txtFhyo2_2Kingaku9C.Name = "txtFhyo2_2Kingaku9C"
+        Me.txtFhyo2_2Kingaku9C.ReadOnly = True
+        Me.txtFhyo2_2Kingaku9C.Shortcuts = New GrapeCity.Win.Input.ShortcutCollection(New String() {"Ctrl+Add", "Ctrl+Subtract", "Ctrl+Multiply", "Ctrl+Divide", "Enter", "Shift+Enter"}, New GrapeCity.Win.Input.KeyActions() {CType(1024, GrapeCity.Win.Input.KeyActions), CType(1024, GrapeCity.Win.Input.KeyActions), CType(1024, GrapeCity.Win.Input.KeyActions), CType(1024, GrapeCity.Win.Input.KeyActions), CType(1, GrapeCity.Win.Input.KeyActions), CType(2, GrapeCity.Win.Input.KeyActions)})
+        Me.txtFhyo2_2Kingaku9C.Size = New System.Drawing.Size(138, 24)
+        Me.txtFhyo2_2Kingaku9C.Spin = New GrapeCity.Win.Input.Spin(0, 1, True, True, GrapeCity.Win.Input.ButtonPosition.Default, False, GrapeCity.Win.Input.Visibility.Automatic, System.Windows.Forms.FlatStyle.System)
+        Me.txtFhyo2_2Kingaku9C.TabIndex = 9
+        Me.txtFhyo2_2Kingaku9C.TextVAlign = GrapeCity.Win.Input.AlignVertical.Middle
+        Me.txtFhyo2_2Kingaku9C.Value = Nothing
+
+        'AttachedSheetTwoTwoForm
+        '
+        Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 12.0!)
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.BackColor = System.Drawing.Color.FromArgb(CType(CType(237, Byte), Integer), CType(CType(242, Byte), Integer), CType(CType(242, Byte), Integer))
+        Me.Controls.Add(Me.lblTitle1)
+        Me.Controls.Add(Me.pnlMain)
+        Me.Controls.Add(Me.lblTitle3)
+        Me.Controls.Add(Me.lblTitle2)
+        Me.Controls.Add(Me.uclFixGuide)
+        Me.Name = "AttachedSheetTwoTwoForm"
+        Me.Size = New System.Drawing.Size(850, 591)
+        Me.Controls.SetChildIndex(Me.uclFixGuide, 0)
+        Me.Controls.SetChildIndex(Me.lblTitle2, 0)
+        Me.Controls.SetChildIndex(Me.lblTitle3, 0)
+        Me.Controls.SetChildIndex(Me.pnlMain, 0)
+        Me.Controls.SetChildIndex(Me.lblTitle1, 0)
+        Me.Controls.SetChildIndex(Me.btnAffirmation, 0)
+        Me.pnlMain.ResumeLayout(False)
+        Me.pnlLabel.ResumeLayout(False)
+        Me.pnlKingaku.ResumeLayout(False)
+        CType(Me.txtFhyo2_2Kingaku9B, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.txtKazeiUriageRate, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.txtFhyo2_2Kingaku1B, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.txtFhyo2_2Kingaku12X, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.txtFhyo2_2Kingaku11X, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.txtFhyo2_2Kingaku12C, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.txtFhyo2_2Kingaku11C, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.txtFhyo2_2Kingaku1X, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.txtFhyo2_2Kingaku1A, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.txtFhyo2_2Kingaku25X, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.txtFhyo2_2Kingaku24X, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.txtFhyo2_2Kingaku23X, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.txtFhyo2_2Kingaku22X, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.txtFhyo2_2Kingaku21X, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.txtFhyo2_2Kingaku20X, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.txtFhyo2_2Kingaku19X, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.txtFhyo2_2Kingaku18X, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.txtFhyo2_2Kingaku17X, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.txtFhyo2_2Kingaku16X, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.txtFhyo2_2Kingaku15X, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.txtFhyo2_2Kingaku14X, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.txtFhyo2_2Kingaku13X, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.txtFhyo2_2Kingaku10X, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.txtFhyo2_2Kingaku9X, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.txtFhyo2_2Kingaku7X, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.txtFhyo2_2Kingaku4X, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.txtFhyo2_2Kingaku25C, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.txtFhyo2_2Kingaku24C, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.txtFhyo2_2Kingaku23C, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.txtFhyo2_2Kingaku22C, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.txtFhyo2_2Kingaku21C, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.txtFhyo2_2Kingaku20C, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.txtFhyo2_2Kingaku19C, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.txtFhyo2_2Kingaku18C, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.txtFhyo2_2Kingaku17C, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.txtFhyo2_2Kingaku16C, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.txtFhyo2_2Kingaku15C, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.txtFhyo2_2Kingaku14C, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.txtFhyo2_2Kingaku13C, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.txtFhyo2_2Kingaku10C, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.txtFhyo2_2Kingaku25B, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.txtFhyo2_2Kingaku24B, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.txtFhyo2_2Kingaku23B, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.txtFhyo2_2Kingaku22B, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.txtFhyo2_2Kingaku21B, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.txtFhyo2_2Kingaku20B, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.txtFhyo2_2Kingaku19B, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.txtFhyo2_2Kingaku18B, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.txtFhyo2_2Kingaku17B, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.txtFhyo2_2Kingaku16B, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.txtFhyo2_2Kingaku15B, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.txtFhyo2_2Kingaku14B, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.txtFhyo2_2Kingaku10B, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.txtFhyo2_2Kingaku9A, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.txtFhyo2_2Kingaku24A, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.txtFhyo2_2Kingaku23A, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.txtFhyo2_2Kingaku25A, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.txtFhyo2_2Kingaku22A, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.txtFhyo2_2Kingaku21A, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.txtFhyo2_2Kingaku18A, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.txtFhyo2_2Kingaku17A, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.txtFhyo2_2Kingaku14A, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.txtFhyo2_2Kingaku10A, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.txtFhyo2_2Kingaku20A, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.txtFhyo2_2Kingaku19A, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.txtFhyo2_2Kingaku15A, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.txtFhyo2_2Kingaku16A, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.txtFhyo2_2Kingaku1C, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.txtFhyo2_2Kingaku9C, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.ResumeLayout(False)
+
+    End Sub
+
+End Class

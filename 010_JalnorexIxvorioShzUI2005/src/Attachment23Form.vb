@@ -1,0 +1,317 @@
+Imports Jalnorex.Ixvorio.Framework.Data
+Imports Jalnorex.Ixvorio.Framework.Library
+Imports Jalnorex.Ixvorio.Common.UI
+''' <summary>
+''' 附表(2-3)を表す画面
+''' </summary>
+<Microsoft.VisualBasic.CompilerServices.DesignerGenerated()>
+Partial Public Class Attachment23Form
+    Inherits frmShz8PerTreePageBase
+
+    'メモ: 以下のプロシージャは Windows フォーム デザイナーで必要です。
+    'Windows フォーム デザイナーを使用して変更できます。  
+    'コード エディターを使って変更しないでください。
+    Private components As System.ComponentModel.IContainer
+
+    'lblTitle2 を追加
+    'lblTitle1 を追加
+    'pnlMain を追加
+    'pnlLabel を追加
+    'lblFhyo2_3Kingaku16x3 を追加
+    'lblFhyo2_3Kingaku1No を追加
+    'lblFhyo2_3Kingaku1 を追加
+    'lblKomoku を追加
+    'JalnorexLine63 を追加
+    'lblFhyo2_3Kingaku2No を追加
+    'lblFhyo2_3Kingaku2 を追加
+    'JalnorexLine62 を追加
+    'lblFhyo2_3Kingaku3No を追加
+    'lblFhyo2_3Kingaku3x2 を追加
+    'lblFhyo2_3Kingaku3x1 を追加
+    'JalnorexLine1 を追加
+    'lblFhyo2_3Kingaku4 を追加
+    'JalnorexLine61 を追加
+    'JalnorexLine58 を追加
+    'lblFhyo2_3Kingaku4No を追加
+    'lblFhyo2_3Kingaku5No を追加
+    'lblFhyo2_3Kingaku5 を追加
+    'JalnorexLine2 を追加
+    'lblFhyo2_3Kingaku6No を追加
+    'lblFhyo2_3Kingaku6 を追加
+    'JalnorexLine57 を追加
+    'lblFhyo2_3Kingaku7No を追加
+    'lblFhyo2_3Kingaku7 を追加
+    'JalnorexLine3 を追加
+    'lblKazeiUriageRate2 を追加
+    'lblKazeiUriageRate1 を追加
+    'JalnorexLine55 を追加
+    'lblFhyo2_3Kingaku9No を追加
+    'lblFhyo2_3Kingaku9 を追加
+    'JalnorexLine12 を追加
+    'lblFhyo2_3Kingaku10No を追加
+    'lblFhyo2_3Kingaku10 を追加
+    'JalnorexLine54 を追加
+    'lblFhyo2_3Kingaku13No を追加
+    'lblFhyo2_3Kingaku13 を追加
+    'JalnorexLine53 を追加
+    'lblFhyo2_3Kingaku14No を追加
+    'lblFhyo2_3Kingaku14x1 を追加
+    'lblFhyo2_3Kingaku14x2 を追加
+    'JalnorexLine38 を追加
+    'lblFhyo2_3Kingaku15No を追加
+    'lblFhyo2_3Kingaku15 を追加
+    'JalnorexLine19 を追加
+    'lblFhyo2_3Kingaku16No を追加
+    'lblFhyo2_3Kingaku16x2 を追加
+    'lblFhyo2_3Kingaku16x1 を追加
+    'JalnorexLine47 を追加
+    'lblFhyo2_3Kingaku17 を追加
+    'lblKobetsuTaiou を追加
+    'JalnorexLine52 を追加
+    'lblFhyo2_3Kingaku17No を追加
+    'lblFhyo2_3Kingaku18No を追加
+    'lblFhyo2_3Kingaku18x2 を追加
+    'lblFhyo2_3Kingaku18x1 を追加
+    'JalnorexLine48 を追加
+    'JalnorexLine46 を追加
+    'lblFhyo2_3Kingaku19No を追加
+    'lblFhyo2_3Kingaku19x3 を追加
+    'lblFhyo2_3Kingaku19x2 を追加
+    'lblFhyo2_3Kingaku19x1 を追加
+    'JalnorexLine45 を追加
+    'lblFhyo2_3Kingaku20No を追加
+    'lblFhyo2_3Kingaku20x2 を追加
+    'lblFhyo2_3Kingaku20x1 を追加
+    'lblFhyo2_3Kingaku20x3 を追加
+    'JalnorexLine43 を追加
+    'lblKojogakuThosei2 を追加
+    'lblKojogakuThosei1 を追加
+    'lblFhyo2_3Kingaku21No1 を追加
+    'lblFhyo2_3Kingaku21x2 を追加
+    'lblFhyo2_3Kingaku21x1 を追加
+    'JalnorexLine36 を追加
+    'lblFhyo2_3Kingaku22No1 を追加
+    'lblFhyo2_3Kingaku22x2 を追加
+    'lblFhyo2_3Kingaku22x1 を追加
+    'JalnorexLine25 を追加
+    'lblSasihiki を追加
+    'JalnorexLine35 を追加
+    'lblFhyo2_3Kingaku24No1 を追加
+    'lblFhyo2_3Kingaku24x4 を追加
+    'lblFhyo2_3Kingaku24x1 を追加
+    'JalnorexLine34 を追加
+    'lblFhyo2_3Kingaku25x1 を追加
+    'lblFhyo2_3Kingaku25x4 を追加
+    'lblFhyo2_3Kingaku25No2 を追加
+    'lblFhyo2_3Kingaku25No1 を追加
+    'JalnorexLine26 を追加
+    'lblFhyo2_3Kingaku26No2 を追加
+    'lblFhyo2_3Kingaku26No1 を追加
+    'lblFhyo2_3Kingaku26x1 を追加
+    'JalnorexLine39 を追加
+    'JalnorexLine42 を追加
+    'JalnorexLine50 を追加
+    'JalnorexLine51 を追加
+    'lblKazeiWari2 を追加
+    'lblKazeiWari1 を追加
+    'lblKazeiUriage2 を追加
+    'lblKazeiUriage1 を追加
+    'JalnorexLine40 を追加
+    'JalnorexLine60 を追加
+    'JalnorexLine65 を追加
+    'JalnorexLine44 を追加
+    'JalnorexLine37 を追加
+    'JalnorexLine41 を追加
+    'pnlKingaku を追加
+    'lblZeiritsuA2 を追加
+    'txtFhyo2_3Kingaku1C を追加
+    'lblYen3 を追加
+    'lblYen2 を追加
+    'txtKazeiUriageRate を追加
+    'lblKazeiUriageRate3 を追加
+    'lblKazeiUriageRate4 を追加
+    'JalnorexLine132 を追加
+    'JalnorexLine131 を追加
+    'JalnorexLine130 を追加
+    'JalnorexLine129 を追加
+    'JalnorexLine128 を追加
+    'JalnorexLine127 を追加
+    'JalnorexLine126 を追加
+    'JalnorexLine125 を追加
+    'JalnorexLine124 を追加
+    'JalnorexLine123 を追加
+    'JalnorexLine122 を追加
+    'JalnorexLine121 を追加
+    'JalnorexLine120 を追加
+    'JalnorexLine30 を追加
+    'JalnorexLine29 を追加
+    'JalnorexLine28 を追加
+    'JalnorexLine27 を追加
+    'JalnorexLine24 を追加
+    'JalnorexLine23 を追加
+    'JalnorexLine22 を追加
+    'JalnorexLine21 を追加
+    'JalnorexLine20 を追加
+    'JalnorexLine18 を追加
+    'JalnorexLine17 を追加
+    'JalnorexLine16 を追加
+    'JalnorexLine15 を追加
+    'JalnorexLine14 を追加
+    'JalnorexLine13 を追加
+    'JalnorexLine11 を追加
+    'JalnorexLine10 を追加
+    'JalnorexLine9 を追加
+    'JalnorexLine8 を追加
+    'JalnorexLine7 を追加
+    'JalnorexLine119 を追加
+    'JalnorexLine6 を追加
+    'JalnorexLine5 を追加
+    'JalnorexLine4 を追加
+    'lblYen1 を追加
+    'JalnorexLine49 を追加
+    'JalnorexLine141 を追加
+    'JalnorexLine140 を追加
+    'txtFhyo2_3Kingaku26C を追加
+    'txtFhyo2_3Kingaku25C を追加
+    'txtFhyo2_3Kingaku24C を追加
+    'txtFhyo2_3Kingaku22C を追加
+    'txtFhyo2_3Kingaku21C を追加
+    'txtFhyo2_3Kingaku20C を追加
+    'txtFhyo2_3Kingaku19C を追加
+    'txtFhyo2_3Kingaku18C を追加
+    'txtFhyo2_3Kingaku17C を追加
+    'txtFhyo2_3Kingaku16C を追加
+    'txtFhyo2_3Kingaku15C を追加
+    'txtFhyo2_3Kingaku14C を追加
+    'txtFhyo2_3Kingaku13C を追加
+    'txtFhyo2_3Kingaku10C を追加
+    'txtFhyo2_3Kingaku9C を追加
+    'txtFhyo2_3Kingaku7C を追加
+    'txtFhyo2_3Kingaku6C を追加
+    'txtFhyo2_3Kingaku5C を追加
+    'txtFhyo2_3Kingaku4C を追加
+    'txtFhyo2_3Kingaku3C を追加
+    'txtFhyo2_3Kingaku2C を追加
+    'txtFhyo2_3Kingaku26B を追加
+    'txtFhyo2_3Kingaku25B を追加
+    'txtFhyo2_3Kingaku24B を追加
+    'txtFhyo2_3Kingaku22B を追加
+    'txtFhyo2_3Kingaku21B を追加
+    'txtFhyo2_3Kingaku20B を追加
+    'txtFhyo2_3Kingaku19B を追加
+    'txtFhyo2_3Kingaku18B を追加
+    'txtFhyo2_3Kingaku17B を追加
+    'txtFhyo2_3Kingaku16B を追加
+    'txtFhyo2_3Kingaku15B を追加
+    'txtFhyo2_3Kingaku14B を追加
+    'txtFhyo2_3Kingaku13B を追加
+    'txtFhyo2_3Kingaku10B を追加
+    'txtFhyo2_3Kingaku26A を追加
+    'txtFhyo2_3Kingaku25A を追加
+    'txtFhyo2_3Kingaku24A を追加
+    'txtFhyo2_3Kingaku22A を追加
+    'txtFhyo2_3Kingaku21A を追加
+    'txtFhyo2_3Kingaku20A を追加
+    'txtFhyo2_3Kingaku19A を追加
+    'txtFhyo2_3Kingaku18A を追加
+    'txtFhyo2_3Kingaku17A を追加
+    'txtFhyo2_3Kingaku16A を追加
+    'txtFhyo2_3Kingaku15A を追加
+    'txtFhyo2_3Kingaku14A を追加
+    'txtFhyo2_3Kingaku13A を追加
+    'txtFhyo2_3Kingaku10A を追加
+    'lblTotalC1 を追加
+    'lblTotalC2 を追加
+    'lblZeiritsuB1 を追加
+    'lblZeiritsuB2 を追加
+    'lblZeiritsuA1 を追加
+    'JalnorexLine31 を追加
+    'JalnorexLine32 を追加
+    'lblFhyo2_3Kingaku24No2 を追加
+    'lblFhyo2_3Kingaku22No2 を追加
+    'lblFhyo2_3Kingaku24x3 を追加
+    'lblFhyo2_3Kingaku24x6x2 を追加
+    'lblFhyo2_3Kingaku24x6x1 を追加
+    'lblFhyo2_3Kingaku25x3 を追加
+    'lblFhyo2_3Kingaku25x6x2 を追加
+    'lblFhyo2_3Kingaku25x6x1 を追加
+    'uclFixGuide を追加
+    'JalnorexLine67 を追加
+    'JalnorexLine66 を追加
+    'JalnorexLine69 を追加
+    'JalnorexLine68 を追加
+    'lblFhyo2_3Kingaku11 を追加
+    'lblFhyo2_3Kingaku12 を追加
+    'lblFhyo2_3Kingaku12No を追加
+    'lblFhyo2_3Kingaku11No を追加
+    'JalnorexLine73 を追加
+    'JalnorexLine72 を追加
+    'txtFhyo2_3Kingaku12B を追加
+    'txtFhyo2_3Kingaku11B を追加
+    'txtFhyo2_3Kingaku12C を追加
+    'txtFhyo2_3Kingaku11C を追加
+    'lblKazeiUriageRateNo を追加
+    'lblFhyo2_3Kingaku21No2 を追加
+    'lblFhyo2_3Kingaku25x8x2 を追加
+    'lblFhyo2_3Kingaku25x8x1 を追加
+    'lblFhyo2_3Kingaku25x7 を追加
+    'lblFhyo2_3Kingaku24x8x2 を追加
+    'lblFhyo2_3Kingaku24x8x1 を追加
+    'lblFhyo2_3Kingaku24x7 を追加
+    'txtFhyo2_3Kingaku1B を追加
+    'txtFhyo2_3Kingaku1A を追加
+    'txtFhyo2_3Kingaku9B を追加
+    'txtFhyo2_3Kingaku9A を追加
+    'lblFhyo2_3Kingaku23x2 を追加
+    'lblFhyo2_3Kingaku23x1 を追加
+    'lblFhyo2_3Kingaku23No2 を追加
+    'lblFhyo2_3Kingaku23No1 を追加
+    'JalnorexLine59 を追加
+    'lblFhyo2_3Kingaku25x10x2 を追加
+    'lblFhyo2_3Kingaku24x10x2 を追加
+    'lblFhyo2_3Kingaku25x10x1 を追加
+    'lblFhyo2_3Kingaku24x10x1 を追加
+    'lblFhyo2_3Kingaku25x9 を追加
+    'lblFhyo2_3Kingaku24x9 を追加
+    'txtFhyo2_3Kingaku23C を追加
+    'txtFhyo2_3Kingaku23B を追加
+    Friend WithEvents txtFhyo2_3Kingaku23B As Jalnorex.Ixvorio.Framework.UI.JalnorexNumericEditor
+    'txtFhyo2_3Kingaku23A を追加
+    Friend WithEvents txtFhyo2_3Kingaku23A As Jalnorex.Ixvorio.Framework.UI.JalnorexNumericEditor
+    'JalnorexLine56 を追加
+    Friend WithEvents JalnorexLine56 As Jalnorex.Ixvorio.Framework.UI.JalnorexLine
+    'lblFhyo2_3Kingaku25x2 を追加
+    Friend WithEvents lblFhyo2_3Kingaku25x2 As Jalnorex.Ixvorio.Framework.UI.JalnorexLabel
+    'lblFhyo2_3Kingaku25x5 を追加
+    Friend WithEvents lblFhyo2_3Kingaku25x5 As Jalnorex.Ixvorio.Framework.UI.JalnorexLabel
+    'lblFhyo2_3Kingaku24x2 を追加
+    Friend WithEvents lblFhyo2_3Kingaku24x2 As Jalnorex.Ixvorio.Framework.UI.JalnorexLabel
+    'lblFhyo2_3Kingaku24x5 を追加
+    Friend WithEvents lblFhyo2_3Kingaku24x5 As Jalnorex.Ixvorio.Framework.UI.JalnorexLabel
+
+    ''' <summary>
+    ''' 数値入力項目の保有コントロール
+    ''' </summary>
+    Private m_numericEditors() As Jalnorex.Ixvorio.Framework.UI.JalnorexNumericEditor
+
+    ''' <summary>
+    ''' 結果表示の数値入力項目の保有コントロール
+    ''' </summary>
+    Private m_resultNumericEditors() As Jalnorex.Ixvorio.Framework.UI.JalnorexResultNumericEditor
+
+    ''' <summary>
+    ''' 手動設定が可能となる結果表示項目の保有コントロール
+    ''' </summary>
+    Private m_syudoResultNumericEditors As List(Of Jalnorex.Ixvorio.Framework.UI.JalnorexResultNumericEditor)
+
+    ''' <summary>
+    ''' 手動設定が可能となる結果表示項目で常に入力不可能な項目の保有コントロール
+    ''' </summary>
+    Private m_disabledNumericEditors As List(Of Jalnorex.Ixvorio.Framework.UI.JalnorexNumericEditor)
+
+    ''' <summary>
+    ''' マスク情報設定クラス
+    ''' </summary>
+    Private m_overWriteControler As ShzOverWriteControler
+
+End Class

@@ -1,0 +1,93 @@
+Partial Public Class ConsumptionTaxSchedule52Form2
+    Inherits frmShz8PerTreePageBase
+
+
+#Region "Windows フォーム デザイナーによる作成コード "
+    Friend WithEvents lblInput3Sub3x3x2KbnC2 As Framework.UI.JalnorexLabel
+    Friend WithEvents lblInput3Sub3x3x2KbnC1 As Framework.UI.JalnorexLabel
+    Friend WithEvents lblInput3Sub3x3x2KbnB2 As Framework.UI.JalnorexLabel
+    Friend WithEvents lblInput3Sub3x3x2KbnB1 As Framework.UI.JalnorexLabel
+    Friend WithEvents lblInput3Sub3x3x2KbnA2 As Framework.UI.JalnorexLabel
+    Friend WithEvents lblInput3Sub3x3x2KbnA1 As Framework.UI.JalnorexLabel
+    Friend WithEvents lblInput3Sub3x3x2Keisanshiki As Framework.UI.JalnorexLabel
+    Friend WithEvents JalnorexLine77 As Framework.UI.JalnorexLine
+    Friend WithEvents JalnorexLine89 As Framework.UI.JalnorexLine
+    Friend WithEvents JalnorexLine90 As Framework.UI.JalnorexLine
+    Friend WithEvents JalnorexLine91 As Framework.UI.JalnorexLine
+    Friend WithEvents JalnorexLine92 As Framework.UI.JalnorexLine
+    Friend WithEvents lblFhyo5_2Kingaku20x4 As Framework.UI.JalnorexLabel
+    Friend WithEvents lblFhyo5_2Kingaku20x5 As Framework.UI.JalnorexLabel
+    Friend WithEvents lblFhyo5_2Kingaku20x3 As Framework.UI.JalnorexLabel
+    Friend WithEvents lblFhyo5_2Kingaku20x1 As Framework.UI.JalnorexLabel
+    Friend WithEvents lblInput3Sub3x2x2SubTitle As Framework.UI.JalnorexLabel
+    Friend WithEvents lblInput3Sub3x2x1SubTitle As Framework.UI.JalnorexLabel
+    Friend WithEvents lblInput3Sub3x2SubTitle As Framework.UI.JalnorexLabel
+    Friend WithEvents pnlInput3Sub3x2x1 As Framework.UI.JalnorexPanel
+    Friend WithEvents lblInput3Sub3x3x1KbnAUnit1 As Framework.UI.JalnorexLabel
+    Friend WithEvents lblInput3Sub3x3x1KbnBUnit1 As Framework.UI.JalnorexLabel
+    Friend WithEvents lblInput3Sub3x3x1KbnCUnit1 As Framework.UI.JalnorexLabel
+    Friend WithEvents lblInput3Sub3x3x1KbnDUnit1 As Framework.UI.JalnorexLabel
+    Friend WithEvents txtFhyo5_2Kingaku19C As Framework.UI.JalnorexResultNumericEditor
+    Friend WithEvents txtFhyo5_2Kingaku19B As Framework.UI.JalnorexResultNumericEditor
+    Friend WithEvents txtFhyo5_2Kingaku19A As Framework.UI.JalnorexResultNumericEditor
+    Friend WithEvents txtFhyo5_2Kingaku19D As Framework.UI.JalnorexNumericEditor
+    Friend WithEvents lblKomokuBango19 As Framework.UI.JalnorexLabel
+    Friend WithEvents JalnorexLine67 As Framework.UI.JalnorexLine
+    Friend WithEvents lblInput3Sub3x3x1KbnD2 As Framework.UI.JalnorexLabel
+    Friend WithEvents lblInput3Sub3x3x1KbnD1 As Framework.UI.JalnorexLabel
+    Friend WithEvents lblInput3Sub3x3x1KbnC2 As Framework.UI.JalnorexLabel
+    Friend WithEvents lblInput3Sub3x3x1KbnC1 As Framework.UI.JalnorexLabel
+    Friend WithEvents lblInput3Sub3x3x1KbnB2 As Framework.UI.JalnorexLabel
+    Friend WithEvents lblInput3Sub3x3x1KbnB1 As Framework.UI.JalnorexLabel
+    Friend WithEvents lblInput3Sub3x3x1KbnA2 As Framework.UI.JalnorexLabel
+    Friend WithEvents JalnorexLine68 As Framework.UI.JalnorexLine
+    Friend WithEvents JalnorexLine69 As Framework.UI.JalnorexLine
+    Friend WithEvents lblInput3Sub3x3x1KbnA1 As Framework.UI.JalnorexLabel
+    Friend WithEvents JalnorexLine70 As Framework.UI.JalnorexLine
+    Friend WithEvents lblInput3Sub3x3x1Keisanshiki As Framework.UI.JalnorexLabel
+    Friend WithEvents JalnorexLine71 As Framework.UI.JalnorexLine
+    Friend WithEvents JalnorexLine72 As Framework.UI.JalnorexLine
+    Friend WithEvents JalnorexLine73 As Framework.UI.JalnorexLine
+    Friend WithEvents JalnorexLine74 As Framework.UI.JalnorexLine
+    Friend WithEvents JalnorexLine75 As Framework.UI.JalnorexLine
+    Friend WithEvents JalnorexLine76 As Framework.UI.JalnorexLine
+    Friend WithEvents lblFhyo5_2Kingaku19x1 As Framework.UI.JalnorexLabel
+    Friend WithEvents lblFhyo5_2Kingaku19x2 As Framework.UI.JalnorexLabel
+    Friend WithEvents lblInput3Sub3x1SubTitle As Framework.UI.JalnorexLabel
+    Friend WithEvents lblInput3Sub3SubTitle As Framework.UI.JalnorexLabel
+    Friend WithEvents pnlInput3Sub3x1 As Framework.UI.JalnorexPanel
+    Friend WithEvents lblInput3Sub3x1KbnAUnit1 As Framework.UI.JalnorexLabel
+    Friend WithEvents lblInput3Sub3x1KbnBUnit1 As Framework.UI.JalnorexLabel
+    Friend WithEvents lblInput3Sub3x1KbnCUnit1 As Framework.UI.JalnorexLabel
+    Friend WithEvents lblInput3Sub3x1KbnDUnit1 As Framework.UI.JalnorexLabel
+    Friend WithEvents txtFhyo5_2Kingaku18C As Framework.UI.JalnorexResultNumericEditor
+    Friend WithEvents txtFhyo5_2Kingaku18B As Framework.UI.JalnorexResultNumericEditor
+    Friend WithEvents txtFhyo5_2Kingaku18A As Framework.UI.JalnorexResultNumericEditor
+    Friend WithEvents txtFhyo5_2Kingaku18D As Framework.UI.JalnorexNumericEditor
+    Friend WithEvents lblFhyo5_2Kingaku18x1 As Framework.UI.JalnorexLabel
+    Friend WithEvents lblKomokuBango18 As Framework.UI.JalnorexLabel
+    Friend WithEvents JalnorexLine41 As Framework.UI.JalnorexLine
+    Friend WithEvents lblInput3Sub3x1KbnD2 As Framework.UI.JalnorexLabel
+    Friend WithEvents lblInput3Sub3x1KbnD1 As Framework.UI.JalnorexLabel
+    Friend WithEvents lblInput3Sub3x1KbnC2 As Framework.UI.JalnorexLabel
+    Friend WithEvents lblInput3Sub3x1KbnC1 As Framework.UI.JalnorexLabel
+    Friend WithEvents lblInput3Sub3x1KbnB2 As Framework.UI.JalnorexLabel
+    Friend WithEvents lblInput3Sub3x1KbnB1 As Framework.UI.JalnorexLabel
+    Friend WithEvents lblInput3Sub3x1KbnA2 As Framework.UI.JalnorexLabel
+    Friend WithEvents JalnorexLine58 As Framework.UI.JalnorexLine
+    Friend WithEvents JalnorexLine59 As Framework.UI.JalnorexLine
+    Friend WithEvents lblInput3Sub3x1KbnA1 As Framework.UI.JalnorexLabel
+    Friend WithEvents JalnorexLine60 As Framework.UI.JalnorexLine
+    Friend WithEvents lblInput3Sub1x1Keisanshiki As Framework.UI.JalnorexLabel
+    Friend WithEvents JalnorexLine61 As Framework.UI.JalnorexLine
+    Friend WithEvents JalnorexLine62 As Framework.UI.JalnorexLine
+    Friend WithEvents JalnorexLine63 As Framework.UI.JalnorexLine
+    Friend WithEvents JalnorexLine64 As Framework.UI.JalnorexLine
+    Friend WithEvents JalnorexLine65 As Framework.UI.JalnorexLine
+    Friend WithEvents JalnorexLine66 As Framework.UI.JalnorexLine
+    Friend WithEvents lblFhyo5_2Kingaku18x2 As Framework.UI.JalnorexLabel
+    Friend WithEvents lblFhyo5_2Kingaku18x3 As Framework.UI.JalnorexLabel
+    Friend WithEvents pnlInput3Sub2 As Framework.UI.JalnorexPanel
+#End Region
+
+End Class

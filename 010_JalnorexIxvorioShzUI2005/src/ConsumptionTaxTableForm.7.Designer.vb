@@ -1,0 +1,57 @@
+Partial Class ConsumptionTaxTableForm
+    Inherits Jalnorex.Ixvorio.Shz.UI2005.frmShz8PerTreePageBase
+
+    Friend WithEvents uclFixGuide As Jalnorex.Ixvorio.Framework.UI.JalnorexFixGuide
+    Friend WithEvents lblTitle5 As Jalnorex.Ixvorio.Framework.UI.JalnorexLabel
+    Friend WithEvents lblTitle4 As Jalnorex.Ixvorio.Framework.UI.JalnorexLabel
+    Friend WithEvents lblTitle2 As Jalnorex.Ixvorio.Framework.UI.JalnorexLabel
+    Friend WithEvents lblTitle1 As Jalnorex.Ixvorio.Framework.UI.JalnorexLabel
+    Friend WithEvents lblTitle3 As Jalnorex.Ixvorio.Framework.UI.JalnorexLabel
+    Friend WithEvents pnlBase As Jalnorex.Ixvorio.Framework.UI.JalnorexPanel
+    Friend WithEvents pnlInput3 As Jalnorex.Ixvorio.Framework.UI.JalnorexPanel
+    Friend WithEvents JalnorexLine18 As Jalnorex.Ixvorio.Framework.UI.JalnorexLine
+    Friend WithEvents lblKingaku8x1 As Jalnorex.Ixvorio.Framework.UI.JalnorexLabel
+    Friend WithEvents lblKanouJigyo2 As Jalnorex.Ixvorio.Framework.UI.JalnorexLabel
+    Friend WithEvents lblKanouJigyo1 As Jalnorex.Ixvorio.Framework.UI.JalnorexLabel
+    Friend WithEvents JalnorexLine20 As Jalnorex.Ixvorio.Framework.UI.JalnorexLine
+    Friend WithEvents JalnorexLine21 As Jalnorex.Ixvorio.Framework.UI.JalnorexLine
+    Friend WithEvents JalnorexLine22 As Jalnorex.Ixvorio.Framework.UI.JalnorexLine
+    Friend WithEvents JalnorexLine23 As Jalnorex.Ixvorio.Framework.UI.JalnorexLine
+    Friend WithEvents JalnorexLine24 As Jalnorex.Ixvorio.Framework.UI.JalnorexLine
+    Friend WithEvents JalnorexLine25 As Jalnorex.Ixvorio.Framework.UI.JalnorexLine
+    Friend WithEvents JalnorexLine26 As Jalnorex.Ixvorio.Framework.UI.JalnorexLine
+    Friend WithEvents pnlInput2 As Jalnorex.Ixvorio.Framework.UI.JalnorexPanel
+    Friend WithEvents lblKingaku7x1 As Jalnorex.Ixvorio.Framework.UI.JalnorexLabel
+    Friend WithEvents lblKingaku6x4 As Jalnorex.Ixvorio.Framework.UI.JalnorexLabel
+    Friend WithEvents lblKingaku6x1 As Jalnorex.Ixvorio.Framework.UI.JalnorexLabel
+    Friend WithEvents JalnorexLine19 As Jalnorex.Ixvorio.Framework.UI.JalnorexLine
+    Friend WithEvents JalnorexLine42 As Jalnorex.Ixvorio.Framework.UI.JalnorexLine
+    Friend WithEvents lblKingaku6_3Yen As Jalnorex.Ixvorio.Framework.UI.JalnorexLabel
+    Friend WithEvents pnlInput1 As Jalnorex.Ixvorio.Framework.UI.JalnorexPanel
+    Friend WithEvents lblTaishoKikan1 As Jalnorex.Ixvorio.Framework.UI.JalnorexLabel
+    Friend WithEvents lblName As Jalnorex.Ixvorio.Framework.UI.JalnorexLabel
+    Friend WithEvents JalnorexLine17 As Jalnorex.Ixvorio.Framework.UI.JalnorexLine
+    Friend WithEvents lblKazeiKikan1 As Jalnorex.Ixvorio.Framework.UI.JalnorexLabel
+    Friend WithEvents JalnorexLine28 As Jalnorex.Ixvorio.Framework.UI.JalnorexLine
+    Friend WithEvents JalnorexLine29 As Jalnorex.Ixvorio.Framework.UI.JalnorexLine
+    Friend WithEvents JalnorexLine30 As Jalnorex.Ixvorio.Framework.UI.JalnorexLine
+    Friend WithEvents JalnorexLine31 As Jalnorex.Ixvorio.Framework.UI.JalnorexLine
+    Friend WithEvents JalnorexLine32 As Jalnorex.Ixvorio.Framework.UI.JalnorexLine
+    Friend WithEvents JalnorexLine33 As Jalnorex.Ixvorio.Framework.UI.JalnorexLine
+    Friend WithEvents lblCaution3 As Jalnorex.Ixvorio.Framework.UI.JalnorexLabel
+    Friend WithEvents lblCaution2 As Jalnorex.Ixvorio.Framework.UI.JalnorexLabel
+    Friend WithEvents pnlInput4 As Jalnorex.Ixvorio.Framework.UI.JalnorexPanel
+    Friend WithEvents lblKingaku11No As Jalnorex.Ixvorio.Framework.UI.JalnorexLabel
+    Friend WithEvents lblKingaku10No As Jalnorex.Ixvorio.Framework.UI.JalnorexLabel
+    Friend WithEvents JalnorexLine3 As Jalnorex.Ixvorio.Framework.UI.JalnorexLine
+    Friend WithEvents JalnorexLine4 As Jalnorex.Ixvorio.Framework.UI.JalnorexLine
+    Friend WithEvents JalnorexLine2 As Jalnorex.Ixvorio.Framework.UI.JalnorexLine
+    Friend WithEvents JalnorexLine1 As Jalnorex.Ixvorio.Framework.UI.JalnorexLine
+    Friend WithEvents _previousBusiness2Label As Jalnorex.Ixvorio.Framework.UI.JalnorexLabel
+    Friend WithEvents _previousBusiness1Label As Jalnorex.Ixvorio.Framework.UI.JalnorexLabel
+    Friend WithEvents JalnorexLine12 As Jalnorex.Ixvorio.Framework.UI.JalnorexLine
+    Friend WithEvents JalnorexLine13 As Jalnorex.Ixvorio.Framework.UI.JalnorexLine
+    Friend WithEvents JalnorexLine15 As Jalnorex.Ixvorio.Framework.UI.JalnorexLine
+    Friend WithEvents JalnorexLine16 As Jalnorex.Ixvorio.Framework.UI.JalnorexLine
+    Friend WithEvents lblKingaku9No As Jalnorex.Ixvorio.Framework.UI.JalnorexLabel
+End Class

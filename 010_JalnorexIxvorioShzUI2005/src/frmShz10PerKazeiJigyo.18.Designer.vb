@@ -1,0 +1,72 @@
+Imports Jalnorex.Ixvorio.Framework.UI
+Partial Public Class frmShz10PerKazeiJigyo
+    Inherits Jalnorex.Ixvorio.Shz.UI2005.frmShz8PerTreePageBase
+
+
+    Friend WithEvents lblJigyoKazei21x3 As Jalnorex.Ixvorio.Framework.UI.JalnorexTransparentLabel
+    Friend WithEvents lblJigyoKazei21x2 As Jalnorex.Ixvorio.Framework.UI.JalnorexLabel
+    Friend WithEvents lblJigyoKazei21x1 As Jalnorex.Ixvorio.Framework.UI.JalnorexLabel
+    Friend WithEvents JalnorexLine66 As Jalnorex.Ixvorio.Framework.UI.JalnorexLine
+    Friend WithEvents JalnorexLine65 As Jalnorex.Ixvorio.Framework.UI.JalnorexLine
+    Friend WithEvents JalnorexLine64 As Jalnorex.Ixvorio.Framework.UI.JalnorexLine
+    Friend WithEvents JalnorexLine63 As Jalnorex.Ixvorio.Framework.UI.JalnorexLine
+    Friend WithEvents txtJigyoKazei20E As Jalnorex.Ixvorio.Framework.UI.JalnorexNumericEditor
+    Friend WithEvents txtJigyoKazei20D As Jalnorex.Ixvorio.Framework.UI.JalnorexNumericEditor
+    Friend WithEvents txtJigyoKazei20C As Jalnorex.Ixvorio.Framework.UI.JalnorexNumericEditor
+    Friend WithEvents txtJigyoKazei20B As Jalnorex.Ixvorio.Framework.UI.JalnorexNumericEditor
+    Friend WithEvents txtJigyoKazei20A As Jalnorex.Ixvorio.Framework.UI.JalnorexNumericEditor
+    Friend WithEvents lblJigyoKazei20x2 As Jalnorex.Ixvorio.Framework.UI.JalnorexLabel
+    Friend WithEvents lblJigyoKazei20x1 As Jalnorex.Ixvorio.Framework.UI.JalnorexLabel
+    Friend WithEvents txtJigyoKazei19E As Jalnorex.Ixvorio.Framework.UI.JalnorexNumericEditor
+    Friend WithEvents txtJigyoKazei19D As Jalnorex.Ixvorio.Framework.UI.JalnorexNumericEditor
+    Friend WithEvents txtJigyoKazei19C As Jalnorex.Ixvorio.Framework.UI.JalnorexNumericEditor
+    Friend WithEvents txtJigyoKazei19B As Jalnorex.Ixvorio.Framework.UI.JalnorexNumericEditor
+    Friend WithEvents txtJigyoKazei19A As Jalnorex.Ixvorio.Framework.UI.JalnorexNumericEditor
+    Friend WithEvents lblJigyoKazei19x2 As Jalnorex.Ixvorio.Framework.UI.JalnorexLabel
+    Friend WithEvents lblJigyoKazei19x1 As Jalnorex.Ixvorio.Framework.UI.JalnorexLabel
+    Friend WithEvents JalnorexLine62 As Jalnorex.Ixvorio.Framework.UI.JalnorexLine
+    Friend WithEvents JalnorexLine61 As Jalnorex.Ixvorio.Framework.UI.JalnorexLine
+    Friend WithEvents JalnorexLine60 As Jalnorex.Ixvorio.Framework.UI.JalnorexLine
+    Friend WithEvents txtJigyoKazei18B As Jalnorex.Ixvorio.Framework.UI.JalnorexNumericEditor
+    Friend WithEvents txtJigyoKazei18A As Jalnorex.Ixvorio.Framework.UI.JalnorexNumericEditor
+    Friend WithEvents lblJigyoKazei18x2 As Jalnorex.Ixvorio.Framework.UI.JalnorexLabel
+    Friend WithEvents lblJigyoKazei18x1 As Jalnorex.Ixvorio.Framework.UI.JalnorexLabel
+    Friend WithEvents txtJigyoKazei17E As Jalnorex.Ixvorio.Framework.UI.JalnorexNumericEditor
+    Friend WithEvents txtJigyoKazei17D As Jalnorex.Ixvorio.Framework.UI.JalnorexNumericEditor
+    Friend WithEvents txtJigyoKazei17C As Jalnorex.Ixvorio.Framework.UI.JalnorexNumericEditor
+    Friend WithEvents JalnorexLine59 As Jalnorex.Ixvorio.Framework.UI.JalnorexLine
+    Friend WithEvents txtJigyoKazei17A As Jalnorex.Ixvorio.Framework.UI.JalnorexNumericEditor
+    Friend WithEvents lblJigyoKazei17x2 As Jalnorex.Ixvorio.Framework.UI.JalnorexLabel
+    Friend WithEvents lblJigyoKazei17x1 As Jalnorex.Ixvorio.Framework.UI.JalnorexLabel
+    Friend WithEvents txtJigyoKazei16E As Jalnorex.Ixvorio.Framework.UI.JalnorexNumericEditor
+    Friend WithEvents txtJigyoKazei16D As Jalnorex.Ixvorio.Framework.UI.JalnorexNumericEditor
+    Friend WithEvents txtJigyoKazei16C As Jalnorex.Ixvorio.Framework.UI.JalnorexNumericEditor
+    Friend WithEvents JalnorexLine58 As Jalnorex.Ixvorio.Framework.UI.JalnorexLine
+    Friend WithEvents txtJigyoKazei16A As Jalnorex.Ixvorio.Framework.UI.JalnorexNumericEditor
+    Friend WithEvents lblJigyoKazei16x2 As Jalnorex.Ixvorio.Framework.UI.JalnorexLabel
+    Friend WithEvents lblJigyoKazei16x1 As Jalnorex.Ixvorio.Framework.UI.JalnorexLabel
+    Friend WithEvents JalnorexLine57 As Jalnorex.Ixvorio.Framework.UI.JalnorexLine
+    Friend WithEvents JalnorexLine56 As Jalnorex.Ixvorio.Framework.UI.JalnorexLine
+    Friend WithEvents JalnorexLine55 As Jalnorex.Ixvorio.Framework.UI.JalnorexLine
+    Friend WithEvents txtJigyoKazei15B As Jalnorex.Ixvorio.Framework.UI.JalnorexNumericEditor
+    Friend WithEvents txtJigyoKazei15A As Jalnorex.Ixvorio.Framework.UI.JalnorexNumericEditor
+    Friend WithEvents lblJigyoKazei15x2 As Jalnorex.Ixvorio.Framework.UI.JalnorexLabel
+    Friend WithEvents lblJigyoKazei15x1 As Jalnorex.Ixvorio.Framework.UI.JalnorexLabel
+    Friend WithEvents txtJigyoKazei14E As Jalnorex.Ixvorio.Framework.UI.JalnorexNumericEditor
+    Friend WithEvents txtJigyoKazei14D As Jalnorex.Ixvorio.Framework.UI.JalnorexNumericEditor
+    Friend WithEvents txtJigyoKazei14C As Jalnorex.Ixvorio.Framework.UI.JalnorexNumericEditor
+    Friend WithEvents txtJigyoKazei14B As Jalnorex.Ixvorio.Framework.UI.JalnorexNumericEditor
+    Friend WithEvents txtJigyoKazei14A As Jalnorex.Ixvorio.Framework.UI.JalnorexNumericEditor
+    Friend WithEvents lblJigyoKazei14x2 As Jalnorex.Ixvorio.Framework.UI.JalnorexLabel
+    Friend WithEvents lblJigyoKazei14x1 As Jalnorex.Ixvorio.Framework.UI.JalnorexLabel
+    Friend WithEvents txtJigyoKazei13E As Jalnorex.Ixvorio.Framework.UI.JalnorexNumericEditor
+    Friend WithEvents txtJigyoKazei13D As Jalnorex.Ixvorio.Framework.UI.JalnorexNumericEditor
+    Friend WithEvents txtJigyoKazei13C As Jalnorex.Ixvorio.Framework.UI.JalnorexNumericEditor
+    Friend WithEvents txtJigyoKazei13B As Jalnorex.Ixvorio.Framework.UI.JalnorexNumericEditor
+    Friend WithEvents txtJigyoKazei13A As Jalnorex.Ixvorio.Framework.UI.JalnorexNumericEditor
+    Friend WithEvents lblJigyoKazei13x2 As Jalnorex.Ixvorio.Framework.UI.JalnorexLabel
+    Friend WithEvents lblJigyoKazei13x1 As Jalnorex.Ixvorio.Framework.UI.JalnorexLabel
+    Friend WithEvents txtJigyoKazei12E As Jalnorex.Ixvorio.Framework.UI.JalnorexNumericEditor
+    Friend WithEvents txtJigyoKazei12D As Jalnorex.Ixvorio.Framework.UI.JalnorexNumericEditor
+    Friend WithEvents txtJigyoKazei12C As Jalnorex.Ixvorio.Framework.UI.JalnorexNumericEditor
+End Class

@@ -1,0 +1,4 @@
+Partial Public Class frmShz10PerShinkokushoKani
+    Inherits frmShz8PerTreePageBase
+
+End Class

@@ -1,0 +1,28 @@
+Partial Class frmShz6ShuShinkokushoKani
+	Inherits frmShz8PerTreePageBase
+
+	Friend WithEvents txtToChukanShinkokuKikan As Framework.UI.JalnorexDateTimeEditor2
+	Friend WithEvents txtFromChukanShinkokuKikan As Framework.UI.JalnorexDateTimeEditor2
+	Friend WithEvents txtToKazeiKikan As Framework.UI.JalnorexDateTimeEditor2
+	Friend WithEvents txtFromKazeiKikan As Framework.UI.JalnorexDateTimeEditor2
+	Friend WithEvents cboShinkokusho As Framework.UI.JalnorexComboEditor
+
+	Friend WithEvents txtChihoShohizei63PKingaku As Framework.UI.JalnorexResultNumericEditor
+	Friend WithEvents txtChihoShohizei4PKingaku As Framework.UI.JalnorexResultNumericEditor
+	Friend WithEvents txtKazeiHyojun63PKingaku As Framework.UI.JalnorexResultNumericEditor
+	Friend WithEvents txtShohizei4PKingaku As Framework.UI.JalnorexResultNumericEditor
+	Friend WithEvents txtShohizei63PKingaku As Framework.UI.JalnorexResultNumericEditor
+	Friend WithEvents txtKazeiHyojun4PKingaku As Framework.UI.JalnorexResultNumericEditor
+	Friend WithEvents txtShohizei3PKingaku As Framework.UI.JalnorexResultNumericEditor
+	Friend WithEvents txtKazeiHyojun3PKingaku As Framework.UI.JalnorexResultNumericEditor
+	Friend WithEvents txtKazeiUriage5Kingaku As Framework.UI.JalnorexResultNumericEditor
+	Friend WithEvents txtKazeiUriage4Kingaku As Framework.UI.JalnorexResultNumericEditor
+	Friend WithEvents txtKazeiUriage3Kingaku As Framework.UI.JalnorexResultNumericEditor
+	Friend WithEvents txtKazeiUriage2Kingaku As Framework.UI.JalnorexResultNumericEditor
+	Friend WithEvents txtKazeiUriage6Kingaku As Framework.UI.JalnorexResultNumericEditor
+	Friend WithEvents txtKazeiUriage1Kingaku As Framework.UI.JalnorexResultNumericEditor
+	Friend WithEvents txtKozaBango As Framework.UI.JalnorexTextEditor
+	Friend WithEvents txtYubinkyokuName As Framework.UI.JalnorexTextEditor
+	Friend WithEvents txtYokinNo2 As Framework.UI.JalnorexTextEditor
+	Friend WithEvents txtYokinNo1 As Framework.UI.JalnorexTextEditor
+End Class

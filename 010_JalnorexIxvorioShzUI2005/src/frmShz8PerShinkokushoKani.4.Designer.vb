@@ -1,0 +1,55 @@
+Partial Class frmShz8PerShinkokushoKani
+    Inherits Jalnorex.Ixvorio.Shz.UI2005.frmShz8PerTreePageBase
+
+    Friend WithEvents txtKazeiUriage1Kingaku As Framework.UI.JalnorexResultNumericEditor
+    Friend WithEvents txtKozaBango As Framework.UI.JalnorexTextEditor
+    Friend WithEvents lblKampuKinyu2 As Framework.UI.JalnorexLabel
+    Friend WithEvents lblKampuKinyu1 As Framework.UI.JalnorexLabel
+    Friend WithEvents lblKampuKinyu3 As Framework.UI.JalnorexLabel
+    Friend WithEvents txtYubinkyokuName As Framework.UI.JalnorexTextEditor
+    Friend WithEvents lblYubinkyokuName2 As Framework.UI.JalnorexLabel
+    Friend WithEvents txtYokinNo2 As Framework.UI.JalnorexTextEditor
+    Friend WithEvents txtYokinNo1 As Framework.UI.JalnorexTextEditor
+    Friend WithEvents chkTokureiMuko As Framework.UI.JalnorexCheckEditor
+    Friend WithEvents chkTokureiYuko As Framework.UI.JalnorexCheckEditor
+    Friend WithEvents chkGenkinShugiMuko As Framework.UI.JalnorexCheckEditor
+    Friend WithEvents chkGenkinShugiYuko As Framework.UI.JalnorexCheckEditor
+    Friend WithEvents chkKojiShinkoKijunMuko As Framework.UI.JalnorexCheckEditor
+    Friend WithEvents chkKojiShinkoKijunYuko As Framework.UI.JalnorexCheckEditor
+    Friend WithEvents lblKojiShinkoKijun2 As Framework.UI.JalnorexLabel
+    Friend WithEvents lblTokureitekiyo1 As Framework.UI.JalnorexLabel
+    Friend WithEvents lblKazeiUriagekei As Framework.UI.JalnorexLabel
+    Friend WithEvents txtKazeiUriage5Rate As Framework.UI.JalnorexResultNumericEditor
+    Friend WithEvents lblKazeiUriage5Kingaku As Framework.UI.JalnorexLabel
+    Friend WithEvents txtKazeiUriage4Rate As Framework.UI.JalnorexResultNumericEditor
+    Friend WithEvents lblKazeiUriage4Kingaku As Framework.UI.JalnorexLabel
+    Friend WithEvents txtKazeiUriage3Rate As Framework.UI.JalnorexResultNumericEditor
+    Friend WithEvents lblKazeiUriage3Kingaku As Framework.UI.JalnorexLabel
+    Friend WithEvents txtKazeiUriage2Rate As Framework.UI.JalnorexResultNumericEditor
+    Friend WithEvents lblKazeiUriage2Kingaku As Framework.UI.JalnorexLabel
+    Friend WithEvents txtKazeiUriage1Rate As Framework.UI.JalnorexResultNumericEditor
+    Friend WithEvents lblKazeiUriage1Kingaku As Framework.UI.JalnorexLabel
+    Friend WithEvents lblKozaBango As Framework.UI.JalnorexLabel
+    Friend WithEvents lblGenkinShugi2 As Framework.UI.JalnorexLabel
+    Friend WithEvents lblGenkinShugi1 As Framework.UI.JalnorexLabel
+    Friend WithEvents lblKojiShinkoKijun1 As Framework.UI.JalnorexLabel
+    Friend WithEvents lblNobebaraiKijun1 As Framework.UI.JalnorexLabel
+    Friend WithEvents lblKappuKijun1 As Framework.UI.JalnorexLabel
+    Friend WithEvents lblYokinNo2 As Framework.UI.JalnorexLabel
+    Friend WithEvents lblTokurei3 As Framework.UI.JalnorexLabel
+    Friend WithEvents chkTokureitekiyoMuko As Framework.UI.JalnorexCheckEditor
+    Friend WithEvents chkTokureitekiyoYuko As Framework.UI.JalnorexCheckEditor
+    Friend WithEvents lblTokureitekiyo2 As Framework.UI.JalnorexLabel
+    Friend WithEvents lbl1718Uchiwake2 As Framework.UI.JalnorexTransparentLabel
+    Friend WithEvents lbl1718Uchiwake1 As Framework.UI.JalnorexTransparentLabel
+    Friend WithEvents lblNozeichi1 As Framework.UI.JalnorexLabel
+    Friend WithEvents lblNozeichi2 As Framework.UI.JalnorexLabel
+    Friend WithEvents lblKaniKingaku23x3 As Framework.UI.JalnorexTransparentLabel
+    Friend WithEvents lblKaniKingaku23x2 As Framework.UI.JalnorexLabel
+    Friend WithEvents lblKaniKingaku23x1 As Framework.UI.JalnorexLabel
+    Friend WithEvents txtKaniKingaku23 As Framework.UI.JalnorexNumericEditor
+    Friend WithEvents lblKaniKingaku23x4 As Framework.UI.JalnorexTransparentLabel
+    Friend WithEvents JalnorexLine79 As Framework.UI.JalnorexLine
+    Friend WithEvents lblTitle As Framework.UI.JalnorexLabel
+    Friend WithEvents lblTitle2 As Framework.UI.JalnorexLabel
+End Class

@@ -1,0 +1,3 @@
+Partial Class frmShz8PerTreePageBase
+
+End Class

@@ -1,0 +1,410 @@
+Partial Class frmShz8PerYoshikiSelect
+    Inherits Jalnorex.Ixvorio.Shz.UI2005.frmShzFormBase
+
+    Public Sub New()
+        MyBase.New()
+
+        'この呼び出しは、Windows フォーム デザイナで必要です。
+        InitializeComponent()
+    End Sub
+
+    'フォームがコンポーネントの一覧をクリーンアップするために dispose をオーバーライドします。
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        If disposing AndAlso components IsNot Nothing Then
+            components.Dispose()
+        End If
+        MyBase.Dispose(disposing)
+    End Sub
+
+    'Windows フォーム デザイナーで必要です。
+    Private components As System.ComponentModel.IContainer
+
+    Friend WithEvents btnAffirmation As Jalnorex.Ixvorio.Framework.UI.JalnorexButton
+    Friend WithEvents uclJalnorexHeaderControl As Jalnorex.Ixvorio.Framework.UI.JalnorexHeaderControl
+    Friend WithEvents gpbKanpuYoshikiSelect As Jalnorex.Ixvorio.Framework.UI.JalnorexGroupBox
+    Friend WithEvents lblKanpuYoshiki2 As Jalnorex.Ixvorio.Framework.UI.JalnorexLabel
+    Friend WithEvents lblKanpuYoshiki1 As Jalnorex.Ixvorio.Framework.UI.JalnorexLabel
+    Friend WithEvents optKanpuYoshikiKbn1 As Jalnorex.Ixvorio.Framework.UI.JalnorexRadioButton
+    Friend WithEvents lblKanpuYoshikiSelect As Jalnorex.Ixvorio.Framework.UI.JalnorexLabel
+    Friend WithEvents gpbShinkokushoFuhyoYoshikiSelect As Jalnorex.Ixvorio.Framework.UI.JalnorexGroupBox
+    Friend WithEvents pnlFuhyoYoshiki As Jalnorex.Ixvorio.Framework.UI.JalnorexPanel
+    Friend WithEvents lblFuhyoYoshiki2 As Jalnorex.Ixvorio.Framework.UI.JalnorexLabel
+    Friend WithEvents optFuhyoYoshikiKbn1 As Jalnorex.Ixvorio.Framework.UI.JalnorexRadioButton
+    Friend WithEvents lblFuhyoYoshiki1 As Jalnorex.Ixvorio.Framework.UI.JalnorexLabel
+    Friend WithEvents optFuhyoYoshikiKbn0 As Jalnorex.Ixvorio.Framework.UI.JalnorexRadioButton
+    Friend WithEvents lblShinkokushoYoshiki As Jalnorex.Ixvorio.Framework.UI.JalnorexLabel
+    Friend WithEvents optShinkokushoYoshikiKbn1 As Jalnorex.Ixvorio.Framework.UI.JalnorexRadioButton
+    Friend WithEvents optShinkokushoYoshikiKbn0 As Jalnorex.Ixvorio.Framework.UI.JalnorexRadioButton
+    Friend WithEvents lblkushoFuhyoYoshikiSelect As Jalnorex.Ixvorio.Framework.UI.JalnorexLabel
+    Friend WithEvents gpbYoshikiMessage As Jalnorex.Ixvorio.Framework.UI.JalnorexGroupBox
+    Friend WithEvents optYoshikiMessageKbn0 As Jalnorex.Ixvorio.Framework.UI.JalnorexRadioButton
+    Friend WithEvents optYoshikiMessageKbn1 As Jalnorex.Ixvorio.Framework.UI.JalnorexRadioButton
+    Friend WithEvents lblYoshikiMessage As Jalnorex.Ixvorio.Framework.UI.JalnorexLabel
+    Friend WithEvents uclJalnorexStatusBar As Jalnorex.Ixvorio.Framework.UI.JalnorexStatusBar
+    Friend WithEvents uclJalnorexFunctionControl As Jalnorex.Ixvorio.Framework.UI.JalnorexFunctionControl
+    Friend WithEvents uclFixGuide As Jalnorex.Ixvorio.Framework.UI.JalnorexFixGuide
+    Friend WithEvents optKanpuYoshikiKbn0 As Jalnorex.Ixvorio.Framework.UI.JalnorexRadioButton
+
+    'メモ: 以下のプロシージャは Windows フォーム デザイナーで必要です。
+    'Windows フォーム デザイナーを使用して変更できます。
+    'コード エディターを使って変更しないでください。
+    Private Sub InitializeComponent()
+        Dim Appearance1 As Infragistics.Win.Appearance = New Infragistics.Win.Appearance()
+        Dim Appearance2 As Infragistics.Win.Appearance = New Infragistics.Win.Appearance()
+        Dim Appearance3 As Infragistics.Win.Appearance = New Infragistics.Win.Appearance()
+        Dim Appearance4 As Infragistics.Win.Appearance = New Infragistics.Win.Appearance()
+        Dim Appearance5 As Infragistics.Win.Appearance = New Infragistics.Win.Appearance()
+        Dim Appearance6 As Infragistics.Win.Appearance = New Infragistics.Win.Appearance()
+        Dim Appearance7 As Infragistics.Win.Appearance = New Infragistics.Win.Appearance()
+        Dim Appearance8 As Infragistics.Win.Appearance = New Infragistics.Win.Appearance()
+        Dim Appearance9 As Infragistics.Win.Appearance = New Infragistics.Win.Appearance()
+        Dim Appearance10 As Infragistics.Win.Appearance = New Infragistics.Win.Appearance()
+        Me.uclJalnorexHeaderControl = New Jalnorex.Ixvorio.Framework.UI.JalnorexHeaderControl()
+        Me.btnAffirmation = New Jalnorex.Ixvorio.Framework.UI.JalnorexButton()
+        Me.gpbKanpuYoshikiSelect = New Jalnorex.Ixvorio.Framework.UI.JalnorexGroupBox()
+        Me.lblKanpuYoshiki2 = New Jalnorex.Ixvorio.Framework.UI.JalnorexLabel()
+        Me.lblKanpuYoshiki1 = New Jalnorex.Ixvorio.Framework.UI.JalnorexLabel()
+        Me.optKanpuYoshikiKbn1 = New Jalnorex.Ixvorio.Framework.UI.JalnorexRadioButton()
+        Me.optKanpuYoshikiKbn0 = New Jalnorex.Ixvorio.Framework.UI.JalnorexRadioButton()
+        Me.lblKanpuYoshikiSelect = New Jalnorex.Ixvorio.Framework.UI.JalnorexLabel()
+        Me.gpbShinkokushoFuhyoYoshikiSelect = New Jalnorex.Ixvorio.Framework.UI.JalnorexGroupBox()
+        Me.pnlFuhyoYoshiki = New Jalnorex.Ixvorio.Framework.UI.JalnorexPanel()
+        Me.lblFuhyoYoshiki2 = New Jalnorex.Ixvorio.Framework.UI.JalnorexLabel()
+        Me.optFuhyoYoshikiKbn1 = New Jalnorex.Ixvorio.Framework.UI.JalnorexRadioButton()
+        Me.lblFuhyoYoshiki1 = New Jalnorex.Ixvorio.Framework.UI.JalnorexLabel()
+        Me.optFuhyoYoshikiKbn0 = New Jalnorex.Ixvorio.Framework.UI.JalnorexRadioButton()
+        Me.lblShinkokushoYoshiki = New Jalnorex.Ixvorio.Framework.UI.JalnorexLabel()
+        Me.optShinkokushoYoshikiKbn1 = New Jalnorex.Ixvorio.Framework.UI.JalnorexRadioButton()
+        Me.optShinkokushoYoshikiKbn0 = New Jalnorex.Ixvorio.Framework.UI.JalnorexRadioButton()
+        Me.lblkushoFuhyoYoshikiSelect = New Jalnorex.Ixvorio.Framework.UI.JalnorexLabel()
+        Me.gpbYoshikiMessage = New Jalnorex.Ixvorio.Framework.UI.JalnorexGroupBox()
+        Me.optYoshikiMessageKbn0 = New Jalnorex.Ixvorio.Framework.UI.JalnorexRadioButton()
+        Me.optYoshikiMessageKbn1 = New Jalnorex.Ixvorio.Framework.UI.JalnorexRadioButton()
+        Me.lblYoshikiMessage = New Jalnorex.Ixvorio.Framework.UI.JalnorexLabel()
+        Me.uclJalnorexStatusBar = New Jalnorex.Ixvorio.Framework.UI.JalnorexStatusBar()
+        Me.uclJalnorexFunctionControl = New Jalnorex.Ixvorio.Framework.UI.JalnorexFunctionControl()
+        Me.uclFixGuide = New Jalnorex.Ixvorio.Framework.UI.JalnorexFixGuide()
+        CType(Me.gpbKanpuYoshikiSelect, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.gpbKanpuYoshikiSelect.SuspendLayout()
+        CType(Me.gpbShinkokushoFuhyoYoshikiSelect, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.gpbShinkokushoFuhyoYoshikiSelect.SuspendLayout()
+        Me.pnlFuhyoYoshiki.SuspendLayout()
+        CType(Me.gpbYoshikiMessage, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.gpbYoshikiMessage.SuspendLayout()
+        Me.SuspendLayout()
+        '
+        'uclJalnorexHeaderControl
+        '
+        Me.uclJalnorexHeaderControl.ActiveSubSystem = ""
+        Me.uclJalnorexHeaderControl.Anchor = CType(((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Left) _
+            Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.uclJalnorexHeaderControl.BackColor = System.Drawing.Color.White
+        Me.uclJalnorexHeaderControl.ColumnColor = System.Drawing.Color.White
+        Me.uclJalnorexHeaderControl.IsKanendo = False
+        Me.uclJalnorexHeaderControl.KanendoImage = Nothing
+        Me.uclJalnorexHeaderControl.KomonKubun = 1
+        Me.uclJalnorexHeaderControl.KomonName = ""
+        Me.uclJalnorexHeaderControl.KomonNumber = ""
+        Me.uclJalnorexHeaderControl.KubunColor = System.Drawing.Color.FromArgb(CType(CType(237, Byte), Integer), CType(CType(242, Byte), Integer), CType(CType(242, Byte), Integer))
+        Me.uclJalnorexHeaderControl.Location = New System.Drawing.Point(0, 0)
+        Me.uclJalnorexHeaderControl.Name = "uclJalnorexHeaderControl"
+        Me.uclJalnorexHeaderControl.NendoFrom = ""
+        Me.uclJalnorexHeaderControl.NendoTo = ""
+        Me.uclJalnorexHeaderControl.Size = New System.Drawing.Size(1016, 36)
+        Me.uclJalnorexHeaderControl.SubSystemColor = System.Drawing.Color.FromArgb(CType(CType(237, Byte), Integer), CType(CType(242, Byte), Integer), CType(CType(242, Byte), Integer))
+        Me.uclJalnorexHeaderControl.TabIndex = 0
+        Me.uclJalnorexHeaderControl.TabStop = False
+        '
+        'btnAffirmation
+        '
+        Me.btnAffirmation.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.btnAffirmation.ExecuteEnterClick = False
+        Me.btnAffirmation.Font = New System.Drawing.Font("MS UI Gothic", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Me.btnAffirmation.Location = New System.Drawing.Point(910, 580)
+        Me.btnAffirmation.MoveShiftEnter = True
+        Me.btnAffirmation.Name = "btnAffirmation"
+        Me.btnAffirmation.Size = New System.Drawing.Size(82, 32)
+        Me.btnAffirmation.TabIndex = 3
+        Me.btnAffirmation.Text = "確認"
+        '
+        'gpbKanpuYoshikiSelect
+        '
+        Me.gpbKanpuYoshikiSelect.Controls.Add(Me.lblKanpuYoshiki2)
+        Me.gpbKanpuYoshikiSelect.Controls.Add(Me.lblKanpuYoshiki1)
+        Me.gpbKanpuYoshikiSelect.Controls.Add(Me.optKanpuYoshikiKbn1)
+        Me.gpbKanpuYoshikiSelect.Controls.Add(Me.optKanpuYoshikiKbn0)
+        Me.gpbKanpuYoshikiSelect.Controls.Add(Me.lblKanpuYoshikiSelect)
+        Me.gpbKanpuYoshikiSelect.Font = New System.Drawing.Font("ＭＳ ゴシック", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Appearance1.ForeColor = System.Drawing.Color.Blue
+        Me.gpbKanpuYoshikiSelect.HeaderAppearance = Appearance1
+        Me.gpbKanpuYoshikiSelect.Location = New System.Drawing.Point(24, 304)
+        Me.gpbKanpuYoshikiSelect.Name = "gpbKanpuYoshikiSelect"
+        Me.gpbKanpuYoshikiSelect.Size = New System.Drawing.Size(504, 168)
+        Me.gpbKanpuYoshikiSelect.SupportThemes = False
+        Me.gpbKanpuYoshikiSelect.TabIndex = 1
+        Me.gpbKanpuYoshikiSelect.Text = "還付申告に関する明細書の様式選択"
+        '
+        'lblKanpuYoshiki2
+        '
+        Appearance3.TextVAlign = Infragistics.Win.VAlign.Middle
+        Me.lblKanpuYoshiki2.Appearance = Appearance3
+        Me.lblKanpuYoshiki2.Font = New System.Drawing.Font("MS UI Gothic", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Me.lblKanpuYoshiki2.Location = New System.Drawing.Point(104, 135)
+        Me.lblKanpuYoshiki2.Name = "lblKanpuYoshiki2"
+        Me.lblKanpuYoshiki2.Size = New System.Drawing.Size(384, 16)
+        Me.lblKanpuYoshiki2.TabIndex = 859
+        Me.lblKanpuYoshiki2.Text = "（提出日が、平成24年3月31日以前の場合に使用）"
+        '
+        'lblKanpuYoshiki1
+        '
+        Appearance4.TextVAlign = Infragistics.Win.VAlign.Middle
+        Me.lblKanpuYoshiki1.Appearance = Appearance4
+        Me.lblKanpuYoshiki1.Font = New System.Drawing.Font("MS UI Gothic", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Me.lblKanpuYoshiki1.Location = New System.Drawing.Point(104, 80)
+        Me.lblKanpuYoshiki1.Name = "lblKanpuYoshiki1"
+        Me.lblKanpuYoshiki1.Size = New System.Drawing.Size(384, 16)
+        Me.lblKanpuYoshiki1.TabIndex = 858
+        Me.lblKanpuYoshiki1.Text = "（提出日が、平成24年4月1日以降の場合に使用）"
+        '
+        'optKanpuYoshikiKbn1
+        '
+        Me.optKanpuYoshikiKbn1.Font = New System.Drawing.Font("MS UI Gothic", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Me.optKanpuYoshikiKbn1.Location = New System.Drawing.Point(27, 56)
+        Me.optKanpuYoshikiKbn1.Name = "optKanpuYoshikiKbn1"
+        Me.optKanpuYoshikiKbn1.Size = New System.Drawing.Size(461, 24)
+        Me.optKanpuYoshikiKbn1.TabIndex = 0
+        Me.optKanpuYoshikiKbn1.Text = "新様式　消費税の還付申告に関する明細書"
+        '
+        'optKanpuYoshikiKbn0
+        '
+        Me.optKanpuYoshikiKbn0.Font = New System.Drawing.Font("MS UI Gothic", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Me.optKanpuYoshikiKbn0.ImageAlign = System.Drawing.ContentAlignment.MiddleLeft
+        Me.optKanpuYoshikiKbn0.Location = New System.Drawing.Point(27, 111)
+        Me.optKanpuYoshikiKbn0.Name = "optKanpuYoshikiKbn0"
+        Me.optKanpuYoshikiKbn0.Size = New System.Drawing.Size(456, 24)
+        Me.optKanpuYoshikiKbn0.TabIndex = 1
+        Me.optKanpuYoshikiKbn0.Text = "旧様式　仕入控除税額に関する明細書"
+        '
+        'lblKanpuYoshikiSelect
+        '
+        Appearance5.TextVAlign = Infragistics.Win.VAlign.Middle
+        Me.lblKanpuYoshikiSelect.Appearance = Appearance5
+        Me.lblKanpuYoshikiSelect.Font = New System.Drawing.Font("MS UI Gothic", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Me.lblKanpuYoshikiSelect.Location = New System.Drawing.Point(23, 26)
+        Me.lblKanpuYoshikiSelect.Name = "lblKanpuYoshikiSelect"
+        Me.lblKanpuYoshikiSelect.Size = New System.Drawing.Size(457, 16)
+        Me.lblKanpuYoshikiSelect.TabIndex = 857
+        Me.lblKanpuYoshikiSelect.Text = "還付申告をおこなう場合、明細書の様式を選択してください。"
+        '
+        'gpbShinkokushoFuhyoYoshikiSelect
+        '
+        Me.gpbShinkokushoFuhyoYoshikiSelect.Controls.Add(Me.pnlFuhyoYoshiki)
+        Me.gpbShinkokushoFuhyoYoshikiSelect.Controls.Add(Me.lblShinkokushoYoshiki)
+        Me.gpbShinkokushoFuhyoYoshikiSelect.Controls.Add(Me.optShinkokushoYoshikiKbn1)
+        Me.gpbShinkokushoFuhyoYoshikiSelect.Controls.Add(Me.optShinkokushoYoshikiKbn0)
+        Me.gpbShinkokushoFuhyoYoshikiSelect.Controls.Add(Me.lblkushoFuhyoYoshikiSelect)
+        Me.gpbShinkokushoFuhyoYoshikiSelect.Font = New System.Drawing.Font("ＭＳ ゴシック", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Appearance6.ForeColor = System.Drawing.Color.Blue
+        Me.gpbShinkokushoFuhyoYoshikiSelect.HeaderAppearance = Appearance6
+        Me.gpbShinkokushoFuhyoYoshikiSelect.Location = New System.Drawing.Point(24, 48)
+        Me.gpbShinkokushoFuhyoYoshikiSelect.Name = "gpbShinkokushoFuhyoYoshikiSelect"
+        Me.gpbShinkokushoFuhyoYoshikiSelect.Size = New System.Drawing.Size(768, 231)
+        Me.gpbShinkokushoFuhyoYoshikiSelect.SupportThemes = False
+        Me.gpbShinkokushoFuhyoYoshikiSelect.TabIndex = 0
+        Me.gpbShinkokushoFuhyoYoshikiSelect.Text = "消費税申告書及び付表の様式選択"
+        '
+        'pnlFuhyoYoshiki
+        '
+        Me.pnlFuhyoYoshiki.Controls.Add(Me.lblFuhyoYoshiki2)
+        Me.pnlFuhyoYoshiki.Controls.Add(Me.optFuhyoYoshikiKbn1)
+        Me.pnlFuhyoYoshiki.Controls.Add(Me.lblFuhyoYoshiki1)
+        Me.pnlFuhyoYoshiki.Controls.Add(Me.optFuhyoYoshikiKbn0)
+        Me.pnlFuhyoYoshiki.Location = New System.Drawing.Point(64, 78)
+        Me.pnlFuhyoYoshiki.Name = "pnlFuhyoYoshiki"
+        Me.pnlFuhyoYoshiki.Size = New System.Drawing.Size(696, 96)
+        Me.pnlFuhyoYoshiki.TabIndex = 1
+        '
+        'lblFuhyoYoshiki2
+        '
+        Appearance7.TextVAlign = Infragistics.Win.VAlign.Middle
+        Me.lblFuhyoYoshiki2.Appearance = Appearance7
+        Me.lblFuhyoYoshiki2.Font = New System.Drawing.Font("MS UI Gothic", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Me.lblFuhyoYoshiki2.Location = New System.Drawing.Point(24, 76)
+        Me.lblFuhyoYoshiki2.Name = "lblFuhyoYoshiki2"
+        Me.lblFuhyoYoshiki2.Size = New System.Drawing.Size(641, 16)
+        Me.lblFuhyoYoshiki2.TabIndex = 862
+        Me.lblFuhyoYoshiki2.Text = "（平成26年4月1日以後に終了する課税期間で、経過措置対象課税資産の譲渡等を含む場合に使用）" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10)
+        '
+        'optFuhyoYoshikiKbn1
+        '
+        Me.optFuhyoYoshikiKbn1.Font = New System.Drawing.Font("MS UI Gothic", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Me.optFuhyoYoshikiKbn1.Location = New System.Drawing.Point(8, 52)
+        Me.optFuhyoYoshikiKbn1.Name = "optFuhyoYoshikiKbn1"
+        Me.optFuhyoYoshikiKbn1.Size = New System.Drawing.Size(336, 24)
+        Me.optFuhyoYoshikiKbn1.TabIndex = 1
+        Me.optFuhyoYoshikiKbn1.Text = "消費税申告書(一般用)､付表1､付表2-(2)"
+        '
+        'lblFuhyoYoshiki1
+        '
+        Appearance8.TextVAlign = Infragistics.Win.VAlign.Middle
+        Me.lblFuhyoYoshiki1.Appearance = Appearance8
+        Me.lblFuhyoYoshiki1.Font = New System.Drawing.Font("MS UI Gothic", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Me.lblFuhyoYoshiki1.Location = New System.Drawing.Point(24, 28)
+        Me.lblFuhyoYoshiki1.Name = "lblFuhyoYoshiki1"
+        Me.lblFuhyoYoshiki1.Size = New System.Drawing.Size(665, 16)
+        Me.lblFuhyoYoshiki1.TabIndex = 860
+        Me.lblFuhyoYoshiki1.Text = "（平成26年4月1日以後に終了する課税期間で、経過措置対象課税資産の譲渡等を含まない場合に使用）" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10)
+        '
+        'optFuhyoYoshikiKbn0
+        '
+        Me.optFuhyoYoshikiKbn0.Font = New System.Drawing.Font("MS UI Gothic", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Me.optFuhyoYoshikiKbn0.Location = New System.Drawing.Point(8, 4)
+        Me.optFuhyoYoshikiKbn0.Name = "optFuhyoYoshikiKbn0"
+        Me.optFuhyoYoshikiKbn0.Size = New System.Drawing.Size(264, 24)
+        Me.optFuhyoYoshikiKbn0.TabIndex = 0
+        Me.optFuhyoYoshikiKbn0.Text = "消費税申告書(一般用)､付表2"
+        '
+        'lblShinkokushoYoshiki
+        '
+        Me.lblShinkokushoYoshiki.Font = New System.Drawing.Font("MS UI Gothic", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Me.lblShinkokushoYoshiki.Location = New System.Drawing.Point(43, 207)
+        Me.lblShinkokushoYoshiki.Name = "lblShinkokushoYoshiki"
+        Me.lblShinkokushoYoshiki.Size = New System.Drawing.Size(385, 16)
+        Me.lblShinkokushoYoshiki.TabIndex = 859
+        Me.lblShinkokushoYoshiki.Text = "（平成26年3月31日以前に終了する課税期間の場合に使用）"
+        '
+        'optShinkokushoYoshikiKbn1
+        '
+        Me.optShinkokushoYoshikiKbn1.Font = New System.Drawing.Font("MS UI Gothic", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Me.optShinkokushoYoshikiKbn1.Location = New System.Drawing.Point(27, 56)
+        Me.optShinkokushoYoshikiKbn1.Name = "optShinkokushoYoshikiKbn1"
+        Me.optShinkokushoYoshikiKbn1.Size = New System.Drawing.Size(189, 24)
+        Me.optShinkokushoYoshikiKbn1.TabIndex = 0
+        Me.optShinkokushoYoshikiKbn1.Text = "平成26年4月改正様式"
+        '
+        'optShinkokushoYoshikiKbn0
+        '
+        Me.optShinkokushoYoshikiKbn0.Font = New System.Drawing.Font("MS UI Gothic", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Me.optShinkokushoYoshikiKbn0.ImageAlign = System.Drawing.ContentAlignment.MiddleLeft
+        Me.optShinkokushoYoshikiKbn0.Location = New System.Drawing.Point(27, 183)
+        Me.optShinkokushoYoshikiKbn0.Name = "optShinkokushoYoshikiKbn0"
+        Me.optShinkokushoYoshikiKbn0.Size = New System.Drawing.Size(181, 24)
+        Me.optShinkokushoYoshikiKbn0.TabIndex = 2
+        Me.optShinkokushoYoshikiKbn0.Text = "平成9年4月改正様式"
+        '
+        'lblkushoFuhyoYoshikiSelect
+        '
+        Appearance9.TextVAlign = Infragistics.Win.VAlign.Middle
+        Me.lblkushoFuhyoYoshikiSelect.Appearance = Appearance9
+        Me.lblkushoFuhyoYoshikiSelect.Font = New System.Drawing.Font("MS UI Gothic", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Me.lblkushoFuhyoYoshikiSelect.Location = New System.Drawing.Point(23, 26)
+        Me.lblkushoFuhyoYoshikiSelect.Name = "lblkushoFuhyoYoshikiSelect"
+        Me.lblkushoFuhyoYoshikiSelect.Size = New System.Drawing.Size(457, 16)
+        Me.lblkushoFuhyoYoshikiSelect.TabIndex = 857
+        Me.lblkushoFuhyoYoshikiSelect.Text = "消費税申告書及び付表の様式を選択してください。" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10)
+        '
+        'gpbYoshikiMessage
+        '
+        Me.gpbYoshikiMessage.Controls.Add(Me.optYoshikiMessageKbn0)
+        Me.gpbYoshikiMessage.Controls.Add(Me.optYoshikiMessageKbn1)
+        Me.gpbYoshikiMessage.Controls.Add(Me.lblYoshikiMessage)
+        Me.gpbYoshikiMessage.Font = New System.Drawing.Font("ＭＳ ゴシック", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Appearance10.ForeColor = System.Drawing.Color.Blue
+        Me.gpbYoshikiMessage.HeaderAppearance = Appearance10
+        Me.gpbYoshikiMessage.Location = New System.Drawing.Point(24, 492)
+        Me.gpbYoshikiMessage.Name = "gpbYoshikiMessage"
+        Me.gpbYoshikiMessage.Size = New System.Drawing.Size(543, 56)
+        Me.gpbYoshikiMessage.SupportThemes = False
+        Me.gpbYoshikiMessage.TabIndex = 2
+        Me.gpbYoshikiMessage.Text = "消費税申告書及び付表の様式確認メッセージ表示"
+        '
+        'optYoshikiMessageKbn0
+        '
+        Me.optYoshikiMessageKbn0.Font = New System.Drawing.Font("MS UI Gothic", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Me.optYoshikiMessageKbn0.Location = New System.Drawing.Point(439, 22)
+        Me.optYoshikiMessageKbn0.Name = "optYoshikiMessageKbn0"
+        Me.optYoshikiMessageKbn0.Size = New System.Drawing.Size(94, 24)
+        Me.optYoshikiMessageKbn0.TabIndex = 1
+        Me.optYoshikiMessageKbn0.Text = "表示しない"
+        '
+        'optYoshikiMessageKbn1
+        '
+        Me.optYoshikiMessageKbn1.Font = New System.Drawing.Font("MS UI Gothic", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Me.optYoshikiMessageKbn1.Location = New System.Drawing.Point(351, 22)
+        Me.optYoshikiMessageKbn1.Name = "optYoshikiMessageKbn1"
+        Me.optYoshikiMessageKbn1.Size = New System.Drawing.Size(82, 24)
+        Me.optYoshikiMessageKbn1.TabIndex = 0
+        Me.optYoshikiMessageKbn1.Text = "表示する"
+        '
+        'lblYoshikiMessage
+        '
+        Appearance2.TextVAlign = Infragistics.Win.VAlign.Middle
+        Me.lblYoshikiMessage.Appearance = Appearance2
+        Me.lblYoshikiMessage.Font = New System.Drawing.Font("MS UI Gothic", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Me.lblYoshikiMessage.Location = New System.Drawing.Point(23, 26)
+        Me.lblYoshikiMessage.Name = "lblYoshikiMessage"
+        Me.lblYoshikiMessage.Size = New System.Drawing.Size(305, 16)
+        Me.lblYoshikiMessage.TabIndex = 858
+        Me.lblYoshikiMessage.Text = "消費税申告書及び付表の様式確認メッセージ" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10)
+        '
+        'uclJalnorexStatusBar
+        '
+        Me.uclJalnorexStatusBar.Location = New System.Drawing.Point(0, 674)
+        Me.uclJalnorexStatusBar.Name = "uclJalnorexStatusBar"
+        Me.uclJalnorexStatusBar.Size = New System.Drawing.Size(1016, 22)
+        Me.uclJalnorexStatusBar.StatusPanelLoad = ""
+        Me.uclJalnorexStatusBar.TabIndex = 856
+        '
+        'uclJalnorexFunctionControl
+        '
+        Me.uclJalnorexFunctionControl.BackColor = System.Drawing.Color.FromArgb(CType(CType(237, Byte), Integer), CType(CType(242, Byte), Integer), CType(CType(242, Byte), Integer))
+        Me.uclJalnorexFunctionControl.Dock = System.Windows.Forms.DockStyle.Bottom
+        Me.uclJalnorexFunctionControl.F10KeyText = "確認へ"
+        Me.uclJalnorexFunctionControl.F12KeyText = "終了"
+        Me.uclJalnorexFunctionControl.Font = New System.Drawing.Font("ＭＳ ゴシック", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Me.uclJalnorexFunctionControl.Location = New System.Drawing.Point(0, 636)
+        Me.uclJalnorexFunctionControl.Name = "uclJalnorexFunctionControl"
+        Me.uclJalnorexFunctionControl.SF12KeyText = "全終了"
+        Me.uclJalnorexFunctionControl.Size = New System.Drawing.Size(1016, 38)
+        Me.uclJalnorexFunctionControl.TabIndex = 857
+        Me.uclJalnorexFunctionControl.TabStop = False
+        '
+        'uclFixGuide
+        '
+        Me.uclFixGuide.DockPadding.All = 1
+        Me.uclFixGuide.FixGuideString = ""
+        Me.uclFixGuide.Location = New System.Drawing.Point(0, 561)
+        Me.uclFixGuide.Name = "uclFixGuide"
+        Me.uclFixGuide.Size = New System.Drawing.Size(1016, 75)
+        Me.uclFixGuide.TabIndex = 858
+        Me.uclFixGuide.TabStop = False
+        '
+        'frmShz8PerYoshikiSelect
+        '
+        Me.AutoScaleBaseSize = New System.Drawing.Size(5, 12)
+        Me.AutoScroll = False
+        Me.BackColor = System.Drawing.Color.FromArgb(CType(CType(237, Byte), Integer), CType(CType(242, Byte), Integer), CType(CType(242, Byte), Integer))
+        Me.ClientSize = New System.Drawing.Size(1016, 696)
+        Me.Controls.Add(Me.btnAffirmation)
+        Me.Controls.Add(Me.uclFixGuide)
+        Me.Controls.Add(Me.uclJalnorexFunctionControl)
+        Me.Controls.Add(Me.uclJalnorexStatusBar)
+        Me.Controls.Add(Me.gpbYoshikiMessage)
+        Me.Controls.Add(Me.gpbShinkokushoFuhyoYoshikiSelect)
+        Me.Controls.Add(Me.gpbKanpuYoshikiSelect)
+        Me.Controls.Add(Me.uclJalnorexHeaderControl)
+        Me.Name = "frmShz8PerYoshikiSelect"
+        Me.Text = "帳表様式選択"
+        CType(Me.gpbKanpuYoshikiSelect, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.gpbKanpuYoshikiSelect.ResumeLayout(False)
+        CType(Me.gpbShinkokushoFuhyoYoshikiSelect, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.gpbShinkokushoFuhyoYoshikiSelect.ResumeLayout(False)
+        Me.pnlFuhyoYoshiki.ResumeLayout(False)
+        CType(Me.gpbYoshikiMessage, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.gpbYoshikiMessage.ResumeLayout(False)
+        Me.ResumeLayout(False)
+
+    End Sub
+
+End Class

@@ -1,0 +1,4 @@
+Partial Class frmShzFuhyo5
+    Inherits frmShzTreePageBase
+
+End Class

@@ -1,0 +1,53 @@
+Partial Class frmShzKanpuMeisaiKojin
+    Inherits Jalnorex.Ixvorio.Shz.UI2005.frmShzTreePageBase
+
+    Friend WithEvents lblTanaoroshiTitle As Jalnorex.Ixvorio.Framework.UI.JalnorexLabel
+    Friend WithEvents txtKessangaku2 As Jalnorex.Ixvorio.Framework.UI.JalnorexResultNumericEditor
+    Friend WithEvents txtKessangaku1 As Jalnorex.Ixvorio.Framework.UI.JalnorexResultNumericEditor
+    Friend WithEvents txtKessangaku11 As Jalnorex.Ixvorio.Framework.UI.JalnorexNumericEditor
+    Friend WithEvents txtKessangaku10 As Jalnorex.Ixvorio.Framework.UI.JalnorexNumericEditor
+    Friend WithEvents txtKessangaku9 As Jalnorex.Ixvorio.Framework.UI.JalnorexNumericEditor
+    Friend WithEvents txtKessangaku8 As Jalnorex.Ixvorio.Framework.UI.JalnorexNumericEditor
+    Friend WithEvents txtKessangaku7 As Jalnorex.Ixvorio.Framework.UI.JalnorexNumericEditor
+    Friend WithEvents txtKessangaku6 As Jalnorex.Ixvorio.Framework.UI.JalnorexNumericEditor
+    Friend WithEvents txtKessangaku4 As Jalnorex.Ixvorio.Framework.UI.JalnorexNumericEditor
+    Friend WithEvents txtKessangaku3 As Jalnorex.Ixvorio.Framework.UI.JalnorexNumericEditor
+    Friend WithEvents txtKessangaku5 As Jalnorex.Ixvorio.Framework.UI.JalnorexResultNumericEditor
+    Friend WithEvents txtKazeiShiiredaka12 As Jalnorex.Ixvorio.Framework.UI.JalnorexNumericEditor
+    Friend WithEvents txtKazeiShiiredaka11 As Jalnorex.Ixvorio.Framework.UI.JalnorexNumericEditor
+    Friend WithEvents txtKazeiShiireIgai11 As Jalnorex.Ixvorio.Framework.UI.JalnorexNumericEditor
+    Friend WithEvents txtKazeiShiiredaka13 As Jalnorex.Ixvorio.Framework.UI.JalnorexNumericEditor
+    Friend WithEvents txtKazeiShiiredaka10 As Jalnorex.Ixvorio.Framework.UI.JalnorexNumericEditor
+    Friend WithEvents txtKazeiShiireIgai10 As Jalnorex.Ixvorio.Framework.UI.JalnorexNumericEditor
+    Friend WithEvents txtKazeiShiiredaka9 As Jalnorex.Ixvorio.Framework.UI.JalnorexNumericEditor
+    Friend WithEvents txtKazeiShiireIgai9 As Jalnorex.Ixvorio.Framework.UI.JalnorexNumericEditor
+    Friend WithEvents txtKazeiShiiredaka8 As Jalnorex.Ixvorio.Framework.UI.JalnorexNumericEditor
+    Friend WithEvents txtKazeiShiireIgai8 As Jalnorex.Ixvorio.Framework.UI.JalnorexNumericEditor
+    Friend WithEvents txtKazeiShiiredaka7 As Jalnorex.Ixvorio.Framework.UI.JalnorexNumericEditor
+    Friend WithEvents txtKazeiShiireIgai7 As Jalnorex.Ixvorio.Framework.UI.JalnorexNumericEditor
+    Friend WithEvents txtKazeiShiiredaka6 As Jalnorex.Ixvorio.Framework.UI.JalnorexNumericEditor
+    Friend WithEvents txtKazeiShiireIgai6 As Jalnorex.Ixvorio.Framework.UI.JalnorexNumericEditor
+    Friend WithEvents txtKazeiShiiredaka5 As Jalnorex.Ixvorio.Framework.UI.JalnorexNumericEditor
+    Friend WithEvents txtKazeiShiiredaka4 As Jalnorex.Ixvorio.Framework.UI.JalnorexNumericEditor
+    Friend WithEvents txtKazeiShiireIgai4 As Jalnorex.Ixvorio.Framework.UI.JalnorexNumericEditor
+    Friend WithEvents txtKazeiShiiredaka3 As Jalnorex.Ixvorio.Framework.UI.JalnorexNumericEditor
+    Friend WithEvents txtKazeiShiireIgai3 As Jalnorex.Ixvorio.Framework.UI.JalnorexNumericEditor
+    Friend WithEvents txtKazeiShiiredaka2 As Jalnorex.Ixvorio.Framework.UI.JalnorexNumericEditor
+    Friend WithEvents txtKazeiShiireIgai5 As Jalnorex.Ixvorio.Framework.UI.JalnorexResultNumericEditor
+    Friend WithEvents txtKazeiShiireIgai2 As Jalnorex.Ixvorio.Framework.UI.JalnorexResultNumericEditor
+    Friend WithEvents txtKazeiShiireIgai1 As Jalnorex.Ixvorio.Framework.UI.JalnorexResultNumericEditor
+    Friend WithEvents txtKazeiShiiredaka1 As Jalnorex.Ixvorio.Framework.UI.JalnorexNumericEditor
+    Friend WithEvents uclFixGuide As Jalnorex.Ixvorio.Framework.UI.JalnorexFixGuide
+    Friend WithEvents uclKanpuShisanMeisai1 As uclShzKanpuShisanMeisai
+    Friend WithEvents lblKoteiShisanZei As Jalnorex.Ixvorio.Framework.UI.JalnorexLabel
+    Friend WithEvents cboKoteiShisanZei As Jalnorex.Ixvorio.Framework.UI.JalnorexResultComboEditor
+    Friend WithEvents cboTanaShisanZei As Jalnorex.Ixvorio.Framework.UI.JalnorexResultComboEditor
+    Friend WithEvents lblTanaShisanZei As Jalnorex.Ixvorio.Framework.UI.JalnorexLabel
+    Friend WithEvents cboShiireZei As Jalnorex.Ixvorio.Framework.UI.JalnorexResultComboEditor
+    Friend WithEvents lblShiireZei As Jalnorex.Ixvorio.Framework.UI.JalnorexLabel
+    Friend WithEvents lblCaution1 As Jalnorex.Ixvorio.Framework.UI.JalnorexLabel
+    Friend WithEvents lblCaution2 As Jalnorex.Ixvorio.Framework.UI.JalnorexLabel
+    Friend WithEvents lblCaution4 As Jalnorex.Ixvorio.Framework.UI.JalnorexLabel
+    Friend WithEvents lblCaution3 As Jalnorex.Ixvorio.Framework.UI.JalnorexLabel
+    Friend WithEvents uclKanpuShisanMeisai2 As uclShzKanpuShisanMeisai
+End Class

@@ -1,0 +1,4 @@
+Partial Class frmShzKazeiTorihikiF
+    Inherits frmShzTreePageBase
+
+End Class

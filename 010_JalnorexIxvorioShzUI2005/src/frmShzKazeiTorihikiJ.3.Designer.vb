@@ -1,0 +1,5 @@
+Imports Infragistics.Win.Misc
+Partial Public Class frmShzKazeiTorihikiJ
+    Inherits frmShzTreePageBase
+
+End Class

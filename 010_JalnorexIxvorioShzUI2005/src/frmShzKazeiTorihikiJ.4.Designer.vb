@@ -1,0 +1,4 @@
+Partial Public Class frmShzKazeiTorihikiJ
+    Inherits frmShzTreePageBase
+
+End Class

@@ -1,0 +1,4 @@
+Partial Class frmShzKazeiTorihikiN
+    Inherits frmShzTreePageBase
+
+End Class

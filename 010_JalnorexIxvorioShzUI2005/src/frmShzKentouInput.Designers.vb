@@ -1,0 +1,4 @@
+Partial Class frmShzKentouInput
+    Inherits Jalnorex.Ixvorio.Framework.UI.FormBase
+
+End Class

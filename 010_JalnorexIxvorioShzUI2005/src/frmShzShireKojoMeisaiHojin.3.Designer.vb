@@ -1,0 +1,4 @@
+Partial Class frmShzShireKojoMeisaiHojin
+  Inherits frmShzTreePageBase
+
+End Class

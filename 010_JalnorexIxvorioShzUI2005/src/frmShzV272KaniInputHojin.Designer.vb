@@ -1,0 +1,61 @@
+Partial Class frmShzV272KaniInputHojin
+    Inherits frmShzTreeInputBase
+
+    'フォームがコンポーネントの一覧をクリーンアップするために dispose をオーバーライドします。
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        Try
+            If disposing AndAlso components IsNot Nothing Then
+                components.Dispose()
+            End If
+        Finally
+            MyBase.Dispose(disposing)
+        End Try
+    End Sub
+
+    'Windows フォーム デザイナーで必要です。
+    Private components As System.ComponentModel.IContainer
+
+    'メモ: 以下のプロシージャは Windows フォーム デザイナーで必要です。
+    'Windows フォーム デザイナーを使用して変更できます。  
+    'コード エディターを使って変更しないでください。
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Me.pnlBaseFixedArea.SuspendLayout()
+        CType(Me.JalnorexGroupBox1, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.chkBaseMoveItem, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.pnlBaseTree.SuspendLayout()
+        CType(Me.treBase, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.SuspendLayout()
+        '
+        'JalnorexGroupBox1
+        '
+        Me.JalnorexGroupBox1.ContentPadding.Bottom = 3
+        Me.JalnorexGroupBox1.ContentPadding.Left = 3
+        Me.JalnorexGroupBox1.ContentPadding.Right = 3
+        Me.JalnorexGroupBox1.ContentPadding.Top = 3
+        '
+        'uclBaseHeader
+        '
+        Me.uclBaseHeader.IsDisplayBtnTodokede = True
+        '
+        'uclBaseFunction
+        '
+        Me.uclBaseFunction.SF1KeyText = "分割表示"
+        '
+        'frmShzV272KaniInputHojin
+        '
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Inherit
+        Me.ClientSize = New System.Drawing.Size(1016, 696)
+        Me.Name = "frmShzV272KaniInputHojin"
+        Me.Text = "消費税情報入力(簡易課税)"
+        Me.pnlBaseFixedArea.ResumeLayout(False)
+        CType(Me.JalnorexGroupBox1, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.chkBaseMoveItem, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.pnlBaseTree.ResumeLayout(False)
+        CType(Me.treBase, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.ResumeLayout(False)
+
+    End Sub
+
+End Class

@@ -1,0 +1,4 @@
+Partial Class frmShzV272KazeiKeisanNogyo
+    Inherits frmShz8PerTreePageBase
+
+End Class

@@ -1,0 +1,182 @@
+Partial Public Class frmShzV272ShinkokushoIppan
+    Inherits Shz.UI2005.frmShz8PerTreePageBase
+
+#Region " Windows フォーム デザイナで生成されたコード "
+
+    'メモ : 次のプロシージャは Windows フォーム デザイナで必要です。
+    'Windows フォーム デザイナを使用して変更できます。  
+    'コード エディタを使って変更しないでください。
+    <System.Diagnostics.DebuggerStepThrough()> Private Sub InitializeComponentPart14()
+        Dim Appearance336 As Infragistics.Win.Appearance = New Infragistics.Win.Appearance
+		'
+		'txtIppanKingaku26
+		'
+		Me.txtIppanKingaku26.Shortcuts = New GrapeCity.Win.Input.ShortcutCollection(New String() {"Ctrl+Add", "Ctrl+Subtract", "Ctrl+Multiply", "Ctrl+Divide", "Enter", "Shift+Enter"}, New GrapeCity.Win.Input.KeyActions() {GrapeCity.Win.Input.KeyActions.DoNothing, GrapeCity.Win.Input.KeyActions.DoNothing, GrapeCity.Win.Input.KeyActions.DoNothing, GrapeCity.Win.Input.KeyActions.DoNothing, GrapeCity.Win.Input.KeyActions.NextControl, GrapeCity.Win.Input.KeyActions.PreviousControl})
+		Me.txtIppanKingaku26.Size = New System.Drawing.Size(160, 21)
+		Me.txtIppanKingaku26.Spin = New GrapeCity.Win.Input.Spin(0, 1, True, True, GrapeCity.Win.Input.ButtonPosition.Right, False, GrapeCity.Win.Input.Visibility.NotShown, System.Windows.Forms.FlatStyle.System)
+		Me.txtIppanKingaku26.TabIndex = 0
+		Me.txtIppanKingaku26.TabStop = False
+		Me.txtIppanKingaku26.TextHAlign = GrapeCity.Win.Input.AlignHorizontal.Right
+		Me.txtIppanKingaku26.TextVAlign = GrapeCity.Win.Input.AlignVertical.Center
+		Me.txtIppanKingaku26.Value = Nothing
+		'
+		'lblIppanKingaku26x1
+		'
+		Appearance336.BorderColor = System.Drawing.Color.Black
+		Appearance336.TextHAlignAsString = "Center"
+		Appearance336.TextVAlignAsString = "Middle"
+		Me.lblIppanKingaku26x1.Appearance = Appearance336
+		Me.lblIppanKingaku26x1.BackColorInternal = System.Drawing.Color.FromArgb(CType(CType(241, Byte), Integer), CType(CType(239, Byte), Integer), CType(CType(226, Byte), Integer))
+		Me.lblIppanKingaku26x1.BorderStyleOuter = Infragistics.Win.UIElementBorderStyle.Solid
+		Me.lblIppanKingaku26x1.Font = New System.Drawing.Font("ＭＳ ゴシック", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+		Me.lblIppanKingaku26x1.JustifyPaddingLeft = 10
+		Me.lblIppanKingaku26x1.JustifyPaddingRight = 10
+		Me.lblIppanKingaku26x1.Location = New System.Drawing.Point(5, 4)
+		Me.lblIppanKingaku26x1.Name = "lblIppanKingaku26x1"
+		Me.lblIppanKingaku26x1.Size = New System.Drawing.Size(180, 31)
+		Me.lblIppanKingaku26x1.TabIndex = 1238
+		Me.lblIppanKingaku26x1.Text = "消費税及び地方消費税の　合計(納付又は還付)税額"
+		'
+		'JalnorexLine23
+		'
+		Me.JalnorexLine23.BackColor = System.Drawing.Color.FromArgb(CType(CType(241, Byte), Integer), CType(CType(239, Byte), Integer), CType(CType(226, Byte), Integer))
+		Me.JalnorexLine23.Font = New System.Drawing.Font("MS UI Gothic", 11.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+		Me.JalnorexLine23.LineType = Framework.UI.JalnorexLine.LineTypes.UpperRight
+		Me.JalnorexLine23.Location = New System.Drawing.Point(208, 4)
+		Me.JalnorexLine23.Name = "JalnorexLine23"
+		Me.JalnorexLine23.Size = New System.Drawing.Size(177, 31)
+		Me.JalnorexLine23.TabIndex = 1242
+		Me.JalnorexLine23.TabStop = False
+		'
+		'JalnorexLine24
+		'
+		Me.JalnorexLine24.BackColor = System.Drawing.Color.FromArgb(CType(CType(241, Byte), Integer), CType(CType(239, Byte), Integer), CType(CType(226, Byte), Integer))
+		Me.JalnorexLine24.Font = New System.Drawing.Font("MS UI Gothic", 11.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+		Me.JalnorexLine24.LineType = Framework.UI.JalnorexLine.LineTypes.UpperRight
+		Me.JalnorexLine24.LineWidth = 2
+		Me.JalnorexLine24.Location = New System.Drawing.Point(3, 3)
+		Me.JalnorexLine24.Name = "JalnorexLine24"
+		Me.JalnorexLine24.Size = New System.Drawing.Size(408, 33)
+		Me.JalnorexLine24.TabIndex = 0
+		Me.JalnorexLine24.TabStop = False
+		'
+		'JalnorexLine48
+		'
+		Me.JalnorexLine48.BackColor = System.Drawing.Color.FromArgb(CType(CType(241, Byte), Integer), CType(CType(239, Byte), Integer), CType(CType(226, Byte), Integer))
+		Me.JalnorexLine48.Font = New System.Drawing.Font("MS UI Gothic", 11.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+		Me.JalnorexLine48.LineType = Framework.UI.JalnorexLine.LineTypes.UpperRight
+		Me.JalnorexLine48.Location = New System.Drawing.Point(184, 4)
+		Me.JalnorexLine48.Name = "JalnorexLine48"
+		Me.JalnorexLine48.Size = New System.Drawing.Size(25, 30)
+		Me.JalnorexLine48.TabIndex = 1338
+		Me.JalnorexLine48.TabStop = False
+		'
+		'frmShzV272ShinkokushoIppan
+		'
+		Me.BackColor = System.Drawing.Color.FromArgb(CType(CType(237, Byte), Integer), CType(CType(242, Byte), Integer), CType(CType(242, Byte), Integer))
+		Me.Controls.Add(Me.pnlMain)
+		Me.Controls.Add(Me.uclFixGuide)
+		Me.Name = "frmShzV272ShinkokushoIppan"
+		Me.Size = New System.Drawing.Size(850, 591)
+		Me.Controls.SetChildIndex(Me.uclFixGuide, 0)
+		Me.Controls.SetChildIndex(Me.pnlMain, 0)
+		Me.Controls.SetChildIndex(Me.btnAffirmation, 0)
+		Me.pnlMain.ResumeLayout(False)
+		Me.pnlZeirishiOin.ResumeLayout(False)
+		Me.pnlZeirishiOin.PerformLayout()
+		CType(Me.txtZeirishiName,System.ComponentModel.ISupportInitialize).EndInit
+		CType(Me.txtJimushoName,System.ComponentModel.ISupportInitialize).EndInit
+		Me.pnlZeimushoShoriran.ResumeLayout(False)
+		CType(Me.txtSeiriCode,System.ComponentModel.ISupportInitialize).EndInit
+		CType(Me.txtYohi,System.ComponentModel.ISupportInitialize).EndInit
+		CType(Me.txtShokan,System.ComponentModel.ISupportInitialize).EndInit
+		Me.pnlRangaiUpper.ResumeLayout(False)
+		CType(Me.txtRangaiUpper2,System.ComponentModel.ISupportInitialize).EndInit
+		CType(Me.txtRangaiUpper1,System.ComponentModel.ISupportInitialize).EndInit
+		Me.pnlRangaiLower.ResumeLayout(False)
+		CType(Me.txtRangaiLower2,System.ComponentModel.ISupportInitialize).EndInit
+		CType(Me.txtRangaiLower1,System.ComponentModel.ISupportInitialize).EndInit
+		Me.pnlNozeiInfo.ResumeLayout(False)
+		Me.pnlNozeiInfo.PerformLayout
+		CType(Me.txtHojinNumber,System.ComponentModel.ISupportInitialize).EndInit
+		CType(Me.txtDaihyoshaName,System.ComponentModel.ISupportInitialize).EndInit
+		CType(Me.txtDaihyoshaNameFrigana,System.ComponentModel.ISupportInitialize).EndInit
+		Me.pnlNozeichiAddressInyoMoto.ResumeLayout(False)
+		CType(Me.txtNozeichiAddress2,System.ComponentModel.ISupportInitialize).EndInit
+		CType(Me.txtYago,System.ComponentModel.ISupportInitialize).EndInit
+		CType(Me.txtYagoFurigana,System.ComponentModel.ISupportInitialize).EndInit
+		CType(Me.txtNozeichiAddress1,System.ComponentModel.ISupportInitialize).EndInit
+		CType(Me.txtZeimuShochoName,System.ComponentModel.ISupportInitialize).EndInit
+		Me.pnlNengappi.ResumeLayout(False)
+		Me.pnlNengappi.PerformLayout()
+		CType(Me.cboShinkokusho,System.ComponentModel.ISupportInitialize).EndInit
+		Me.pnlLeft1.ResumeLayout(False)
+		CType(Me.txtIppanKingaku6,System.ComponentModel.ISupportInitialize).EndInit
+		CType(Me.txtIppanKingaku5,System.ComponentModel.ISupportInitialize).EndInit
+		CType(Me.txtIppanKingaku18,System.ComponentModel.ISupportInitialize).EndInit
+		CType(Me.txtIppanKingaku17,System.ComponentModel.ISupportInitialize).EndInit
+		CType(Me.txtIppanKingaku14,System.ComponentModel.ISupportInitialize).EndInit
+		CType(Me.txtIppanKingaku23,System.ComponentModel.ISupportInitialize).EndInit
+		CType(Me.txtIppanKingaku20,System.ComponentModel.ISupportInitialize).EndInit
+		CType(Me.txtIppanKingaku22,System.ComponentModel.ISupportInitialize).EndInit
+		CType(Me.txtIppanKingaku25,System.ComponentModel.ISupportInitialize).EndInit
+		CType(Me.txtIppanKingaku21,System.ComponentModel.ISupportInitialize).EndInit
+		CType(Me.txtIppanKingaku24,System.ComponentModel.ISupportInitialize).EndInit
+		CType(Me.txtIppanKingaku19,System.ComponentModel.ISupportInitialize).EndInit
+		CType(Me.txtIppanKingaku12,System.ComponentModel.ISupportInitialize).EndInit
+		CType(Me.txtIppanKingaku11,System.ComponentModel.ISupportInitialize).EndInit
+		CType(Me.txtIppanKingaku10,System.ComponentModel.ISupportInitialize).EndInit
+		CType(Me.txtIppanKingaku9,System.ComponentModel.ISupportInitialize).EndInit
+		CType(Me.txtIppanKingaku1,System.ComponentModel.ISupportInitialize).EndInit
+		CType(Me.txtIppanKingaku16,System.ComponentModel.ISupportInitialize).EndInit
+		CType(Me.txtIppanKingaku15,System.ComponentModel.ISupportInitialize).EndInit
+		CType(Me.txtIppanKingaku13,System.ComponentModel.ISupportInitialize).EndInit
+		CType(Me.txtIppanKingaku4,System.ComponentModel.ISupportInitialize).EndInit
+		CType(Me.txtIppanKingaku3,System.ComponentModel.ISupportInitialize).EndInit
+		CType(Me.txtIppanKingaku2,System.ComponentModel.ISupportInitialize).EndInit
+		CType(Me.txtIppanKingaku8,System.ComponentModel.ISupportInitialize).EndInit
+		CType(Me.txtIppanKingaku7,System.ComponentModel.ISupportInitialize).EndInit
+		Me.pnlRight.ResumeLayout(False)
+		CType(Me.chkTokuKazeiBepyoKbn,System.ComponentModel.ISupportInitialize).EndInit
+		CType(Me.txtKijunkikanKazeiuriage,System.ComponentModel.ISupportInitialize).EndInit
+		CType(Me.txtChihoShohizei6_3PKingaku,System.ComponentModel.ISupportInitialize).EndInit
+		CType(Me.txtChihoShohizei4PKingaku,System.ComponentModel.ISupportInitialize).EndInit
+		CType(Me.txtShohizei63PKingaku,System.ComponentModel.ISupportInitialize).EndInit
+		CType(Me.txtKazeiHyojun63PKingaku,System.ComponentModel.ISupportInitialize).EndInit
+		CType(Me.txtShohizei4PKingaku,System.ComponentModel.ISupportInitialize).EndInit
+		CType(Me.txtKazeiHyojun4PKingaku,System.ComponentModel.ISupportInitialize).EndInit
+		CType(Me.txtShohizei3PKingaku,System.ComponentModel.ISupportInitialize).EndInit
+		CType(Me.txtKazeiHyojun3PKingaku,System.ComponentModel.ISupportInitialize).EndInit
+		CType(Me.txtChihoShohizeiBlankKingaku,System.ComponentModel.ISupportInitialize).EndInit
+		CType(Me.txtShohizeiBlankKingaku,System.ComponentModel.ISupportInitialize).EndInit
+		CType(Me.txtKazeiHyojunBlankKingaku,System.ComponentModel.ISupportInitialize).EndInit
+		CType(Me.txtChihoShohizeiBlankKbn,System.ComponentModel.ISupportInitialize).EndInit
+		CType(Me.txtKazeiHyojunBlankKbn,System.ComponentModel.ISupportInitialize).EndInit
+		CType(Me.cboBankName,System.ComponentModel.ISupportInitialize).EndInit
+		CType(Me.cboYokinName,System.ComponentModel.ISupportInitialize).EndInit
+		CType(Me.txtYokinNo1,System.ComponentModel.ISupportInitialize).EndInit
+		CType(Me.txtYokinNo2,System.ComponentModel.ISupportInitialize).EndInit
+		CType(Me.txtKozaBango,System.ComponentModel.ISupportInitialize).EndInit
+		CType(Me.chkTokureiMuko,System.ComponentModel.ISupportInitialize).EndInit
+		CType(Me.chkTokureiYuko,System.ComponentModel.ISupportInitialize).EndInit
+		CType(Me.chkGenkinShugiMuko,System.ComponentModel.ISupportInitialize).EndInit
+		CType(Me.chkGenkinShugiYuko,System.ComponentModel.ISupportInitialize).EndInit
+		CType(Me.chkKojiShinkoKijunMuko,System.ComponentModel.ISupportInitialize).EndInit
+		CType(Me.chkKojiShinkoKijunYuko,System.ComponentModel.ISupportInitialize).EndInit
+		CType(Me.chkNobebaraiKijunMuko,System.ComponentModel.ISupportInitialize).EndInit
+		CType(Me.chkNobebaraiKijunYuko,System.ComponentModel.ISupportInitialize).EndInit
+		CType(Me.txtYubinkyokuName,System.ComponentModel.ISupportInitialize).EndInit
+		CType(Me.cboShitenKbn,System.ComponentModel.ISupportInitialize).EndInit
+		CType(Me.txtShitenName,System.ComponentModel.ISupportInitialize).EndInit
+		CType(Me.cboBankKbn,System.ComponentModel.ISupportInitialize).EndInit
+		CType(Me.chkKappuKijunMuko,System.ComponentModel.ISupportInitialize).EndInit
+		CType(Me.chkKappuKijunYuko,System.ComponentModel.ISupportInitialize).EndInit
+		Me.pnlLeft2.ResumeLayout(False)
+		CType(Me.txtIppanKingaku26,System.ComponentModel.ISupportInitialize).EndInit
+		Me.ResumeLayout(False)
+
+	End Sub
+
+#End Region
+
+End Class

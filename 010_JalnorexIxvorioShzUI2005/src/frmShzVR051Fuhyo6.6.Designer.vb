@@ -1,0 +1,49 @@
+Partial Class frmShzVR051Fuhyo6
+    Inherits frmShz8PerTreePageBase
+
+    Friend WithEvents lblTitle2 As Framework.UI.JalnorexLabel
+    Friend WithEvents lblTitle1 As Framework.UI.JalnorexLabel
+    Friend WithEvents pnlMain As Framework.UI.JalnorexPanel
+    Friend WithEvents pnlKingaku As Framework.UI.JalnorexPanel
+    Friend WithEvents lblZeiritsuA1x2 As Framework.UI.JalnorexLabel
+    Friend WithEvents txtFhyo6Kingaku1C As Framework.UI.JalnorexNumericEditor
+    Friend WithEvents lblYen3 As Framework.UI.JalnorexLabel
+    Friend WithEvents lblYen2 As Framework.UI.JalnorexLabel
+    Friend WithEvents JalnorexLine10 As Framework.UI.JalnorexLine
+    Friend WithEvents JalnorexLine9 As Framework.UI.JalnorexLine
+    Friend WithEvents JalnorexLine8 As Framework.UI.JalnorexLine
+    Friend WithEvents JalnorexLine7 As Framework.UI.JalnorexLine
+    Friend WithEvents JalnorexLine6 As Framework.UI.JalnorexLine
+    Friend WithEvents JalnorexLine5 As Framework.UI.JalnorexLine
+    Friend WithEvents JalnorexLine4 As Framework.UI.JalnorexLine
+    Friend WithEvents lblYen1 As Framework.UI.JalnorexLabel
+    Friend WithEvents JalnorexLine49 As Framework.UI.JalnorexLine
+    Friend WithEvents JalnorexLine141 As Framework.UI.JalnorexLine
+    Friend WithEvents JalnorexLine140 As Framework.UI.JalnorexLine
+    Friend WithEvents txtFhyo6Kingaku6C As Framework.UI.JalnorexNumericEditor
+    Friend WithEvents txtFhyo6Kingaku2C As Framework.UI.JalnorexNumericEditor
+    Friend WithEvents txtFhyo6Kingaku3C As Framework.UI.JalnorexNumericEditor
+    Friend WithEvents txtFhyo6Kingaku5C As Framework.UI.JalnorexNumericEditor
+    Friend WithEvents txtFhyo6Kingaku4C As Framework.UI.JalnorexNumericEditor
+    Friend WithEvents txtFhyo6Kingaku3B As Framework.UI.JalnorexResultNumericEditor
+    Friend WithEvents txtFhyo6Kingaku3A As Framework.UI.JalnorexResultNumericEditor
+    Friend WithEvents lblTotalC1x1 As Framework.UI.JalnorexLabel
+    Friend WithEvents lblTotalC1x2 As Framework.UI.JalnorexLabel
+    Friend WithEvents lblZeiritsuB1x1 As Framework.UI.JalnorexLabel
+    Friend WithEvents lblZeiritsuB1x2 As Framework.UI.JalnorexLabel
+    Friend WithEvents lblZeiritsuA1x1 As Framework.UI.JalnorexLabel
+    Friend WithEvents uclFixGuide As Framework.UI.JalnorexFixGuide
+    Friend WithEvents txtFhyo6Kingaku1B As Framework.UI.JalnorexResultNumericEditor
+    Friend WithEvents txtFhyo6Kingaku1A As Framework.UI.JalnorexResultNumericEditor
+    Friend WithEvents txtFhyo6Kingaku2B As Framework.UI.JalnorexResultNumericEditor
+    Friend WithEvents txtFhyo6Kingaku2A As Framework.UI.JalnorexResultNumericEditor
+    Friend WithEvents txtFhyo6Kingaku6A As Framework.UI.JalnorexNumericEditor
+    Friend WithEvents txtFhyo6Kingaku4B As Framework.UI.JalnorexNumericEditor
+    Friend WithEvents txtFhyo6Kingaku4A As Framework.UI.JalnorexNumericEditor
+    Friend WithEvents txtFhyo6Kingaku6B As Framework.UI.JalnorexNumericEditor
+    Friend WithEvents txtFhyo6Kingaku5B As Framework.UI.JalnorexNumericEditor
+    Friend WithEvents txtFhyo6Kingaku5A As Framework.UI.JalnorexNumericEditor
+    Friend WithEvents JalnorexLine31 As Framework.UI.JalnorexLine
+    Friend WithEvents JalnorexLine32 As Framework.UI.JalnorexLine
+    Friend WithEvents JalnorexLine11 As Framework.UI.JalnorexLine
+End Class

@@ -1,0 +1,104 @@
+Imports Jalnorex.Ixvorio.Framework.UI
+
+Partial Public Class frmShzVR060KazeiFudosan
+	Inherits frmShz8PerTreePageBase
+
+#Region "コントロール定義"
+	Friend WithEvents lblFudosanKazei9 As JalnorexLabel
+	Friend WithEvents lblFudosanKazei8 As JalnorexLabel
+	Friend WithEvents lblFudosanKazei7 As JalnorexLabel
+	Friend WithEvents lblFudosanKazei6 As JalnorexLabel
+	Friend WithEvents lblFudosanKazei5 As JalnorexLabel
+	Friend WithEvents JalnorexLine4 As Framework.UI.JalnorexLine
+	Friend WithEvents JalnorexLine12 As Framework.UI.JalnorexLine
+	Friend WithEvents JalnorexLine8 As Framework.UI.JalnorexLine
+	Friend WithEvents JalnorexLine7 As Framework.UI.JalnorexLine
+	Friend WithEvents JalnorexLine6 As Framework.UI.JalnorexLine
+	Friend WithEvents JalnorexLine5 As Framework.UI.JalnorexLine
+	Friend WithEvents JalnorexLine9 As Framework.UI.JalnorexLine
+	Friend WithEvents JalnorexLine43 As Framework.UI.JalnorexLine
+	Friend WithEvents txtFudosanKazei14F As Jalnorex.Ixvorio.Framework.UI.JalnorexNumericEditor
+	Friend WithEvents txtFudosanKazei13F As Jalnorex.Ixvorio.Framework.UI.JalnorexNumericEditor
+	Friend WithEvents txtFudosanKazei12F As Jalnorex.Ixvorio.Framework.UI.JalnorexNumericEditor
+	Friend WithEvents txtFudosanKazei11F As Jalnorex.Ixvorio.Framework.UI.JalnorexNumericEditor
+	Friend WithEvents txtFudosanKazei10F As Jalnorex.Ixvorio.Framework.UI.JalnorexNumericEditor
+	Friend WithEvents txtFudosanKazei7F As Jalnorex.Ixvorio.Framework.UI.JalnorexNumericEditor
+	Friend WithEvents txtFudosanKazei5F As Jalnorex.Ixvorio.Framework.UI.JalnorexNumericEditor
+	Friend WithEvents JalnorexLine39 As Framework.UI.JalnorexLine
+	Friend WithEvents JalnorexLine40 As Framework.UI.JalnorexLine
+	Friend WithEvents JalnorexLine42 As Framework.UI.JalnorexLine
+	Friend WithEvents txtFudosanKazei4F As Jalnorex.Ixvorio.Framework.UI.JalnorexNumericEditor
+	Friend WithEvents txtFudosanKazei2F As Jalnorex.Ixvorio.Framework.UI.JalnorexNumericEditor
+	Friend WithEvents txtFudosanKazei3F As Jalnorex.Ixvorio.Framework.UI.JalnorexNumericEditor
+	Friend WithEvents txtFudosanKazei1F As Jalnorex.Ixvorio.Framework.UI.JalnorexNumericEditor
+	Friend WithEvents lblInput2keigen10per As JalnorexLabel
+	Friend WithEvents lblInput2keigen8per As JalnorexLabel
+	Friend WithEvents lblInput2Ax2 As JalnorexLabel
+	Friend WithEvents lblInput2Ax1 As JalnorexLabel
+	Friend WithEvents lblInput2Cx2 As JalnorexLabel
+	Friend WithEvents lblInput2Cx3 As JalnorexLabel
+	Friend WithEvents lblInput2Bx1 As JalnorexLabel
+	Friend WithEvents lblInput2Bx2 As JalnorexLabel
+	Friend WithEvents lblInput2Fx2 As JalnorexLabel
+	Friend WithEvents lblInput2Fx1 As JalnorexLabel
+	Friend WithEvents lblInput2Ex2 As JalnorexLabel
+	Friend WithEvents lblInput2Ex3 As JalnorexLabel
+	Friend WithEvents lblInput2Ex1 As JalnorexLabel
+	Friend WithEvents lblInput2Dx1 As JalnorexLabel
+	Friend WithEvents lblInput2Dx2 As JalnorexLabel
+	Friend WithEvents lblInput2Cx1 As JalnorexLabel
+	Friend WithEvents lblInput2Bx3 As JalnorexLabel
+	Friend WithEvents lblInput2Kamoku As JalnorexLabel
+	Friend WithEvents JalnorexLine44 As Framework.UI.JalnorexLine
+	Friend WithEvents JalnorexLine100 As Framework.UI.JalnorexLine
+	Friend WithEvents JalnorexLine98 As Framework.UI.JalnorexLine
+	Friend WithEvents lblTitle2 As JalnorexLabel
+	Friend WithEvents lblFudosanShotoku As JalnorexLabel
+	Friend WithEvents lblTitle1 As JalnorexLabel
+	Friend WithEvents JalnorexLine38 As Framework.UI.JalnorexLine
+	Friend WithEvents pnlInput1 As Framework.UI.JalnorexPanel
+	Friend WithEvents JalnorexLine45 As Framework.UI.JalnorexLine
+	Friend WithEvents JalnorexLine46 As Framework.UI.JalnorexLine
+	Friend WithEvents JalnorexLine48 As Framework.UI.JalnorexLine
+	Friend WithEvents lblInput1Kamoku As JalnorexLabel
+	Friend WithEvents lblInput1Ax2 As JalnorexLabel
+	Friend WithEvents lblInput1Ax1 As JalnorexLabel
+	Friend WithEvents lblInput1Cx2 As JalnorexLabel
+	Friend WithEvents lblInput1Cx3 As JalnorexLabel
+	Friend WithEvents lblInput1Bx1 As JalnorexLabel
+	Friend WithEvents lblInput1Bx2 As JalnorexLabel
+	Friend WithEvents lblInput1Fx2 As JalnorexLabel
+	Friend WithEvents lblInput1Fx3 As JalnorexLabel
+	Friend WithEvents lblInput1Fx1 As JalnorexLabel
+	Friend WithEvents lblInput1Dx2 As JalnorexLabel
+	Friend WithEvents lblInput1Ex1 As JalnorexLabel
+	Friend WithEvents lblInput1Dx1 As JalnorexLabel
+	Friend WithEvents lblInput1Dx3 As JalnorexLabel
+	Friend WithEvents lblInput1Cx1 As JalnorexLabel
+	Friend WithEvents lblInput1Bx3 As JalnorexLabel
+	Friend WithEvents JalnorexLine49 As Framework.UI.JalnorexLine
+	Friend WithEvents lblYenF As JalnorexLabel
+	Friend WithEvents JalnorexLine54 As Framework.UI.JalnorexLine
+	Friend WithEvents JalnorexLine55 As Framework.UI.JalnorexLine
+	Friend WithEvents JalnorexLine56 As Framework.UI.JalnorexLine
+	Friend WithEvents JalnorexLine57 As Framework.UI.JalnorexLine
+	Friend WithEvents JalnorexLine58 As Framework.UI.JalnorexLine
+	Friend WithEvents JalnorexLine69 As Framework.UI.JalnorexLine
+	Friend WithEvents txtFudosanKazeiName3 As Jalnorex.Ixvorio.Framework.UI.JalnorexTextEditor
+	Friend WithEvents lblFudosanKazei4No As JalnorexLabel
+	Friend WithEvents lblFudosanKazei3No As JalnorexLabel
+	Friend WithEvents lblFudosanKazei2No As JalnorexLabel
+	Friend WithEvents lblFudosanKazei4 As JalnorexLabel
+	Friend WithEvents lblFudosanKazei1 As JalnorexLabel
+	Friend WithEvents lblFudosanKazei2x2 As JalnorexLabel
+	Friend WithEvents lblFudosanKazei2x1 As JalnorexLabel
+	Friend WithEvents JalnorexLine90 As Framework.UI.JalnorexLine
+	Friend WithEvents JalnorexLine91 As Framework.UI.JalnorexLine
+	Friend WithEvents JalnorexLine92 As Framework.UI.JalnorexLine
+	Friend WithEvents lblYenE As JalnorexLabel
+	Friend WithEvents lblYenD As JalnorexLabel
+	Friend WithEvents lblYenC As JalnorexLabel
+	Friend WithEvents lblYenB As JalnorexLabel
+#End Region
+
+End Class
