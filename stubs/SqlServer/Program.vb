@@ -1,6 +1,7 @@
 ' SQL Server の代替 (stand-in): SQL Server が使えない環境で、Pap05DB への接続を受ける小さな TDS 7.4 サーバ。
 ' 127.0.0.1 の指定ポートで待ち受け、受けた SQL を SQLite (Mono.Data.Sqlite) で実行する。
-' 起動時に database/Pap05DB.sql のスキーマを新規または指定の DB ファイルに作成し、--seed のときだけ seed.sql を流す。
+' 起動時に database/Pap05DB.sql のスキーマを新規または指定の DB ファイルに作成してメッセージマスタ (database/M_FwkMessageInfo.sql) を入れ、
+' --seed のときだけ seed.sql を流す。
 '
 '   mono SqlServerStandIn.exe <port> [--db <file>] [--schema <Pap05DB.sql>] [--seed [<seed.sql>]]
 Imports System.IO
@@ -42,6 +43,7 @@ Module Program
 
         Dim store As New SqliteStore(dbPath)
         store.CreateSchema(File.ReadAllText(schemaPath))
+        store.RunScript(File.ReadAllText(Path.Combine(baseDir, "M_FwkMessageInfo.sql")))
         If seedPath IsNot Nothing Then store.RunScript(File.ReadAllText(seedPath))
 
         Dim listener As New TcpListener(IPAddress.Loopback, port)

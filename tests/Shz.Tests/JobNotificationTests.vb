@@ -63,11 +63,12 @@ Public Class JobNotificationTests
 
     ''' <summary>
     ''' Runs a step with a watchdog that closes each message box (or answers it with answer)
-    ''' and returns the texts of the boxes shown.
+    ''' and returns the boxes shown as "[buttons] caption: text".
     ''' </summary>
     Private Shared Function WithMessages(ByVal action As Action, Optional ByVal answer As DialogResult = DialogResult.None) As List(Of String)
         Dim messages As New List(Of String)
         Dim field As FieldInfo = Nothing
+        Dim buttons As FieldInfo = Nothing
         Dim watchdog As New System.Threading.Timer( _
             Sub(state)
                 Dim forms As New List(Of Form)
@@ -81,8 +82,9 @@ Public Class JobNotificationTests
                 For Each f As Form In forms
                     If f.GetType().Name = "MessageBoxForm" Then
                         If field Is Nothing Then field = f.GetType().GetField("msgbox_text", BindingFlags.Instance Or BindingFlags.NonPublic)
+                        If buttons Is Nothing Then buttons = f.GetType().GetField("msgbox_buttons", BindingFlags.Instance Or BindingFlags.NonPublic)
                         SyncLock messages
-                            messages.Add(f.Text & ": " & CStr(field.GetValue(f)))
+                            messages.Add("[" & buttons.GetValue(f).ToString() & "] " & f.Text & ": " & CStr(field.GetValue(f)))
                         End SyncLock
                         If answer = DialogResult.None Then
                             f.BeginInvoke(New MethodInvoker(AddressOf f.Close))
@@ -245,9 +247,8 @@ Public Class JobNotificationTests
                 Find(Of Button)(frm, "btnAffirmation").PerformClick()
             End Sub)
         Try
-            ' The message master has no text for the ID here, so the box shows the ID.
             Assert.Equal(1, messages.Count)
-            Assert.EndsWith(": ErrZeimushoTeishutsubiFusei", messages(0))
+            Assert.EndsWith(": 適用開始日を入力した行には、税務署への提出日を入力してください。", messages(0))
             Assert.False(frm.IsDisposed)
             Dim stored As DataTable = StoredNotices(naibu)
             Assert.Equal(1, stored.Rows.Count)
@@ -364,7 +365,8 @@ Public Class JobNotificationTests
                 Assert.True(frm.IsDisposed)
             End Sub, DialogResult.Yes)
         Assert.Equal(1, messages.Count)
-        Assert.EndsWith(": Shz_Con_DataUpdate", messages(0))
+        ' The question comes from the message master with the Yes/No buttons of a question.
+        Assert.Equal("[YesNo] 確認: 当年のデータを財務会計システム（または顧問先情報）から引用します。よろしいですか？", messages(0))
 
         Dim seiseki As DataTable = Query("SELECT Kisu, KishuHiduke, KimatsuHiduke, KazeiKbn, KazeiUriage, KariukeShohizei FROM M_CmmKomonsakiEigyoSeiseki WHERE JimushoID = @p0 AND NaibuID = @p1 ORDER BY Kisu", Jimusho, naibu)
         Assert.Equal(2, seiseki.Rows.Count)

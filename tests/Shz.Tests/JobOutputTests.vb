@@ -328,7 +328,7 @@ Public Class JobOutputTests
 
         Assert.Empty(OutputFiles(folder))
         Assert.Equal(1, messages.Count)
-        Assert.Contains("ID_Err_OutputKomonsakiSelect", messages(0))
+        Assert.Contains("出力する顧問先と部数を指定してください。", messages(0))
     End Sub
 
     Private Shared Function Nofusho(ByVal naibuID As Integer, ByVal column As String) As Object
@@ -431,7 +431,7 @@ Public Class JobOutputTests
         End Try
 
         Assert.Equal(1, messages.Count)
-        Assert.Contains("Exclusion_Err_Komonsaki", messages(0))
+        Assert.Contains("この顧問先は他のユーザーが使用中のため、処理できません。", messages(0))
         Assert.False(stillOpen)
         ' The key row the client had is left as it was (nothing written over it).
         Assert.True(IsDBNull(Nofusho(64302, "NofushoGokeigaku")))
@@ -465,7 +465,7 @@ Public Class JobOutputTests
             End Sub, DialogResult.No)
 
         Assert.Equal(1, messages.Count)
-        Assert.Contains("Shz_Con_K_Uriage_Chk2", messages(0))
+        Assert.Contains("簡易課税は適用できません。このまま続けますか？", messages(0))
         Assert.True(closed)
         Assert.Empty(OutputFiles(folder))
     End Sub
