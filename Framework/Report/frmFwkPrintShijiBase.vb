@@ -142,7 +142,7 @@ Public Class frmFwkPrintShijiBase
         ' 派生画面は基底のコントロールを画面直下の子として並べ替え・移動するので、すべて画面に直接置く。
         ' 左列：出力方法・マイナンバー・プリンタ、右列：帳票一覧。
 
-        '出力先・印刷種類（枠は JalnorexGroupBox1）
+        '出力先・印刷種類（見出しは JalnorexGroupBox1。派生画面が枠を選択肢の前面に出すので、枠は選択肢に重ねない）
         SetOption(Me.lblOutput, "lblOutput", "出力先", 0)
         SetOption(Me.optPreview, "optPreview", "プレビュー", 1)
         SetOption(Me.optPrintOut, "optPrintOut", "印刷", 2)
@@ -158,7 +158,7 @@ Public Class frmFwkPrintShijiBase
         SetPanel(Me.pnlPrintShurui, "pnlPrintShurui", New Drawing.Point(8, 108), Me.lblPrint, Me.optFormPrint, Me.optDirectPrint, Me.optDirectPrintA3)
         Me.JalnorexGroupBox1.Name = "JalnorexGroupBox1"
         Me.JalnorexGroupBox1.Text = "出力方法"
-        Me.JalnorexGroupBox1.Bounds = New Drawing.Rectangle(2, 60, 486, 80)
+        Me.JalnorexGroupBox1.Bounds = New Drawing.Rectangle(2, 60, 486, 20)
 
         'マイナンバー
         SetOption(Me.optOutput, "optOutput", "マイナンバーを出力する", 0)
@@ -206,7 +206,7 @@ Public Class frmFwkPrintShijiBase
         Me.btnAllClear.Text = "全解除"
         Me.btnAllClear.Bounds = New Drawing.Rectangle(940, 436, 72, 24)
 
-        ' 先に加えたものが前面になる（枠の JalnorexGroupBox1・grpPrinter は中の選択肢の後ろ）
+        ' 先に加えたものが前面になる（枠の grpPrinter は中の選択肢の後ろ）
         Me.ClientSize = New Drawing.Size(1016, 696)
         Me.Controls.Add(Me.pnlOutputShurui)
         Me.Controls.Add(Me.pnlPrintShurui)
@@ -458,7 +458,7 @@ Public Class frmFwkPrintShijiBase
         SetAll(0)
     End Sub
 
-    Private Sub SetAll(ByVal busu As Integer)
+    Protected Overridable Sub SetAll(ByVal busu As Integer)
         For row As Integer = 0 To Me.ReportListSheet.MaxRows - 1
             For Each c As ColumnShurui In New ColumnShurui() {ColumnShurui.Teishutsu, ColumnShurui.Etc1, ColumnShurui.Hikae, ColumnShurui.JimushoHikae}
                 If ColumnVisible(c) Then

@@ -67,4 +67,16 @@ Public Class frmFwkPrintShijiMultiBase
         Next
     End Sub
 
+    ''' <summary>
+    ''' 全選択・全解除は画面に出ている顧問先一覧の、表示する写しの部数を揃える。
+    ''' </summary>
+    Protected Overrides Sub SetAll(ByVal busu As Integer)
+        Dim visibles() As Boolean = {TeishutsuVisible, Etc1Visible, HikaeVisible, JimushoHikaeVisible}
+        For Each row As DataRow In m_KomonsakiList.Rows
+            For i As Integer = 0 To visibles.Length - 1
+                If visibles(i) Then row(4 + i) = busu
+            Next
+        Next
+    End Sub
+
 End Class

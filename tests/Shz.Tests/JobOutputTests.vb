@@ -470,4 +470,105 @@ Public Class JobOutputTests
         Assert.Empty(OutputFiles(folder))
     End Sub
 
+    ''' <summary>
+    ''' Menu 21: 印刷 is chosen where the 出力方法 choices show (the control under the pointer there is
+    ''' the option itself), and F9 sends every listed form to the printer.
+    ''' </summary>
+    <Fact>
+    Public Sub Menu21PrintsWithPrintChosenFromTheShownChoices()
+        Dim ctx As UserContextData = StoreClient(64110, "印刷商事", "6")
+        Dim folder As String = Path.Combine(Path.GetTempPath(), "JobOutputPrintOut")
+        Dim messages As List(Of String) = RunJob(folder, _
+            Sub()
+                Dim frm As Form = OpenFromMenu(ctx, "frmShzVR051TeiOut")
+                Try
+                    Dim opt As Control = Field(frm, "optPrintOut")
+                    Dim pt As Drawing.Point = opt.PointToScreen(New Drawing.Point(opt.Width \ 2, opt.Height \ 2))
+                    Dim hit As Control = frm
+                    While hit.GetChildAtPoint(hit.PointToClient(pt)) IsNot Nothing
+                        hit = hit.GetChildAtPoint(hit.PointToClient(pt))
+                    End While
+                    DirectCast(hit, RadioButton).PerformClick()
+                    PressKey(frm, 9)
+                Finally
+                    frm.Close()
+                End Try
+            End Sub)
+
+        Assert.True(messages.Count = 0, String.Join(vbLf, messages))
+        Dim files() As String = OutputFiles(folder)
+        Assert.NotEmpty(files)
+        Assert.All(files, Sub(f) Assert.Contains("Output" & vbTab & "1 印刷", File.ReadAllLines(f)))
+    End Sub
+
+    ''' <summary>
+    ''' Menu 22: with every copy count of the chosen clients cleared, 全選択 selects them all again
+    ''' on the client list the screen shows, and F9 prints each client.
+    ''' </summary>
+    <Fact>
+    Public Sub Menu22SelectAllSelectsEveryClient()
+        StoreClient(64204, "全選択一", "6")
+        Dim ctx As UserContextData = StoreClient(64205, "全選択二", "6")
+        Dim folder As String = Path.Combine(Path.GetTempPath(), "JobOutputFukusuAll")
+        Dim messages As List(Of String) = RunJob(folder, _
+            Sub()
+                Using timer As System.Windows.Forms.Timer = AnswerClientSelection(New String() {"J464204", "J464205"})
+                    Dim frm As Form = OpenFromMenu(ctx, "frmShzTeiFukusuOut")
+                    Try
+                        For Each row As DataRow In DirectCast(frm, frmFwkPrintShijiMultiBase).KomonsakiList.Rows
+                            row("Teishutsu") = 0 : row("Hikae") = 0 : row("JimushoHikae") = 0
+                        Next
+                        DirectCast(Field(frm, "btnAllSelect"), Button).PerformClick()
+                        PressKey(frm, 9)
+                    Finally
+                        frm.Close()
+                    End Try
+                End Using
+            End Sub)
+
+        Assert.True(messages.Count = 0, String.Join(vbLf, messages))
+        Dim lines As New List(Of String)
+        For Each f As String In OutputFiles(folder)
+            lines.AddRange(File.ReadAllLines(f))
+        Next
+        Assert.Contains("Komonsaki" & vbTab & "64204", lines)
+        Assert.Contains("Komonsaki" & vbTab & "64205", lines)
+    End Sub
+
+    ''' <summary>
+    ''' Menu 31 for an individual client (HojinKojinKbn 1, as the seed's 000001) whose return row was
+    ''' made key-only: F9 in the slip output prints the slip and the file list shows its file.
+    ''' </summary>
+    <Fact>
+    Public Sub Menu31IndividualPaymentSlipPrintsAndListsItsFile()
+        Dim ctx As UserContextData = StoreClient(64303, "納付 個人", "6")
+        Using con As SqlConnection = Connect()
+            Exec(con, "UPDATE M_CmmKomonsakiInfo SET HojinKojinKbn = 1 WHERE JimushoID = @p0 AND NaibuID = @p1", Jimusho, 64303)
+        End Using
+        Dim folder As String = Path.Combine(Path.GetTempPath(), "JobOutputNofushoKojin")
+        Dim listed As New List(Of String)
+        Dim messages As List(Of String) = RunJob(folder, _
+            Sub()
+                Dim frm As Form = OpenFromMenu(ctx, "frmShzNofushoOut")
+                Try
+                    PressKey(frm, 9)
+                    For Each f As Form In Application.OpenForms
+                        If TypeOf f Is frmFwkReportOutput Then
+                            For Each item As Object In DirectCast(f.Controls(1), ListBox).Items
+                                listed.Add(CStr(item))
+                            Next
+                        End If
+                    Next
+                Finally
+                    frm.Close()
+                End Try
+            End Sub)
+
+        Assert.True(messages.Count = 0, String.Join(vbLf, messages))
+        Dim files() As String = OutputFiles(folder)
+        Assert.NotEmpty(files)
+        Assert.Equal(files, listed.ToArray())
+        Assert.Contains("Class" & vbTab & "ShzNofushoOutputEdit", File.ReadAllLines(files(0)))
+    End Sub
+
 End Class
