@@ -38,7 +38,7 @@ Public Class SqliteStore
                 For Each stmt As String In SplitScript(ddl)
                     Dim m As Match = Regex.Match(stmt, "^\s*CREATE\s+TABLE\s+(?:\[?dbo\]?\.)?\[?(\w+)\]?", RegexOptions.IgnoreCase)
                     If Not m.Success Then
-                        Execute(con, SqlTranslator.Translate(stmt))
+                        Execute(con, Regex.Replace(SqlTranslator.Translate(stmt), "^\s*CREATE\s+VIEW\s+", "CREATE VIEW IF NOT EXISTS ", RegexOptions.IgnoreCase))
                         Continue For
                     End If
                     Dim table As String = m.Groups(1).Value
