@@ -732,4 +732,34 @@ Public Class JobMenuTests
         Assert.Equal(before, Scalar("SELECT JigyoKazei1A FROM T_ShzVR060KazeiJigyo WHERE JimushoID = @p0 AND NaibuID = 1101", Jimusho))
     End Sub
 
+    ''' <summary>
+    ''' Job 4, styles the year excludes: for a client of 2025 menu 01 lists the 令和5年10月 form alone (the
+    ''' excluded ones take no room in the list), Down and End in the style combo reach no excluded style,
+    ''' and confirming keeps 令和5年10月 (6).
+    ''' </summary>
+    <Fact>
+    Public Sub FormStyleSelectionOffersNoStyleTheYearExcludes()
+        StoreOffice()
+        FormController.Instance.UserContext = ClientContext(1101, New Date(2025, 1, 1), New Date(2025, 12, 31))
+        Dim holder As New GeneralDataHolder
+        holder.GeneralData.Add("1")
+        Using watch As New MessageWatch
+            Dim sel As Form = FormController.Instance.Open("frmShzVR051YoshikiSelect", Nothing, holder)
+            Dim combo As GrapeCity.Win.Input.Combo = Find(Of GrapeCity.Win.Input.Combo)(sel, "cboShinkokushoYoshikiKbn")
+            Dim listed As New List(Of String)
+            For i As Integer = 0 To combo.Items.Count - 1
+                If combo.GetItemHeight(i) > 0 Then listed.Add(CStr(DirectCast(combo.Items(i), GrapeCity.Win.Input.ComboItem).Value))
+            Next
+            Assert.Equal(New String() {"6"}, listed.ToArray())
+            For Each key As Keys In New Keys() {Keys.Down, Keys.End}
+                GetType(Control).GetMethod("OnKeyDown", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(combo, New Object() {New KeyEventArgs(key)})
+                Assert.Equal("6", CStr(combo.Value))
+            Next
+            Find(Of Button)(sel, "btnAffirmation").PerformClick()
+            Assert.True(sel.IsDisposed OrElse Not sel.Visible)
+            Assert.Empty(watch.Messages)
+        End Using
+        Assert.Equal("6", CStr(Scalar("SELECT ShinkokushoYoshikiKbn FROM T_ShzBase WHERE JimushoID = @p0 AND NaibuID = 1101", Jimusho)))
+    End Sub
+
 End Class

@@ -313,6 +313,43 @@ Public Class JobNotificationTests
         Assert.Equal(CObj(New Date(2009, 5, 1)), StoredNotices(naibu).Rows(0)("TeishutsuDate"))
     End Sub
 
+    ''' <summary>A key as the keyboard sends it to the sheet: WM_KEYDOWN, then its WM_CHAR.</summary>
+    Private Shared Sub PressKey(ByVal sht As Control, ByVal key As Keys, ByVal ch As Char)
+        Dim wndProc As MethodInfo = GetType(Control).GetMethod("WndProc", BindingFlags.Instance Or BindingFlags.NonPublic)
+        wndProc.Invoke(sht, New Object() {Message.Create(sht.Handle, &H100, New IntPtr(CInt(key)), IntPtr.Zero)})
+        wndProc.Invoke(sht, New Object() {Message.Create(sht.Handle, &H102, New IntPtr(AscW(ch)), IntPtr.Zero)})
+        Application.DoEvents()
+    End Sub
+
+    ''' <summary>
+    ''' Menu 41, the era key: R typed into a filing date's era cell goes to the screen's KeyDown, which
+    ''' sets 令和 and moves on (no text is typed into the cell); the date is saved in 令和.
+    ''' </summary>
+    <Fact>
+    Public Sub Menu41EraKeyTypedIntoTheEraCellSetsReiwa()
+        Const naibu As Integer = 51104
+        Unlock(naibu)
+        Exec("DELETE FROM M_CmmKomonsakiShohizeiTodokeInfo WHERE JimushoID = @p0 AND NaibuID = @p1", Jimusho, naibu)
+        Dim messages As List(Of String) = WithMessages( _
+            Sub()
+                Dim frm As Form = OpenByMenu(Context(naibu), "frmShzTodokedeInput")
+                Dim sht As JalnorexSheet = Find(Of JalnorexSheet)(frm, "shtTodokedeInput")
+                TypeIn(sht, 0, 0, "消費税課税事業者選択届出書")
+                sht.ActivePosition = New GrapeCity.Win.ElTabelle.Position(1, 0)
+                PressKey(sht, Keys.R, "r"c)
+                Assert.False(sht.IsCurrentCellInEditMode)
+                Assert.Equal("令和", sht(1, 0).Text)
+                TypeIn(sht, 2, 0, "7")
+                TypeIn(sht, 4, 0, "3")
+                TypeIn(sht, 6, 0, "10")
+                TypeIn(sht, 15, 0, "税理 太郎")
+                Find(Of Button)(frm, "btnAffirmation").PerformClick()
+                Assert.True(frm.IsDisposed)
+            End Sub)
+        Assert.Empty(messages)
+        Assert.Equal(CObj(New Date(2025, 3, 10)), StoredNotices(naibu).Rows(0)("TeishutsuDate"))
+    End Sub
+
 #End Region
 
 #Region "menu 42 消費税検討情報入力"

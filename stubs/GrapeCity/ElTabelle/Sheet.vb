@@ -1,6 +1,7 @@
 ' Stand-in for GrapeCity.Win.ElTabelle.Sheet (grid control) and its Position, Range, cell, column and
 ' column-header objects: a WinForms DataGridView addressed by (column, row), bound through
 ' DataSource/DataMember with columns mapped by DataField, raising CellNotify and LeaveCell (own code).
+' A key pressed outside editing reaches the screen's KeyDown handlers before it starts editing the cell.
 ' The sheet layout (SheetData from the screens' .resx) is not available: Data accepts Nothing and the
 ' sheet shows the columns the code sets.
 Namespace GrapeCity.Win.ElTabelle
@@ -300,6 +301,9 @@ Namespace GrapeCity.Win.ElTabelle
         Private _raisingLeave As Boolean
         Private _editing As Boolean
         Private _raisingChanged As Boolean
+        Private _keyActed As Boolean
+        Private _keyTaken As Boolean
+        Private _keyDownRaised As Boolean
 
         Public Event CellNotify As CellNotifyEventHandler
         Public Event LeaveCell As LeaveCellEventHandler
@@ -425,6 +429,7 @@ Namespace GrapeCity.Win.ElTabelle
 
         ''' <summary>キー操作を実行する。</summary>
         Public Sub KeyAction(action As KeyAction)
+            _keyActed = True
             Dim p As Position = ActivePosition
             Select Case action
                 Case ElTabelle.KeyAction.StopEdit, ElTabelle.KeyAction.LeaveCell
@@ -570,6 +575,36 @@ Namespace GrapeCity.Win.ElTabelle
                 End If
             End If
             MyBase.OnCellFormatting(e)
+        End Sub
+
+        ''' <summary>
+        ''' 編集中でないときのキーは、先に画面の KeyDown へ渡す。画面が扱った（Handled にした、または
+        ''' KeyAction を実行した）キーはセルの編集を始めず、その文字も入力しない。
+        ''' </summary>
+        Protected Overrides Function ProcessKeyEventArgs(ByRef m As Message) As Boolean
+            Const WM_KEYDOWN As Integer = &H100
+            Const WM_CHAR As Integer = &H102
+            If m.Msg = WM_KEYDOWN AndAlso Not IsCurrentCellInEditMode Then
+                Dim e As New KeyEventArgs(CType(m.WParam.ToInt32(), Keys) Or ModifierKeys)
+                _keyActed = False
+                OnKeyDown(e)
+                _keyTaken = e.Handled OrElse _keyActed
+                If _keyTaken Then Return True
+                _keyDownRaised = True
+            ElseIf m.Msg = WM_CHAR AndAlso _keyTaken Then
+                _keyTaken = False
+                Return True
+            End If
+            Try
+                Return MyBase.ProcessKeyEventArgs(m)
+            Finally
+                _keyDownRaised = False
+            End Try
+        End Function
+
+        ''' <summary>ProcessKeyEventArgs が先に出した KeyDown は二度出さない。</summary>
+        Protected Overrides Sub OnKeyDown(e As KeyEventArgs)
+            If Not _keyDownRaised Then MyBase.OnKeyDown(e)
         End Sub
 
         Protected Overrides Sub OnDataError(displayErrorDialogIfNoHandler As Boolean, e As DataGridViewDataErrorEventArgs)

@@ -1,6 +1,7 @@
 ' Stand-in for GrapeCity.Win.Input.Combo (InputMan combo box): a WinForms ComboBox whose items are
 ' ComboItem (text and value), with Value / SelectedItem.Value, FindObject, TextChanging, KeyExit and the
-' shortcut keys of the InputMan editors (own code, members the callers use).
+' shortcut keys of the InputMan editors (own code, members the callers use). Items with Visible = False keep
+' their index but are not listed (drawn with no height) and the keys and the wheel pass over them.
 Namespace GrapeCity.Win.Input
 
     Public Class Combo
@@ -22,6 +23,10 @@ Namespace GrapeCity.Win.Input
 
         Public Event KeyExit As KeyExitEventHandler
         Public Event TextChanging As TextChangingEventHandler
+
+        Public Sub New()
+            DrawMode = DrawMode.OwnerDrawVariable
+        End Sub
 
         Public Property Shortcuts As ShortcutCollection
             Get
@@ -119,6 +124,74 @@ Namespace GrapeCity.Win.Input
                 If args.Cancel Then e.Handled = True
             End If
             MyBase.OnKeyPress(e)
+        End Sub
+
+        ''' <summary>位置 index の項目を一覧に出すか（ComboItem.Visible）。</summary>
+        Private Function IsShown(index As Integer) As Boolean
+            Dim item As ComboItem = TryCast(Items(index), ComboItem)
+            Return item Is Nothing OrElse item.Visible
+        End Function
+
+        ''' <summary>隠した項目があるか。</summary>
+        Private Function HidesItems() As Boolean
+            For i As Integer = 0 To Items.Count - 1
+                If Not IsShown(i) Then Return True
+            Next
+            Return False
+        End Function
+
+        ''' <summary>from から step の向きに次の表示項目の位置。無ければ -1。</summary>
+        Private Function NextShown(from As Integer, [step] As Integer) As Integer
+            Dim i As Integer = from + [step]
+            While i >= 0 AndAlso i < Items.Count
+                If IsShown(i) Then Return i
+                i += [step]
+            End While
+            Return -1
+        End Function
+
+        ''' <summary>隠した項目は高さ 0 で一覧に出さない。</summary>
+        Protected Overrides Sub OnMeasureItem(e As MeasureItemEventArgs)
+            If e.Index >= 0 AndAlso Not IsShown(e.Index) Then e.ItemHeight = 0
+            MyBase.OnMeasureItem(e)
+        End Sub
+
+        Protected Overrides Sub OnDrawItem(e As DrawItemEventArgs)
+            e.DrawBackground()
+            If e.Index >= 0 AndAlso e.Bounds.Height > 0 Then
+                TextRenderer.DrawText(e.Graphics, GetItemText(Items(e.Index)), e.Font, e.Bounds, If(Enabled, e.ForeColor, SystemColors.GrayText), TextFormatFlags.VerticalCenter Or TextFormatFlags.NoPrefix)
+            End If
+            e.DrawFocusRectangle()
+            MyBase.OnDrawItem(e)
+        End Sub
+
+        ''' <summary>隠した項目があるとき、上下・Home/End・PageUp/PageDown は表示項目だけを移る。</summary>
+        Protected Overrides Sub OnKeyDown(e As KeyEventArgs)
+            If HidesItems() Then
+                Dim target As Integer = -2
+                Select Case e.KeyData
+                    Case Keys.Up : target = NextShown(SelectedIndex, -1)
+                    Case Keys.Down : target = NextShown(SelectedIndex, 1)
+                    Case Keys.Home, Keys.PageUp : target = NextShown(-1, 1)
+                    Case Keys.End, Keys.PageDown : target = NextShown(Items.Count, -1)
+                End Select
+                If target <> -2 Then
+                    If target >= 0 Then SelectedIndex = target
+                    e.Handled = True
+                    Return
+                End If
+            End If
+            MyBase.OnKeyDown(e)
+        End Sub
+
+        ''' <summary>隠した項目があるとき、閉じた一覧のホイールも表示項目だけを移る。</summary>
+        Protected Overrides Sub OnMouseWheel(e As MouseEventArgs)
+            If HidesItems() AndAlso Not DroppedDown Then
+                Dim target As Integer = NextShown(SelectedIndex, If(e.Delta > 0, -1, 1))
+                If target >= 0 Then SelectedIndex = target
+                Return
+            End If
+            MyBase.OnMouseWheel(e)
         End Sub
 
         Protected Overrides Function ProcessCmdKey(ByRef msg As Message, keyData As Keys) As Boolean

@@ -428,7 +428,7 @@ Namespace GrapeCity.Win.Input
         Public Property Description As String
         Public Property Value As Object
         Public Property Enabled As Boolean = True
-        ''' <summary>表示するか（この代替はドロップダウンの描画を変えず、値として持つだけ）。</summary>
+        ''' <summary>一覧に出すか（False の項目は位置を保ったまま一覧に出ず、選べない）。</summary>
         Public Property Visible As Boolean = True
 
         Public Overrides Function ToString() As String
