@@ -3,6 +3,7 @@
 #   build  builds Ixvorio.sln (net48, run under Mono)
 #   test   builds, starts the SQL Server stand-in, runs tests/ under xvfb-run + Mono, prints "N passed, N failed"
 #   start  builds, starts the SQL Server stand-in with its seed data and opens Ixvorio.exe
+# test and start run the program with the Japanese culture (ja-JP), as on the machines it was made for.
 set -u
 cd "$(dirname "$0")"
 export MONO_IOMAP=all
@@ -14,6 +15,17 @@ build() {
   dotnet build Ixvorio.sln -nologo -v q -clp:ErrorsOnly "$@" || exit 1
   # the configs name 127.0.0.1,14330; another SHZ_DB_PORT is written into the built copies
   [ "$PORT" = 14330 ] || sed -i "s/127.0.0.1,14330/127.0.0.1,$PORT/" tests/Shz.Tests/$OUT/Shz.Tests.dll.config Start/$OUT/Ixvorio.exe.config
+}
+
+# Mono takes the culture from LANG; glibc needs the ja_JP.UTF-8 locale for it (without it the charset falls back
+# to ASCII), so where the system has none it is compiled into obj/locale.
+japanese() {
+  if ! locale -a 2>/dev/null | grep -qix 'ja_JP.utf-\?8'; then
+    export LOCPATH=$PWD/obj/locale
+    [ -d "$LOCPATH/ja_JP.UTF-8" ] || { mkdir -p "$LOCPATH" && localedef -i ja_JP -f UTF-8 "$LOCPATH/ja_JP.UTF-8"; }
+  fi
+  export LANG=ja_JP.UTF-8
+  unset LC_ALL
 }
 
 start_db() {
@@ -36,6 +48,7 @@ case "$cmd" in
   test)
     build
     start_db --seed
+    japanese
     runner=$(dotnet nuget locals global-packages --list | sed 's/^[^:]*: *//')xunit.runner.console/2.9.3/tools/net48/xunit.console.exe
     rm -f /tmp/shz-tests.xml
     xvfb-run -a mono "$runner" tests/Shz.Tests/$OUT/Shz.Tests.dll -noshadow -xml /tmp/shz-tests.xml
@@ -53,6 +66,7 @@ case "$cmd" in
     build
     db=${SHZ_DB:-$HOME/.shz/Pap05DB.sqlite}; mkdir -p "$(dirname "$db")"
     if [ -f "$db" ]; then start_db --db "$db"; else start_db --db "$db" --seed; fi
+    japanese
     shift
     if [ -n "${DISPLAY:-}" ]; then mono Start/$OUT/Ixvorio.exe "$@"; else xvfb-run -a mono Start/$OUT/Ixvorio.exe "$@"; fi ;;
   *) echo "usage: $0 build|test|start" >&2; exit 2 ;;
