@@ -222,7 +222,8 @@ Public Class JobMenuTests
             Assert.Equal(New String() {"J1101", "J1102", "J1106"}, ListedIDs(frm).ToArray())
 
             Dim zeimusho As ComboBox = Find(Of ComboBox)(frm, "cboZeimusho")
-            Assert.Equal(New String() {"すべて", "函館", "札幌中"}, zeimusho.Items.Cast(Of Object)().Select(Function(o) CStr(o)).ToArray())
+            ' The offices are sorted in the Japanese (ja-JP) order: 札幌中 before 函館.
+            Assert.Equal(New String() {"すべて", "札幌中", "函館"}, zeimusho.Items.Cast(Of Object)().Select(Function(o) CStr(o)).ToArray())
             zeimusho.SelectedItem = "函館"
             Assert.Equal(New String() {"J1102"}, ListedIDs(frm).ToArray())
             zeimusho.SelectedItem = "すべて"
