@@ -564,7 +564,7 @@ Partial Public Class ShzCalcLogic
             ' zero from the reset.
             If Not NBool(drTekiyo.Item("JigyobunruiKbn")) Then
                 Dim funWariai As Func(Of Object, Decimal)
-                funWariai = AddressOf RoundFrom0To100
+                funWariai = Function(kingaku As Object) CalcKingaku5F53(drTekiyo, kingaku)
                 .Item("Fhyo5_1Kingaku5X") = NDec(fhyo5_2Kani.Item("Fhyo5_2Kingaku5X"))
                 .Item("Fhyo5_1Kingaku5D") = funWariai(.Item("Fhyo5_1Kingaku4D"))
                 .Item("Fhyo5_1Kingaku5E") = funWariai(.Item("Fhyo5_1Kingaku4E"))

@@ -307,6 +307,53 @@ Public Class JobKaniInputTests
     End Sub
 
     ''' <summary>
+    ''' The current style (VR051) for an individual in one business type (type 3, 70%): sales of
+    ''' 5,500,000 on the business sheet give schedule 5-1 its tax on sales (row 4), and the deemed
+    ''' purchase tax (row 5) is 70% of it, shown on the page and stored in the schedule and the return.
+    ''' </summary>
+    <Fact>
+    Public Sub CurrentStyleSingleBusinessTypeDeductsTheDeemedPurchaseRateOfItsType()
+        Dim ctx As UserContextData = Context(61350, False)
+        StoreClient(ctx, False, "6")
+        Exec("UPDATE M_CmmKomonsakiInfo SET JigyobunruiKbn = @p2, JigyoKbn3 = @p3 WHERE JimushoID = @p0 AND NaibuID = @p1", Jimusho, 61350, False, True)
+        Dim messages As New List(Of String)
+        Dim watchdog = StartWatchdog(messages)
+        Try
+            Dim frm As TreeInputBase2 = Open("frmShzVR051KaniInput", ctx)
+            Try
+                DirectCast(frm.CurrentPage.Controls.Find("txtJigyoKazei1A", True)(0), JalnorexNumericEditor).Value = 5500000D
+                TreeOf(frm).SelectedNode = AllNodes(TreeOf(frm).Nodes).First(Function(n) n.Name = "frmShz10PerFuhyo51")
+                Application.DoEvents()
+                Dim page As TreePageBase2 = frm.CurrentPage
+                Assert.Equal("frmShz10PerFuhyo51", page.NodeKey)
+                Assert.Equal(390000D, Convert.ToDecimal(DirectCast(page.Controls.Find("txtFhyo5_1Kingaku4E", True)(0), JalnorexNumericEditor).Value))
+                Assert.Equal(273000D, Convert.ToDecimal(DirectCast(page.Controls.Find("txtFhyo5_1Kingaku5E", True)(0), JalnorexNumericEditor).Value))
+            Finally
+                frm.Close()
+                Application.DoEvents()
+            End Try
+        Finally
+            watchdog.Dispose()
+        End Try
+        Assert.Empty(messages)
+
+        Using con As New SqlConnection(ConfigurationManager.ConnectionStrings("Pap05DB").ConnectionString)
+            con.Open()
+            Using cmd As SqlCommand = con.CreateCommand()
+                cmd.CommandText = "SELECT F.Fhyo5_1Kingaku5E, S.KaniKingaku4 FROM T_Shz10PerFhyo5_1Kani F, T_ShzVR051ShinkokushoKani S " & _
+                                  "WHERE F.JimushoID = @p0 AND F.NaibuID = @p1 AND S.JimushoID = @p0 AND S.NaibuID = @p1"
+                cmd.Parameters.AddWithValue("@p0", Jimusho)
+                cmd.Parameters.AddWithValue("@p1", 61350)
+                Using r As SqlDataReader = cmd.ExecuteReader()
+                    Assert.True(r.Read())
+                    Assert.Equal(273000D, Convert.ToDecimal(r(0)))
+                    Assert.Equal(273000D, Convert.ToDecimal(r(1)))
+                End Using
+            End Using
+        End Using
+    End Sub
+
+    ''' <summary>
     ''' A client another user is editing: the input screen shows the lock message, closes at once
     ''' without loading or saving, and leaves the other user's lock in place.
     ''' </summary>
