@@ -386,6 +386,36 @@ Public Class JobHonsokuInputTests
     End Sub
 
     ''' <summary>
+    ''' The 令和2年4月 return (VR030) of a new client: choosing 全額控除 while the taxable-sales ratio
+    ''' is under 95% shows the error and the return keeps the method it started with.
+    ''' </summary>
+    <Fact>
+    Public Sub FullDeductionUnder95PercentShowsTheErrorAndKeepsThePreviousMethod()
+        Const naibuID As Integer = 61176
+        StoreClient(naibuID, "5")
+        Using watch As New MessageWatch
+            Dim frm As TreeInputBase2 = OpenScreen("frmShzVR030HonsokuInputHojin", naibuID)
+            Try
+                frm.treeActiveControl("frmShzVR030Fuhyo21")
+                FindEditor(frm.CurrentPage, "txtFhyo2_1Kingaku1E").Value = 1000000D
+                FindEditor(frm.CurrentPage, "txtFhyo2_1Kingaku6F").Value = 500000D
+                frm.treeActiveControl("frmShz10PerShinkokushoIppan")
+                Dim page As TreePageBase2 = frm.CurrentPage
+                Dim before As RadioButton = DirectCast(page.Controls.Find("optKoujoZeigakuCalc2", True)(0), RadioButton)
+                DirectCast(page.Controls.Find("optKoujoZeigakuCalc3", True)(0), RadioButton).Checked = True
+                Application.DoEvents()
+                Assert.DoesNotContain("エラーが発生しました", String.Join(" / ", watch.Messages))
+                Assert.Equal(1, watch.Messages.Count)
+                Assert.True(before.Checked)
+            Finally
+                frm.Close()
+                Application.DoEvents()
+            End Try
+        End Using
+        Assert.Equal("2", CStr(StoredAmount("T_Shz10PerShinkokushoIppan", "KoujoZeigakuCalc", naibuID)))
+    End Sub
+
+    ''' <summary>
     ''' The menu's button 11 targets the general-method screen of the client's form generation and
     ''' opens it as the start does (FormController, FormKbn "1").
     ''' </summary>
