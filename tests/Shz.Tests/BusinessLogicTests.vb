@@ -205,7 +205,7 @@ Public Class BusinessLogicTests
         Dim gw As New ShzKomonsakiSelectLogicGW
 
         Dim list As DataTable = gw.GetKomonsakiList(ctx).PrtObjDataSet.Tables("KomonsakiList")
-        Assert.Equal(New Integer() {1}, list.Rows.Cast(Of DataRow)().Select(Function(r) CInt(r("NaibuID"))).ToArray())
+        Assert.Equal(New Integer() {1, 3}, list.Rows.Cast(Of DataRow)().Select(Function(r) CInt(r("NaibuID"))).ToArray())
 
         ctx.User.UserID = "NoSuchUser"
         Assert.Equal(0, gw.GetKomonsakiList(ctx).PrtObjDataSet.Tables("KomonsakiList").Rows.Count)
