@@ -49,6 +49,13 @@ Public Class FwkKomonsakiUtilLogic
     End Function
 
     ''' <summary>
+    ''' コンテキストの顧問先の顧問先情報（M_CmmKomonsakiInfo の行）を返します。
+    ''' </summary>
+    Public Function GetKomonsakiInfo(ByVal userContext As UserContextData) As DataSet
+        Return New GuideDac().GetKomonsakiInfo(userContext.JimushoID, userContext.Komonsaki.NaibuID)
+    End Function
+
+    ''' <summary>
     ''' 年度更新・法人個人切替で作った顧問先（userContext.Komonsaki.NaibuID）の事業年度を、呼出し元の
     ''' トランザクションで読みます。サブシステムの事業年度が未登録なら基本の事業年度を返します。
     ''' </summary>

@@ -13,4 +13,11 @@ Public Class FwkKomonsakiUtilLogicGW
         Return Me.Invoke(userContext, "GetSubSystemUserContextbyJigyoNendoisMatch", New Object() {subSystemID})
     End Function
 
+    ''' <summary>
+    ''' コンテキストの顧問先の顧問先情報（M_CmmKomonsakiInfo の行）を取得します。
+    ''' </summary>
+    Public Function GetKomonsakiInfo(ByVal userContext As UserContextData) As DataSet
+        Return Me.Invoke(userContext, "GetKomonsakiInfo")
+    End Function
+
 End Class

@@ -1,4 +1,5 @@
 Imports Jalnorex.Ixvorio.Framework.Data
+Imports Jalnorex.Ixvorio.Framework.UI.ServiceGateway
 
 ''' <summary>
 ''' 画面の基底
@@ -6,7 +7,8 @@ Imports Jalnorex.Ixvorio.Framework.Data
 ''' <remarks>
 ''' ユーザーコンテキスト・画面ID・渡されたデータ（FormController が設定します）を持ち、
 ''' F1～F12 / Shift+F1～F12 のキーを画面のファンクションキー（FunctionControl）に渡して、
-''' 押されたキーの FnKeyDown / SFnKeyDown イベントを発生させます。
+''' 押されたキーの FnKeyDown / SFnKeyDown イベントを発生させます（F1 を処理しない画面では項目ヘルプを表示します）。
+''' ヘッダー（JalnorexHeaderControl）にはユーザーコンテキストの顧問先を表示し、届出ボタンで届出の画面を開きます。
 ''' </remarks>
 Public Class FormBase
     Inherits Form
@@ -121,7 +123,35 @@ Public Class FormBase
     Protected Overrides Sub OnLoad(ByVal e As EventArgs)
         ' ボタンのクリックも画面のイベントになるよう、ロード前にファンクションキーのコントロールを結び付ける
         Dim fc As JalnorexFunctionControl = FunctionControl
+        ' ヘッダーに顧問先を表示し、届出ボタンを結び付ける
+        Dim headers As New List(Of JalnorexHeaderControl)
+        FindHeaderControls(Me, headers)
+        If headers.Count > 0 AndAlso UserContext IsNot Nothing Then
+            Dim info As DataTable = New FwkKomonsakiUtilLogicGW().GetKomonsakiInfo(UserContext).Tables(0)
+            For Each header As JalnorexHeaderControl In headers
+                If info.Rows.Count > 0 Then
+                    header.KomonNumber = Convert.ToString(info.Rows(0)("KomonsakiID"))
+                    header.KomonName = Convert.ToString(info.Rows(0)("KomonsakiName"))
+                End If
+                AddHandler header.TodokedeClick, AddressOf Header_TodokedeClick
+            Next
+        End If
         MyBase.OnLoad(e)
+    End Sub
+
+    Private Sub Header_TodokedeClick(ByVal sender As Object, ByVal e As EventArgs)
+        Try
+            OpenTodokede()
+        Catch ex As Exception
+            UIUtil.ShowErrorMessage("ボタン押下時の処理でエラーが発生しました。", ex, MessageBoxButtons.OK, MessageBoxIcon.Hand, False)
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' ヘッダーの届出ボタン：この画面の顧問先で、サブシステムの届出の画面（frm + サブシステムID + TodokedeInput）を開きます。
+    ''' </summary>
+    Protected Overridable Sub OpenTodokede()
+        FormController.Instance.Open("frm" & UserContext.SubSystemID & "TodokedeInput", Me, Nothing)
     End Sub
 
     ''' <summary>
@@ -155,7 +185,12 @@ Public Class FormBase
     Protected Overridable Sub RaiseFunctionKeyEvent(ByVal keyNumber As Integer, ByVal isShift As Boolean)
         Select Case keyNumber + If(isShift, 12, 0)
             Case 1
-                RaiseEvent F1KeyDown()
+                If F1KeyDownEvent Is Nothing Then
+                    ' 画面が F1 を処理しないときは、フォーカスのある項目のヘルプを表示する
+                    HelpController.Instance.ShowItemHelp(Me, ActiveControl)
+                Else
+                    RaiseEvent F1KeyDown()
+                End If
             Case 2
                 RaiseEvent F2KeyDown()
             Case 3
@@ -249,6 +284,16 @@ Public Class FormBase
             m_FunctionControl.ShiftMode = False
         End If
         MyBase.OnDeactivate(e)
+    End Sub
+
+    Private Shared Sub FindHeaderControls(ByVal parent As Control, ByVal headers As List(Of JalnorexHeaderControl))
+        For Each ctl As Control In parent.Controls
+            If TypeOf ctl Is JalnorexHeaderControl Then
+                headers.Add(DirectCast(ctl, JalnorexHeaderControl))
+            Else
+                FindHeaderControls(ctl, headers)
+            End If
+        Next
     End Sub
 
     Private Shared Function FindFunctionControl(ByVal parent As Control) As JalnorexFunctionControl

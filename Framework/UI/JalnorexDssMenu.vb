@@ -1,6 +1,7 @@
 ''' <summary>
 ''' 電子申告（e-Tax / eLTAX）のメニューボタン
 ''' </summary>
+''' <remarks>e-Tax ボタンは、画面のユーザーコンテキストで e-Tax プログラム（EtaxStandIn）に電子申告データを作らせます。</remarks>
 Public Class JalnorexDssMenu
     Inherits UserControl
 
@@ -15,11 +16,20 @@ Public Class JalnorexDssMenu
     Public Sub New()
         btnEtax.Text = "e-Tax"
         btnELtax.Text = "eLTAX"
-        AddHandler btnEtax.Click, Sub(s, e) RaiseEvent EtaxClick(Me, e)
+        AddHandler btnEtax.Click, AddressOf btnEtax_Click
         AddHandler btnELtax.Click, Sub(s, e) RaiseEvent ELtaxClick(Me, e)
         Controls.Add(btnEtax)
         Controls.Add(btnELtax)
         LayoutItems()
+    End Sub
+
+    Private Sub btnEtax_Click(ByVal sender As Object, ByVal e As EventArgs)
+        RaiseEvent EtaxClick(Me, e)
+        Try
+            EtaxStandIn.Run(DirectCast(FindForm(), FormBase).UserContext)
+        Catch ex As Exception
+            UIUtil.ShowErrorMessage("ボタン押下時の処理でエラーが発生しました。", ex, MessageBoxButtons.OK, MessageBoxIcon.Hand, False)
+        End Try
     End Sub
 
     Public Property EnabledEtax() As Boolean

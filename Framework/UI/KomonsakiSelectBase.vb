@@ -170,6 +170,17 @@ Public Class KomonsakiSelectBase
         Return True
     End Function
 
+    ''' <summary>
+    ''' ヘッダーの届出ボタン：選んでいる行の顧問先で届出の画面を開きます。
+    ''' </summary>
+    Protected Overrides Sub OpenTodokede()
+        If shtKomonsakiList.CurrentRow Is Nothing Then Return
+        Dim frm As FormBase = DirectCast(FormController.Instance.CreateForm("frm" & UserContext.SubSystemID & "TodokedeInput"), FormBase)
+        frm.UserContext = FormController.Instance.Copy2NewUserContext(UserContext)
+        frm.UserContext.Komonsaki = ToKomonsakiSelectData(DirectCast(shtKomonsakiList.CurrentRow.DataBoundItem, DataRowView).Row)
+        FormController.Instance.ShowDialog(frm, Me, Nothing)
+    End Sub
+
     Private Shared Sub AddRow(ByVal rows As List(Of DataRow), ByVal gridRow As DataGridViewRow)
         Dim view As DataRowView = TryCast(gridRow.DataBoundItem, DataRowView)
         If view IsNot Nothing Then rows.Add(view.Row)
