@@ -732,4 +732,88 @@ Public Class JobMenuTests
         Assert.Equal(before, Scalar("SELECT JigyoKazei1A FROM T_ShzVR060KazeiJigyo WHERE JimushoID = @p0 AND NaibuID = 1101", Jimusho))
     End Sub
 
+    ''' <summary>The menu's header (uclBaseHeader) button of the given text.</summary>
+    Private Shared Function HeaderButton(ByVal frm As Form, ByVal text As String) As Button
+        Return Find(Of Control)(frm, "uclBaseHeader").Controls.OfType(Of Button)().Single(Function(b) b.Text = text)
+    End Function
+
+    ''' <summary>
+    ''' The header of the menu of client 1101 shows the client; its 届出 opens the notification input
+    ''' (menu 41's screen) through FormController for that client, whose header shows it too.
+    ''' </summary>
+    <Fact>
+    Public Sub TheHeadersTodokedeOpensTheNotificationInputOfTheClientItShows()
+        StoreOffice()
+        FormController.Instance.UserContext = ClientContext(1101, New Date(2025, 1, 1), New Date(2025, 12, 31))
+        Dim watch As New MessageWatch
+        Dim menu As Form = FormController.Instance.Open("frmShzMenu", Nothing, Nothing)
+        Try
+            Assert.Contains(Find(Of Control)(menu, "uclBaseHeader").Controls.OfType(Of Label)(), Function(l) l.Text = "J1101 顧問先J1101")
+            HeaderButton(menu, "届出").PerformClick()
+            Dim child As FormBase = FormController.Instance.OpenForms.OfType(Of FormBase)().Single(Function(f) f.FormID = "frmShzTodokedeInput")
+            Assert.Equal(1101, child.UserContext.Komonsaki.NaibuID)
+            Assert.Contains(Find(Of Control)(child, "JalnorexHeaderControl1").Controls.OfType(Of Label)(), Function(l) l.Text = "J1101 顧問先J1101")
+            child.Close()
+        Finally
+            menu.Close()
+            watch.Dispose()
+        End Try
+        Assert.True(watch.Messages.Count = 0, String.Join(vbLf, watch.Messages))
+    End Sub
+
+    ''' <summary>
+    ''' The menu's e-Tax button does the e-Tax program's part (its stand-in): client 1101's e-Tax data, made
+    ''' by the subsystem's ShzEtaxDataControl, is written by the report stand-in with the amount typed on
+    ''' the return (base-period taxable sales).
+    ''' </summary>
+    <Fact>
+    Public Sub TheEtaxButtonWritesTheReturnsEtaxDataWithTheTypedAmount()
+        StoreOffice()
+        Using con As SqlConnection = Connect()
+            Exec(con, "UPDATE T_ShzVR051ShinkokushoIppan SET KijunkikanKazeiuriage = @p1 WHERE JimushoID = @p0 AND NaibuID = 1101", Jimusho, 4321000D)
+        End Using
+        Dim folder As String = Path.Combine(Path.GetTempPath(), "JobMenuEtax")
+        If Directory.Exists(folder) Then Directory.Delete(folder, True)
+        Dim saved As String = Environment.GetEnvironmentVariable("IXVORIO_REPORT_DIR")
+        Environment.SetEnvironmentVariable("IXVORIO_REPORT_DIR", folder)
+        FormController.Instance.UserContext = ClientContext(1101, New Date(2025, 1, 1), New Date(2025, 12, 31))
+        Dim watch As New MessageWatch
+        Dim menu As Form = FormController.Instance.Open("frmShzMenu", Nothing, Nothing)
+        Try
+            Find(Of Control)(menu, "uclDssMenu").Controls.OfType(Of Button)().Single(Function(b) b.Text = "e-Tax").PerformClick()
+        Finally
+            Environment.SetEnvironmentVariable("IXVORIO_REPORT_DIR", saved)
+            For Each f As Form In Application.OpenForms.OfType(Of Jalnorex.Ixvorio.Framework.Report.Engine.frmFwkReportOutput)().ToArray()
+                f.Dispose()
+            Next
+            menu.Close()
+            watch.Dispose()
+        End Try
+        Assert.True(watch.Messages.Count = 0, String.Join(vbLf, watch.Messages))
+        Assert.Contains(Directory.GetFiles(folder).SelectMany(Function(f) File.ReadAllLines(f)), _
+                        Function(l) l.StartsWith("Text" & vbTab & "URIAGE-KIN" & vbTab) AndAlso l.Contains("4,321"))
+    End Sub
+
+    ''' <summary>
+    ''' F1 ヘルプ on the menu, which handles no F1 itself, looks the focused item up in the help map through
+    ''' HelpController (Mono's Help.ShowHelp shows nothing; the help files and map are the maker's): with the
+    ''' map taken away, the lookup's failure comes from HelpController.
+    ''' </summary>
+    <Fact>
+    Public Sub MenuF1LooksTheItemHelpUpThroughHelpController()
+        StoreOffice()
+        FormController.Instance.UserContext = ClientContext(1101, New Date(2025, 1, 1), New Date(2025, 12, 31))
+        Dim menu As Form = FormController.Instance.Open("frmShzMenu", Nothing, Nothing)
+        Dim con As SqlConnection = Connect()
+        Try
+            Exec(con, "ALTER TABLE M_FwkHelpMap RENAME TO M_FwkHelpMapAway")
+            Dim ex As Exception = Record.Exception(Sub() FunctionKeys(menu).PerformKey(1, False))
+            Assert.Contains("HelpController.ShowItemHelp", If(ex Is Nothing, "", ex.StackTrace))
+        Finally
+            Exec(con, "ALTER TABLE M_FwkHelpMapAway RENAME TO M_FwkHelpMap")
+            con.Dispose()
+            menu.Close()
+        End Try
+    End Sub
+
 End Class
