@@ -51,7 +51,7 @@ Public Class JalnorexHeaderControl
         btnChangeKomon.Visible = False
         AddHandler btnChangeKomon.Click, Sub(s, e) RaiseEvent ChangeKomonClick(Me, e)
         Controls.Add(btnChangeKomon)
-        Size = New Size(1016, 56)
+        Size = New Size(1016, 36)
         ResumeLayout(False)
         LayoutItems()
     End Sub
