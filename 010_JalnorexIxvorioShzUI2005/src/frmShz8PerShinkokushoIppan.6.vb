@@ -82,8 +82,7 @@ Partial Public Class frmShz8PerShinkokushoIppan
             .NIppanKingaku5 = txtIppanKingaku5.DBValue
             .NIppanKingaku6 = txtIppanKingaku6.DBValue
             ' Overwrite flags for amounts 5 and 6 are written only when the format kind is "1".
-            ' For other kinds the row keeps its earlier flags. _formatKindCode must be set before
-            ' this runs, because Equals on Nothing throws.
+            ' For other kinds the row keeps its earlier flags.
             If _formatKindCode.Equals("1") Then
                 .IppanKingaku5Kbn = txtIppanKingaku5.IsOverWrite
                 .IppanKingaku6Kbn = txtIppanKingaku6.IsOverWrite

@@ -38,6 +38,7 @@ Partial Public Class frmShz8PerShinkokushoIppan
 
         '選択している申告書に対する申告書共通部データ
         baseData = Me.CommonDS.ShzBaseData.T_ShzBase(0)
+        _formatKindCode = baseData.FuhyoYoshikiKbn
 
         '選択している申告書に対する第2表データ
         Dim fhyo2Data As T_Shz8perFhyo2IppanRow '選択している申告書に対する第2表データ

@@ -417,4 +417,109 @@ Public Class JobHonsokuInputTests
         End Using
     End Sub
 
+    ''' <summary>
+    ''' 平成9年 tree (its designer sets SelectionType None): a click on a node, delivered to the tree as
+    ''' the mouse delivers it (button down, button up on the node), opens that node's page.
+    ''' </summary>
+    <Fact>
+    Public Sub ClickingANodeOfTheHeisei9TreeOpensItsPage()
+        Const naibuID As Integer = 61171
+        StoreClient(naibuID, "0")
+        Using watch As New MessageWatch
+            Dim frm As TreeInputBase2 = OpenScreen("frmShzHonsokuInput", naibuID)
+            Try
+                Dim tree As TreeView = DirectCast(frm.Controls.Find("treBase", True)(0), TreeView)
+                Dim node As TreeNode = tree.Nodes.Find("Fuhyo2", True)(0)
+                Assert.NotEqual("Fuhyo2", frm.CurrentPage.NodeKey)
+                Dim args As New MouseEventArgs(MouseButtons.Left, 1, node.Bounds.X + 2, node.Bounds.Y + 2, 0)
+                For Each handler As String In New String() {"OnMouseDown", "OnMouseUp"}
+                    GetType(Control).GetMethod(handler, Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(tree, New Object() {args})
+                Next
+                Application.DoEvents()
+                Assert.Equal("Fuhyo2", frm.CurrentPage.NodeKey)
+            Finally
+                frm.Close()
+                Application.DoEvents()
+            End Try
+            Assert.Empty(watch.Messages)
+        End Using
+    End Sub
+
+    ''' <summary>
+    ''' 平成26年4月 (8Per): an amount typed on schedule 2-(2), the return page shown, and the screen
+    ''' closed: the return is saved with the taxable sales carried from the schedule.
+    ''' </summary>
+    <Fact>
+    Public Sub The8PerReturnShownIsSavedOnClosing()
+        Const naibuID As Integer = 61173
+        StoreClient(naibuID, "1")
+        Using watch As New MessageWatch
+            Dim frm As TreeInputBase2 = OpenScreen("frmShz8PerHonsokuInput", naibuID)
+            frm.treeActiveControl("frmShz8PerFuhyo22")
+            FindEditor(frm.CurrentPage, "txtFhyo22Kingaku1A").Value = 1234567D
+            frm.treeActiveControl("frmShz8PerShinkokushoIppan")
+            Assert.Equal("frmShz8PerShinkokushoIppan", frm.CurrentPage.NodeKey)
+            frm.Close()
+            Application.DoEvents()
+            Assert.True(frm.IsDisposed)
+            Assert.Empty(watch.Messages)
+        End Using
+        Assert.Equal(1234567D, CDec(StoredAmount("T_Shz8perShinkokushoIppan", "IppanKingaku15", naibuID)))
+    End Sub
+
+    ''' <summary>
+    ''' A client of 2020 moved by menu 01 (frmShzVR051YoshikiSelect) to 令和2年4月改正様式: the return page
+    ''' shows the 令和2年4月 paper chosen, and F9 prints the return on the 令和2年4月 form.
+    ''' </summary>
+    <Fact>
+    Public Sub A2020PeriodOfTheReiwa2StylePrintsOnTheReiwa2Form()
+        Const naibuID As Integer = 61175
+        StoreClient(naibuID, "6")
+        Dim ctx As UserContextData = Context(naibuID)
+        ctx.Komonsaki.FromJigyoNendo = New Date(2020, 1, 1)
+        ctx.Komonsaki.ToJigyoNendo = New Date(2020, 12, 31)
+        ctx.Komonsaki.FromBasicJigyoNendo = ctx.Komonsaki.FromJigyoNendo
+        ctx.Komonsaki.ToBasicJigyoNendo = ctx.Komonsaki.ToJigyoNendo
+        Using con As SqlConnection = Connect()
+            For Each table As String In New String() {"M_CmmKomonsakiInfo", "M_CmmKomonsakiShoriKbn"}
+                Exec(con, "UPDATE " & table & " SET FromJigyoNendo = @p2, ToJigyoNendo = @p3 WHERE JimushoID = @p0 AND NaibuID = @p1", _
+                     Jimusho, naibuID, ctx.Komonsaki.FromJigyoNendo, ctx.Komonsaki.ToJigyoNendo)
+            Next
+        End Using
+        Dim folder As String = Path.Combine(Path.GetTempPath(), "JobHonsokuInputTests" & naibuID.ToString())
+        If Directory.Exists(folder) Then Directory.Delete(folder, True)
+        Dim saved As String = Environment.GetEnvironmentVariable("IXVORIO_REPORT_DIR")
+        Environment.SetEnvironmentVariable("IXVORIO_REPORT_DIR", folder)
+        FormController.Instance.UserContext = ctx
+        Using watch As New MessageWatch
+            Try
+                Dim sel As Form = FormController.Instance.Open("frmShzVR051YoshikiSelect", Nothing, Nothing)
+                Dim combo As GrapeCity.Win.Input.Combo = DirectCast(sel.Controls.Find("cboShinkokushoYoshikiKbn", True)(0), GrapeCity.Win.Input.Combo)
+                combo.SelectedIndex = combo.FindStringExact("5", -1, GrapeCity.Win.Input.TargetMember.Value)
+                DirectCast(sel.Controls.Find("btnAffirmation", True)(0), Button).PerformClick()
+                Application.DoEvents()
+
+                Dim holder As New GeneralDataHolder
+                holder.GeneralData.Add("1")
+                Dim frm As TreeInputBase2 = DirectCast(FormController.Instance.Open("frmShzVR030HonsokuInput", Nothing, holder), TreeInputBase2)
+                Try
+                    frm.treeActiveControl("frmShz10PerShinkokushoIppan")
+                    Assert.True(DirectCast(frm.CurrentPage.Controls.Find("optShinkokushoYoshiki2Kbn0", True)(0), RadioButton).Checked)
+                    PressKey(frm, 9, False)
+                    Application.DoEvents()
+                Finally
+                    CloseOutputWindows()
+                    frm.Close()
+                    Application.DoEvents()
+                End Try
+            Finally
+                Environment.SetEnvironmentVariable("IXVORIO_REPORT_DIR", saved)
+            End Try
+            Assert.Empty(watch.Messages)
+        End Using
+        Dim forms As String = String.Join(vbLf, Array.ConvertAll(Directory.GetFiles(folder), Function(f) File.ReadAllText(f)))
+        Assert.Contains("Form" & vbTab & "CorShzVR030ShinkokushoIpnKojin", forms)
+        Assert.DoesNotContain("CorShzVR050ShinkokushoIpnKojin", forms)
+    End Sub
+
 End Class

@@ -164,14 +164,6 @@ Namespace Infragistics.Win.UltraWinTree
             MyBase.OnBeforeCheck(e)
         End Sub
 
-        Protected Overrides Sub OnBeforeSelect(e As TreeViewCancelEventArgs)
-            If _override IsNot Nothing AndAlso _override.SelectionType = SelectType.None AndAlso e.Action <> TreeViewAction.Unknown Then
-                e.Cancel = True
-                Return
-            End If
-            MyBase.OnBeforeSelect(e)
-        End Sub
-
         Protected Overrides Sub OnHandleCreated(e As EventArgs)
             MyBase.OnHandleCreated(e)
             RefreshCheckBoxes()
