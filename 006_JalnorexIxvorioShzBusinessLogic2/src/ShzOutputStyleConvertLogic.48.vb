@@ -152,8 +152,8 @@ Partial Public Class ShzOutputStyleConvertLogic
         ''支店名を12桁化
         newshzOutputRow.ShitenName = Framework.Library.Strings.MidB2(newshzOutputRow.ShitenName, 1, 12).Value
 
-        ''②「申告書様式２区分」に"1"を設定
-        newshzOutputRow.ShinkokushoYoshiki2Kbn = "1"
+        ''②「申告書様式２区分」に令和4年4月1日以後に終了する事業年度なら"1"、それ以前なら"0"を設定
+        newshzOutputRow.ShinkokushoYoshiki2Kbn = If(DateValue("2022/04/01") <= userContext.Komonsaki.ToJigyoNendo, "1", "0")
 
         ''③「1行目」ならば「入力事項」をコピー
         If ttlsh10ppanOutput.Rows.Count > 0 Then
@@ -371,7 +371,7 @@ Partial Public Class ShzOutputStyleConvertLogic
         ' When the target is not empty, its first row lends its KaniKingaku and KazeiUriage
         ' amounts and is removed. Two existing rows X, Y become Y, X' after one call and X',
         ' Y' after two. As in the general method, ShitenName is cut to 12 bytes only after the
-        ' common copy, and ShinkokushoYoshiki2Kbn is fixed to "1". The amount map here has no
+        ' common copy, and ShinkokushoYoshiki2Kbn follows the fiscal year's end. The amount map here has no
         ' NiwaritokureiKbn entry, so this copy does not take that column from the replaced
         ' row. The common map lists CoronaKbn with an empty source name, matching the general
         ' method, while TokureitekiyoYuko and TokureitekiyoMuko come from the source row.
@@ -518,8 +518,8 @@ Partial Public Class ShzOutputStyleConvertLogic
         ''支店名を12桁化
         newshzOutputRow.ShitenName = Framework.Library.Strings.MidB2(newshzOutputRow.ShitenName, 1, 12).Value
 
-        ''②「申告書様式２区分」に"1"を設定
-        newshzOutputRow.ShinkokushoYoshiki2Kbn = "1"
+        ''②「申告書様式２区分」に令和4年4月1日以後に終了する事業年度なら"1"、それ以前なら"0"を設定
+        newshzOutputRow.ShinkokushoYoshiki2Kbn = If(DateValue("2022/04/01") <= userContext.Komonsaki.ToJigyoNendo, "1", "0")
 
         ''③「1行目」ならば「入力事項」をコピー
         If ttlsh10KaniOutput.Rows.Count > 0 Then

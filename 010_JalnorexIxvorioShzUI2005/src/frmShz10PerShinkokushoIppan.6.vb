@@ -14,6 +14,13 @@ Partial Public Class frmShz10PerShinkokushoIppan
 
         chkNewCoronaKigenEnchoKbn.Checked = itemShin.CoronaKbn
 
+        ' 申告書(2) 様式選択
+        If "1".Equals(itemShin.ShinkokushoYoshiki2Kbn) Then
+            optShinkokushoYoshiki2Kbn1.Checked = True
+        ElseIf "0".Equals(itemShin.ShinkokushoYoshiki2Kbn) Then
+            optShinkokushoYoshiki2Kbn0.Checked = True
+        End If
+
         ' Each call passes the control, the value saved on the return, the master value, and the
         ' return's flag, in that order.
         m_overWriteControler.Add(txtZeimuShochoName, itemShin.NZeimuShochoName, itemMaster.NTeishutsusakiZeimushoName, itemShin.NZeimuShochoNameKbn)
