@@ -35,6 +35,15 @@ Public Class JalnorexResultDateTimeEditor2
         End Set
     End Property
 
+    ''' <summary>F5（上書切替）で、上書きを使えるときは上書きを切り替えます</summary>
+    Protected Overrides Function ProcessCmdKey(ByRef msg As Message, ByVal keyData As Keys) As Boolean
+        If keyData = Keys.F5 AndAlso m_UseOverWrite Then
+            IsOverWrite = Not m_IsOverWrite
+            Return True
+        End If
+        Return MyBase.ProcessCmdKey(msg, keyData)
+    End Function
+
     ''' <summary>年を表示するか</summary>
     Public Property VisibleYear() As Boolean
         Get

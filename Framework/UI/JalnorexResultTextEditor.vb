@@ -21,6 +21,7 @@ Public Class JalnorexResultTextEditor
             If m_NormalForeColor.IsEmpty Then m_NormalForeColor = ForeColor
             m_IsOverWrite = value
             ForeColor = If(value, Color.Red, m_NormalForeColor)
+            [ReadOnly] = Not value
             RaiseEvent OverWriteCheckedChanged()
         End Set
     End Property
@@ -34,4 +35,13 @@ Public Class JalnorexResultTextEditor
             m_UseOverWrite = value
         End Set
     End Property
+
+    ''' <summary>F5（上書切替）で、上書きを使えるときは上書きを切り替えます</summary>
+    Protected Overrides Function ProcessCmdKey(ByRef msg As Message, ByVal keyData As Keys) As Boolean
+        If keyData = Keys.F5 AndAlso m_UseOverWrite Then
+            IsOverWrite = Not m_IsOverWrite
+            Return True
+        End If
+        Return MyBase.ProcessCmdKey(msg, keyData)
+    End Function
 End Class

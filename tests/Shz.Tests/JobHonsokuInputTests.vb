@@ -417,4 +417,47 @@ Public Class JobHonsokuInputTests
         End Using
     End Sub
 
+    ''' <summary>
+    ''' Keys as the message loop hands them to the focused editor: F5 as a key-down message (the editor, then
+    ''' its page and form, see it through ProcessCmdKey), then the digits as typed characters.
+    ''' </summary>
+    Private Shared Sub PressF5AndType(ByVal editor As Control, ByVal digits As String)
+        editor.Focus()
+        editor.PreProcessMessage(Message.Create(editor.Handle, &H100, New IntPtr(Keys.F5), IntPtr.Zero))
+        Dim wndProc As Reflection.MethodInfo = GetType(Control).GetMethod("WndProc", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+        For Each c As Char In digits
+            wndProc.Invoke(editor, New Object() {Message.Create(editor.Handle, &H102, New IntPtr(AscW(c)), IntPtr.Zero)})
+        Next
+    End Sub
+
+    ''' <summary>
+    ''' Corporate VR051 return: the current-rate sales are typed by overwriting the calculated fields of
+    ''' schedule 2-1 ① and schedule 1-1 ①-1 (F5 上書切替, then the amount); closing saves them with their
+    ''' overwrite flag and the return's tax is calculated from them.
+    ''' </summary>
+    <Fact>
+    Public Sub F5OverwritesTheCalculatedSalesOfTheCorporateReturnAndTheTaxFollows()
+        Const naibuID As Integer = 61212
+        StoreClient(naibuID, "6")
+        Using watch As New MessageWatch
+            Dim frm As TreeInputBase2 = OpenScreen("frmShzVR051HonsokuInputHojin", naibuID)
+            Try
+                For Each pageKey As String In New String() {"frmShzVR051Fuhyo21", "frmShz10PerFuhyo11"}
+                    frm.treeActiveControl(pageKey)
+                    Dim prefix As String = If(pageKey = "frmShz10PerFuhyo11", "txtFhyo1_1Kingaku1_1", "txtFhyo2_1Kingaku1")
+                    PressF5AndType(FindEditor(frm.CurrentPage, prefix & "D"), "1000000")
+                    PressF5AndType(FindEditor(frm.CurrentPage, prefix & "E"), "2000000")
+                Next
+            Finally
+                frm.Close()
+                Application.DoEvents()
+            End Try
+            Assert.Empty(watch.Messages)
+        End Using
+        Assert.Equal(3000000D, CDec(StoredAmount("T_ShzVR051Fhyo2_1Ippan", "Fhyo2_1Kingaku1F", naibuID)))
+        Assert.True(CBool(StoredAmount("T_ShzVR051Fhyo2_1Ippan", "Fhyo2_1Kingaku1DKbn", naibuID)))
+        Assert.Equal(156000D, CDec(StoredAmount("T_Shz10PerFhyo1_1Ippan", "Fhyo1_1Kingaku2E", naibuID)))
+        Assert.Equal(218400D, CDec(StoredAmount("T_ShzVR051ShinkokushoIppan", "IppanKingaku2", naibuID)))
+    End Sub
+
 End Class
