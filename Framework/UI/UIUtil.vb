@@ -11,7 +11,7 @@ Public Class UIUtil
     ''' 入力欄の表示状態。画面ごとに綴りが異なるため、各綴りを同じ値の別名として持ちます。
     ''' </summary>
     Public Enum TextState As Integer
-        ''' <summary>指定なし（色を変えない）</summary>
+        ''' <summary>指定なし（色も入力可否も変えない）</summary>
         None = 0
         [Default] = None
         NotSet = None
@@ -19,23 +19,11 @@ Public Class UIUtil
         ''' <summary>入力（白地・黒字）</summary>
         Normal = 1
         Enable = Normal
-        Enable3 = Normal
         Input = Normal
         Nyuryoku = Normal
-        Kbn = Normal
-        Eisu = Normal
-        All = Normal
-        AllHyphen = Normal
-        AllZero = Normal
-        BothZeroHyphen = Normal
-        Number = Normal
         Control = Normal
-        Unselect = Normal
-        Collapse = Normal
-        Last = Normal
-        Black = Normal
-        DDAUnder = Normal
-        ''' <summary>入力不可（灰色）</summary>
+        disableWrite = Normal
+        ''' <summary>入力不可（灰色・読み取り専用）</summary>
         Disable = 2
         Disabled = Disable
         [ReadOnly] = Disable
@@ -43,22 +31,34 @@ Public Class UIUtil
         Kotei = Disable
         Clean = Disable
         Gray = Disable
-        Covered = Disable
-        disableWrite = Disable
-        ''' <summary>計算結果（水色）</summary>
+        ''' <summary>計算結果（水色・読み取り専用）</summary>
         Result = 3
         Keisange = Result
         Calc = Result
         Total = Result
         Display = Result
         Blue = Result
+        Enable3 = Result
+        Kbn = Result
+        Eisu = Result
+        All = Result
+        AllHyphen = Result
+        BothZeroHyphen = Result
+        Number = Result
+        Unselect = Result
+        Collapse = Result
+        Last = Result
+        Black = Result
+        DDAUnder = Result
+        writing = Result
         ''' <summary>上書き（赤字）</summary>
         OverWrite = 4
         Uwagaki = OverWrite
         Man = OverWrite
-        writing = OverWrite
         Red = OverWrite
         Holiday = OverWrite
+        AllZero = OverWrite
+        Covered = OverWrite
     End Enum
 
     Private Shared ReadOnly InputBackColor As Color = SystemColors.Window
@@ -219,10 +219,11 @@ Public Class UIUtil
     ''' </summary>
     ''' <param name="ctl">コントロール</param>
     ''' <param name="enabled">使用可否（省略時は使用可）</param>
-    ''' <param name="state">表示状態（None のとき色を変えません）</param>
+    ''' <param name="state">表示状態（None のとき色も入力可否も変えません。入力不可と計算結果は読み取り専用、入力と上書きは入力可にします）</param>
     Public Shared Sub SetEnable(ByVal ctl As Control, Optional ByVal enabled As Boolean = True, Optional ByVal state As TextState = TextState.None)
         ctl.Enabled = enabled
         ctl.TabStop = enabled AndAlso Not TypeOf ctl Is Label
+        If TypeOf ctl Is TextBoxBase AndAlso state <> TextState.None Then DirectCast(ctl, TextBoxBase).ReadOnly = (state = TextState.Disable OrElse state = TextState.Result)
         ApplyTextState(ctl, state)
     End Sub
 

@@ -418,12 +418,12 @@ Public Class JobHonsokuInputTests
     End Sub
 
     ''' <summary>
-    ''' Keys as the message loop hands them to the focused editor: F5 as a key-down message (the editor, then
-    ''' its page and form, see it through ProcessCmdKey), then the digits as typed characters.
+    ''' Keys as the message loop hands them to the focused editor: F5 (when asked) as a key-down message (the
+    ''' editor, then its page and form, see it through ProcessCmdKey), then the digits as typed characters.
     ''' </summary>
-    Private Shared Sub PressF5AndType(ByVal editor As Control, ByVal digits As String)
+    Private Shared Sub TypeInto(ByVal editor As Control, ByVal digits As String, Optional ByVal pressF5 As Boolean = False)
         editor.Focus()
-        editor.PreProcessMessage(Message.Create(editor.Handle, &H100, New IntPtr(Keys.F5), IntPtr.Zero))
+        If pressF5 Then editor.PreProcessMessage(Message.Create(editor.Handle, &H100, New IntPtr(Keys.F5), IntPtr.Zero))
         Dim wndProc As Reflection.MethodInfo = GetType(Control).GetMethod("WndProc", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
         For Each c As Char In digits
             wndProc.Invoke(editor, New Object() {Message.Create(editor.Handle, &H102, New IntPtr(AscW(c)), IntPtr.Zero)})
@@ -445,8 +445,8 @@ Public Class JobHonsokuInputTests
                 For Each pageKey As String In New String() {"frmShzVR051Fuhyo21", "frmShz10PerFuhyo11"}
                     frm.treeActiveControl(pageKey)
                     Dim prefix As String = If(pageKey = "frmShz10PerFuhyo11", "txtFhyo1_1Kingaku1_1", "txtFhyo2_1Kingaku1")
-                    PressF5AndType(FindEditor(frm.CurrentPage, prefix & "D"), "1000000")
-                    PressF5AndType(FindEditor(frm.CurrentPage, prefix & "E"), "2000000")
+                    TypeInto(FindEditor(frm.CurrentPage, prefix & "D"), "1000000", True)
+                    TypeInto(FindEditor(frm.CurrentPage, prefix & "E"), "2000000", True)
                 Next
             Finally
                 frm.Close()
@@ -458,6 +458,34 @@ Public Class JobHonsokuInputTests
         Assert.True(CBool(StoredAmount("T_ShzVR051Fhyo2_1Ippan", "Fhyo2_1Kingaku1DKbn", naibuID)))
         Assert.Equal(156000D, CDec(StoredAmount("T_Shz10PerFhyo1_1Ippan", "Fhyo1_1Kingaku2E", naibuID)))
         Assert.Equal(218400D, CDec(StoredAmount("T_ShzVR051ShinkokushoIppan", "IppanKingaku2", naibuID)))
+    End Sub
+
+    ''' <summary>
+    ''' V272 individual return, real-estate page: after its rate option 6.3 % the 6.3 % column takes the amount
+    ''' typed; closing saves it and the return's tax is calculated at 6.3 %.
+    ''' </summary>
+    <Fact>
+    Public Sub TheV272RealEstatePageTakesA63PercentAmountAfterItsRateOption()
+        Const naibuID As Integer = 61213
+        StoreClient(naibuID, "3")
+        Using watch As New MessageWatch
+            Dim frm As TreeInputBase2 = OpenScreen("frmShzV272HonsokuInput", naibuID)
+            Try
+                frm.treeActiveControl("frmShz8PerKazeiKeisanFudosan")
+                Dim page As TreePageBase2 = frm.CurrentPage
+                TypeInto(FindEditor(page, "txtFudosanKazei1A"), "1320000")
+                TypeInto(FindEditor(page, "txtFudosanKazei1B"), "220000")
+                DirectCast(page.Controls.Find("optFudosanKazeiZeiTekiyoKbn1", True)(0), RadioButton).PerformClick()
+                TypeInto(FindEditor(page, "txtFudosanKazei1E"), "1100000")
+                page.MoveNext()
+            Finally
+                frm.Close()
+                Application.DoEvents()
+            End Try
+            Assert.Empty(watch.Messages)
+        End Using
+        Assert.Equal(1100000D, CDec(StoredAmount("T_Shz8perFudosanKazei", "FudosanKazei1E", naibuID)))
+        Assert.Equal(64134D, CDec(StoredAmount("T_ShzV272ShinkokushoIppan", "IppanKingaku2", naibuID)))
     End Sub
 
 End Class
