@@ -552,4 +552,75 @@ Public Class JobHonsokuInputTests
         Assert.DoesNotContain("CorShzVR050ShinkokushoIpnKojin", forms)
     End Sub
 
+    ''' <summary>
+    ''' Keys as the message loop hands them to the focused editor: F5 (when asked) as a key-down message (the
+    ''' editor, then its page and form, see it through ProcessCmdKey), then the digits as typed characters.
+    ''' </summary>
+    Private Shared Sub TypeInto(ByVal editor As Control, ByVal digits As String, Optional ByVal pressF5 As Boolean = False)
+        editor.Focus()
+        If pressF5 Then editor.PreProcessMessage(Message.Create(editor.Handle, &H100, New IntPtr(Keys.F5), IntPtr.Zero))
+        Dim wndProc As Reflection.MethodInfo = GetType(Control).GetMethod("WndProc", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+        For Each c As Char In digits
+            wndProc.Invoke(editor, New Object() {Message.Create(editor.Handle, &H102, New IntPtr(AscW(c)), IntPtr.Zero)})
+        Next
+    End Sub
+
+    ''' <summary>
+    ''' Corporate VR051 return: the current-rate sales are typed by overwriting the calculated fields of
+    ''' schedule 2-1 ① and schedule 1-1 ①-1 (F5 上書切替, then the amount); closing saves them with their
+    ''' overwrite flag and the return's tax is calculated from them.
+    ''' </summary>
+    <Fact>
+    Public Sub F5OverwritesTheCalculatedSalesOfTheCorporateReturnAndTheTaxFollows()
+        Const naibuID As Integer = 61212
+        StoreClient(naibuID, "6")
+        Using watch As New MessageWatch
+            Dim frm As TreeInputBase2 = OpenScreen("frmShzVR051HonsokuInputHojin", naibuID)
+            Try
+                For Each pageKey As String In New String() {"frmShzVR051Fuhyo21", "frmShz10PerFuhyo11"}
+                    frm.treeActiveControl(pageKey)
+                    Dim prefix As String = If(pageKey = "frmShz10PerFuhyo11", "txtFhyo1_1Kingaku1_1", "txtFhyo2_1Kingaku1")
+                    TypeInto(FindEditor(frm.CurrentPage, prefix & "D"), "1000000", True)
+                    TypeInto(FindEditor(frm.CurrentPage, prefix & "E"), "2000000", True)
+                Next
+            Finally
+                frm.Close()
+                Application.DoEvents()
+            End Try
+            Assert.Empty(watch.Messages)
+        End Using
+        Assert.Equal(3000000D, CDec(StoredAmount("T_ShzVR051Fhyo2_1Ippan", "Fhyo2_1Kingaku1F", naibuID)))
+        Assert.True(CBool(StoredAmount("T_ShzVR051Fhyo2_1Ippan", "Fhyo2_1Kingaku1DKbn", naibuID)))
+        Assert.Equal(156000D, CDec(StoredAmount("T_Shz10PerFhyo1_1Ippan", "Fhyo1_1Kingaku2E", naibuID)))
+        Assert.Equal(218400D, CDec(StoredAmount("T_ShzVR051ShinkokushoIppan", "IppanKingaku2", naibuID)))
+    End Sub
+
+    ''' <summary>
+    ''' V272 individual return, real-estate page: after its rate option 6.3 % the 6.3 % column takes the amount
+    ''' typed; closing saves it and the return's tax is calculated at 6.3 %.
+    ''' </summary>
+    <Fact>
+    Public Sub TheV272RealEstatePageTakesA63PercentAmountAfterItsRateOption()
+        Const naibuID As Integer = 61213
+        StoreClient(naibuID, "3")
+        Using watch As New MessageWatch
+            Dim frm As TreeInputBase2 = OpenScreen("frmShzV272HonsokuInput", naibuID)
+            Try
+                frm.treeActiveControl("frmShz8PerKazeiKeisanFudosan")
+                Dim page As TreePageBase2 = frm.CurrentPage
+                TypeInto(FindEditor(page, "txtFudosanKazei1A"), "1320000")
+                TypeInto(FindEditor(page, "txtFudosanKazei1B"), "220000")
+                DirectCast(page.Controls.Find("optFudosanKazeiZeiTekiyoKbn1", True)(0), RadioButton).PerformClick()
+                TypeInto(FindEditor(page, "txtFudosanKazei1E"), "1100000")
+                page.MoveNext()
+            Finally
+                frm.Close()
+                Application.DoEvents()
+            End Try
+            Assert.Empty(watch.Messages)
+        End Using
+        Assert.Equal(1100000D, CDec(StoredAmount("T_Shz8perFudosanKazei", "FudosanKazei1E", naibuID)))
+        Assert.Equal(64134D, CDec(StoredAmount("T_ShzV272ShinkokushoIppan", "IppanKingaku2", naibuID)))
+    End Sub
+
 End Class
