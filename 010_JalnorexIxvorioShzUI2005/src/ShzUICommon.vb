@@ -180,7 +180,7 @@ Public NotInheritable Class ShzUICommon
     ''' <param name="yoshikiKbn">申告書様式区分</param>
     ''' <param name="kazeiKbn">課税区分（1 が簡易課税）</param>
     ''' <param name="fuhyoKbn">付表様式区分</param>
-    ''' <param name="yoshiki2Kbn">申告書様式2区分（令和2年4月改正様式のとき、申告書の版の年月）</param>
+    ''' <param name="yoshiki2Kbn">申告書様式2区分（令和2年4月改正様式のとき、申告書の版：0 が令和2年4月、1 が令和4年4月）</param>
     ''' <param name="isNiwaritokurei">２割特例を適用するか</param>
     Public Shared Function GetShinkokushoYoshiName(ByVal yoshikiKbn As String, ByVal kazeiKbn As String, ByVal fuhyoKbn As String, _
                                                    ByVal yoshiki2Kbn As String, ByVal isNiwaritokurei As Boolean) As String
@@ -199,7 +199,7 @@ Public NotInheritable Class ShzUICommon
             End If
         End If
         If Not String.IsNullOrEmpty(yoshiki2Kbn) AndAlso index = 5 Then
-            name &= "（" & yoshiki2Kbn & "版）"
+            name &= "（" & If("0".Equals(yoshiki2Kbn), "令和2年4月", "令和4年4月") & "版）"
         End If
         If isNiwaritokurei Then name &= "（２割特例）"
         Return name
