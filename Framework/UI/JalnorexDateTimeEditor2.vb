@@ -362,7 +362,7 @@ Public Class JalnorexDateTimeEditor2
     Protected Sub LayoutParts()
         If lblDay Is Nothing Then Return
         Dim h As Integer = ClientSize.Height
-        Dim labelWidth As Integer = 16
+        Dim labelWidth As Integer = 12
         Dim parts As New List(Of Control())
         parts.Add(New Control() {cmbEra})
         For Each pair As Control() In New Control()() {New Control() {cmbYear, lblYear}, New Control() {cmbMonth, lblMonth}, New Control() {cmbDay, lblDay}}

@@ -535,6 +535,10 @@ Public Class JobHonsokuInputTests
                 Try
                     frm.treeActiveControl("frmShz10PerShinkokushoIppan")
                     Assert.True(DirectCast(frm.CurrentPage.Controls.Find("optShinkokushoYoshiki2Kbn0", True)(0), RadioButton).Checked)
+                    ' The period end's month (12) shows whole beside its drop-down button and borders.
+                    Dim toMonth As ComboBox = DirectCast(frm.CurrentPage.Controls.Find("txtToKazeiKikan", True)(0), JalnorexDateTimeEditor2).cmbMonth
+                    Assert.True(toMonth.Text = "12" AndAlso TextRenderer.MeasureText(toMonth.Text, toMonth.Font, Drawing.Size.Empty, TextFormatFlags.NoPadding).Width <= _
+                                toMonth.Width - SystemInformation.VerticalScrollBarWidth - 2 * SystemInformation.Border3DSize.Width, toMonth.Text & " in " & toMonth.Width.ToString())
                     PressKey(frm, 9, False)
                     Application.DoEvents()
                 Finally
