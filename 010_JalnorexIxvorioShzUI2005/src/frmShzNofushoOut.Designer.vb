@@ -141,6 +141,7 @@ Partial Class frmShzNofushoOut
         '
         'frmShzNofushoOut
         '
+        Me.AutoScaleBaseSize = New System.Drawing.Size(5, 12)
         Me.ClientSize = New System.Drawing.Size(1016, 696)
         Me.Name = "frmShzNofushoOut"
         Me.Text = "納付書出力"

@@ -1002,8 +1002,8 @@ Public Class JalnorexFunctionControl
         LayoutButtons()
     End Sub
 
-    Protected Overrides Sub OnResize(ByVal e As EventArgs)
-        MyBase.OnResize(e)
+    Protected Overrides Sub OnLayout(ByVal e As LayoutEventArgs)
+        MyBase.OnLayout(e)
         LayoutButtons()
     End Sub
 

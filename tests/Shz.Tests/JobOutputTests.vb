@@ -547,10 +547,13 @@ Public Class JobOutputTests
         End Using
         Dim folder As String = Path.Combine(Path.GetTempPath(), "JobOutputNofushoKojin")
         Dim listed As New List(Of String)
+        Dim f12Inside As Boolean
         Dim messages As List(Of String) = RunJob(folder, _
             Sub()
                 Dim frm As Form = OpenFromMenu(ctx, "frmShzNofushoOut")
                 Try
+                    Dim f12 As Control = Field(frm, "uclFunction").Controls(11)
+                    f12Inside = frm.ClientRectangle.Contains(frm.RectangleToClient(f12.RectangleToScreen(f12.ClientRectangle)))
                     PressKey(frm, 9)
                     For Each f As Form In Application.OpenForms
                         If TypeOf f Is frmFwkReportOutput Then
@@ -569,6 +572,8 @@ Public Class JobOutputTests
         Assert.NotEmpty(files)
         Assert.Equal(files, listed.ToArray())
         Assert.Contains("Class" & vbTab & "ShzNofushoOutputEdit", File.ReadAllLines(files(0)))
+        ' The function bar's F12 lies within the dialog.
+        Assert.True(f12Inside)
     End Sub
 
 End Class
