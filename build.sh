@@ -26,9 +26,6 @@ japanese() {
   fi
   export LANG=ja_JP.UTF-8
   unset LC_ALL
-  # fonts stay as fontconfig picks them for English: its Japanese choice (IPAGothic) has taller lines than the
-  # screens were sized for, and the header buttons' text no longer fits them
-  export FC_LANG=en
 }
 
 start_db() {

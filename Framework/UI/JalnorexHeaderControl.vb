@@ -246,11 +246,12 @@ Public Class JalnorexHeaderControl
         Dim w As Integer = ClientSize.Width
         lblGyomu.Bounds = New Rectangle(0, 0, 160, h)
         lblTitle.Bounds = New Rectangle(160, 0, Math.Max(0, w - 400), h)
-        btnChangeKomon.Bounds = New Rectangle(Math.Max(0, w - 240), 0, 120, h)
-        btnTodokede.Bounds = New Rectangle(Math.Max(0, w - 120), 0, 120, h)
+        ' ボタンはヘッダーの高さいっぱいに置く（半分の高さでは文字が収まらないフォントがある）
+        btnChangeKomon.Bounds = New Rectangle(Math.Max(0, w - 240), 0, 120, ClientSize.Height)
+        btnTodokede.Bounds = New Rectangle(Math.Max(0, w - 120), 0, 120, ClientSize.Height)
         lblKomon.Bounds = New Rectangle(0, h, Math.Max(0, w \ 2), ClientSize.Height - h)
-        lblNendo.Bounds = New Rectangle(w \ 2, h, Math.Max(0, w \ 2 - 40), ClientSize.Height - h)
-        picKanendo.Bounds = New Rectangle(Math.Max(0, w - 40), h, 40, ClientSize.Height - h)
+        lblNendo.Bounds = New Rectangle(w \ 2, h, Math.Max(0, w \ 2 - 280), ClientSize.Height - h)
+        picKanendo.Bounds = New Rectangle(Math.Max(0, w - 280), h, 40, ClientSize.Height - h)
     End Sub
 
 End Class
