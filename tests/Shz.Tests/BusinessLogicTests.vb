@@ -205,7 +205,10 @@ Public Class BusinessLogicTests
         Dim gw As New ShzKomonsakiSelectLogicGW
 
         Dim list As DataTable = gw.GetKomonsakiList(ctx).PrtObjDataSet.Tables("KomonsakiList")
-        Assert.Equal(New Integer() {1, 3}, list.Rows.Cast(Of DataRow)().Select(Function(r) CInt(r("NaibuID"))).ToArray())
+        ' the seed's individuals (other tests may add their own to the office), not its corporate client
+        Dim ids As Integer() = list.Rows.Cast(Of DataRow)().Select(Function(r) CInt(r("NaibuID"))).ToArray()
+        Assert.Subset(New HashSet(Of Integer)(ids), New HashSet(Of Integer) From {1, 3})
+        Assert.DoesNotContain(2, ids)
 
         ctx.User.UserID = "NoSuchUser"
         Assert.Equal(0, gw.GetKomonsakiList(ctx).PrtObjDataSet.Tables("KomonsakiList").Rows.Count)
