@@ -71,10 +71,11 @@ Public Class frmFwkPrintShijiMultiBase
     ''' 全選択・全解除は画面に出ている顧問先一覧の、表示する写しの部数を揃える。
     ''' </summary>
     Protected Overrides Sub SetAll(ByVal busu As Integer)
-        Dim visibles() As Boolean = {TeishutsuVisible, Etc1Visible, HikaeVisible, JimushoHikaeVisible}
+        Dim visibles As New Dictionary(Of String, Boolean) From { _
+            {"Teishutsu", TeishutsuVisible}, {"Etc1", Etc1Visible}, {"Hikae", HikaeVisible}, {"JimushoHikae", JimushoHikaeVisible}}
         For Each row As DataRow In m_KomonsakiList.Rows
-            For i As Integer = 0 To visibles.Length - 1
-                If visibles(i) Then row(4 + i) = busu
+            For Each column As KeyValuePair(Of String, Boolean) In visibles
+                If column.Value Then row(column.Key) = busu
             Next
         Next
     End Sub
