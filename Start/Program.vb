@@ -24,7 +24,7 @@ Public Module Program
         context.Komonsaki.ToJigyoNendo = New Date(CInt(settings("JigyoNendo")), 12, 31)
         context.Komonsaki.BusinessKbn = If(args.Length > 0, args(0), settings("BusinessKbn")).ToUpperInvariant()
 
-        ' メニューの「顧問先変更」で閉じたときは顧問先選択に戻る
+        ' メニューの「顧問先変更」で閉じたとき、排他で開けずにロード中に閉じたときは顧問先選択に戻る
         Dim changeKomonsaki As Boolean
         Do
             FormController.Instance.UserContext = context
@@ -39,7 +39,9 @@ Public Module Program
             ' 個人はfrmShzMenu、法人はfrmShzMenuHojin
             Dim menuID As String = If(context.Komonsaki.BusinessKbn = "K", "frmShzMenu", "frmShzMenuHojin")
             Dim menu As Form = FormController.Instance.Open(menuID, Nothing, Nothing)
-            changeKomonsaki = False
+            Application.DoEvents()
+            changeKomonsaki = menu.IsDisposed
+            If changeKomonsaki Then Continue Do
             AddHandler DirectCast(menu.Controls.Find("uclBaseHeader", True)(0), JalnorexHeaderControl).ChangeKomonClick, _
                 Sub(sender As Object, e As EventArgs)
                     menu.Close()

@@ -437,7 +437,8 @@ Public Class JobMenuTests
 
     ''' <summary>
     ''' Job 3, error path: while another user holds the client's menu lock the menu shows the code's
-    ''' message (Exclusion_Err_Submenu), closes and leaves the other user's lock in place.
+    ''' message (Exclusion_Err_Submenu), closes and leaves the other user's lock in place; the start then
+    ''' shows the client selection again.
     ''' </summary>
     <Fact>
     Public Sub MenuOfAClientLockedByAnotherUserShowsTheMessageAndCloses()
@@ -467,6 +468,10 @@ Public Class JobMenuTests
                 Assert.Equal(New String() {MessageText("Exclusion_Err_Submenu")}, watch.Messages.ToArray())
             End Using
             Assert.Equal("J1Other", CStr(Scalar("SELECT UserID FROM T_FwkExclusion WHERE JimushoID = @p0 AND NaibuID = 1101", Jimusho)))
+            ' From the start, the refused menu brings back the client selection, where another client is chosen.
+            Dim run As StartRun = RunStart("J1101", "J1102")
+            Assert.Equal(New String() {MessageText("Exclusion_Err_Submenu")}, run.Messages.ToArray())
+            Assert.Equal(New String() {"frmShzMenu 1102 frmShz10PerKaniInput"}, run.Menus.ToArray())
         Finally
             controller.ExclusionRelease(other, lock, True)
         End Try
