@@ -314,11 +314,12 @@ Public Class JobNotificationTests
         Assert.Equal(CObj(New Date(2009, 5, 1)), StoredNotices(naibu).Rows(0)("TeishutsuDate"))
     End Sub
 
-    ''' <summary>A key as the keyboard sends it to the sheet: WM_KEYDOWN, then its WM_CHAR.</summary>
+    ''' <summary>A key as the keyboard sends it to the sheet: WM_KEYDOWN, then its WM_CHAR, then WM_KEYUP.</summary>
     Private Shared Sub PressKey(ByVal sht As Control, ByVal key As Keys, ByVal ch As Char)
         Dim wndProc As MethodInfo = GetType(Control).GetMethod("WndProc", BindingFlags.Instance Or BindingFlags.NonPublic)
         wndProc.Invoke(sht, New Object() {Message.Create(sht.Handle, &H100, New IntPtr(CInt(key)), IntPtr.Zero)})
         wndProc.Invoke(sht, New Object() {Message.Create(sht.Handle, &H102, New IntPtr(AscW(ch)), IntPtr.Zero)})
+        wndProc.Invoke(sht, New Object() {Message.Create(sht.Handle, &H101, New IntPtr(CInt(key)), IntPtr.Zero)})
         Application.DoEvents()
     End Sub
 

@@ -579,10 +579,11 @@ Namespace GrapeCity.Win.ElTabelle
 
         ''' <summary>
         ''' 編集中でないときのキーは、先に画面の KeyDown へ渡す。画面が扱った（Handled にした、または
-        ''' KeyAction を実行した）キーはセルの編集を始めず、その文字も入力しない。
+        ''' KeyAction を実行した）キーはセルの編集を始めず、その文字も入力せず、キーを離したことも渡さない。
         ''' </summary>
         Protected Overrides Function ProcessKeyEventArgs(ByRef m As Message) As Boolean
             Const WM_KEYDOWN As Integer = &H100
+            Const WM_KEYUP As Integer = &H101
             Const WM_CHAR As Integer = &H102
             If m.Msg = WM_KEYDOWN AndAlso Not IsCurrentCellInEditMode Then
                 Dim e As New KeyEventArgs(CType(m.WParam.ToInt32(), Keys) Or ModifierKeys)
@@ -591,8 +592,8 @@ Namespace GrapeCity.Win.ElTabelle
                 _keyTaken = e.Handled OrElse _keyActed
                 If _keyTaken Then Return True
                 _keyDownRaised = True
-            ElseIf m.Msg = WM_CHAR AndAlso _keyTaken Then
-                _keyTaken = False
+            ElseIf (m.Msg = WM_CHAR OrElse m.Msg = WM_KEYUP) AndAlso _keyTaken Then
+                _keyTaken = (m.Msg = WM_CHAR)
                 Return True
             End If
             Try
