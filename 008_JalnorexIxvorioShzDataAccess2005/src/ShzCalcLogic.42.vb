@@ -945,6 +945,16 @@ Public Function Shz10PerFuhyo52Kani(ByVal userContext As Jalnorex.Ixvorio.Framew
                 System.Math.Max(Decimal.Zero, ShzNullReplace.NDec(.Item("Fhyo5_2Kingaku17X"), False)) + _
                 System.Math.Max(Decimal.Zero, ShzNullReplace.NDec(.Item("Fhyo5_2Kingaku18X"), False)) + _
                 System.Math.Max(Decimal.Zero, ShzNullReplace.NDec(.Item("Fhyo5_2Kingaku19X"), False))
+        Else
+            '２）(2)  単一事業の場合　④ × みなし仕入率（円未満切捨て）
+            .Item("Fhyo5_2Kingaku5A") = CalcKingaku5F53(rowM_CmmKomonsakiInfo, .Item("Fhyo5_2Kingaku4A"))
+            .Item("Fhyo5_2Kingaku5B") = CalcKingaku5F53(rowM_CmmKomonsakiInfo, .Item("Fhyo5_2Kingaku4B"))
+            .Item("Fhyo5_2Kingaku5C") = CalcKingaku5F53(rowM_CmmKomonsakiInfo, .Item("Fhyo5_2Kingaku4C"))
+            '２）(2)  合計
+            .Item("Fhyo5_2Kingaku5X") = _
+                ShzNullReplace.NDec(.Item("Fhyo5_2Kingaku5A"), False) + _
+                ShzNullReplace.NDec(.Item("Fhyo5_2Kingaku5B"), False) + _
+                ShzNullReplace.NDec(.Item("Fhyo5_2Kingaku5C"), False)
         End If
 
         '-- *********************************

@@ -202,16 +202,26 @@ Public Class DataAccessTests
     ''' 12,345,000 → 962,910; deduction 962,910 × 50% = 481,455; 481,455 → 481,400 (hundreds
     ''' cut); local 481,400 × 22/78 = 135,779.5 → 135,700. Mixed: 187,200 and 546,000 as above;
     ''' deductions 93,600 and 273,000; 733,200 − 366,600 = 366,600; local 366,600 × 22/78 = 103,400.
+    ''' 令和元年10月 forms (style "4"), type 3 (70%), 6.3% sales 10,000,000 → 630,000; deduction
+    ''' 630,000 × 70% = 441,000 (5-2 ⑤, 4-2 ④); 630,000 − 441,000 = 189,000 (4-1 ⑨); local
+    ''' 189,000 × 17/63 = 51,000.
     ''' </summary>
     <Theory>
     <InlineData(0, 12345678, 0, 962910, 0, 481455, 481400, 135700)>
     <InlineData(3000500, 7000999, 187200, 546000, 93600, 273000, 366600, 103400)>
+    <InlineData(0, 0, 0, 0, 0, 0, 189000, 51000, "4", 3, 10000000, 441000)>
     Public Sub KaniAllGivesTheTaxTheDeemedRateGives(ByVal sales8 As Decimal, ByVal sales10 As Decimal,
                                                     ByVal tax8 As Decimal, ByVal tax10 As Decimal,
                                                     ByVal deduction8 As Decimal, ByVal deduction10 As Decimal,
-                                                    ByVal nationalTax As Decimal, ByVal localTax As Decimal)
+                                                    ByVal nationalTax As Decimal, ByVal localTax As Decimal,
+                                                    Optional ByVal yoshiki As String = "6", Optional ByVal jigyo As Integer = 5,
+                                                    Optional ByVal sales63 As Decimal = 0, Optional ByVal deduction63 As Decimal = 0)
         Dim ds As DataSet = FilledDataSet()
         ds.Tables("M_CmmKomonsakiInfo").Rows(0)("KazeiKbn") = "1"
+        ' The lowest type set counts, so a lower one overrides the data set's type 5.
+        ds.Tables("M_CmmKomonsakiInfo").Rows(0)("JigyoKbn" & jigyo) = True
+        ds.Tables("T_ShzBase").Rows(0)("ShinkokushoYoshikiKbn") = yoshiki
+        ds.Tables("T_Shz10PerFhyo4_2Kani").Rows(0)("Fhyo4_2Kingaku1_1C") = sales63
         With ds.Tables("T_ShzVR030Fhyo4_3Kani").Rows(0)
             .Item("Fhyo4_3Kingaku1_1A") = sales8
             .Item("Fhyo4_3Kingaku1_1B") = sales10
@@ -219,6 +229,14 @@ Public Class DataAccessTests
 
         Dim result As DataSet = New ShzCalcLogic().KaniAll(Context(1), ds)
 
+        If yoshiki = "4" Then
+            ' The 令和元年10月 forms: the old rate on 5-2 and 4-2, the tax on 4-1.
+            Assert.Equal(deduction63, CDec(result.Tables("T_Shz10PerFhyo5_2Kani").Rows(0)("Fhyo5_2Kingaku5C")))
+            Assert.Equal(deduction63, CDec(result.Tables("T_Shz10PerFhyo4_2Kani").Rows(0)("Fhyo4_2Kingaku4C")))
+            Assert.Equal(nationalTax, CDec(result.Tables("T_Shz10PerFhyo4_1Kani").Rows(0)("Fhyo4_1Kingaku9F")))
+            Assert.Equal(localTax, CDec(result.Tables("T_Shz10PerFhyo4_1Kani").Rows(0)("Fhyo4_1Kingaku16F")))
+            Return
+        End If
         With result.Tables("T_ShzVR030Fhyo5_3Kani").Rows(0)
             Assert.Equal(tax8, CDec(.Item("Fhyo5_3Kingaku1A")))
             Assert.Equal(tax10, CDec(.Item("Fhyo5_3Kingaku1B")))
