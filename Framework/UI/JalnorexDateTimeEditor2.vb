@@ -358,6 +358,12 @@ Public Class JalnorexDateTimeEditor2
         LayoutParts()
     End Sub
 
+    ''' <summary>自動スケールは欄も広げるため、広げた後の幅に並べ直します。</summary>
+    Protected Overrides Sub ScaleCore(ByVal dx As Single, ByVal dy As Single)
+        MyBase.ScaleCore(dx, dy)
+        LayoutParts()
+    End Sub
+
     ''' <summary>元号・年・月・日の欄を並べます（表示しない欄は詰めます）。</summary>
     Protected Sub LayoutParts()
         If lblDay Is Nothing Then Return

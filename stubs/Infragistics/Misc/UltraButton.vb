@@ -8,6 +8,12 @@ Namespace Infragistics.Win.Misc
         Inherits Button
         Implements ISupportInitialize
 
+        ''' <summary>Mono の Button は文字の行が内側より高いと何も描かない（TextBoxControl の LineLimit）ため、その指定を外して中央に描きます。</summary>
+        Public Sub New()
+            Dim flags As Reflection.FieldInfo = GetType(ButtonBase).GetField("text_format_flags", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+            If flags IsNot Nothing Then flags.SetValue(Me, CType(flags.GetValue(Me), TextFormatFlags) And Not TextFormatFlags.TextBoxControl)
+        End Sub
+
         ''' <summary>デザイナの初期化開始（何もしない）。</summary>
         Public Overridable Sub BeginInit() Implements ISupportInitialize.BeginInit
         End Sub
