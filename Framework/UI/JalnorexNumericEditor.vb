@@ -16,7 +16,6 @@ Public Class JalnorexNumericEditor
         ResumeLayout(False)
     End Sub
 
-    Private m_CalculateValue As Decimal
     Private m_LinkedLabelControl As Control
     Private m_LinkedLabelForeColor As Color
 
@@ -35,13 +34,13 @@ Public Class JalnorexNumericEditor
         End Set
     End Property
 
-    ''' <summary>計算値</summary>
+    ''' <summary>計算値（値。空のとき 0）</summary>
     Public Property CalculateValue() As Decimal
         Get
-            Return m_CalculateValue
+            Return Value.GetValueOrDefault()
         End Get
         Set(ByVal value As Decimal)
-            m_CalculateValue = value
+            Me.Value = value
         End Set
     End Property
 

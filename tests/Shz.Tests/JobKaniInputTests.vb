@@ -309,7 +309,8 @@ Public Class JobKaniInputTests
     ''' <summary>
     ''' The current style (VR051) for an individual in one business type (type 3, 70%): sales of
     ''' 5,500,000 on the business sheet give schedule 5-1 its tax on sales (row 4), and the deemed
-    ''' purchase tax (row 5) is 70% of it, shown on the page and stored in the schedule and the return.
+    ''' purchase tax (row 5) is 70% of it, shown on the page beside that rate and stored in the
+    ''' schedule and the return.
     ''' </summary>
     <Fact>
     Public Sub CurrentStyleSingleBusinessTypeDeductsTheDeemedPurchaseRateOfItsType()
@@ -328,6 +329,7 @@ Public Class JobKaniInputTests
                 Assert.Equal("frmShz10PerFuhyo51", page.NodeKey)
                 Assert.Equal(390000D, Convert.ToDecimal(DirectCast(page.Controls.Find("txtFhyo5_1Kingaku4E", True)(0), JalnorexNumericEditor).Value))
                 Assert.Equal(273000D, Convert.ToDecimal(DirectCast(page.Controls.Find("txtFhyo5_1Kingaku5E", True)(0), JalnorexNumericEditor).Value))
+                Assert.Equal("70%", page.Controls.Find("txtFhyo5_1Shiireritsu", True)(0).Text)
             Finally
                 frm.Close()
                 Application.DoEvents()
