@@ -92,7 +92,7 @@ Public Class UpdateCheckLogic
 
                 UpdateUtil.LogOut("ePAP起動中のプロセスチェック中")
                 '***** 画面起動中チェック　ここから *****
-                Dim win32_process_search As New ManagementObjectSearcher
+                Using win32_process_search As New ManagementObjectSearcher
                 Dim win32_process_collect As ManagementObjectCollection
                 Dim win32_process_object As ManagementObject
                 Dim BootInformation As String = ""
@@ -106,10 +106,12 @@ Public Class UpdateCheckLogic
 
                 win32_process_collect = win32_process_search.Get()
 
+                Using win32_process_collect
                 For Each win32_process_object In win32_process_collect
                     win32_process_object.InvokeMethod("GetOwner", owner)
                     BootInformation &= "　･ " & CStr(owner(0)) & vbCrLf
                 Next
+                End Using
 
                 ' Any running Ixvorio.exe or ePAPR.exe blocks the update. The message lists one
                 ' owner line per process.
@@ -124,6 +126,7 @@ Public Class UpdateCheckLogic
                     Return rResult
 
                 End If
+                End Using
                 '***** 画面起動中チェック　ここまで *****
 
             Catch ex As Exception
@@ -253,6 +256,10 @@ Public Class UpdateCheckLogic
 
                 rResult.msg = "自動バックアップ中です。バックアップが終了してからセットアップをおこなってください。"
 
+                Try
+                    updatDac.ePAPSetupFlgUpdate(False)
+                Catch ex As Exception
+                End Try
                 Return rResult
             End If
 
@@ -263,6 +270,10 @@ Public Class UpdateCheckLogic
 
                 rResult.msg = "自動バックアップ中です。バックアップが終了してからセットアップをおこなってください。"
 
+                Try
+                    updatDac.ePAPSetupFlgUpdate(False)
+                Catch ex As Exception
+                End Try
                 Return rResult
             End If
             'AutoBackupData.exeプロセスを終了させる
@@ -296,7 +307,7 @@ Public Class UpdateCheckLogic
             ' it exits, and its exit code is not read.
             If iniSQLFlg = "1" Then
 
-                Dim p As New Process()
+                Using p As New Process()
 
                 p.StartInfo.WorkingDirectory = AppDomain.CurrentDomain.BaseDirectory & "SQL\"
                 p.StartInfo.FileName = AppDomain.CurrentDomain.BaseDirectory & "SQL\SQLUpdate.bat"
@@ -315,6 +326,7 @@ Public Class UpdateCheckLogic
 
                     Threading.Thread.Sleep(100)
                 Loop
+                End Using
 
             End If
 
@@ -378,7 +390,8 @@ Public Class UpdateCheckLogic
                 Dim AutoBacBackupDataINFO As New ProcessStartInfo()
                 AutoBacBackupDataINFO.FileName = BackupEXEpath & "System\AutoBackupData.exe"
                 AutoBacBackupDataINFO.WorkingDirectory = BackupEXEpath & "System\"
-                Process.Start(AutoBacBackupDataINFO)
+                Using BackupProcess As Process = Process.Start(AutoBacBackupDataINFO)
+                End Using
 
                 'インストール実行中フラグを解除する
                 Try
@@ -531,6 +544,7 @@ Public Class UpdateCheckLogic
                     myProcess = Process.GetProcessById(CInt(mo.Item("ProcessId").ToString()))
 
                     myProcess.Kill()
+                    myProcess.Dispose()
 
                 End If
 
@@ -541,6 +555,8 @@ Public Class UpdateCheckLogic
 
         Finally
 
+            If moc IsNot Nothing Then moc.Dispose()
+            myManagementObjectSearcher.Dispose()
             myProcess = Nothing
             myManagementObjectSearcher = Nothing
             moc = Nothing
