@@ -79,9 +79,9 @@ Public Class UpdateDac
         parameters.Add("@ModuleID", ModuleID)
 
         If con Is Nothing Then
-            ExecDelete(sql, parameters, 0)
+            Cnt = ExecDelete(sql, parameters, DataVersion)
         Else
-            ExecDelete(con, trans, sql, parameters, 0)
+            Cnt = ExecDelete(con, trans, sql, parameters, DataVersion)
         End If
 
         Return Cnt
