@@ -62,7 +62,7 @@ Public Class ePAPUpdateSetup
             'リビジョンの修復
             Try
                 UpdateUtil.LogOut("RepairRivision.exeを実施します。")
-                Dim p As New Process
+                Using p As New Process
                 p.StartInfo.FileName = AppDomain.CurrentDomain.BaseDirectory & "RepairRivision.exe"
                 p.StartInfo.Arguments = "/q"
                 p.StartInfo.WindowStyle = ProcessWindowStyle.Hidden
@@ -75,6 +75,7 @@ Public Class ePAPUpdateSetup
                     End If
                     System.Threading.Thread.Sleep(100)
                 Loop
+                End Using
                 UpdateUtil.LogOut("RepairRivision.exeが完了しました。")
             Catch ex As Exception
                 UpdateUtil.LogOut("RepairRivision.exeでエラーが発生しました。")
@@ -182,7 +183,7 @@ Public Class ServiceUtil
     Public Sub BackupServiceProcessStart()
 
         Try
-            Dim sc As New ServiceController("BackupUtil Service")
+            Using sc As New ServiceController("BackupUtil Service")
 
             If sc.Status <> ServiceControllerStatus.Running Then
                 sc.Start()
@@ -190,7 +191,7 @@ Public Class ServiceUtil
 
             ' Blocks with no timeout until the service reports Running.
             sc.WaitForStatus(ServiceControllerStatus.Running)
-            sc.Dispose()
+            End Using
 
         Catch ex As Exception
             UpdateUtil.LogOut("バックアップサービスの開始は失敗しています。")
@@ -205,7 +206,7 @@ Public Class ServiceUtil
     Public Sub BackupServiceProcessStop()
 
         Try
-            Dim sc As New ServiceController("BackupUtil Service")
+            Using sc As New ServiceController("BackupUtil Service")
 
             If sc.Status <> ServiceControllerStatus.Stopped Then
                 sc.Stop()
@@ -215,7 +216,7 @@ Public Class ServiceUtil
             End If
 
             Call sc.WaitForStatus(ServiceControllerStatus.Stopped)
-            Call sc.Dispose()
+            End Using
 
         Catch ex As Exception
             UpdateUtil.LogOut("バックアップサービスの停止は失敗しています。")
@@ -230,14 +231,14 @@ Public Class ServiceUtil
     Public Sub YurikagoServiceProcessStart()
 
         Try
-            Dim sc As New ServiceController("ePAPYurikagoService")
+            Using sc As New ServiceController("ePAPYurikagoService")
 
             If sc.Status <> ServiceControllerStatus.Running Then
                 sc.Start()
             End If
 
             sc.WaitForStatus(ServiceControllerStatus.Running)
-            sc.Dispose()
+            End Using
 
         Catch ex As Exception
             UpdateUtil.LogOut("ゆりかご顧問先自動連携用サービスの開始は失敗しています。")
@@ -252,7 +253,7 @@ Public Class ServiceUtil
     Public Sub YurikagoServiceProcessStop()
 
         Try
-            Dim sc As New ServiceController("ePAPYurikagoService")
+            Using sc As New ServiceController("ePAPYurikagoService")
 
             If sc.Status <> ServiceControllerStatus.Stopped Then
                 sc.Stop()
@@ -261,7 +262,7 @@ Public Class ServiceUtil
             End If
 
             Call sc.WaitForStatus(ServiceControllerStatus.Stopped)
-            Call sc.Dispose()
+            End Using
 
         Catch ex As Exception
             UpdateUtil.LogOut("ゆりかご顧問先自動連携用サービスの停止は失敗しています。")
@@ -276,14 +277,14 @@ Public Class ServiceUtil
     Public Sub UpdateServiceProcessStart()
 
         Try
-            Dim sc As New ServiceController("ePAPUpdateService")
+            Using sc As New ServiceController("ePAPUpdateService")
 
             If sc.Status <> ServiceControllerStatus.Running Then
                 sc.Start()
             End If
 
             sc.WaitForStatus(ServiceControllerStatus.Running)
-            sc.Dispose()
+            End Using
 
         Catch ex As Exception
             UpdateUtil.LogOut("ePAPアップデートサービスの開始は失敗しています。")
@@ -298,7 +299,7 @@ Public Class ServiceUtil
     Public Sub UpdateServiceProcessStop()
 
         Try
-            Dim sc As New ServiceController("ePAPUpdateService")
+            Using sc As New ServiceController("ePAPUpdateService")
 
             If sc.Status <> ServiceControllerStatus.Stopped Then
                 ' Unlike the other two stop methods, this one has no fixed wait. It relies
@@ -307,7 +308,7 @@ Public Class ServiceUtil
             End If
 
             Call sc.WaitForStatus(ServiceControllerStatus.Stopped)
-            Call sc.Dispose()
+            End Using
 
         Catch ex As Exception
             UpdateUtil.LogOut("ePAPアップデートサービスの停止は失敗しています。")
