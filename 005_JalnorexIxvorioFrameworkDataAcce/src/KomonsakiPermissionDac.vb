@@ -332,9 +332,9 @@ Public Class KomonsakiPermissionDac
         Param("@LastUpdateUserID").Value = usercontext.User.UserID
 
         If con Is Nothing Then
-            Return ExecInsert(strSql, Param, 0)
+            Return ExecInsert(strSql, Param, DataVersion)
         Else
-            Return ExecInsert(con, trans, strSql, Param, 0)
+            Return ExecInsert(con, trans, strSql, Param, DataVersion)
         End If
 
     End Function
