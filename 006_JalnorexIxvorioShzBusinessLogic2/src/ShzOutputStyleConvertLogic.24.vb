@@ -88,7 +88,7 @@ Partial Public Class ShzOutputStyleConvertLogic : Inherits BusinessLogicBase
                shz8perrow.NJigyoKazei13A = .NJigyoKazei13A         '合計
                shz8perrow.NJigyoKazei13B = .NJigyoKazei13B         '国税
                shz8perrow.SetJigyoKazei13CNull()              '謳｢出
-               shz8perrow.SetJigyoKazei13ENull()
+               shz8perrow.SetJigyoKazei13DNull()
                shz8perrow.NJigyoKazei13E = .NJigyoKazei13C         '謳｢入
                '(14)納付額
                shz8perrow.NJigyoKazei14A = .NJigyoKazei14A         '合計
@@ -204,10 +204,10 @@ Partial Public Class ShzOutputStyleConvertLogic : Inherits BusinessLogicBase
                shz8perrow.NLastUpdateUserID = usercontext.User.UserID
            End With
            ' RemoveAt drops the first row from the collection outright instead of marking it
-           ' Deleted. The target table must already hold a row, or this throws. The replacement
+           ' Deleted, and only when the target table holds a row. The replacement
            ' is then appended, so with a single row per return the converted row ends up back at
            ' index 0 with RowState Added.
-           dataResultDs.Shz8perJigyoKazei.T_Shz8perJigyoKazei.Rows.RemoveAt(0)
+           If dataResultDs.Shz8perJigyoKazei.T_Shz8perJigyoKazei.Rows.Count > 0 Then dataResultDs.Shz8perJigyoKazei.T_Shz8perJigyoKazei.Rows.RemoveAt(0)
            dataResultDs.Shz8perJigyoKazei.T_Shz8perJigyoKazei.AddT_Shz8perJigyoKazeiRow(shz8perrow)
        End Sub
 #End Region
@@ -354,10 +354,10 @@ Partial Public Class ShzOutputStyleConvertLogic : Inherits BusinessLogicBase
                '【システム制御項目】
                shzv272row.NLastUpdateUserID = usercontext.User.UserID
            End With
-           ' This follows the same rule as the business-income table. The target must already
-           ' hold a row, RemoveAt discards it without tracking a deletion, and the new row is
+           ' This follows the same rule as the business-income table. A row the target holds
+           ' is discarded by RemoveAt without tracking a deletion, and the new row is
            ' appended as an added row.
-           dataResultDs.ShzV272NogyoKazei.T_ShzV272NogyoKazei.Rows.RemoveAt(0)
+           If dataResultDs.ShzV272NogyoKazei.T_ShzV272NogyoKazei.Rows.Count > 0 Then dataResultDs.ShzV272NogyoKazei.T_ShzV272NogyoKazei.Rows.RemoveAt(0)
            dataResultDs.ShzV272NogyoKazei.T_ShzV272NogyoKazei.AddT_ShzV272NogyoKazeiRow(shzv272row)
        End Sub
 #End Region
