@@ -220,7 +220,7 @@ Partial Public Class ShzOutputStyleConvertLogic
         ' ---------------------------------------------------------
         ' 次に8perNogyoKazeiで１行以上ある場合は削除して差し替える
         ' ---------------------------------------------------------
-        Me.dataResultDs.Shz8perNogyoKazei.T_Shz8perNogyoKazei.Rows.RemoveAt(0)
+        If Me.dataResultDs.Shz8perNogyoKazei.T_Shz8perNogyoKazei.Rows.Count > 0 Then Me.dataResultDs.Shz8perNogyoKazei.T_Shz8perNogyoKazei.Rows.RemoveAt(0)
         ' If exactly one row was present, the replacement ends up at index 0 again.
         Me.dataResultDs.Shz8perNogyoKazei.T_Shz8perNogyoKazei.AddT_Shz8perNogyoKazeiRow(row)
 
@@ -313,7 +313,7 @@ Partial Public Class ShzOutputStyleConvertLogic
         ' ------------------------------------------------------------
         ' 次にShzV272FudosanKazeiで１行以上ある場合は削除して差し替える
         ' ------------------------------------------------------------
-        Me.dataResultDs.ShzV272FudosanKazei.T_ShzV272FudosanKazei.Rows.RemoveAt(0)
+        If Me.dataResultDs.ShzV272FudosanKazei.T_ShzV272FudosanKazei.Rows.Count > 0 Then Me.dataResultDs.ShzV272FudosanKazei.T_ShzV272FudosanKazei.Rows.RemoveAt(0)
         Me.dataResultDs.ShzV272FudosanKazei.T_ShzV272FudosanKazei.AddT_ShzV272FudosanKazeiRow(rowV272)
 
     End Sub
@@ -429,7 +429,7 @@ Partial Public Class ShzOutputStyleConvertLogic
         ' ---------------------------------------------------------
         ' 次に8perFudosanKazeiで１行以上ある場合は削除して差し替える
         ' ---------------------------------------------------------
-        Me.dataResultDs.Shz8perFudosanKazei.T_Shz8perFudosanKazei.Rows.RemoveAt(0)
+        If Me.dataResultDs.Shz8perFudosanKazei.T_Shz8perFudosanKazei.Rows.Count > 0 Then Me.dataResultDs.Shz8perFudosanKazei.T_Shz8perFudosanKazei.Rows.RemoveAt(0)
         Me.dataResultDs.Shz8perFudosanKazei.T_Shz8perFudosanKazei.AddT_Shz8perFudosanKazeiRow(row)
 
     End Sub
