@@ -330,7 +330,7 @@ Partial Public Class ShzOutputStyleConvertLogic
         ' The null test comes before the selection is read, so CStr only ever sees a present
         ' value; a null selection writes no formula text.
         If SourceData.IsFhyo5Sanshutsu37SelectNull = True Then
-            TargetData.SetFhyo5_2Keisanshiki37XKbnNull()
+            TargetData.SetFhyo5_2Keisanshiki37XNull()
 
         Else
             ' CStr stores the selection as text in the X formula column, the only formula column
