@@ -233,10 +233,10 @@ Partial Public Class ShzOutputStyleConvertLogic
         Dim row As ShzV272JigyoKazeiData.T_ShzV272JigyoKazeiRow = dist.NewT_ShzV272JigyoKazeiRow
 
         ' This map is built from the V272 columns themselves, so every V272 column except the two
-        ' excluded below is paired with the 10% column of the same name. A column added to V272
-        ' joins the map with no change here. It is not the reverse of the map in
-        ' Set10PerKazeiJigyoDataFromV272JigyoKazei: here V272 3C takes 10% 3C, while that map put
-        ' V272 3C into 10% 3D.
+        ' excluded below is paired with the 10% column of the same name, save that each V272
+        ' JigyoKazei C column takes the 10% D column. A column added to V272 joins the map with no
+        ' change here. Like the map in Set10PerKazeiJigyoDataFromV272JigyoKazei, V272 3C pairs
+        ' with 10% 3D.
         mapRowDatas = New Dictionary(Of String, String)
 
         '同じ名称のカラムを設定
@@ -244,7 +244,11 @@ Partial Public Class ShzOutputStyleConvertLogic
             ' RowVersion and LastUpdateTime stay out of the map, so they are not paired with 10%
             ' columns of the same name.
             If Not {"RowVersion", "LastUpdateTime"}.Contains(column.ColumnName) Then
-                mapRowDatas.Add(column.ColumnName, column.ColumnName)
+                If column.ColumnName.StartsWith("JigyoKazei") AndAlso column.ColumnName.EndsWith("C") Then
+                    mapRowDatas.Add(column.ColumnName, column.ColumnName.Substring(0, column.ColumnName.Length - 1) & "D")
+                Else
+                    mapRowDatas.Add(column.ColumnName, column.ColumnName)
+                End If
             End If
         Next
 
