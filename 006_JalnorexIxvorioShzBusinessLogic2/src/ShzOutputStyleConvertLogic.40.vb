@@ -806,7 +806,7 @@ Partial Public Class ShzOutputStyleConvertLogic
 
         ' Unlike the other three methods, this map is built from the V272 table's own columns
         ' rather than listed by hand. Each V272 column is read from the 10-per column of the
-        ' same name, with none of the one-column shift the opposite method applies. A column
+        ' same name, except that the shifted C columns are read back from the 10-per D. A column
         ' later added to the V272 table is picked up here automatically and is looked up under
         ' the same name in the 10-per row.
         For Each col As DataColumn In destV272DataTable.Columns
@@ -814,12 +814,18 @@ Partial Public Class ShzOutputStyleConvertLogic
             ' array compares case-sensitively, so a column is skipped only when its name is
             ' spelled exactly as written here.
             If Not {"RowVersion", "LastUpdateTime"}.Contains(col.ColumnName) Then
-                al10PerFields.Add(col.ColumnName, col.ColumnName)
+                Dim srcName As String = col.ColumnName
+                '当期発生の入力欄を戻す(10号の2 D → V272 C)
+                For Each g As String In {"1", "2", "3", "4", "5", "7", "10", "11", "12", "13", "14"}
+                    If srcName = "FudosanKazei" & g & "C" Then srcName = "FudosanKazei" & g & "D"
+                Next
+                al10PerFields.Add(col.ColumnName, srcName)
             End If
         Next
 
         ' Here the map holds every V272 column except the two excluded above, so JimushoID,
-        ' NaibuID and the name columns come across unshifted together with the amounts.
+        ' NaibuID and the name columns come across unshifted, and the shifted C amounts come
+        ' from the 10-per D columns.
         CopyRowData(destV272Row, dest10Row, al10PerFields, usercontext.User.UserID)
 
         ' At most one V272 row is expected. Only the first is removed, and the check avoids
