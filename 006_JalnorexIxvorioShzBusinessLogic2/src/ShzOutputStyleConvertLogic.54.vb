@@ -39,7 +39,7 @@ Partial Public Class ShzOutputStyleConvertLogic
     Private Function Calculate(ByVal usercontext As UserContextData, ByVal kazeiKbn As String) As DataSet
         Dim calcDs As DataSet = Nothing
         ' "2" goes through the same general calculation as "0".
-        If kazeiKbn.Equals("0") OrElse kazeiKbn.Equals("2") Then
+        If kazeiKbn.Equals("0") OrElse kazeiKbn.Equals("2") OrElse kazeiKbn.Equals("3") Then
             '一般（税抜・税込 または その他消費税額）
             calcDs = New ShzCalcLogic().IppanAll(usercontext, dataResultDs.GetAllDataSet())
         ElseIf kazeiKbn.Equals("1") Then
@@ -47,7 +47,7 @@ Partial Public Class ShzOutputStyleConvertLogic
             calcDs = New ShzCalcLogic().KaniAll(usercontext, dataResultDs.GetAllDataSet())
         End If
 
-        ' For any other kubun, including "3", no calculation runs and the function returns
+        ' For any other kubun, no calculation runs and the function returns
         ' Nothing.
         Return calcDs
     End Function
@@ -60,10 +60,10 @@ Partial Public Class ShzOutputStyleConvertLogic
     Private Sub Clear8PerFuhyo1Data(ByVal userContext As UserContextData)
 
         '既存のデータテーブル削除（フラグを立てているため）
-        dataResultDs.Shz8perFhyo1Ippan.T_Shz8perFhyo1Ippan.Rows.RemoveAt(0)
+        If dataResultDs.Shz8perFhyo1Ippan.T_Shz8perFhyo1Ippan.Rows.Count > 0 Then dataResultDs.Shz8perFhyo1Ippan.T_Shz8perFhyo1Ippan.Rows.RemoveAt(0)
 
         ' The old row was removed with RemoveAt, not marked Deleted, so it leaves the
-        ' collection entirely. The table must hold at least one row or RemoveAt throws, and
+        ' collection entirely. An empty table has nothing removed, and
         ' only its first row is replaced. Columns not set below keep their column default.
         Dim addRow = dataResultDs.Shz8perFhyo1Ippan.T_Shz8perFhyo1Ippan.NewT_Shz8perFhyo1IppanRow
         With addRow
@@ -100,9 +100,9 @@ Partial Public Class ShzOutputStyleConvertLogic
     Private Sub ClearV272Fhyo1IppanData(ByVal userContext As UserContextData)
 
         '既存のデータテーブル削除（フラグを立てているため）
-        dataResultDs.ShzV272Fhyo1Ippan.T_ShzV272Fhyo1Ippan.Rows.RemoveAt(0)
+        If dataResultDs.ShzV272Fhyo1Ippan.T_ShzV272Fhyo1Ippan.Rows.Count > 0 Then dataResultDs.ShzV272Fhyo1Ippan.T_ShzV272Fhyo1Ippan.Rows.RemoveAt(0)
 
-        ' Same replacement rule as the 八表１ reset: the first row must exist and is removed
+        ' Same replacement rule as the 八表１ reset: the first row, if any, is removed
         ' outright, and every N付表1 flag starts as False in the new row.
         Dim addRow = dataResultDs.ShzV272Fhyo1Ippan.T_ShzV272Fhyo1Ippan.NewT_ShzV272Fhyo1IppanRow
         With addRow
@@ -146,7 +146,7 @@ Partial Public Class ShzOutputStyleConvertLogic
     Private Sub Clear8PerFuhyo4Data(ByVal userContext As UserContextData)
 
         '既存のデータテーブル削除（フラグを立てているため）
-        dataResultDs.Shz8perFhyo4Kani.T_Shz8perFhyo4Kani.Rows.RemoveAt(0)
+        If dataResultDs.Shz8perFhyo4Kani.T_Shz8perFhyo4Kani.Rows.Count > 0 Then dataResultDs.Shz8perFhyo4Kani.T_Shz8perFhyo4Kani.Rows.RemoveAt(0)
 
         ' Same replacement rule as the 八表１ reset. Here the flag set follows the 付表4 columns,
         ' which include a D column.
