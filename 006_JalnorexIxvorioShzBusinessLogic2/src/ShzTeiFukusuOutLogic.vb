@@ -1034,10 +1034,10 @@ Public Class ShzTeiFukusuOutLogic
                         ' hojinKojinKbn. Any other value adds the refund front and back pair
                         ' instead.
                         If hojinKojinKbn Then
-                            reportClassIDList.Add("ShzShireKojoMeisaiOutputEdit")
-                        Else
                             '法人出力
                             reportClassIDList.Add("ShzShireKojoMeisaiHojinOutputEdit")
+                        Else
+                            reportClassIDList.Add("ShzShireKojoMeisaiOutputEdit")
                         End If
                     Else
                         reportClassIDList.Add("ShzKanpuMeisaiOmoteOutputEdit")
