@@ -34,14 +34,13 @@ Public Class ShzTransferHojinLogic
                                  ByVal settingInfoDs As DataSet) As TransferResultData
 
         Dim result As New TransferResultData
+        Dim OldKomon As KomonsakiSelectData = userContext.Komonsaki
 
         Try
 
-            Dim OldKomon As KomonsakiSelectData = userContext.Komonsaki
             ' The lookups, the DAC select and the common logic below read the client from
-            ' userContext, so it is switched to komon here. It is put back only after
-            ' DeleteInsertData succeeds. If an exception propagates, the caller's context
-            ' still holds komon.
+            ' userContext, so it is switched to komon here. It is put back after
+            ' DeleteInsertData succeeds, or in the Catch block if an exception propagates.
             userContext.Komonsaki = komon
 
             ' This must be set before GetNewUserContextData, which seeds the new context with
@@ -111,6 +110,7 @@ Public Class ShzTransferHojinLogic
             result.Code = 0
 
         Catch ex As Exception
+            userContext.Komonsaki = OldKomon
             result.Code = 1
             result.Message = "処理年度更新処理は失敗しました" + vbCrLf + ex.Message
             Throw ex
