@@ -38,12 +38,12 @@ Public Class ShzTransferKojinLogic
 
         Dim result As New Common.Data.TransferResultData
 
+        Dim oldKomon As Framework.Data.KomonsakiSelectData
+        oldKomon = userContext.Komonsaki
         Try
-            Dim oldKomon As Framework.Data.KomonsakiSelectData
-            oldKomon = userContext.Komonsaki
             ' SelectData and the calls below take userContext, so from here on they see komon, the
             ' client being transferred. The caller's previous client is held in oldKomon and put
-            ' back after the save.
+            ' back after the save, or when any step fails.
             userContext.Komonsaki = komon
             ' Must be assigned before GetNewUserContextData and before any section helper, because
             ' they read m_NewNaibuID rather than the parameter.
@@ -112,6 +112,7 @@ Public Class ShzTransferKojinLogic
             ' Code 0 is set only after every step, including the save, has completed.
             result.Code = 0
         Catch ex As Exception
+            userContext.Komonsaki = oldKomon
             result.Code = 1
             result.Message = "処理年度更新処理は失敗しました" & vbCrLf & ex.Message
             Throw ex
