@@ -616,6 +616,7 @@ Imports Jalnorex.Ixvorio.Framework.Library.Attribute
         ' Each member is checked for Nothing first, since any of them may never have been
         ' assigned.
         If (Not Me.m_ShzKomonsakiInfo Is Nothing) Then Me.m_ShzKomonsakiInfo.Dispose()
+        If (Not Me.m_ShzKomonsakiKeiriTantosha Is Nothing) Then Me.m_ShzKomonsakiKeiriTantosha.Dispose()
         If (Not Me.m_ShzBase Is Nothing) Then Me.m_ShzBase.Dispose()
         If (Not Me.m_Shz8perFhyo1Ippan Is Nothing) Then Me.m_Shz8perFhyo1Ippan.Dispose()
         If (Not Me.m_Shz8perFhyo2Ippan Is Nothing) Then Me.m_Shz8perFhyo2Ippan.Dispose()
