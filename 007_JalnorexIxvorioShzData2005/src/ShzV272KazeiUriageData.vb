@@ -1091,6 +1091,7 @@ Public Class ShzV272KazeiUriageData
             Dim sequence As Global.System.Xml.Schema.XmlSchemaSequence = New Global.System.Xml.Schema.XmlSchemaSequence()
             Dim ds As ShzV272KazeiUriageData = New ShzV272KazeiUriageData()
             Dim any1 As Global.System.Xml.Schema.XmlSchemaAny = New Global.System.Xml.Schema.XmlSchemaAny()
+            any1.Namespace = Global.System.Xml.Schema.XmlSchema.Namespace
             ' MinOccurs 0 with MaxOccurs Decimal.MaxValue makes this particle optional and
             ' unbounded.
             any1.MinOccurs = New Decimal(0)
