@@ -18,7 +18,8 @@ Partial Public Class ShzVR030Fhyo2_1IppanData
             ' schema. No rows are involved.
             Dim ds As ShzVR030Fhyo2_1IppanData = New ShzVR030Fhyo2_1IppanData()
             Dim any1 As Global.System.Xml.Schema.XmlSchemaAny = New Global.System.Xml.Schema.XmlSchemaAny()
-            ' MinOccurs 0 and MaxOccurs Decimal.MaxValue let any number of elements, including
+            any1.Namespace = "http://www.w3.org/2001/XMLSchema"
+            ' MinOccurs 0 and MaxOccurs Decimal.MaxValue let any number of XML Schema elements, including
             ' none, appear ahead of the diffgram part. Lax means each element is validated only
             ' where a schema for it is known.
             any1.MinOccurs = New Decimal(0)
