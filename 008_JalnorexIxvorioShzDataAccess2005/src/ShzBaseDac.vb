@@ -145,9 +145,9 @@ Public Class ShzBaseDac
       pc("@JimushoID").Value = NullReplace.NStr(dr("JimushoID"))
       pc("@NaibuID").Value = NullReplace.NInt(dr("NaibuID"))
       If con Is Nothing Then
-        DeleteCount = MyBase.ExecDelete(sql, pc, dataVersion)
+        DeleteCount += MyBase.ExecDelete(sql, pc, dataVersion)
       Else
-        DeleteCount = MyBase.ExecDelete(con, trans, sql, pc, dataVersion)
+        DeleteCount += MyBase.ExecDelete(con, trans, sql, pc, dataVersion)
       End If
     Next
 
