@@ -298,11 +298,11 @@ Partial Public Class ShzCalcLogic
                     Dim blnKazeiUriage10 As Boolean
                     Dim blnKazeiUriage11 As Boolean
                     '2019.07.27 (課税売上７～１１の課税売上高１以上の件数取得
-                    blnKazeiUriage7 = ShzNullReplace.NDec(.Item("Fhyo5KazeiUriage7"), False) <> 0D
-                    blnKazeiUriage8 = ShzNullReplace.NDec(.Item("Fhyo5KazeiUriage8"), False) <> 0D
-                    blnKazeiUriage9 = ShzNullReplace.NDec(.Item("Fhyo5KazeiUriage9"), False) <> 0D
-                    blnKazeiUriage10 = ShzNullReplace.NDec(.Item("Fhyo5KazeiUriage10"), False) <> 0D
-                    blnKazeiUriage11 = ShzNullReplace.NDec(.Item("Fhyo5KazeiUriage11"), False) <> 0D
+                    blnKazeiUriage7 = ShzNullReplace.NDec(.Item("Fhyo5KazeiUriage7"), False) > 0D
+                    blnKazeiUriage8 = ShzNullReplace.NDec(.Item("Fhyo5KazeiUriage8"), False) > 0D
+                    blnKazeiUriage9 = ShzNullReplace.NDec(.Item("Fhyo5KazeiUriage9"), False) > 0D
+                    blnKazeiUriage10 = ShzNullReplace.NDec(.Item("Fhyo5KazeiUriage10"), False) > 0D
+                    blnKazeiUriage11 = ShzNullReplace.NDec(.Item("Fhyo5KazeiUriage11"), False) > 0D
 
                     Dim cntKazeiUriage1To3 As Integer
                     cntKazeiUriage1To3 = 0
