@@ -773,10 +773,9 @@ Partial Public Class ShzCalcLogic
                 End If
 
                 ' With Flg8, 30D takes the chosen D line; otherwise it is the sum of 30A to 30C.
-                ' Neither branch checks Fhyo5_2Kingaku30DKbn, so in per-category mode 30D is
-                ' overwritten even when that flag is set. The only exception is the Flg8 branch
-                ' when no line was chosen.
-                If Flg8 Then
+                ' When Fhyo5_2Kingaku30DKbn is set, the hand-entered 30D is kept, as for columns
+                ' A to C. The Flg8 branch also leaves 30D alone when no line was chosen.
+                If Flg8 AndAlso Not ShzNullReplace.NBool(.Item("Fhyo5_2Kingaku30DKbn")) Then
                     Select Case ShzNullReplace.NDec(.Item("Fhyo5_2Keisanshiki30D"))
                         Case 18
                             .Item("Fhyo5_2Kingaku30D") = ShzNullReplace.NDec(.Item("Fhyo5_2Kingaku18D"))
@@ -803,7 +802,7 @@ Partial Public Class ShzCalcLogic
                         Case 29
                             .Item("Fhyo5_2Kingaku30D") = ShzNullReplace.NDec(.Item("Fhyo5_2Kingaku29D"))
                     End Select
-                Else
+                ElseIf Not Flg8 AndAlso Not ShzNullReplace.NBool(.Item("Fhyo5_2Kingaku30DKbn")) Then
                     .Item("Fhyo5_2Kingaku30D") = ShzNullReplace.NDec(.Item("Fhyo5_2Kingaku30A")) + ShzNullReplace.NDec(.Item("Fhyo5_2Kingaku30B")) + ShzNullReplace.NDec(.Item("Fhyo5_2Kingaku30C"))
                 End If
 
