@@ -65,7 +65,7 @@ Partial Public Class ShzCalcLogic
             .Item("Fhyo2_2Kingaku4D") = NDec(.Item("Fhyo2_2Kingaku1D")) + NDec(.Item("Fhyo2_2Kingaku2D")) + NDec(.Item("Fhyo2_2Kingaku3D"))
             ' Negative taxable sales are floored at 0 before the ratio is taken.
             If NDec(.Item("Fhyo2_2Kingaku4D")) < 0 Then .Item("Fhyo2_2Kingaku4D") = 0D
-            .Item("Fhyo2_2Kingaku5D") = NDec(.Item("Fhyo2_2Kingaku1D")) + NDec(.Item("Fhyo2_2Kingaku2D")) + NDec(.Item("Fhyo2_2Kingaku3D"))
+            .Item("Fhyo2_2Kingaku5D") = NDec(.Item("Fhyo2_2Kingaku4D"))
             .Item("Fhyo2_2Kingaku7D") = NDec(.Item("Fhyo2_2Kingaku5D")) + NDec(.Item("Fhyo2_2Kingaku6D"))
             If NDec(.Item("Fhyo2_2Kingaku7D")) < 0 Then .Item("Fhyo2_2Kingaku7D") = 0D
 
