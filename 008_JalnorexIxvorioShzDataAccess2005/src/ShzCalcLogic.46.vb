@@ -218,7 +218,7 @@ Partial Public Class ShzCalcLogic
     '（タ）の２	        ●	「第五表（簡易用）」を再計算する	２．申告書（原則）の計算を行うと、「第五表（簡易用）」を再計算する	
     '								
     '｜	②	「M_CmmKomonsakiInfo.JigyobunruiKbn=2(3種)」で、	「(M_CmmKomonsakiInfo.HojinKojinKbn=1(個人)　OR　ダウンロードファイルが用意されていない」で、	
-    '｜	②階	を計算する	かつ「T_Shz8perKazeiUriage」が存在する場合、＜再計算＞を行う	
+    '｜	②階	を計算する	かつ「T_Shz10PerKazeiUriage」が存在する場合、＜再計算＞を行う	
     '													
     Dim Komonsaki As DataRow
     Komonsaki = ds.Tables("M_CmmKomonsakiInfo").Rows(0)
@@ -226,7 +226,7 @@ Partial Public Class ShzCalcLogic
     ' three sales columns.
     If NBool(Komonsaki("HojinKojinKbn")) Then
 
-      If ds.Tables.Contains("T_Shz8perKazeiUriage") Then
+      If ds.Tables.Contains("T_Shz10PerKazeiUriage") Then
         Dim hHoj51 As DataRow = ds.Tables("T_Shz10PerKazeiUriage").Rows(0)
         If Not NBool(hst10per("KaniKingaku15Kbn")) Then
           ' ｼｭｲﾄﾃﾞｰﾀﾍﾞｰｽの「T_Shz10PerKazeiUriage.KazeiUriageKingaku11」；売上高
