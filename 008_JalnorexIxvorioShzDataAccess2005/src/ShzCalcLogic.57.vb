@@ -121,12 +121,9 @@ Partial Public Class ShzCalcLogic
         r22.Item("Fhyo2_2Kingaku4X") =
             NDec(r21.Item("Fhyo2_1Kingaku4F"), False)
 
-        ' This repeats the 4F sum but reads 1F to 3F directly. A negative total that 4F clamped to
-        ' zero still lowers 5F and therefore 7F.
+        ' This takes the clamped 4F, so a negative total of 1F to 3F does not lower 5F or 7F.
         r21.Item("Fhyo2_1Kingaku5F") =
-            NDec(r21.Item("Fhyo2_1Kingaku1F"), False) +
-            NDec(r21.Item("Fhyo2_1Kingaku2F"), False) +
-            NDec(r21.Item("Fhyo2_1Kingaku3F"), False)
+            NDec(r21.Item("Fhyo2_1Kingaku4F"), False)
         r21.Item("Fhyo2_1Kingaku7F") =
             NDec(r21.Item("Fhyo2_1Kingaku5F"), False) +
             NDec(r21.Item("Fhyo2_1Kingaku6F"), False)
