@@ -330,6 +330,7 @@ Public Class ShzHonsokuInputDac
                 infList.Add(New Shz8perFhyo5KaniDac)
                 infList.Add(New Shz8perFhyo5_2KaniDac)
                 infList.Add(New Shz8perShinkokushoIppanDac)
+                infList.Add(New Shz8perShinkokushoKaniDac)
                 infList.Add(New Shz8perJigyoKazeiDac)
                 infList.Add(New Shz8perNogyoKazeiDac)
                 infList.Add(New Shz8perFudosanKazeiDac)
