@@ -95,10 +95,10 @@ Public Class ShzKentouInputDac
             Dim retData As New ShzKentouInputResultData
             retData.ShzKomonsakiShohizeiTodokeInfoData = New ShzKomonsakiShohizeiTodokeInfoData
             Dim shohizeiTodokeInfoDac As New ShzKomonsakiShohizeiTodokeInfoDac
-            ' The two filing names narrow the search. The period always comes from the from/to
-            ' fiscal years held in userContext.Komonsaki.
+            ' The two filing names narrow the search. The period runs from the from fiscal
+            ' year held in userContext.Komonsaki to the passed toJigyoNendo.
             retData.FindDataset(shohizeiTodokeInfoDac.TypeDataSetId).Merge(shohizeiTodokeInfoDac.SelectInfo(userContext.JimushoID, userContext.Komonsaki.NaibuID, todokedeName1, todokedeName2 _
-                                                                                       , userContext.Komonsaki.FromJigyoNendo, userContext.Komonsaki.ToJigyoNendo, _
+                                                                                       , userContext.Komonsaki.FromJigyoNendo, toJigyoNendo, _
                                                                                        , , DataVer))
             Return retData
         Catch ex As Exception
