@@ -125,6 +125,7 @@ Public Class ShzNofushoDac
         ' are set per row.
         Dim sql As String = GetDeleteSQL(TableName, param)
 
+        Dim resCount As Integer = 0
         For Each row As DataRow In ds.Tables(TableName).Rows
             With param
                 .Item("@JimushoID").Value = NullReplace.NStr(row("JimushoID"))
@@ -132,14 +133,14 @@ Public Class ShzNofushoDac
             End With
 
             If con Is Nothing Then
-                Return ExecDelete(sql, param, dataVersion)
+                resCount += ExecDelete(sql, param, dataVersion)
             Else
-                Return ExecDelete(con, trans, sql, param, dataVersion)
+                resCount += ExecDelete(con, trans, sql, param, dataVersion)
             End If
 
         Next
 
-        Return 0
+        Return resCount
     End Function
 
 #End Region
