@@ -61,12 +61,15 @@ Public Class ShzZaiInyoLogicDac
                         'FromData取得
                         mainResult = Me.SelectData(komonsakiRow.JimushoID, komonsakiRow.NaibuID, cn, trans)
 
-                        ' mainResult is overwritten for each non-Nothing row, so only the last
-                        ' such row decides whether calculation and saving run. Result.Message
-                        ' keeps the most recent failure text.
+                        ' The loop stops at the first client whose read or copy fails, so
+                        ' nothing is calculated or saved. Result.Message keeps that failure
+                        ' text.
                         If mainResult = True Then
                             'ToData作成
                             mainResult = Me.CopyData(userContext, komonsakiRow.ShinkokushoShuruiKbn, shinkokushoYoshikiKbn, fuhyoYoshikiKbn)
+                        End If
+                        If mainResult = False Then
+                            Exit For
                         End If
                     End If
                 Next
