@@ -61,8 +61,8 @@ Public Class Shz10PerKazeiFudosanOutputEdit
     ''' <summary>
     ''' This merges its own copy of the table rather than reusing the one in OutputEdit. If an
     ''' exception is raised while writing, the fields after that point are not written, and the
-    ''' exception does not reach OutputEdit. The caller then still sets no error and closes the
-    ''' form.
+    ''' exception is passed on to OutputEdit. The caller then closes the form and the exception
+    ''' continues to its caller.
     ''' </summary>
     Private Sub EditDataSet(ByVal report As EngineBase, ByVal info As OutputInfoItem)
         Dim koteishisankanrenshusanzeitoshitageshoData As New Shz10PerKazeiFudosanData
@@ -279,6 +279,7 @@ Public Class Shz10PerKazeiFudosanOutputEdit
 
             Catch ex As Exception
                 errMsg = ex.Message
+                Throw
             End Try
 
         Finally
