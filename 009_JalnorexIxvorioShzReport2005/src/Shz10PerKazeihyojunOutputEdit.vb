@@ -456,11 +456,11 @@ Public Class Shz10PerKazeihyojunOutputEdit
                 NouzeiYubin = KomonsakiInfoRow.ZipCode
             End If
             ' Spaces are removed only for this emptiness test. The printed parts keep them.
-            ' The value must contain a hyphen, e.g. "123-4567" gives "123" and "4567".
+            ' The value is split at a hyphen, e.g. "123-4567" gives "123" and "4567". Without a hyphen the whole value goes to YUBIN1.
             If Not String.IsNullOrEmpty(NouzeiYubin.Replace(" ", "")) Then
                 Dim zips() As String = NouzeiYubin.Split("-"c)
                 report.Text("YUBIN1", zips(0))
-                report.Text("YUBIN2", zips(1))
+                If zips.Length > 1 Then report.Text("YUBIN2", zips(1))
             End If
         End If
 
@@ -517,12 +517,12 @@ Public Class Shz10PerKazeihyojunOutputEdit
             nouzeiTel = KomonsakiInfoRow.Tel1
         End If
 
-        ' The phone must have two hyphens, e.g. "012-345-6789" gives "012", "345" and "6789".
+        ' The phone is split at hyphens, e.g. "012-345-6789" gives "012", "345" and "6789". Missing parts are left blank.
         If Not String.IsNullOrEmpty(nouzeiTel) Then
             Dim tels() As String = nouzeiTel.Split("-"c)
             report.Text("TEL-1", tels(0))
-            report.Text("TEL-2", tels(1))
-            report.Text("TEL-3", tels(2))
+            If tels.Length > 1 Then report.Text("TEL-2", tels(1))
+            If tels.Length > 2 Then report.Text("TEL-3", tels(2))
         End If
 
         ' 屋号
