@@ -114,6 +114,9 @@ Public Class Shz10PerShinkokushoIppanOutputEdit
                             layerPattern = "A,MNB,AM,B,J,M"
                         End If
 
+                    ElseIf info.ReportSyurui = ReportSyurui.ZenMuiAll Then
+                        'レイヤーパターン設定
+                        layerPattern = "A,MNB,AM,B,E,L"
                     ElseIf info.ReportSyurui = ReportSyurui.MuiHanniOnly Then
                         'レイヤーパターン設定
                         layerPattern = "A,AM,B,E,I,L"
@@ -327,13 +330,13 @@ Public Class Shz10PerShinkokushoIppanOutputEdit
             End If
         End If
         If Not String.IsNullOrEmpty(nozeichiTel) Then
-            ' The number must have at least three hyphen-separated parts, or tel(1) or tel(2)
-            ' throws IndexOutOfRangeException. For example, "03-1234-5678" gives "03", "1234"
+            ' The number is split on hyphens; missing parts leave TEL-2 or TEL-3 blank.
+            ' For example, "03-1234-5678" gives "03", "1234"
             ' and "5678"; any extra parts are ignored.
             Dim tel As String() = nozeichiTel.Split("-"c)
             report.Text("TEL-1", tel(0))
-            report.Text("TEL-2", tel(1))
-            report.Text("TEL-3", tel(2))
+            If tel.Length > 1 Then report.Text("TEL-2", tel(1))
+            If tel.Length > 2 Then report.Text("TEL-3", tel(2))
         End If
 
         '屋号フリガナ
@@ -585,12 +588,12 @@ Public Class Shz10PerShinkokushoIppanOutputEdit
         '電話番号
         If PrintItems!ZeiTelKbn Then
             If Not String.IsNullOrEmpty(zeirishishomeiData.ZeirishiTel) Then
-                ' The same three-part rule applies here: fewer than two hyphens throws, and
+                ' The same three-part rule applies here: missing parts are left blank, and
                 ' parts after the third are dropped.
                 Dim tel As String() = zeirishishomeiData.ZeirishiTel.Split("-"c)
                 report.Text("Z-TEL1", tel(0))
-                report.Text("Z-TEL2", tel(1))
-                report.Text("Z-TEL3", tel(2))
+                If tel.Length > 1 Then report.Text("Z-TEL2", tel(1))
+                If tel.Length > 2 Then report.Text("Z-TEL3", tel(2))
             End If
         End If
 
