@@ -228,7 +228,7 @@ Public Class Shz6ShuShinkokushoIppanOutputEdit
             End If
 
         End If
-        Dim tel As String
+        Dim tel As String = String.Empty
         If dataRow.NozeichiTelKbn = True Then
             tel = dataRow.NozeichiTel
         Else
@@ -246,15 +246,15 @@ Public Class Shz6ShuShinkokushoIppanOutputEdit
             End If
         End If
 
-        ' The phone must be in three hyphen-separated parts, for example "03-1234-5678"
-        ' becomes "03", "1234" and "5678". Parts after the third are not printed.
+        ' The phone is split at hyphens, for example "03-1234-5678" becomes "03", "1234"
+        ' and "5678". Missing parts are left blank; parts after the third are not printed.
         If Not tel.Equals(String.Empty) Then
 
             Dim telArray As String() = Split(tel, "-")
 
             report.Text("TEL-1", telArray(0))
-            report.Text("TEL-2", telArray(1))
-            report.Text("TEL-3", telArray(2))
+            If telArray.Length > 1 Then report.Text("TEL-2", telArray(1))
+            If telArray.Length > 2 Then report.Text("TEL-3", telArray(2))
         End If
 
         If dataRow.YagoFuriganaKbn = True Then
@@ -563,12 +563,12 @@ Public Class Shz6ShuShinkokushoIppanOutputEdit
         If Me.printZeiTelKbn = True Then
             If Not shzKomonsakiInfoRow.KanyoZeirishiTel.Equals(String.Empty) Then
 
-                ' Same three-part hyphen form as the client phone.
+                ' Same hyphen split as the client phone: missing parts are left blank.
                 Dim telArray As String() = Split(shzKomonsakiInfoRow.KanyoZeirishiTel, "-")
 
                 report.Text("Z-TEL1", telArray(0))
-                report.Text("Z-TEL2", telArray(1))
-                report.Text("Z-TEL3", telArray(2))
+                If telArray.Length > 1 Then report.Text("Z-TEL2", telArray(1))
+                If telArray.Length > 2 Then report.Text("Z-TEL3", telArray(2))
             End If
         End If
 
