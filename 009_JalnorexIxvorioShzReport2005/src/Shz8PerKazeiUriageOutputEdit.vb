@@ -143,7 +143,7 @@ Public Class Shz8PerKazeiUriageOutputEdit
                 ' Total 13 is keyed on the subtotals 3, 6, 9 and 12, not on their inputs.
                 report.Text("KazeiUriageKingaku13", String.Empty)
             Else
-                report.Text("KazeiUriageKingaku13", Jalnorex.Ixvorio.Framework.Library.Strings.RSetFormat(kazeiPrintData.KazeiUriageKingaku13, HeadItemFormat, 19))
+                report.Text("KazeiUriageKingaku13", Jalnorex.Ixvorio.Framework.Library.Strings.RSetFormat(kazeiPrintData.KazeiUriageKingaku13, lineItemFormat, 19))
             End If
             '13欄b
             report.Text("KazeiUriageKingaku13B", Jalnorex.Ixvorio.Framework.Library.Strings.RSetFormat(kazeiPrintData.KazeiUriageKingaku13B, HeadItemFormat, 19))
