@@ -122,7 +122,7 @@ Public Class Shz8PerShinkokushoIppanOutputEdit
     Private Sub EditDataSet(ByVal report As EngineBase, ByVal info As OutputInfoItem)
         ' This stays Nothing unless info.Customize is set; the checks below rely on that.
         Dim customize As ShzReportDataHolderData
-        Dim tel As String
+        Dim tel As String = String.Empty
 
 
         '顧問先担当者
@@ -213,12 +213,12 @@ Public Class Shz8PerShinkokushoIppanOutputEdit
         ' An empty number leaves all three phone parts blank.
         If Not tel.Equals(String.Empty) Then
             Dim tels As String()
-            ' A non-empty number needs at least two hyphens because parts 0 to 2 are read
-            ' directly. For example, 03-1234-5678 gives 03, 1234 and 5678.
+            ' The number is split at hyphens; missing parts are left blank. For example,
+            ' 03-1234-5678 gives 03, 1234 and 5678.
             tels = Split(tel, "-")
             report.Text("TEL-1", tels(0))
-            report.Text("TEL-2", tels(1))
-            report.Text("TEL-3", tels(2))
+            If tels.Length > 1 Then report.Text("TEL-2", tels(1))
+            If tels.Length > 2 Then report.Text("TEL-3", tels(2))
         End If
 
         '屋号フリガナ
@@ -474,12 +474,12 @@ Public Class Shz8PerShinkokushoIppanOutputEdit
             If Not Me.shzKomonsakiInfoRow.KanyoZeirishiTel.Equals(String.Empty) Then
 
                 Dim shzTel As String()
-                ' This follows the same hyphen rule as the filer's phone: three parts are read
-                ' directly.
+                ' This follows the same hyphen rule as the filer's phone: missing parts are
+                ' left blank.
                 shzTel = Split(Me.shzKomonsakiInfoRow.KanyoZeirishiTel, "-")
                 report.Text("Z-TEL1", shzTel(0))
-                report.Text("Z-TEL2", shzTel(1))
-                report.Text("Z-TEL3", shzTel(2))
+                If shzTel.Length > 1 Then report.Text("Z-TEL2", shzTel(1))
+                If shzTel.Length > 2 Then report.Text("Z-TEL3", shzTel(2))
             End If
         End If
 
