@@ -82,7 +82,7 @@ Public Class ShzFuhyo2OutputEdit
         '帳票ポジション設定処理
         Me.PositionSetting(Report, info)
 
-        ' Exceptions are caught here and never rethrown. Finally always closes the form, even
+        ' Exceptions are passed on to the caller. Finally always closes the form, even
         ' when a field fails partway through.
         Try
 
@@ -179,6 +179,7 @@ Public Class ShzFuhyo2OutputEdit
             End If
 
         Catch ex As Exception
+            Throw
         Finally
             'レポートクローズ
             Report.FormClose()
