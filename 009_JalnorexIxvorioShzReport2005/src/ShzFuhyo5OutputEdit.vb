@@ -100,31 +100,31 @@ Public Class ShzFuhyo5OutputEdit
             If Not FhyoKaniHurikomiRow Is Nothing Then
                 With FhyoKaniHurikomiRow
 
-                    If NBool(KomonsakiInfoRow!JigyobunruiKbn) = False AndAlso NDec(!Fhyo5Kingaku5) <> 0 AndAlso NBool(KomonsakiInfoRow!JigyoKbn1) = True Then
+                    If Not KomonsakiInfoRow Is Nothing AndAlso NBool(KomonsakiInfoRow!JigyobunruiKbn) = False AndAlso NDec(!Fhyo5Kingaku5) <> 0 AndAlso NBool(KomonsakiInfoRow!JigyoKbn1) = True Then
                         Report.Visible("CIRCLE5-90", True)
                     Else
                         Report.Visible("CIRCLE5-90", False)
                     End If
 
-                    If NBool(KomonsakiInfoRow!JigyobunruiKbn) = False AndAlso NDec(!Fhyo5Kingaku5) <> 0 AndAlso NBool(KomonsakiInfoRow!JigyoKbn2) = True Then
+                    If Not KomonsakiInfoRow Is Nothing AndAlso NBool(KomonsakiInfoRow!JigyobunruiKbn) = False AndAlso NDec(!Fhyo5Kingaku5) <> 0 AndAlso NBool(KomonsakiInfoRow!JigyoKbn2) = True Then
                         Report.Visible("CIRCLE5-80", True)
                     Else
                         Report.Visible("CIRCLE5-80", False)
                     End If
 
-                    If NBool(KomonsakiInfoRow!JigyobunruiKbn) = False AndAlso NDec(!Fhyo5Kingaku5) <> 0 AndAlso NBool(KomonsakiInfoRow!JigyoKbn3) = True Then
+                    If Not KomonsakiInfoRow Is Nothing AndAlso NBool(KomonsakiInfoRow!JigyobunruiKbn) = False AndAlso NDec(!Fhyo5Kingaku5) <> 0 AndAlso NBool(KomonsakiInfoRow!JigyoKbn3) = True Then
                         Report.Visible("CIRCLE5-70", True)
                     Else
                         Report.Visible("CIRCLE5-70", False)
                     End If
 
-                    If NBool(KomonsakiInfoRow!JigyobunruiKbn) = False AndAlso NDec(!Fhyo5Kingaku5) <> 0 AndAlso NBool(KomonsakiInfoRow!JigyoKbn4) = True Then
+                    If Not KomonsakiInfoRow Is Nothing AndAlso NBool(KomonsakiInfoRow!JigyobunruiKbn) = False AndAlso NDec(!Fhyo5Kingaku5) <> 0 AndAlso NBool(KomonsakiInfoRow!JigyoKbn4) = True Then
                         Report.Visible("CIRCLE5-60", True)
                     Else
                         Report.Visible("CIRCLE5-60", False)
                     End If
 
-                    If NBool(KomonsakiInfoRow!JigyobunruiKbn) = False AndAlso NDec(!Fhyo5Kingaku5) <> 0 AndAlso NBool(KomonsakiInfoRow!JigyoKbn5) = True Then
+                    If Not KomonsakiInfoRow Is Nothing AndAlso NBool(KomonsakiInfoRow!JigyobunruiKbn) = False AndAlso NDec(!Fhyo5Kingaku5) <> 0 AndAlso NBool(KomonsakiInfoRow!JigyoKbn5) = True Then
                         Report.Visible("CIRCLE5-50", True)
                     Else
                         Report.Visible("CIRCLE5-50", False)
@@ -217,6 +217,7 @@ Public Class ShzFuhyo5OutputEdit
             End If
 
         Catch ex As Exception
+            Throw
         Finally
             Report.FormClose()
         End Try
