@@ -222,6 +222,7 @@ End Select
    End If
 
       Catch ex As Exception
+         Throw
 
       Finally
          ' The form is closed in Finally, so it is closed even when a field fails partway
