@@ -221,9 +221,9 @@ Public Class ShzNofushoOutputEdit
             Report.Text("NofushoNumber", ShzNullReplace.NStr(.Item("NofushoNumber"), False))
 
             '通知書年度
-            If NullReplace.NStr(.Item("NofushoNendo")) <> "" AndAlso NullReplace.NStr(.Item("NofushoNendo")) <> "0" Then
-                ' The year block is skipped when NofushoNendo is empty or "0", even though the
-                ' era branch does not print that value. With the flag set, the entered year is
+            If (NullReplace.NStr(.Item("NofushoNendo")) <> "" AndAlso NullReplace.NStr(.Item("NofushoNendo")) <> "0") OrElse ShzNullReplace.NBool(.Item("NofushoNendoKbn")) = False Then
+                ' With the flag set, the year block is skipped when NofushoNendo is empty or
+                ' "0"; the era branch does not need that value. With the flag set, the entered year is
                 ' padded to two digits (5 prints as 05). Otherwise the era year of the
                 ' client's business year is printed, padded the same way.
                 If ShzNullReplace.NBool(.Item("NofushoNendoKbn")) = True Then
@@ -533,7 +533,7 @@ Public Class ShzNofushoOutputEdit
         End With
         '各申告書によって住所項目が異なるため取得できる住所項目をSET
         Dim NozeichiAddressInyoMotoKbn As String = Nothing
-        Dim TelKbn As String = Nothing
+        Dim TelKbn As String = String.Empty
 
         '一般共通編集
         If ShzBaseData.T_ShzBase(0).ShinkokushoYoshikiKbn.Equals("0") Then
@@ -687,8 +687,8 @@ Public Class ShzNofushoOutputEdit
             End If
 
             Dim TEstr() As String
-            ' Split needs TelKbn to have a value. It gets one from the slip flag, from an
-            ' individual, or from a source code of "0" or "1". Each hyphen-separated part goes
+            ' TelKbn gets its value from the slip flag, from an individual, or from a source
+            ' code of "0" or "1"; otherwise it stays empty. Each hyphen-separated part goes
             ' to its own field: 03-1234-5678 fills Tel11, Tel12 and Tel13 on all three copies,
             ' and a number without hyphens lands wholly in Tel11.
             TEstr = TelKbn.Split("-"c)
