@@ -53,10 +53,12 @@ Public Class ShzShinkokushoIppanOutputEdit
         Dim shzKomonsakiInfo As ShzKomonsakiInfoData = New ShzKomonsakiInfoData
         shzKomonsakiInfo.Merge(sourceData)
         Dim KomonsakiInfoRow As ShzKomonsakiInfoData.M_CmmKomonsakiInfoRow
-        ' When the client table is empty, KomonsakiInfoRow stays Nothing, although the form and
-        ' layer choice below read it straight away.
+        ' When the client table is empty, the form and layer cannot be chosen, so nothing is
+        ' printed.
         If 0 < shzKomonsakiInfo.M_CmmKomonsakiInfo.Count Then
             KomonsakiInfoRow = shzKomonsakiInfo.M_CmmKomonsakiInfo(0)
+        Else
+            Exit Sub
         End If
 
         Dim shzShinkokushoIppan As ShzShinkokushoIppanData = New ShzShinkokushoIppanData
@@ -167,7 +169,7 @@ Public Class ShzShinkokushoIppanOutputEdit
         PositionSetting(Report, info)
 
         ' The Finally below closes the opened form on every path. An exception stops filling at
-        ' that point, is not rethrown, and leaves whatever fields were already written.
+        ' that point and is passed on to the caller.
         Try
 
             '汎用データホルダーの転記
@@ -220,7 +222,7 @@ Public Class ShzShinkokushoIppanOutputEdit
                         Call Report.Text("ZEIMU", ShzNullReplace.NStr(KomonsakiInfoRow.Item("TeishutsusakiZeimushoName")))
                     End If
 
-                    Dim telNo As String
+                    Dim telNo As String = String.Empty
                     '納税地の入力委選択されていなければ、顧問先マスタから取得した値を設定、選択されていれば充当元区分の値を判定
                     If Not .NozeichiAddressKbn Then
                         If Not KomonsakiInfoRow.HojinKojinKbn Then
@@ -284,6 +286,7 @@ Public Class ShzShinkokushoIppanOutputEdit
                     ' "03-1234-5678" fills TEL-1 "03", TEL-2 "1234" and TEL-3 "5678".
                     If Not (telNo.Equals(String.Empty)) Then
                         Dim tels As String() = Split(telNo, "-")
+                        If tels.Length < 3 Then ReDim Preserve tels(2)
                         Call Report.Text("TEL-1", ShzNullReplace.NStr(tels(0)))
                         Call Report.Text("TEL-2", ShzNullReplace.NStr(tels(1)))
                         Call Report.Text("TEL-3", ShzNullReplace.NStr(tels(2)))
@@ -761,6 +764,7 @@ Public Class ShzShinkokushoIppanOutputEdit
                     ' Z-TEL1 to Z-TEL3.
                     If telNo <> "" Then
                         Dim tels As String() = Split(telNo, "-")
+                        If tels.Length < 3 Then ReDim Preserve tels(2)
                         Call Report.Text("Z-TEL1", ShzNullReplace.NStr(tels(0)))
                         Call Report.Text("Z-TEL2", ShzNullReplace.NStr(tels(1)))
                         Call Report.Text("Z-TEL3", ShzNullReplace.NStr(tels(2)))
@@ -790,7 +794,7 @@ Public Class ShzShinkokushoIppanOutputEdit
             End If
 
         Catch ex As Exception
-
+            Throw
         Finally
             '個別差しこみ項目印字処理終了
             'フォームを閉じる
