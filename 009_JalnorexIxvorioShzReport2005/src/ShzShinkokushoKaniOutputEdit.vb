@@ -82,7 +82,7 @@ Public Class ShzShinkokushoKaniOutputEdit
         '帳票用紙の選択は PrintSyurui で行う
         If ReportCommonInfo.Instance.Etax Then
             '法人個人で使用する帳票が異なるため、ここで切り分けを行う
-            If Not rowKomonsakiInfo.IsHojinKojinKbnNull AndAlso rowKomonsakiInfo.HojinKojinKbn Then  '法人
+            If rowKomonsakiInfo IsNot Nothing AndAlso Not rowKomonsakiInfo.IsHojinKojinKbnNull AndAlso rowKomonsakiInfo.HojinKojinKbn Then  '法人
                 ' HojinKojinKbn True selects the corporation form. False or null selects the
                 ' individual form.
                 Report.FormOpen("CORZA46Z", False)
@@ -91,7 +91,7 @@ Public Class ShzShinkokushoKaniOutputEdit
             End If
         Else
             If ReportCommonInfo.Instance.PrintSyurui = PrintSyurui.P2 Then
-                If Not rowKomonsakiInfo.IsHojinKojinKbnNull AndAlso rowKomonsakiInfo.HojinKojinKbn Then  '法人
+                If rowKomonsakiInfo IsNot Nothing AndAlso Not rowKomonsakiInfo.IsHojinKojinKbnNull AndAlso rowKomonsakiInfo.HojinKojinKbn Then  '法人
                     Report.FormOpen("CORZA46Z", False)
                     ' A ReportSyurui not listed here, such as JIGO_KAKUNIN_DATA for a
                     ' corporation, leaves the form's own layer setting.
@@ -145,7 +145,7 @@ Public Class ShzShinkokushoKaniOutputEdit
                     End Select
                 End If
             ElseIf ReportCommonInfo.Instance.PrintSyurui = PrintSyurui.P5 Then
-                If Not rowKomonsakiInfo.IsHojinKojinKbnNull AndAlso rowKomonsakiInfo.HojinKojinKbn Then  '法人
+                If rowKomonsakiInfo IsNot Nothing AndAlso Not rowKomonsakiInfo.IsHojinKojinKbnNull AndAlso rowKomonsakiInfo.HojinKojinKbn Then  '法人
                     ' P5 uses a separate pair of forms with a single fixed layer set, for
                     ' every ReportSyurui.
                     Report.FormOpen("CORZA46N", False)
@@ -200,7 +200,7 @@ Public Class ShzShinkokushoKaniOutputEdit
                     End If
                     '住所1,2、電話番号
                     If Not rowShinkokushoKani.NozeichiAddressKbn Then
-                        If Not rowKomonsakiInfo.HojinKojinKbn Then
+                        If rowKomonsakiInfo.IsHojinKojinKbnNull OrElse Not rowKomonsakiInfo.HojinKojinKbn Then
                             Report.Text("NOUZEI-1", NStr(rowKomonsakiInfo("Address1")))
                         Else
                             If rowShinkokushoKani.NozeichiAddressInyoMotoKbn.Equals(NozeichiAddressInyoMotoKbnNozei) Then
@@ -213,7 +213,7 @@ Public Class ShzShinkokushoKaniOutputEdit
                         Report.Text("NOUZEI-1", rowShinkokushoKani.NozeichiAddress1)
                     End If
                     If Not rowShinkokushoKani.NozeichiAddressKbn Then
-                        If Not rowKomonsakiInfo.HojinKojinKbn Then
+                        If rowKomonsakiInfo.IsHojinKojinKbnNull OrElse Not rowKomonsakiInfo.HojinKojinKbn Then
                             Report.Text("NOUZEI-2", NStr(rowKomonsakiInfo("Address2")))
                         Else
                             If rowShinkokushoKani.NozeichiAddressInyoMotoKbn.Equals(NozeichiAddressInyoMotoKbnNozei) Then
@@ -227,7 +227,7 @@ Public Class ShzShinkokushoKaniOutputEdit
                     End If
                     Dim strTel1 As String = String.Empty
                     If Not rowShinkokushoKani.NozeichiTelKbn Then
-                        If Not rowKomonsakiInfo.HojinKojinKbn Then
+                        If rowKomonsakiInfo.IsHojinKojinKbnNull OrElse Not rowKomonsakiInfo.HojinKojinKbn Then
                             strTel1 = NStr(rowKomonsakiInfo("Tel1"))
                         Else
                             If rowShinkokushoKani.NozeichiAddressInyoMotoKbn.Equals(NozeichiAddressInyoMotoKbnNozei) Then
@@ -246,8 +246,8 @@ Public Class ShzShinkokushoKaniOutputEdit
                         ' example "03-1234-5678" gives "03", "1234" and "5678".
                         Dim arrSplit As String() = Split(strTel1, "-")
                         Report.Text("TEL-1", NStr(arrSplit(0)))
-                        Report.Text("TEL-2", NStr(arrSplit(1)))
-                        Report.Text("TEL-3", NStr(arrSplit(2)))
+                        If arrSplit.Length > 1 Then Report.Text("TEL-2", NStr(arrSplit(1)))
+                        If arrSplit.Length > 2 Then Report.Text("TEL-3", NStr(arrSplit(2)))
                     End If
 
                     '屋号、屋号フリガナ、氏名、氏名フリガナ
@@ -857,9 +857,9 @@ Public Class ShzShinkokushoKaniOutputEdit
     End Function
 
     Private Function FormatFloor(ByVal value As Decimal) As String
-        ' This is the first digit after the decimal point, for example 72.3 gives 3. The "0"
-        ' pattern rounds any further digits rather than dropping them.
-        Return Format((value - Decimal.Truncate(value)) * 10, "0")  '小数部
+        ' This is the first digit after the decimal point, for example 72.3 gives 3. Any
+        ' further digits are dropped rather than rounded.
+        Return Format(Decimal.Truncate((value - Decimal.Truncate(value)) * 10), "0")  '小数部
     End Function
 #End Region
 End Class
