@@ -71,12 +71,16 @@ Public Class ShzShireKojoMeisaiHojinOutputEdit
 
             Call PositionSetting(report, info)
 
-            ' With no client row, name, address and the numbered marks are skipped entirely.
-            ' The keys hidden here carry no 1 to 3 suffix, unlike those set below.
+            ' With no client row, name and address are skipped and the numbered marks are hidden.
+            ' The keys hidden here carry the same 1 to 3 suffix as those set below.
             If komonsakiInfo.M_CmmKomonsakiInfo.Count = 0 Then
                 'データ数のない場合は申告税種を非表示
-                report.Visible("Circlezeikomi", False)
-                report.Visible("Circlezeinuki", False)
+                report.Visible("Circlezeikomi1", False)
+                report.Visible("Circlezeikomi2", False)
+                report.Visible("Circlezeikomi3", False)
+                report.Visible("Circlezeinuki1", False)
+                report.Visible("Circlezeinuki2", False)
+                report.Visible("Circlezeinuki3", False)
             Else
                 Dim m_CmmKomonsakiInfoRow As ShzKomonsakiInfoData.M_CmmKomonsakiInfoRow = komonsakiInfo.M_CmmKomonsakiInfo(0)
 
