@@ -337,10 +337,9 @@ Public Class ShzShireKojoMeisaiOutputEdit
 
         For i As Integer = 1 To shisanjokyo
 
-            ' The guard tests the row count, not i, so when more than four asset rows exist the
-            ' loop exits on its first pass and no asset row is printed at all; one to four rows
-            ' print in full.
-            If shisanjokyo > 4 Then
+            ' The guard tests i, so at most the first four asset rows are printed; one to four
+            ' rows print in full.
+            If i > 4 Then
                 Exit For
             End If
 
