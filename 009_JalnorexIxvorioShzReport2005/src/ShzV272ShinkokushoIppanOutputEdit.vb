@@ -281,13 +281,13 @@ Public Class ShzV272ShinkokushoIppanOutputEdit
             '2017/08/07 ③　外枠印字対応　限定的個別　END
         End If
         If Not String.IsNullOrEmpty(NzPhoneNumber) Then
-            ' The number must hold at least two hyphens, or index 1 or 2 is out of range. For
+            ' The number is split at hyphens; missing parts leave their boxes blank. For
             ' example "03-1234-5678" gives "03", "1234" and "5678". Parts after the third are
             ' ignored.
             Dim telArray() As String = NzPhoneNumber.Split(New Char() {"-"c})
             report.Text("TEL-1", telArray(0))
-            report.Text("TEL-2", telArray(1))
-            report.Text("TEL-3", telArray(2))
+            If telArray.Length > 1 Then report.Text("TEL-2", telArray(1))
+            If telArray.Length > 2 Then report.Text("TEL-3", telArray(2))
         End If
 
         '屋号（ふりがな）
@@ -562,11 +562,11 @@ Public Class ShzV272ShinkokushoIppanOutputEdit
 
         '税理士連絡先電話番号
         If commonPrintItemFlags.Item("ZeiTelKbn") AndAlso Not String.IsNullOrEmpty(objShzZeirishiShomeiData.ZeirishiTel) Then
-            ' Same rule as the client phone: at least three hyphen-separated parts are needed.
+            ' Same rule as the client phone: missing hyphen-separated parts leave their boxes blank.
             Dim telArray() As String = objShzZeirishiShomeiData.ZeirishiTel.Split(New Char() {"-"c})
             report.Text("Z-TEL1", telArray(0))
-            report.Text("Z-TEL2", telArray(1))
-            report.Text("Z-TEL3", telArray(2))
+            If telArray.Length > 1 Then report.Text("Z-TEL2", telArray(1))
+            If telArray.Length > 2 Then report.Text("Z-TEL3", telArray(2))
         End If
 
         ''[法第30条の規定による届出書]　提出の有無フラグ
