@@ -176,7 +176,7 @@ Public Class ShzV272TokuKazeiShiireOutputEdit
         ' 電話番号
         '----------------------------------------
         Dim alarr() As String
-        Dim strTel1 As String
+        Dim strTel1 As String = String.Empty
 
         If shzV272ShinkokushoIppanRow.NozeichiTelKbn Then
             strTel1 = shzV272ShinkokushoIppanRow.NozeichiTel
@@ -195,13 +195,13 @@ Public Class ShzV272TokuKazeiShiireOutputEdit
         End If
 
         If Not strTel1.Equals(String.Empty) Then
-            ' The number must contain at least two hyphens, or alarr(1) or alarr(2) throws.
+            ' A field with no matching hyphen-separated part is left blank.
             ' For example, "03-1234-5678" fills TEL-1 to TEL-3 with 03, 1234 and 5678. Parts
             ' after the third are not printed.
             alarr = Split(strTel1, "-")
             report.Text("TEL-1", alarr(0))
-            report.Text("TEL-2", alarr(1))
-            report.Text("TEL-3", alarr(2))
+            If alarr.Length > 1 Then report.Text("TEL-2", alarr(1))
+            If alarr.Length > 2 Then report.Text("TEL-3", alarr(2))
         End If
 
         '----------------------------------------
