@@ -149,12 +149,12 @@ Public Class ShzVR051ShinkokushoIppanOutputEdit
             zipCode = komonsakiRow.ZipCode
         End If
 
-        ' A non-blank code must contain a hyphen, because the second part is read unconditionally.
+        ' The second part is printed only when the code contains a hyphen.
         ' Only half-width spaces count as blank here.
         If Not String.IsNullOrEmpty(zipCode.Replace(" ", "")) Then
             Dim zip = zipCode.Split("-"c)
             report.Text("YUBIN1", zip(0))
-            report.Text("YUBIN2", zip(1))
+            If zip.Length > 1 Then report.Text("YUBIN2", zip(1))
         End If
 
         '納税地のふりがな
@@ -205,12 +205,12 @@ Public Class ShzVR051ShinkokushoIppanOutputEdit
                 tel = komonsakiRow.Tel1
             End If
         End If
-        ' A non-empty number must have at least two hyphens, because all three parts are read.
+        ' Only the parts present in a non-empty number are printed.
         If Not String.IsNullOrEmpty(tel) Then
             Dim telArray() As String = tel.Split("-"c)
             report.Text("TEL-1", telArray(0))
-            report.Text("TEL-2", telArray(1))
-            report.Text("TEL-3", telArray(2))
+            If telArray.Length > 1 Then report.Text("TEL-2", telArray(1))
+            If telArray.Length > 2 Then report.Text("TEL-3", telArray(2))
         End If
 
         '屋号／雅号・改名・フリガナ
@@ -428,12 +428,12 @@ Public Class ShzVR051ShinkokushoIppanOutputEdit
 
         ''電話番号
         If seigyoDic.Item("ZeiTelKbn") Then
-            ' As with the client phone, a non-empty number must have at least two hyphens.
+            ' As with the client phone, only the parts present in a non-empty number are printed.
             If Not String.IsNullOrEmpty(zeirishiInfo.ZeirishiTel) Then
                 Dim telNumber = zeirishiInfo.ZeirishiTel.Split("-"c)
                 report.Text("Z-TEL1", telNumber(0))
-                report.Text("Z-TEL2", telNumber(1))
-                report.Text("Z-TEL3", telNumber(2))
+                If telNumber.Length > 1 Then report.Text("Z-TEL2", telNumber(1))
+                If telNumber.Length > 2 Then report.Text("Z-TEL3", telNumber(2))
             End If
         End If
 
