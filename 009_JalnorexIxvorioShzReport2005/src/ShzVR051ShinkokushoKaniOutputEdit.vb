@@ -169,9 +169,9 @@ Public Class ShzVR051ShinkokushoKaniOutputEdit
         If Not String.IsNullOrEmpty(yubin.Replace(" ", "")) Then
             Dim yubins() As String = yubin.Split("-"c)
             ' A postal code that is blank or only spaces prints nothing. A non-blank value
-            ' must contain a hyphen, because the second part is read without a check.
+            ' without a hyphen is printed whole in the first part.
             report.Text("YUBIN1", yubins(0))
-            report.Text("YUBIN2", yubins(1))
+            If yubins.Length > 1 Then report.Text("YUBIN2", yubins(1))
         End If
         '住所フリガナ
         Dim strFura As String = String.Empty
