@@ -303,6 +303,7 @@ Public Class ShzVR060KazeiFudosanOutputEdit
         End With
 
       Catch ex As Exception
+        Throw
       End Try
     End Using
 
