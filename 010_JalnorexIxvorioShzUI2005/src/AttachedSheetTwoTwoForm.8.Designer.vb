@@ -294,6 +294,7 @@ Partial Public Class frmShz10PerFuhyo22
 		Me.txtFhyo2_2Kingaku10A.MaxValue = New Decimal(New Integer() {276447231, 23283, 0, 0})
 		Me.txtFhyo2_2Kingaku10A.MinValue = New Decimal(New Integer() {276447231, 23283, 0, -2147483648})
 		Me.txtFhyo2_2Kingaku10A.Name = "txtFhyo2_2Kingaku10A"
+		Me.txtFhyo2_2Kingaku10A.ReadOnly = True
 		Me.txtFhyo2_2Kingaku10A.Shortcuts = New GrapeCity.Win.Input.ShortcutCollection(New String() {"Ctrl+Add", "Ctrl+Subtract", "Ctrl+Multiply", "Ctrl+Divide", "Enter", "Shift+Enter"}, New GrapeCity.Win.Input.KeyActions() {GrapeCity.Win.Input.KeyActions.UnitScaling, GrapeCity.Win.Input.KeyActions.UnitScaling, GrapeCity.Win.Input.KeyActions.UnitScaling, GrapeCity.Win.Input.KeyActions.UnitScaling, GrapeCity.Win.Input.KeyActions.FieldExit, GrapeCity.Win.Input.KeyActions.FieldEnter})
 		Me.txtFhyo2_2Kingaku10A.Size = New System.Drawing.Size(138, 24)
 		Me.txtFhyo2_2Kingaku10A.Spin = New GrapeCity.Win.Input.Spin(0, 1, True, True, GrapeCity.Win.Input.ButtonPosition.Right, False, GrapeCity.Win.Input.Visibility.NotShown, System.Windows.Forms.FlatStyle.System)
