@@ -258,11 +258,13 @@ Partial Public Class frmShzVR030Fuhyo23
             For Each numericEditor As JalnorexNumericEditor In numericEditorsCollapseUnEnable
                 numericEditor.Clear()
                 UIUtil.SetEnable(numericEditor, False, UIUtil.TextState.Enable)
+                m_disabledNumericEditors.Add(numericEditor)
             Next
 
             For Each numericEditor As JalnorexNumericEditor In numericEditorsEnableEdit
                 numericEditor.Clear()
                 UIUtil.SetEnable(numericEditor, False, UIUtil.TextState.Enable)
+                m_disabledNumericEditors.Add(numericEditor)
             Next
 
             For Each resultNumericEditor As JalnorexResultNumericEditor In resultNumericEditorsEnableEdit
