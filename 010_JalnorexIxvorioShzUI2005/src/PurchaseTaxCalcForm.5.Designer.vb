@@ -33,7 +33,7 @@ Partial Public Class frmShz10PerT05x03x
         Me.txtKingaku2_2.DropDown = New GrapeCity.Win.Input.DropDown(GrapeCity.Win.Input.ButtonPosition.Default, False, GrapeCity.Win.Input.Visibility.NotShown, System.Windows.Forms.FlatStyle.System)
         Me.txtKingaku2_2.Font = New System.Drawing.Font("ＭＳ ゴシック", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.txtKingaku2_2.Format = New GrapeCity.Win.Input.NumberDisplayFormat("##,###,###,###,###", "", "", "-", "", "", "")
-        Me.txtKingaku2_2.Location = New System.Drawing.Point(584, 227)
+        Me.txtKingaku2_2.Location = New System.Drawing.Point(584, 157)
         Me.txtKingaku2_2.MaxValue = New Decimal(New Integer() {276447231, 23283, 0, 0})
         Me.txtKingaku2_2.MinValue = New Decimal(New Integer() {276447231, 23283, 0, -2147483648})
         Me.txtKingaku2_2.Name = "txtKingaku2_2"
