@@ -81,14 +81,13 @@ Public Class ShzEtaxDataControl
             If shinkokuRow.ShinkokushoYoshikiKbn.Equals("4") OrElse shinkokuRow.ShinkokushoYoshikiKbn.Equals("5") Then
                 shinkokuIppan = New Shz10PerShinkokushoIppanData
                 shinkokuIppan.Merge(ds)
-                Dim shinkokuIppanRow = shinkokuIppan.T_Shz10PerShinkokushoIppan(0)
+                Dim shinkokuIppanRow = If(shinkokuIppan.T_Shz10PerShinkokushoIppan.Rows.Count > 0, shinkokuIppan.T_Shz10PerShinkokushoIppan(0), Nothing)
 
                 shinkokuKani = New Shz10PerShinkokushoKaniData
                 shinkokuKani.Merge(ds)
-                ' Both the general and the simplified rows are read before the tax-method branch.
-                ' An empty table on either side throws, and the catch returns False even if the
-                ' other table has the flag set.
-                Dim shinkokuKaniRow = shinkokuKani.T_Shz10PerShinkokushoKani(0)
+                ' An empty general or simplified table leaves its row as Nothing. Only the table
+                ' used by the tax-method branch must have a row, otherwise the catch returns False.
+                Dim shinkokuKaniRow = If(shinkokuKani.T_Shz10PerShinkokushoKani.Rows.Count > 0, shinkokuKani.T_Shz10PerShinkokushoKani(0), Nothing)
 
                 ' KazeiKbn "1" takes the flag from the simplified return. Every other value takes
                 ' it from the general return.
@@ -162,13 +161,13 @@ Public Class ShzEtaxDataControl
             '申告書データ
             shinkokuIppan = New Shz10PerShinkokushoIppanData
             shinkokuIppan.Merge(ds)
-            ' These rows are read unconditionally, so an empty general or simplified table ends in
-            ' "0" through the catch, whatever the form type.
-            Dim shinkokuIppanRow = shinkokuIppan.T_Shz10PerShinkokushoIppan(0)
+            ' An empty general or simplified table leaves its row as Nothing. Only the table used
+            ' by the tax-method branch must have a row, otherwise the catch returns "0".
+            Dim shinkokuIppanRow = If(shinkokuIppan.T_Shz10PerShinkokushoIppan.Rows.Count > 0, shinkokuIppan.T_Shz10PerShinkokushoIppan(0), Nothing)
 
             shinkokuKani = New Shz10PerShinkokushoKaniData
             shinkokuKani.Merge(ds)
-            Dim shinkokuKaniRow = shinkokuKani.T_Shz10PerShinkokushoKani(0)
+            Dim shinkokuKaniRow = If(shinkokuKani.T_Shz10PerShinkokushoKani.Rows.Count > 0, shinkokuKani.T_Shz10PerShinkokushoKani(0), Nothing)
 
 
             '本体情報の事務所の判定を行う
