@@ -169,6 +169,10 @@ Public Class frmShz10PerHonsokuInput
                 ppRow.NKijunkikanKazeiuriage = If(kazeiUriage Is DBNull.Value, kazeiUriage, Math.ToHalfAjust(CDec(kazeiUriage) / 1000, 0))
             End If
 
+            If ppRow.RowState = DataRowState.Detached Then
+                m_CommonDS.Shz10PerShinkokushoIppan.T_Shz10PerShinkokushoIppan.Rows.Add(ppRow)
+            End If
+
         Catch ex As Exception
             'エラーが発生した旨のエラーメッセージを表示。
             m_IsLoadError = True
@@ -222,6 +226,8 @@ Public Class frmShz10PerHonsokuInput
         Catch ex As Exception
             'エラーが発生した旨のエラーメッセージを表示。
             UIUtil.ShowErrorMessage("画面を閉じる時の処理でエラーが発生しました。", ex, MessageBoxButtons.OK, MessageBoxIcon.Error, False)
+            ' The close is cancelled, so the form stays open with the input and the lock.
+            e.Cancel = True
 
         Finally
             '排他エラーの時、または、キャンセルフラグがたっていたら排他解除処理はしない
