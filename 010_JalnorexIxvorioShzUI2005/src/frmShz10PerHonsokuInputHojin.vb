@@ -114,6 +114,7 @@ Public Class frmShz10PerHonsokuInputHojin
             ' Row 0 is read only when it exists, because indexing an empty table would throw.
             If m_CommonDS.Shz10PerShinkokushoIppan.T_Shz10PerShinkokushoIppan.Count = 0 Then
                 shinkokushoIppan = m_CommonDS.Shz10PerShinkokushoIppan.T_Shz10PerShinkokushoIppan.NewT_Shz10PerShinkokushoIppanRow()
+                m_CommonDS.Shz10PerShinkokushoIppan.T_Shz10PerShinkokushoIppan.Rows.Add(shinkokushoIppan)
             Else
                 shinkokushoIppan = m_CommonDS.Shz10PerShinkokushoIppan.T_Shz10PerShinkokushoIppan(0)
             End If
@@ -276,9 +277,9 @@ Public Class frmShz10PerHonsokuInputHojin
             bLogic.SetData(Me.UserContext, m_CommonDS)
 
         Catch ex As Exception
-            ' An exception does not set e.Cancel, so the form still closes and Finally still
-            ' releases the lock.
+            ' An exception cancels the close, so the form stays open and Finally keeps the lock.
             UIUtil.ShowErrorMessage("画面を閉じる時の処理でエラーが発生しました。", ex, MessageBoxButtons.OK, MessageBoxIcon.Hand, False)
+            e.Cancel = True
         Finally
             ' Finally also runs after the Exit Sub statements above. The lock is released only
             ' if this screen holds it and the close was not cancelled. A cancelled close keeps
