@@ -76,7 +76,7 @@ Partial Public Class frmShz10PerShinkokushoKani
                 m_overWriteControler.Add(Me.txtNozeichiAddress2, rowKani.NNozeichiAddress2,
                                          HojinData.NAddress2, rowKani.NNozeichiAddressKbn)
                 m_overWriteControler.Add(Me.txtNozeichiTel, rowKani.NNozeichiTel,
-                                         UIUtil.SetTelText(HojinData.Tel1), rowKani.NNozeichiTelKbn)
+                                         UIUtil.SetTelText(HojinData.NTel1), rowKani.NNozeichiTelKbn)
             End If
 
             ' 屋号
