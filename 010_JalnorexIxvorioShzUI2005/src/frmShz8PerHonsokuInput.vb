@@ -194,6 +194,7 @@ Partial Public Class frmShz8PerHonsokuInput
             ' An empty table gets a new row instead of indexing (0), which would throw.
             If m_CommonDS.Shz8perShinkokushoIppan.T_Shz8perShinkokushoIppan.Count = 0 Then
                 shinkokushoIppan = m_CommonDS.Shz8perShinkokushoIppan.T_Shz8perShinkokushoIppan.NewT_Shz8perShinkokushoIppanRow()
+                m_CommonDS.Shz8perShinkokushoIppan.T_Shz8perShinkokushoIppan.Rows.Add(shinkokushoIppan)
             Else
                 shinkokushoIppan = m_CommonDS.Shz8perShinkokushoIppan.T_Shz8perShinkokushoIppan(0)
             End If
@@ -268,9 +269,10 @@ Partial Public Class frmShz8PerHonsokuInput
             gw.SetData(UserContext, m_CommonDS)
 
         Catch ex As Exception
-            ' After an error the close is not cancelled, so the form closes without a
-            ' completed save and the lock is still released.
+            ' After an error the close is cancelled, so the form stays open with the unsaved
+            ' data and keeps the lock.
             UIUtil.ShowErrorMessage("画面を閉じる時の処理でエラーが発生しました。", ex, MessageBoxButtons.OK, MessageBoxIcon.Hand, False)
+            e.Cancel = True
         Finally
             ' The lock is released only if it was obtained and the close is going ahead.
             If MyBase.IsRegistExclusionError = False And e.Cancel = False Then
