@@ -122,6 +122,9 @@ Partial Public Class frmShz8PerHonsokuInputHojin
             If shinkokushoIppan.IsKijunkikanKazeiuriageNull() Then
                 shinkokushoIppan.NKijunkikanKazeiuriage = GetKazeiUriage()
             End If
+            If shinkokushoIppan.RowState = System.Data.DataRowState.Detached Then
+                m_CommonDS.Shz8perShinkokushoIppan.T_Shz8perShinkokushoIppan.Rows.Add(shinkokushoIppan)
+            End If
 
         Catch ex As Exception
             ' The flag is set before CloseMe so the Closing this raises does not save.
@@ -176,9 +179,10 @@ Partial Public Class frmShz8PerHonsokuInputHojin
 
         Catch ex As Exception
             UIUtil.ShowErrorMessage("画面を閉じる時の処理でエラーが発生しました。", ex, MessageBoxButtons.OK, MessageBoxIcon.Hand, False)
+            e.Cancel = True
         Finally
-            ' The lock is released only when it was obtained and the close was not cancelled,
-            ' including after a logged error.
+            ' The lock is released only when it was obtained and the close was not cancelled;
+            ' an error cancels the close.
             If MyBase.IsRegistExclusionError = False And e.Cancel = False Then
                 ReleaseExclusion()
             End If
