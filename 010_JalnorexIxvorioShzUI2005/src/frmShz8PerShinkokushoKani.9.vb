@@ -59,7 +59,7 @@ Partial Public Class frmShz8PerShinkokushoKani
                     optNozeichiAddressInyoMotoKbn1.Checked = True
                     shzOverWriteControler.Add(txtNozeichiAddress1, .NNozeichiAddress1, KomonsakiInfo.NAddress1, .NNozeichiAddressKbn)
                     shzOverWriteControler.Add(txtNozeichiAddress2, .NNozeichiAddress2, KomonsakiInfo.NAddress2, .NNozeichiAddressKbn)
-                    shzOverWriteControler.Add(txtNozeichiTel, .NNozeichiTel, UIUtil.SetTelText(KomonsakiInfo.Tel1), .NNozeichiTelKbn)
+                    shzOverWriteControler.Add(txtNozeichiTel, .NNozeichiTel, UIUtil.SetTelText(KomonsakiInfo.NTel1), .NNozeichiTelKbn)
                 End If
 
                 '納税地フリガナ
