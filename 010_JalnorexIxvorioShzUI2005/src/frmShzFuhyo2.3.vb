@@ -148,6 +148,9 @@ Partial Public Class frmShzFuhyo2
                 If Me.ActiveControl Is Me.txtKazeiUriagegaku Then
                     Me.txtKazeiUriagegaku.ForeColor = Me.txtKazeiUriagegaku.FocusForeColor
                     Me.txtKazeiUriagegaku.BackColor = Me.txtKazeiUriagegaku.FocusBackColor
+                ElseIf Me.ActiveControl Is Me.txtKazeiSiharaiTaika Then
+                    Me.txtKazeiSiharaiTaika.ForeColor = Me.txtKazeiSiharaiTaika.FocusForeColor
+                    Me.txtKazeiSiharaiTaika.BackColor = Me.txtKazeiSiharaiTaika.FocusBackColor
                 End If
 
                 If fuhyo2Row.IsFhyo2Kingaku1Null Then
