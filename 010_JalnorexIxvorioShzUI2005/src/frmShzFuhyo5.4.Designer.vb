@@ -438,7 +438,7 @@ Partial Public Class frmShzFuhyo5
         Me.txt5shuJigyoWariai.DisplayFormat = New GrapeCity.Win.Input.NumberDisplayFormat("##0.0", "", "", "-", "", "0", "")
         Me.txt5shuJigyoWariai.DropDown = New GrapeCity.Win.Input.DropDown(CType(0, GrapeCity.Win.Input.ButtonPosition), False, CType(0, GrapeCity.Win.Input.Visibility), System.Windows.Forms.FlatStyle.System)
         Me.txt5shuJigyoWariai.Font = New System.Drawing.Font("ＭＳ ゴシック", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-        Me.txt5shuJigyoWariai.Format = New GrapeCity.Win.Input.NumberDisplayFormat("###.0", "", "", "-", "", "0", "")
+        Me.txt5shuJigyoWariai.Format = New GrapeCity.Win.Input.NumberDisplayFormat("##0.0", "", "", "-", "", "0", "")
         Me.txt5shuJigyoWariai.ImeMode = System.Windows.Forms.ImeMode.Off
         Me.txt5shuJigyoWariai.Location = New System.Drawing.Point(431, 437)
         Me.txt5shuJigyoWariai.MaxValue = New Decimal(New Integer() {9999, 0, 0, 65536})
