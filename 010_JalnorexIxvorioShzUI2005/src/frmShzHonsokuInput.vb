@@ -10,6 +10,7 @@ Imports Jalnorex.Ixvorio.Framework.Data
 #Region "排他制御用変数"
     Private exParam As ExclusionResultData.ExclusionParameters
     Private IsExclusionError As Boolean = False
+    Private IsLoadError As Boolean = False
 #End Region
 
 #Region "フォームロード時に、データ取得"
@@ -94,6 +95,7 @@ Imports Jalnorex.Ixvorio.Framework.Data
             Else
 
                 row = ShinkokushoIppanData.T_ShzShinkokushoIppan.NewT_ShzShinkokushoIppanRow
+                ShinkokushoIppanData.T_ShzShinkokushoIppan.Rows.Add(row)
 
             End If
 
@@ -179,9 +181,11 @@ Imports Jalnorex.Ixvorio.Framework.Data
 
         Catch ex As Exception
 
-            ' After a load error the form stays open, and any lock taken above is held until the
-            ' form closes.
+            ' After a load error the form closes without saving, and any lock taken above is
+            ' released then.
+            IsLoadError = True
             UIUtil.ShowErrorMessage("画面をロードする時の処理でエラーが発生しました。", ex, MessageBoxButtons.OK, MessageBoxIcon.Hand, False)
+            Me.CloseMe()
 
         End Try
 
@@ -198,7 +202,7 @@ Imports Jalnorex.Ixvorio.Framework.Data
 
             ' Exit Sub inside the Try still runs the Finally block, so ExclusionRelease is reached
             ' here too; it checks the lock state before it releases anything.
-            If IsExclusionError Then
+            If IsExclusionError OrElse IsLoadError Then
                 Exit Sub
             End If
 
@@ -239,12 +243,15 @@ Imports Jalnorex.Ixvorio.Framework.Data
         Catch ex As Exception
 
             UIUtil.ShowErrorMessage("画面を閉じる時の処理でエラーが発生しました。", ex, MessageBoxButtons.OK, MessageBoxIcon.Hand, False)
+            e.Cancel = True
 
         Finally
 
             ' This runs on every path out of the Try, including the early Exit Sub lines and
-            ' errors, so the lock taken at load is handled each time a close is attempted.
-            ExclusionRelease()
+            ' errors, so the lock taken at load is handled each time the form actually closes.
+            If Not e.Cancel Then
+                ExclusionRelease()
+            End If
 
         End Try
 
