@@ -17,6 +17,11 @@ Public Class frmShzKaniInput
     ''' </summary>
     Dim IsExclusionError As Boolean = False
 
+    ''' <summary>
+    ''' Set when Load fails; Load then closes the form and Closing skips saving.
+    ''' </summary>
+    Dim IsLoadError As Boolean = False
+
     Public Sub New()
         MyBase.New()
         InitializeComponent()
@@ -82,9 +87,9 @@ Public Class frmShzKaniInput
                 If .T_ShzShinkokushoKani.Count > 0 Then
                     shzshinkokushoKaniRow = .T_ShzShinkokushoKani.Item(0)
                 Else
-                    ' The new row is not yet in the table; the pre-fill below writes into this row
-                    ' only.
+                    ' The new row is added to the table so the pre-fill below is kept.
                     shzshinkokushoKaniRow = .T_ShzShinkokushoKani.NewT_ShzShinkokushoKaniRow
+                    .T_ShzShinkokushoKani.Rows.Add(shzshinkokushoKaniRow)
                 End If
 
                 ' Bank details are copied only when both name and account number are empty, so a
@@ -153,8 +158,10 @@ Public Class frmShzKaniInput
             Next
 
         Catch ex As Exception
-            ' After a load error the form stays open with whatever was loaded before the failure.
+            ' After a load error the form closes without saving what was loaded before the failure.
+            IsLoadError = True
             UIUtil.ShowErrorMessage("画面をロードする時の処理でエラーが発生しました。", ex, MessageBoxButtons.OK, MessageBoxIcon.Hand, False)
+            CloseMe()
         End Try
     End Sub
 
@@ -162,15 +169,15 @@ Public Class frmShzKaniInput
         Try
             ' This return also passes through the Finally block, so ExclusionRelease runs even
             ' when registration failed.
-            If IsExclusionError Then
+            If IsExclusionError OrElse IsLoadError Then
                 Return
             End If
             '---<Override>-----------------------------------------------------begin
             ExecAutoCalcAll()
             'ページがPageCloseをオーバーライドしている場合
             If TypeOf CurrentPage Is frmShzTreePageBase Then
-                ' Returning True from PageClose keeps the form open, but the Finally block still
-                ' runs ExclusionRelease on this return.
+                ' Returning True from PageClose keeps the form open, and the Finally block then
+                ' keeps the lock.
                 If DirectCast(CurrentPage, frmShzTreePageBase).PageClose() Then
                     e.Cancel = True
                     Return
@@ -184,9 +191,12 @@ Public Class frmShzKaniInput
 
         Catch ex As Exception
             UIUtil.ShowErrorMessage("画面を閉じる時の処理でエラーが発生しました。", ex, MessageBoxButtons.OK, MessageBoxIcon.Hand, False)
+            e.Cancel = True
         Finally
-            ' Runs on every exit path of Closing, including cancel and error.
-            ExclusionRelease()
+            ' Runs on every exit path of Closing except a cancelled close, an error included.
+            If Not e.Cancel Then
+                ExclusionRelease()
+            End If
         End Try
     End Sub
 
