@@ -15,6 +15,8 @@ Public Class frmShzKaniInputHojin
     Private exParam As ExclusionResultData.ExclusionParameters
     ''排他エラーフラグ
     Private IsExclusionError As Boolean = False
+    ''ロードエラーフラグ
+    Private IsLoadError As Boolean = False
 #End Region
 #Region "コンストラクタ"
     Public Sub New()
@@ -66,6 +68,7 @@ Public Class frmShzKaniInputHojin
                 ' When the table is empty, the defaults below are written to a new row from
                 ' NewT_ShzShinkokushoKaniRow.
                 rowSK = dtShinkokusho.T_ShzShinkokushoKani.NewT_ShzShinkokushoKaniRow()
+                dtShinkokusho.T_ShzShinkokushoKani.Rows.Add(rowSK)
             End If
             '金融機関が未入力の場合、公租公課データの納税地銀行の内容を流し込む
             If rowSK.IsBankNameNull AndAlso rowSK.IsKozaBangoNull Then
@@ -121,6 +124,8 @@ Public Class frmShzKaniInputHojin
 
         Catch ex As Exception
             UIUtil.ShowErrorMessage("画面をロードする時の処理でエラーが発生しました。", ex, MessageBoxButtons.OK, MessageBoxIcon.Hand, False)
+            IsLoadError = True
+            CloseMe()
         End Try
 
     End Sub
@@ -128,7 +133,7 @@ Public Class frmShzKaniInputHojin
 #Region "クロージング"
     Private Sub frmShzKaniInput_Closing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles Me.Closing
         Try
-            If IsExclusionError Then
+            If IsExclusionError OrElse IsLoadError Then
                 Exit Sub
             End If
             '自動計算の実行
@@ -146,9 +151,12 @@ Public Class frmShzKaniInputHojin
 
         Catch ex As Exception
             UIUtil.ShowErrorMessage("画面を閉じる時の処理でエラーが発生しました。", ex, MessageBoxButtons.OK, MessageBoxIcon.Hand, False)
+            e.Cancel = True
         Finally
-            ' This runs even when saving throws.
-            ExclusionRelease()
+            ' A save that throws cancels the close. The lock is kept then, and when another user holds it.
+            If Not IsExclusionError AndAlso Not e.Cancel Then
+                ExclusionRelease()
+            End If
         End Try
     End Sub
 #End Region
