@@ -467,7 +467,7 @@ Partial Public Class frmShzKanpuMeisaiHojin
         Me.txtKessangaku7.Shortcuts = New GrapeCity.Win.Input.ShortcutCollection(New String() {"Ctrl+Add", "Ctrl+Subtract", "Ctrl+Multiply", "Ctrl+Divide", "Enter", "Shift+Enter"}, New GrapeCity.Win.Input.KeyActions() {CType(1024, GrapeCity.Win.Input.KeyActions), CType(1024, GrapeCity.Win.Input.KeyActions), CType(1024, GrapeCity.Win.Input.KeyActions), CType(1024, GrapeCity.Win.Input.KeyActions), GrapeCity.Win.Input.KeyActions.NextControl, GrapeCity.Win.Input.KeyActions.PreviousControl})
         Me.txtKessangaku7.Size = New System.Drawing.Size(165, 25)
         Me.txtKessangaku7.Spin = New GrapeCity.Win.Input.Spin(0, 1, True, True, GrapeCity.Win.Input.ButtonPosition.Inside, False, GrapeCity.Win.Input.Visibility.NotShown, System.Windows.Forms.FlatStyle.System)
-        Me.txtKessangaku7.TabIndex = 12
+        Me.txtKessangaku7.TabIndex = 11
         Me.txtKessangaku7.TextVAlign = GrapeCity.Win.Input.AlignVertical.Middle
         Me.txtKessangaku7.Value = Nothing
         '
