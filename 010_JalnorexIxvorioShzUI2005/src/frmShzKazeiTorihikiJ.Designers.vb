@@ -16,7 +16,7 @@ Partial Public Class frmShzKazeiTorihikiJ
         Me.txtSyomohinhiA.Font = New System.Drawing.Font("ＭＳ ゴシック", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.txtSyomohinhiA.Format = New GrapeCity.Win.Input.NumberDisplayFormat("##,###,###,###,###", "", "", "-", "", "0", "")
         Me.txtSyomohinhiA.ImeMode = System.Windows.Forms.ImeMode.Off
-        Me.txtSyomohinhiA.Location = New System.Drawing.Point(219, 375)
+        Me.txtSyomohinhiA.Location = New System.Drawing.Point(219, 399)
         Me.txtSyomohinhiA.MaxValue = New Decimal(New Integer() {276447231, 23283, 0, 0})
         Me.txtSyomohinhiA.MinValue = New Decimal(New Integer() {276447231, 23283, 0, -2147483648})
         Me.txtSyomohinhiA.Name = "txtSyomohinhiA"
