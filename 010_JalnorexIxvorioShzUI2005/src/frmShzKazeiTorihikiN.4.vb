@@ -68,12 +68,11 @@ Partial Public Class frmShzKazeiTorihikiN
             'NogyoKazei2JigyoA
             'NogyoKazei2JigyoB
             txtKajiSyohiC.Value = ShzNullReplace.NDec(NogyoKazeiRow.Item("NogyoKazei2KajiC"), False)
-            ' Unlike the lines around it, this reads the typed property, which raises
-            ' StrongTypingException when the column is DBNull. NogyoKazei2JigyoC must therefore
-            ' hold a value, or a column default, whenever this page is shown, including for the
-            ' new empty row made above. NogyoKazei17C, which fills txtDoryokukonetuhiC further
-            ' down, is read the same way.
-            txtJigyoSyohiC.Value = .NogyoKazei2JigyoC
+            ' Like the lines around it, this reads the column by name, so a DBNull value in
+            ' NogyoKazei2JigyoC is handled by NDec rather than the typed property. This also
+            ' covers the new empty row made above. NogyoKazei17C, which fills
+            ' txtDoryokukonetuhiC further down, is read the same way.
+            txtJigyoSyohiC.Value = ShzNullReplace.NDec(NogyoKazeiRow.Item("NogyoKazei2JigyoC"), False)
             'NogyoKazei3A
             'NogyoKazei3B
             txtZatsushunyuC.Value = ShzNullReplace.NDec(NogyoKazeiRow.Item("NogyoKazei3C"), False)
@@ -98,7 +97,7 @@ Partial Public Class frmShzKazeiTorihikiN
             txtSyozairyohiC.Value = ShzNullReplace.NDec(NogyoKazeiRow.Item("NogyoKazei15C"), False)
             txtShuzenhiC.Value = ShzNullReplace.NDec(NogyoKazeiRow.Item("NogyoKazei16C"), False)
             'NogyoKazei17A
-            txtDoryokukonetuhiC.Value = .NogyoKazei17C
+            txtDoryokukonetuhiC.Value = ShzNullReplace.NDec(NogyoKazeiRow.Item("NogyoKazei17C"), False)
             'NogyoKazei17B
             txtSagyoiryohiC.Value = ShzNullReplace.NDec(NogyoKazeiRow.Item("NogyoKazei18C"), False)
             ' On several expense lines the third field is B rather than C, for example
