@@ -94,7 +94,12 @@ Partial Public Class frmShzKentouInput
                     data.ShzKentoInfoData = Me.SetKentoInfo()
 
                     ' Both the period figures and the review notes go in one SetData call.
-                    logic.SetData(UserContext, data)
+                    Try
+                        logic.SetData(UserContext, data)
+                    Catch
+                        e.Cancel = True
+                        Throw
+                    End Try
 
                 Else
                     '入力チェックNg
@@ -104,14 +109,16 @@ Partial Public Class frmShzKentouInput
             ' Runs on every close, including when Load failed or the save was skipped. Each lock
             ' is checked and released on its own, so the result for the client lock does not
             ' decide whether the accounting-system lock is released.
-            Dim exController As New ExclusionController
-            Dim rtn As ExclusionResultData = exController.ExclusionCheck(UserContext, exParam, ExclusionResultData.ExclusionLevel.None, False)
-            If rtn.CheckResult = False Then 'Okだった場合の情報
-                exController.ExclusionRelease(UserContext, exParam, True)   '解除処理
-            End If
-            rtn = exController.ExclusionCheck(UserContext, exZaiParam, ExclusionResultData.ExclusionLevel.None, False)
-            If rtn.CheckResult = False Then 'Okだった場合の情報
-                exController.ExclusionRelease(UserContext, exZaiParam, True)   '解除処理
+            If Not e.Cancel Then
+                Dim exController As New ExclusionController
+                Dim rtn As ExclusionResultData = exController.ExclusionCheck(UserContext, exParam, ExclusionResultData.ExclusionLevel.None, False)
+                If rtn.CheckResult = False Then 'Okだった場合の情報
+                    exController.ExclusionRelease(UserContext, exParam, True)   '解除処理
+                End If
+                rtn = exController.ExclusionCheck(UserContext, exZaiParam, ExclusionResultData.ExclusionLevel.None, False)
+                If rtn.CheckResult = False Then 'Okだった場合の情報
+                    exController.ExclusionRelease(UserContext, exZaiParam, True)   '解除処理
+                End If
             End If
 
         Catch ex As Pap05InvalidOperationException
@@ -204,6 +211,7 @@ Partial Public Class frmShzKentouInput
                 '納期数が無い場合
                 '却下、処理中断
                 ShzUICommon.ShowErrorMessage(Me, "Shz_Err_NotFoundKisu")
+                isExclusionErr = True
                 Me.Close()
                 Exit Sub
             End If
