@@ -314,11 +314,13 @@ Public Class frmShzKojInyoShiji
             Dim wkBunriYm As DateTime
             Dim KakuteishinkokuDt As DateTime
             Dim dt As DataTable = shoriKbnDS.M_CmmKomonsakiShoriKbn
+            Dim kojUseFlg As Boolean = False
             ' Takes the first Koj row. With no Koj row, wkBunriYm keeps the DateTime default (year
             ' 1), so the year check fails.
             For Each dr As DataRow In dt.Rows
                 If CStr(dr("SubSystemID")) = "Koj" Then
                     wkBunriYm = CDate(dr("FromJigyoNendo"))
+                    kojUseFlg = NBool(dr("SubSystemUseFlg"))
                     Exit For
                 End If
             Next
@@ -346,7 +348,7 @@ Public Class frmShzKojInyoShiji
             End If
 
             '個人システムを使用しない場合
-            If shoriKbnDS.M_CmmKomonsakiShoriKbn.Count = 0 OrElse shoriKbnDS.M_CmmKomonsakiShoriKbn(0).SubSystemUseFlg = False Then
+            If kojUseFlg = False Then
                 ShzUICommon.ShowErrorMessage(Me, "Shz_Err_NotUseKoj")
                 ClearKomonsaki(shurui)
                 Return False
@@ -650,9 +652,8 @@ Public Class frmShzKojInyoShiji
 
         Dim kojInyoShijiGW As ShzKojInyoShijiBusinessLogicGW = New ShzKojInyoShijiBusinessLogicGW()
         Dim kojInyoShijiResult As ShzKojInyoShijiResultData = kojInyoShijiGW.GetKomonsakiShoriKbn(UserContext, jimushoID, naibuID)
-        ' Requires more than one ShoriKbn row, so a client with a single row, even a Koj row,
-        ' returns False.
-        If kojInyoShijiResult.ShzKojInyoShijiData.Tables(0).Rows.Count > 1 Then
+        ' Requires at least one ShoriKbn row; a client with no rows returns False.
+        If kojInyoShijiResult.ShzKojInyoShijiData.Tables(0).Rows.Count > 0 Then
             For Each row As System.Data.DataRow In kojInyoShijiResult.ShzKojInyoShijiData.Tables(0).Rows
                 If NStr(row("SubSystemID"), False) = "Koj" Then
                     Dim jigyoNendo As DateTime = UserContext.Komonsaki.FromJigyoNendo
