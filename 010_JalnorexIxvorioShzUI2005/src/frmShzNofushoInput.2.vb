@@ -83,8 +83,8 @@ Partial Public Class frmShzNofushoInput
     ''' <param name="e"></param>
     ''' <remarks></remarks>
     Private Sub frmShzNofushoInput_Closing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles Me.Closing
-        ' The data is saved on every close unless the lock failed. An error is shown, but the
-        ' close is not cancelled, and the lock release still runs in Finally.
+        ' The data is saved on every close unless the lock failed. If saving the loaded data fails,
+        ' an error is shown and the close is cancelled, so the lock is kept while the form stays open.
         Try
             ' 排他制御エラーの場合
             If IsExclusionError Then
@@ -101,9 +101,12 @@ Partial Public Class frmShzNofushoInput
 
         Catch ex As Exception
             UIUtil.ShowErrorMessage("画面を閉じる時の処理でエラーが発生しました。", ex, MessageBoxButtons.OK, MessageBoxIcon.Error)
+            e.Cancel = m_ResultDS IsNot Nothing
         Finally
             ' 排他制御解除
-            ExclusionRelease()
+            If Not e.Cancel Then
+                ExclusionRelease()
+            End If
 
         End Try
     End Sub
