@@ -115,6 +115,7 @@ Partial Public Class frmShzShinkokushoIppan
                     Else
                         .IppanKingaku1 = CDec(txtKazeihyojungaku.Value)
                     End If
+                    .IppanKingaku1Kbn = txtKazeihyojungaku.IsOverWrite
 
                 End If
 
