@@ -42,7 +42,7 @@ Partial Public Class frmShzShinkokushoKani : Inherits frmShzTreePageBase
                 .NozeichiAddress1 = txtNozeiti1.Text
                 .NozeichiAddressKbn = txtNozeiti1.IsOverWrite
                 .NozeichiAddress2 = txtNozeiti2.Text
-                .NozeichiAddressKbn = txtNozeiti2.IsOverWrite
+                .NozeichiAddressKbn = txtNozeiti1.IsOverWrite OrElse txtNozeiti2.IsOverWrite
                 .YagoFurigana = txtMeishoFrigana.Text
                 .YagoFuriganaKbn = txtMeishoFrigana.IsOverWrite
                 .Yago = txtMeisho.Text
