@@ -169,10 +169,11 @@ Partial Public Class frmShzShireKojoMeisaiHojin
 				With m_CommonDS.ShzMainKazeiShiireData.T_ShzMainKazeiShiire.Item(0)
 					txtShisanShurui1.Text = NStr(.Item("ShisanShurui"))
 
-					' The date field is written only when a date is stored. Unlike the price
-					' field below, it is not cleared on null.
+					' The date field is cleared on null, like the price field below.
 					If Not .IsShutokuDateNull Then
 						txtShutokuNengappi1.DBValue = .Item("ShutokuDate")
+					Else
+						txtShutokuNengappi1.DBValue = DBNull.Value
 					End If
 					If .IsShutokuKakakuNull Then
 						txtTorihikiKingaku1.Clear()
@@ -190,6 +191,8 @@ Partial Public Class frmShzShireKojoMeisaiHojin
 
 					If Not .IsShutokuDateNull Then
 						txtShutokuNengappi2.DBValue = .Item("ShutokuDate")
+					Else
+						txtShutokuNengappi2.DBValue = DBNull.Value
 					End If
 					If .IsShutokuKakakuNull Then
 						txtTorihikiKingaku2.Clear()
@@ -207,6 +210,8 @@ Partial Public Class frmShzShireKojoMeisaiHojin
 
 					If Not .IsShutokuDateNull Then
 						txtShutokuNengappi3.DBValue = .Item("ShutokuDate")
+					Else
+						txtShutokuNengappi3.DBValue = DBNull.Value
 					End If
 					If .IsShutokuKakakuNull Then
 						txtTorihikiKingaku3.Clear()
@@ -224,6 +229,8 @@ Partial Public Class frmShzShireKojoMeisaiHojin
 
 					If Not .IsShutokuDateNull Then
 						txtShutokuNengappi4.DBValue = .Item("ShutokuDate")
+					Else
+						txtShutokuNengappi4.DBValue = DBNull.Value
 					End If
 					If .IsShutokuKakakuNull Then
 						txtTorihikiKingaku4.Clear()
@@ -241,6 +248,8 @@ Partial Public Class frmShzShireKojoMeisaiHojin
 
 					If Not .IsShutokuDateNull Then
 						txtShutokuNengappi5.DBValue = .Item("ShutokuDate")
+					Else
+						txtShutokuNengappi5.DBValue = DBNull.Value
 					End If
 					If .IsShutokuKakakuNull Then
 						txtTorihikiKingaku5.Clear()
@@ -258,6 +267,8 @@ Partial Public Class frmShzShireKojoMeisaiHojin
 
 					If Not .IsShutokuDateNull Then
 						txtShutokuNengappi6.DBValue = .Item("ShutokuDate")
+					Else
+						txtShutokuNengappi6.DBValue = DBNull.Value
 					End If
 					If .IsShutokuKakakuNull Then
 						txtTorihikiKingaku6.Clear()
@@ -275,6 +286,8 @@ Partial Public Class frmShzShireKojoMeisaiHojin
 
 					If Not .IsShutokuDateNull Then
 						txtShutokuNengappi7.DBValue = .Item("ShutokuDate")
+					Else
+						txtShutokuNengappi7.DBValue = DBNull.Value
 					End If
 					If .IsShutokuKakakuNull Then
 						txtTorihikiKingaku7.Clear()
@@ -292,6 +305,8 @@ Partial Public Class frmShzShireKojoMeisaiHojin
 
 					If Not .IsShutokuDateNull Then
 						txtShutokuNengappi8.DBValue = .Item("ShutokuDate")
+					Else
+						txtShutokuNengappi8.DBValue = DBNull.Value
 					End If
 					If .IsShutokuKakakuNull Then
 						txtTorihikiKingaku8.Clear()
@@ -309,6 +324,8 @@ Partial Public Class frmShzShireKojoMeisaiHojin
 
 					If Not .IsShutokuDateNull Then
 						txtShutokuNengappi9.DBValue = .Item("ShutokuDate")
+					Else
+						txtShutokuNengappi9.DBValue = DBNull.Value
 					End If
 					If .IsShutokuKakakuNull Then
 						txtTorihikiKingaku9.Clear()
@@ -326,6 +343,8 @@ Partial Public Class frmShzShireKojoMeisaiHojin
 
 					If Not .IsShutokuDateNull Then
 						txtShutokuNengappi10.DBValue = .Item("ShutokuDate")
+					Else
+						txtShutokuNengappi10.DBValue = DBNull.Value
 					End If
 					If .IsShutokuKakakuNull Then
 						txtTorihikiKingaku10.Clear()
