@@ -220,19 +220,23 @@ Public Class frmShzTeiFukusuOut
         Dim visControl As frmShzKomonsakiSelect
         visControl = New frmShzKomonsakiSelect()
         visControl.IsMultiSelectMode = True
-        ' The dialog is disposed only after its selection has been copied into the list.
-        Dim rsl As DialogResult = FormController.Instance.ShowDialog(visControl, Me, Nothing)
-        If rsl = Windows.Forms.DialogResult.OK Then
-            '出力顧問先一覧に設定
-            Me.SetKomonsakiList(visControl.KomonsakiSelectCollection)
-            ' This must run before usedNaibuIDList is extended below. Otherwise every client just
-            ' selected would count as already handled and no copies would be zeroed.
-            Me.SetHojinReiwa5nen10gatsuKaiseiSetValue(visControl.KomonsakiSelectCollection)
-            For i As Integer = 0 To visControl.KomonsakiSelectCollection.Count - 1
-                usedNaibuIDList.Add(visControl.KomonsakiSelectCollection.GetKomonsakiSelectData(i).Komonsaki.NaibuID)
-            Next
-        End If
-        visControl.Dispose()
+        ' The dialog is disposed after its selection has been copied into the list, or when that fails.
+        Dim rsl As DialogResult
+        Try
+            rsl = FormController.Instance.ShowDialog(visControl, Me, Nothing)
+            If rsl = Windows.Forms.DialogResult.OK Then
+                '出力顧問先一覧に設定
+                Me.SetKomonsakiList(visControl.KomonsakiSelectCollection)
+                ' This must run before usedNaibuIDList is extended below. Otherwise every client just
+                ' selected would count as already handled and no copies would be zeroed.
+                Me.SetHojinReiwa5nen10gatsuKaiseiSetValue(visControl.KomonsakiSelectCollection)
+                For i As Integer = 0 To visControl.KomonsakiSelectCollection.Count - 1
+                    usedNaibuIDList.Add(visControl.KomonsakiSelectCollection.GetKomonsakiSelectData(i).Komonsaki.NaibuID)
+                Next
+            End If
+        Finally
+            visControl.Dispose()
+        End Try
 
         Return rsl
 
