@@ -401,7 +401,7 @@ Public Class frmShzTeiOut
     ''' <remarks></remarks>
     Private Sub SetGroupList()
 
-        Dim masterPrintPattern As String
+        Dim masterPrintPattern As String = String.Empty
         Dim dm As GeneralDataHolder = Me.DataHolder
         Try
             If dm IsNot Nothing Then
