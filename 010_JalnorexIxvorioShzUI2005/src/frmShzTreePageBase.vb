@@ -96,7 +96,7 @@ Public Class frmShzTreePageBase
         Catch ex As ArgumentException
             ' Only ArgumentException is handled here; it is treated as an oversized entry and
             ' focus returns to the editor.
-            CType(sender, JalnorexNumericEditor).Focus()
+            CType(sender, Control).Focus()
             UIUtil.ShowErrorMessage("入力された値が大きすぎます。", MessageBoxButtons.OK, MessageBoxIcon.Error, False)
         Finally
             ' Reset in Finally so the flag is never left set after an exception.
@@ -265,7 +265,7 @@ Public Class frmShzTreePageBase
             Using frm As New Jalnorex.Ixvorio.Common.UI.frmCmmTorihikisakiSelect
 
                 'インボイス登録番号
-                If Not meisai.shtKanpuShisan.Controller.GetDBValue(New GrapeCity.Win.ElTabelle.Position(ColIndex_TORIHIKISAKI_NO, meisai.shtKanpuShisan.ActivePosition.Row)) Is "" Then
+                If NullReplace.NStr(meisai.shtKanpuShisan.Controller.GetDBValue(New GrapeCity.Win.ElTabelle.Position(ColIndex_TORIHIKISAKI_NO, meisai.shtKanpuShisan.ActivePosition.Row))) <> "" Then
                     ' The sheet stores the number without the "T", which is added for the
                     ' dialog and stripped again when the selection is written back.
                     frm.InvoiceNumber = "T" + NullReplace.NStr(meisai.shtKanpuShisan.Controller.GetDBValue(New GrapeCity.Win.ElTabelle.Position(ColIndex_TORIHIKISAKI_NO, meisai.shtKanpuShisan.ActivePosition.Row)))
