@@ -123,6 +123,7 @@ Public Class frmShzV272HonsokuInput
       ' An empty table yields a new row instead of index 0, which avoids an index error.
       If m_CommonDS.ShzV272ShinkokushoIppan.T_ShzV272ShinkokushoIppan.Count() = 0 Then
         shz272Shinkokusho = m_CommonDS.ShzV272ShinkokushoIppan.T_ShzV272ShinkokushoIppan.NewT_ShzV272ShinkokushoIppanRow
+        m_CommonDS.ShzV272ShinkokushoIppan.T_ShzV272ShinkokushoIppan.Rows.Add(shz272Shinkokusho)
       Else
         shz272Shinkokusho = m_CommonDS.ShzV272ShinkokushoIppan.T_ShzV272ShinkokushoIppan(0)
       End If
@@ -185,11 +186,12 @@ Public Class frmShzV272HonsokuInput
       service.SetData(Me.UserContext, m_CommonDS)
 
     Catch ex As Exception
-      ' A save error is only reported. Cancel stays false, so the form still closes and the lock
-      ' is released without the data being saved.
+      ' A save error is reported and cancels the close, so the form stays open with the unsaved
+      ' data and keeps the lock.
       Framework.UI.UIUtil.ShowErrorMessage("画面を閉じる時の処理でエラーが発生しました。", ex, _
       System.Windows.Forms.MessageBoxButtons.OK, _
       System.Windows.Forms.MessageBoxIcon.Error, False)
+      e.Cancel = True
     Finally
       ' The lock is released only when it was obtained and the close goes ahead; a cancelled close
       ' keeps the record locked.
