@@ -15,7 +15,7 @@ Partial Public Class frmShzV272KazeiKeisanNogyo
         Me.txtNogyoKazei25B.DropDown = New GrapeCity.Win.Input.DropDown(GrapeCity.Win.Input.ButtonPosition.[Default], False, GrapeCity.Win.Input.Visibility.NotShown, System.Windows.Forms.FlatStyle.System)
         Me.txtNogyoKazei25B.Font = New System.Drawing.Font("ＭＳ ゴシック", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.txtNogyoKazei25B.Format = New GrapeCity.Win.Input.NumberFormat("##,###,###,###,###", "", "", "-", "", "", "")
-        Me.txtNogyoKazei25B.Location = New System.Drawing.Point(380, 645)
+        Me.txtNogyoKazei25B.Location = New System.Drawing.Point(382, 647)
         Me.txtNogyoKazei25B.MaxValue = New Decimal(New Integer() {276447231, 23283, 0, 0})
         Me.txtNogyoKazei25B.MinValue = New Decimal(New Integer() {276447231, 23283, 0, -2147483648})
         Me.txtNogyoKazei25B.Name = "txtNogyoKazei25B"
