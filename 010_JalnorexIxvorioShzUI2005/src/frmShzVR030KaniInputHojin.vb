@@ -40,6 +40,7 @@ Public Class frmShzVR030KaniInputHojin
             If IsRegistExclusionError Then
                 ' HasExclusion stays False here, so the Closing handler does not release a lock
                 ' this form never took.
+                IsFormOpenException = True
                 CloseMe()
                 Return
             End If
@@ -94,9 +95,9 @@ Public Class frmShzVR030KaniInputHojin
             SaveDBPageData()
 
         Catch ex As Exception
-            ' An error while saving does not cancel the close, so the form closes and the lock is
-            ' still released.
+            ' An error while saving cancels the close, so the form stays open and keeps the lock.
             UIUtil.ShowErrorMessage("画面を閉じる時の処理でエラーが発生しました。", ex, MessageBoxButtons.OK, MessageBoxIcon.Hand, False)
+            e.Cancel = True
         Finally
             ' The lock is released only when the form really closes and this form took it.
             If Not e.Cancel AndAlso HasExclusion Then '画面を閉じる場合で排他があった場合
