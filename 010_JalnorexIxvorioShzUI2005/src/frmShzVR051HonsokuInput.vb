@@ -83,10 +83,11 @@ Public Class frmShzVR051HonsokuInput : Inherits frmShzTreeInputBase
             SaveDBPageData()
         Catch ex As Exception
             UIUtil.ShowErrorMessage("画面を閉じる時の処理でエラーが発生しました。", ex, MessageBoxButtons.OK, MessageBoxIcon.Error, False)
+            e.Cancel = True
         Finally
             ' The lock is released only when the close goes ahead and this form holds it. A
             ' cancelled close keeps the lock while the form stays open. A save that throws is
-            ' reported, e.Cancel stays False, and the close and release still proceed.
+            ' reported and cancels the close, so the form stays open and keeps the lock.
             If e.Cancel = False AndAlso HasExclusion = True Then
                 ReleaseExclusion()
             End If
