@@ -45,7 +45,7 @@ Partial Public Class frmShzVR051ShinkokushoIppan
                 m_overWriteControler.Add(txtNozeichiAddressFurigana2, info.NNozeichiAddressFurigana2 _
                             , komonsakiInfo.NAddressFurigana2, info.NNozeichiAddressFuriganaKbn)
                 m_overWriteControler.Add(txtNozeichiTel, info.NNozeichiTel _
-                            , UIUtil.SetTelText(komonsakiInfo.Tel1), info.NNozeichiTelKbn)
+                            , UIUtil.SetTelText(komonsakiInfo.NTel1), info.NNozeichiTelKbn)
 
             ElseIf "0".Equals(info.NozeichiAddressInyoMotoKbn) Then
 
