@@ -172,6 +172,7 @@ Partial Public Class frmShzVR051ShinkokushoKani
             ' Until the loading flag is set, selection changes leave the branch, deposit type and
             ' account number as they are, so values shown during load are not overwritten.
             If m_isFinishedLoading = False Then Return
+            If cboBankName.SelectedItem Is Nothing Then Return
 
             ' Only the first row matching the selected BankID is used; with no match every
             ' bank-related field keeps its previous value.
