@@ -229,6 +229,7 @@ Public Class frmShzVR051YoshikiSelect
 
         Catch ex As Exception
             UIUtil.ShowErrorMessage("画面を閉じる時の処理でエラーが発生しました。", ex, MessageBoxButtons.OK, MessageBoxIcon.Hand, False)
+            e.Cancel = True
         Finally
             If e.Cancel = False Then
                 '排他解除
@@ -951,8 +952,11 @@ Public Class frmShzVR051YoshikiSelect
                 Else
                     ' For periods starting after 2026/09/30 the 20% rule is forced off. Clearing
                     ' the box raises CheckedChanged, which runs this method once more with the box
-                    ' already clear.
-                    Me.chkNiwaritokureiKbn.Checked = False
+                    ' already clear and completes the layout there.
+                    If Me.chkNiwaritokureiKbn.Checked = True Then
+                        Me.chkNiwaritokureiKbn.Checked = False
+                        Exit Sub
+                    End If
                     Me.pnlNiwaritokureiKbn.Enabled = False
                 End If
                 '付表の様式選択エリアを表示する。
