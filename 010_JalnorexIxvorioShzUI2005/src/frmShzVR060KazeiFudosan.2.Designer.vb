@@ -15,7 +15,7 @@ Partial Public Class frmShzVR060KazeiFudosan
         'txtFudosanKazei13F
         '
         Me.txtFudosanKazei13F.Format = New GrapeCity.Win.Input.NumberDisplayFormat("##,###,###,###,##0", "", "", "-", "", "0", "0")
-        Me.txtFudosanKazei13F.Location = New System.Drawing.Point(892, 389)
+        Me.txtFudosanKazei13F.Location = New System.Drawing.Point(892, 429)
         Me.txtFudosanKazei13F.Name = "txtFudosanKazei13F"
         Me.txtFudosanKazei13F.ReadOnly = True
         Me.txtFudosanKazei13F.Shortcuts = New GrapeCity.Win.Input.ShortcutCollection(New String() {"Ctrl+Add", "Ctrl+Subtract", "Ctrl+Multiply", "Ctrl+Divide", "Enter", "Shift+Enter"}, New GrapeCity.Win.Input.KeyActions() {GrapeCity.Win.Input.KeyActions.Calculate, GrapeCity.Win.Input.KeyActions.Calculate, GrapeCity.Win.Input.KeyActions.Calculate, GrapeCity.Win.Input.KeyActions.Calculate, GrapeCity.Win.Input.KeyActions.NextControl, GrapeCity.Win.Input.KeyActions.PreviousControl})
