@@ -65,8 +65,8 @@ Partial Public Class frmShzVR060KazeiFudosan
 
         ' Both arrays are built once here and reused by ShowData and SetData. The Enter and
         ' Leave handlers below reach only the editors collected into these arrays.
-        Me.m_numericEditors = New List(Of JalnorexNumericEditor)(Me.pnlMain.Controls.Count).OfType(Of JalnorexNumericEditor).Concat(Me.pnlInput1.Controls.OfType(Of JalnorexNumericEditor)).Concat(Me.pnlInput2.Controls.OfType(Of JalnorexNumericEditor)).ToArray
-        Me.m_textEditors = New List(Of JalnorexTextEditor)(Me.pnlMain.Controls.Count).OfType(Of JalnorexTextEditor).Concat(Me.pnlInput1.Controls.OfType(Of JalnorexTextEditor)).Concat(Me.pnlInput2.Controls.OfType(Of JalnorexTextEditor)).ToArray
+        Me.m_numericEditors = Me.pnlMain.Controls.OfType(Of JalnorexNumericEditor).Concat(Me.pnlInput1.Controls.OfType(Of JalnorexNumericEditor)).Concat(Me.pnlInput2.Controls.OfType(Of JalnorexNumericEditor)).ToArray
+        Me.m_textEditors = Me.pnlMain.Controls.OfType(Of JalnorexTextEditor).Concat(Me.pnlInput1.Controls.OfType(Of JalnorexTextEditor)).Concat(Me.pnlInput2.Controls.OfType(Of JalnorexTextEditor)).ToArray
 
         '不動産取得税　名称を入力し安い入力幅内でも、全て表示
         For Each txtFudosanKazeiName As JalnorexTextEditor In Me.m_textEditors
