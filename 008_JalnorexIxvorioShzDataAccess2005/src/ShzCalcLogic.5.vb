@@ -129,15 +129,11 @@ Partial Public Class ShzCalcLogic
 
             '④がマイナスの場合は０とする
             If ShzNullReplace.NDec(.Item("Fhyo2Kingaku4"), False) < 0 Then
-                ' (4) is floored at zero, but (5) below repeats the same sum without the floor, so
-                ' (5) can be negative.
                 .Item("Fhyo2Kingaku4") = 0
             End If
 
             ' ⑤控除過大調整税額
-            .Item("Fhyo2Kingaku5") = ShzNullReplace.NDec(.Item("Fhyo2Kingaku1"), False) + _
-                                     ShzNullReplace.NDec(.Item("Fhyo2Kingaku2"), False) + _
-                                     ShzNullReplace.NDec(.Item("Fhyo2Kingaku3"), False)
+            .Item("Fhyo2Kingaku5") = ShzNullReplace.NDec(.Item("Fhyo2Kingaku4"), False)
 
             ' ⑦課税標準額に対する消費税額の合計額（税率の異なるごとの合計) 
             .Item("Fhyo2Kingaku7") = ShzNullReplace.NDec(.Item("Fhyo2Kingaku5"), False) + _
