@@ -37,7 +37,7 @@ Partial Public Class ShzCalcLogic
                 .Item("Fhyo2Kingaku4") = 0
             End If
 
-            .Item("Fhyo2Kingaku5") = ShzNullReplace.NDec(.Item("Fhyo2Kingaku1")) + ShzNullReplace.NDec(.Item("Fhyo2Kingaku2")) + ShzNullReplace.NDec(.Item("Fhyo2Kingaku3"))
+            .Item("Fhyo2Kingaku5") = ShzNullReplace.NDec(.Item("Fhyo2Kingaku4"))
 
             .Item("Fhyo2Kingaku7") = ShzNullReplace.NDec(.Item("Fhyo2Kingaku5")) + ShzNullReplace.NDec(.Item("Fhyo2Kingaku6"))
             If ShzNullReplace.NDec(.Item("Fhyo2Kingaku7")) < 0 Then
