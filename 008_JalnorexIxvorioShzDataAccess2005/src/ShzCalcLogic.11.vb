@@ -49,13 +49,12 @@ Partial Public Class ShzCalcLogic
         End If
 
         rowFhyo2_2("Fhyo2_2Kingaku1D") = NDec(rowFhyo2_2("Fhyo2_2Kingaku1A"), False) + NDec(rowFhyo2_2("Fhyo2_2Kingaku1B"), False) + NDec(rowFhyo2_2("Fhyo2_2Kingaku1C"), False)
-        ' 4D and 5D are the same sum. Only 4D is floored at 0, so a negative 5D can still offset
-        ' 6D in 7D.
+        ' 4D is floored at 0 and 5D takes it, so a negative sum cannot offset 6D in 7D.
         rowFhyo2_2("Fhyo2_2Kingaku4D") = NDec(rowFhyo2_2("Fhyo2_2Kingaku1D"), False) + NDec(rowFhyo2_2("Fhyo2_2Kingaku2D"), False) + NDec(rowFhyo2_2("Fhyo2_2Kingaku3D"), False)
         If NDec(rowFhyo2_2("Fhyo2_2Kingaku4D"), False) < 0 Then
             rowFhyo2_2("Fhyo2_2Kingaku4D") = 0
         End If
-        rowFhyo2_2("Fhyo2_2Kingaku5D") = NDec(rowFhyo2_2("Fhyo2_2Kingaku1D"), False) + NDec(rowFhyo2_2("Fhyo2_2Kingaku2D"), False) + NDec(rowFhyo2_2("Fhyo2_2Kingaku3D"), False)
+        rowFhyo2_2("Fhyo2_2Kingaku5D") = NDec(rowFhyo2_2("Fhyo2_2Kingaku4D"), False)
         rowFhyo2_2("Fhyo2_2Kingaku7D") = NDec(rowFhyo2_2("Fhyo2_2Kingaku5D"), False) + NDec(rowFhyo2_2("Fhyo2_2Kingaku6D"), False)
         If NDec(rowFhyo2_2("Fhyo2_2Kingaku7D"), False) < 0 Then
             rowFhyo2_2("Fhyo2_2Kingaku7D") = 0
