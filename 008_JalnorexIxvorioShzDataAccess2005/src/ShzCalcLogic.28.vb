@@ -68,7 +68,7 @@ Partial Public Class ShzCalcLogic
             If NDec(.Item("Fhyo2Kingaku4")) < 0 Then
                 .Item("Fhyo2Kingaku4") = 0D
             End If
-            .Item("Fhyo2Kingaku5") = NDec(.Item("Fhyo2Kingaku1")) + NDec(.Item("Fhyo2Kingaku2")) + NDec(.Item("Fhyo2Kingaku3"))
+            .Item("Fhyo2Kingaku5") = NDec(.Item("Fhyo2Kingaku4"))
             .Item("Fhyo2Kingaku7") = NDec(.Item("Fhyo2Kingaku5")) + NDec(.Item("Fhyo2Kingaku6"))
             If NDec(.Item("Fhyo2Kingaku7")) < 0 Then
                 .Item("Fhyo2Kingaku7") = 0D
