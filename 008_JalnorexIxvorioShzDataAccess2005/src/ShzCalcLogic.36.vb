@@ -102,7 +102,7 @@ Partial Public Class ShzCalcLogic
                 .Item("Fhyo2_1Kingaku4F") = 0            '－の場合は計算しない
             End If
             'ｎ（Ｌ＋Ｖ＋Ｗ）　課税売上割合を計算する場合の，総売上高
-            .Item("Fhyo2_1Kingaku5F") = ShzNullReplace.NDec(.Item("Fhyo2_1Kingaku1F")) + ShzNullReplace.NDec(.Item("Fhyo2_1Kingaku2F")) + ShzNullReplace.NDec(.Item("Fhyo2_1Kingaku3F"))
+            .Item("Fhyo2_1Kingaku5F") = ShzNullReplace.NDec(.Item("Fhyo2_1Kingaku4F"))
             'ｏ（Ｏ＋Ｒ）　非課税売上高
             .Item("Fhyo2_1Kingaku7F") = ShzNullReplace.NDec(.Item("Fhyo2_1Kingaku5F")) + ShzNullReplace.NDec(.Item("Fhyo2_1Kingaku6F"))
             If ShzNullReplace.NDec(.Item("Fhyo2_1Kingaku7F")) < 0 Then
