@@ -112,7 +112,7 @@ Partial Public Class ShzCalcLogic
         row2("Fhyo2_2Kingaku4X") = NDec(row1.Item("Fhyo2_1Kingaku4F"))
 
         '２　32へ
-        row1("Fhyo2_1Kingaku5F") = NDec(row1.Item("Fhyo2_1Kingaku1F")) + NDec(row1.Item("Fhyo2_1Kingaku2F")) + NDec(row1.Item("Fhyo2_1Kingaku3F"))
+        row1("Fhyo2_1Kingaku5F") = NDec(row1.Item("Fhyo2_1Kingaku4F"))
 
         '２の２　の３６
         row1("Fhyo2_1Kingaku7F") = NDec(row1.Item("Fhyo2_1Kingaku5F")) + NDec(row1.Item("Fhyo2_1Kingaku6F"))
