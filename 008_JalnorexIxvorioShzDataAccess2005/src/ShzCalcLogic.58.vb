@@ -105,15 +105,11 @@ Partial Public Class ShzCalcLogic
                                  ShzNullReplace.NDec(dr("Fhyo2_3Kingaku3C"), False)
         '上記額が負となる場合は0とする
         If ShzNullReplace.NDec(dr("Fhyo2_3Kingaku4C"), False) < 0 Then
-            ' Only 4C is floored at zero. 5C below is the same sum left unfloored, so 5C can be
-            ' negative while 4C shows 0.
             dr("Fhyo2_3Kingaku4C") = 0D
         End If
 
-        '付表２－３(5C)欄 (1C)欄～(3C)欄の合計額とする
-        dr("Fhyo2_3Kingaku5C") = ShzNullReplace.NDec(dr("Fhyo2_3Kingaku1C"), False) + _
-                                 ShzNullReplace.NDec(dr("Fhyo2_3Kingaku2C"), False) + _
-                                 ShzNullReplace.NDec(dr("Fhyo2_3Kingaku3C"), False)
+        '付表２－３(5C)欄 (4C)欄の金額とする
+        dr("Fhyo2_3Kingaku5C") = ShzNullReplace.NDec(dr("Fhyo2_3Kingaku4C"), False)
 
         '付表２－３(7C)欄 (5C)欄～(6C)欄の合計額とする
         dr("Fhyo2_3Kingaku7C") = ShzNullReplace.NDec(dr("Fhyo2_3Kingaku5C"), False) + _
