@@ -91,16 +91,14 @@ Partial Public Class ShzCalcLogic
           NDec(shz030Data("Fhyo2_3Kingaku2C")) + _
           NDec(shz030Data("Fhyo2_3Kingaku3C"))
 
-    ' 4C is floored at 0 but 5C keeps its sign. Only 7C is clamped again, so the ratio never has
-    ' a negative numerator or denominator.
+    ' 4C is floored at 0 and 5C takes it. 7C is clamped again, so the ratio never has a negative
+    ' numerator or denominator.
     If NDec(shz030Data("Fhyo2_3Kingaku4C")) < 0 Then
       shz030Data("Fhyo2_3Kingaku4C") = 0
     End If
 
     shz030Data("Fhyo2_3Kingaku5C") = _
-          NDec(shz030Data("Fhyo2_3Kingaku1C")) + _
-          NDec(shz030Data("Fhyo2_3Kingaku2C")) + _
-          NDec(shz030Data("Fhyo2_3Kingaku3C"))
+          NDec(shz030Data("Fhyo2_3Kingaku4C"))
 
     shz030Data("Fhyo2_3Kingaku7C") = _
           NDec(shz030Data("Fhyo2_3Kingaku5C")) + _
