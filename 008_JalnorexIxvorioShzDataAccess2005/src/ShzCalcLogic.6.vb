@@ -462,14 +462,14 @@ Partial Public Class ShzCalcLogic
                     If Shz.Data2005.ShzNullReplace.NBool(.Item("Fhyo5Sanshutsu20Kbn")) = False Then
                         ' Pair of categories 7 and 8. The combined share is truncated to two
                         ' decimals, so 0.7499 counts as 0.74 and fails the 0.75 test. Both
-                        ' categories must have non-zero sales, so a single category at 75% or more
+                        ' categories must have positive sales, so a single category at 75% or more
                         ' does not qualify a pair on its own. The total sales divisor is non-zero
                         ' here because of the zero test above.
                         If Jalnorex.Ixvorio.Framework.Library.Math.RoundDown((Shz.Data2005.ShzNullReplace.NDec(.Item("Fhyo5KazeiUriage7"), False) _
                                                 + Shz.Data2005.ShzNullReplace.NDec(.Item("Fhyo5KazeiUriage8"), False)) _
                                             / Shz.Data2005.ShzNullReplace.NDec(.Item("Fhyo5KazeiUriage6"), False), 2) >= 0.75 _
-                        And Shz.Data2005.ShzNullReplace.NDec(.Item("Fhyo5KazeiUriage7"), False) <> 0D _
-                        And Shz.Data2005.ShzNullReplace.NDec(.Item("Fhyo5KazeiUriage8"), False) <> 0D Then
+                        And Shz.Data2005.ShzNullReplace.NDec(.Item("Fhyo5KazeiUriage7"), False) > 0D _
+                        And Shz.Data2005.ShzNullReplace.NDec(.Item("Fhyo5KazeiUriage8"), False) > 0D Then
 
                             ' The pair's higher-rate category keeps its own rate (0.9 on
                             ' Fhyo5Shouhizei13). All the remaining tax, from whichever categories,
@@ -503,8 +503,8 @@ Partial Public Class ShzCalcLogic
                         If Jalnorex.Ixvorio.Framework.Library.Math.RoundDown((Shz.Data2005.ShzNullReplace.NDec(.Item("Fhyo5KazeiUriage7"), False) _
                                                 + Shz.Data2005.ShzNullReplace.NDec(.Item("Fhyo5KazeiUriage9"), False)) _
                                             / Shz.Data2005.ShzNullReplace.NDec(.Item("Fhyo5KazeiUriage6"), False), 2) >= 0.75 _
-                        And Shz.Data2005.ShzNullReplace.NDec(.Item("Fhyo5KazeiUriage7"), False) <> 0D _
-                        And Shz.Data2005.ShzNullReplace.NDec(.Item("Fhyo5KazeiUriage9"), False) <> 0D Then
+                        And Shz.Data2005.ShzNullReplace.NDec(.Item("Fhyo5KazeiUriage7"), False) > 0D _
+                        And Shz.Data2005.ShzNullReplace.NDec(.Item("Fhyo5KazeiUriage9"), False) > 0D Then
 
                             decCnt1 = Jalnorex.Ixvorio.Framework.Library.Math.RoundDown(Shz.Data2005.ShzNullReplace.NDec(.Item("Fhyo5Shouhizei13"), False) * 0.9D, 0)
                             decCnt2 = Jalnorex.Ixvorio.Framework.Library.Math.RoundDown((Shz.Data2005.ShzNullReplace.NDec(.Item("Fhyo5Shouhizei12"), False) - Shz.Data2005.ShzNullReplace.NDec(.Item("Fhyo5Shouhizei13"), False)) * 0.7D, 0)
@@ -522,8 +522,8 @@ Partial Public Class ShzCalcLogic
                         If Jalnorex.Ixvorio.Framework.Library.Math.RoundDown((Shz.Data2005.ShzNullReplace.NDec(.Item("Fhyo5KazeiUriage7"), False) _
                                                 + Shz.Data2005.ShzNullReplace.NDec(.Item("Fhyo5KazeiUriage10"), False)) _
                                             / Shz.Data2005.ShzNullReplace.NDec(.Item("Fhyo5KazeiUriage6"), False), 2) >= 0.75 _
-                        And Shz.Data2005.ShzNullReplace.NDec(.Item("Fhyo5KazeiUriage7"), False) <> 0D _
-                        And Shz.Data2005.ShzNullReplace.NDec(.Item("Fhyo5KazeiUriage10"), False) <> 0D Then
+                        And Shz.Data2005.ShzNullReplace.NDec(.Item("Fhyo5KazeiUriage7"), False) > 0D _
+                        And Shz.Data2005.ShzNullReplace.NDec(.Item("Fhyo5KazeiUriage10"), False) > 0D Then
 
                             decCnt1 = Jalnorex.Ixvorio.Framework.Library.Math.RoundDown(Shz.Data2005.ShzNullReplace.NDec(.Item("Fhyo5Shouhizei13"), False) * 0.9D, 0)
                             decCnt2 = Jalnorex.Ixvorio.Framework.Library.Math.RoundDown((Shz.Data2005.ShzNullReplace.NDec(.Item("Fhyo5Shouhizei12"), False) - Shz.Data2005.ShzNullReplace.NDec(.Item("Fhyo5Shouhizei13"), False)) * 0.6D, 0)
@@ -540,8 +540,8 @@ Partial Public Class ShzCalcLogic
                         If Jalnorex.Ixvorio.Framework.Library.Math.RoundDown((Shz.Data2005.ShzNullReplace.NDec(.Item("Fhyo5KazeiUriage7"), False) _
                                                 + Shz.Data2005.ShzNullReplace.NDec(.Item("Fhyo5KazeiUriage11"), False)) _
                                             / Shz.Data2005.ShzNullReplace.NDec(.Item("Fhyo5KazeiUriage6"), False), 2) >= 0.75 _
-                        And Shz.Data2005.ShzNullReplace.NDec(.Item("Fhyo5KazeiUriage7"), False) <> 0D _
-                        And Shz.Data2005.ShzNullReplace.NDec(.Item("Fhyo5KazeiUriage11"), False) <> 0D Then
+                        And Shz.Data2005.ShzNullReplace.NDec(.Item("Fhyo5KazeiUriage7"), False) > 0D _
+                        And Shz.Data2005.ShzNullReplace.NDec(.Item("Fhyo5KazeiUriage11"), False) > 0D Then
 
                             decCnt1 = Jalnorex.Ixvorio.Framework.Library.Math.RoundDown(Shz.Data2005.ShzNullReplace.NDec(.Item("Fhyo5Shouhizei13"), False) * 0.9D, 0)
                             decCnt2 = Jalnorex.Ixvorio.Framework.Library.Math.RoundDown((Shz.Data2005.ShzNullReplace.NDec(.Item("Fhyo5Shouhizei12"), False) - Shz.Data2005.ShzNullReplace.NDec(.Item("Fhyo5Shouhizei13"), False)) * 0.5D, 0)
@@ -558,8 +558,8 @@ Partial Public Class ShzCalcLogic
                         If Jalnorex.Ixvorio.Framework.Library.Math.RoundDown((Shz.Data2005.ShzNullReplace.NDec(.Item("Fhyo5KazeiUriage8"), False) _
                                                 + Shz.Data2005.ShzNullReplace.NDec(.Item("Fhyo5KazeiUriage9"), False)) _
                                             / Shz.Data2005.ShzNullReplace.NDec(.Item("Fhyo5KazeiUriage6"), False), 2) >= 0.75 _
-                        And Shz.Data2005.ShzNullReplace.NDec(.Item("Fhyo5KazeiUriage8"), False) <> 0D _
-                        And Shz.Data2005.ShzNullReplace.NDec(.Item("Fhyo5KazeiUriage9"), False) <> 0D Then
+                        And Shz.Data2005.ShzNullReplace.NDec(.Item("Fhyo5KazeiUriage8"), False) > 0D _
+                        And Shz.Data2005.ShzNullReplace.NDec(.Item("Fhyo5KazeiUriage9"), False) > 0D Then
 
                             decCnt1 = Jalnorex.Ixvorio.Framework.Library.Math.RoundDown(Shz.Data2005.ShzNullReplace.NDec(.Item("Fhyo5Shouhizei14"), False) * 0.8D, 0)
                             decCnt2 = Jalnorex.Ixvorio.Framework.Library.Math.RoundDown((Shz.Data2005.ShzNullReplace.NDec(.Item("Fhyo5Shouhizei12"), False) - Shz.Data2005.ShzNullReplace.NDec(.Item("Fhyo5Shouhizei14"), False)) * 0.7D, 0)
@@ -576,8 +576,8 @@ Partial Public Class ShzCalcLogic
                         If Jalnorex.Ixvorio.Framework.Library.Math.RoundDown((Shz.Data2005.ShzNullReplace.NDec(.Item("Fhyo5KazeiUriage8"), False) _
                                                 + Shz.Data2005.ShzNullReplace.NDec(.Item("Fhyo5KazeiUriage10"), False)) _
                                             / Shz.Data2005.ShzNullReplace.NDec(.Item("Fhyo5KazeiUriage6"), False), 2) >= 0.75 _
-                        And Shz.Data2005.ShzNullReplace.NDec(.Item("Fhyo5KazeiUriage8"), False) <> 0D _
-                        And Shz.Data2005.ShzNullReplace.NDec(.Item("Fhyo5KazeiUriage10"), False) <> 0D Then
+                        And Shz.Data2005.ShzNullReplace.NDec(.Item("Fhyo5KazeiUriage8"), False) > 0D _
+                        And Shz.Data2005.ShzNullReplace.NDec(.Item("Fhyo5KazeiUriage10"), False) > 0D Then
 
                             decCnt1 = Jalnorex.Ixvorio.Framework.Library.Math.RoundDown(Shz.Data2005.ShzNullReplace.NDec(.Item("Fhyo5Shouhizei14"), False) * 0.8D, 0)
                             decCnt2 = Jalnorex.Ixvorio.Framework.Library.Math.RoundDown((Shz.Data2005.ShzNullReplace.NDec(.Item("Fhyo5Shouhizei12"), False) - Shz.Data2005.ShzNullReplace.NDec(.Item("Fhyo5Shouhizei14"), False)) * 0.6D, 0)
@@ -594,8 +594,8 @@ Partial Public Class ShzCalcLogic
                         If Jalnorex.Ixvorio.Framework.Library.Math.RoundDown((Shz.Data2005.ShzNullReplace.NDec(.Item("Fhyo5KazeiUriage8"), False) _
                                                 + Shz.Data2005.ShzNullReplace.NDec(.Item("Fhyo5KazeiUriage11"), False)) _
                                             / Shz.Data2005.ShzNullReplace.NDec(.Item("Fhyo5KazeiUriage6"), False), 2) >= 0.75 _
-                        And Shz.Data2005.ShzNullReplace.NDec(.Item("Fhyo5KazeiUriage8"), False) <> 0D _
-                        And Shz.Data2005.ShzNullReplace.NDec(.Item("Fhyo5KazeiUriage11"), False) <> 0D Then
+                        And Shz.Data2005.ShzNullReplace.NDec(.Item("Fhyo5KazeiUriage8"), False) > 0D _
+                        And Shz.Data2005.ShzNullReplace.NDec(.Item("Fhyo5KazeiUriage11"), False) > 0D Then
 
                             decCnt1 = Jalnorex.Ixvorio.Framework.Library.Math.RoundDown(Shz.Data2005.ShzNullReplace.NDec(.Item("Fhyo5Shouhizei14"), False) * 0.8D, 0)
                             decCnt2 = Jalnorex.Ixvorio.Framework.Library.Math.RoundDown((Shz.Data2005.ShzNullReplace.NDec(.Item("Fhyo5Shouhizei12"), False) - Shz.Data2005.ShzNullReplace.NDec(.Item("Fhyo5Shouhizei14"), False)) * 0.5D, 0)
@@ -612,8 +612,8 @@ Partial Public Class ShzCalcLogic
                         If Jalnorex.Ixvorio.Framework.Library.Math.RoundDown((Shz.Data2005.ShzNullReplace.NDec(.Item("Fhyo5KazeiUriage9"), False) _
                                                 + Shz.Data2005.ShzNullReplace.NDec(.Item("Fhyo5KazeiUriage10"), False)) _
                                             / Shz.Data2005.ShzNullReplace.NDec(.Item("Fhyo5KazeiUriage6"), False), 2) >= 0.75 _
-                        And Shz.Data2005.ShzNullReplace.NDec(.Item("Fhyo5KazeiUriage9"), False) <> 0D _
-                        And Shz.Data2005.ShzNullReplace.NDec(.Item("Fhyo5KazeiUriage10"), False) <> 0D Then
+                        And Shz.Data2005.ShzNullReplace.NDec(.Item("Fhyo5KazeiUriage9"), False) > 0D _
+                        And Shz.Data2005.ShzNullReplace.NDec(.Item("Fhyo5KazeiUriage10"), False) > 0D Then
 
                             decCnt1 = Jalnorex.Ixvorio.Framework.Library.Math.RoundDown(Shz.Data2005.ShzNullReplace.NDec(.Item("Fhyo5Shouhizei15"), False) * 0.7D, 0)
                             decCnt2 = Jalnorex.Ixvorio.Framework.Library.Math.RoundDown((Shz.Data2005.ShzNullReplace.NDec(.Item("Fhyo5Shouhizei12"), False) - Shz.Data2005.ShzNullReplace.NDec(.Item("Fhyo5Shouhizei15"), False)) * 0.6D, 0)
@@ -630,8 +630,8 @@ Partial Public Class ShzCalcLogic
                         If Jalnorex.Ixvorio.Framework.Library.Math.RoundDown((Shz.Data2005.ShzNullReplace.NDec(.Item("Fhyo5KazeiUriage9"), False) _
                                                 + Shz.Data2005.ShzNullReplace.NDec(.Item("Fhyo5KazeiUriage11"), False)) _
                                             / Shz.Data2005.ShzNullReplace.NDec(.Item("Fhyo5KazeiUriage6"), False), 2) >= 0.75 _
-                        And Shz.Data2005.ShzNullReplace.NDec(.Item("Fhyo5KazeiUriage9"), False) <> 0D _
-                        And Shz.Data2005.ShzNullReplace.NDec(.Item("Fhyo5KazeiUriage11"), False) <> 0D Then
+                        And Shz.Data2005.ShzNullReplace.NDec(.Item("Fhyo5KazeiUriage9"), False) > 0D _
+                        And Shz.Data2005.ShzNullReplace.NDec(.Item("Fhyo5KazeiUriage11"), False) > 0D Then
 
                             decCnt1 = Jalnorex.Ixvorio.Framework.Library.Math.RoundDown(Shz.Data2005.ShzNullReplace.NDec(.Item("Fhyo5Shouhizei15"), False) * 0.7D, 0)
                             decCnt2 = Jalnorex.Ixvorio.Framework.Library.Math.RoundDown((Shz.Data2005.ShzNullReplace.NDec(.Item("Fhyo5Shouhizei12"), False) - Shz.Data2005.ShzNullReplace.NDec(.Item("Fhyo5Shouhizei15"), False)) * 0.5D, 0)
@@ -648,8 +648,8 @@ Partial Public Class ShzCalcLogic
                         If Jalnorex.Ixvorio.Framework.Library.Math.RoundDown((Shz.Data2005.ShzNullReplace.NDec(.Item("Fhyo5KazeiUriage10"), False) _
                                                 + Shz.Data2005.ShzNullReplace.NDec(.Item("Fhyo5KazeiUriage11"), False)) _
                                             / Shz.Data2005.ShzNullReplace.NDec(.Item("Fhyo5KazeiUriage6"), False), 2) >= 0.75 _
-                        And Shz.Data2005.ShzNullReplace.NDec(.Item("Fhyo5KazeiUriage10"), False) <> 0D _
-                        And Shz.Data2005.ShzNullReplace.NDec(.Item("Fhyo5KazeiUriage11"), False) <> 0D Then
+                        And Shz.Data2005.ShzNullReplace.NDec(.Item("Fhyo5KazeiUriage10"), False) > 0D _
+                        And Shz.Data2005.ShzNullReplace.NDec(.Item("Fhyo5KazeiUriage11"), False) > 0D Then
 
                             decCnt1 = Jalnorex.Ixvorio.Framework.Library.Math.RoundDown(Shz.Data2005.ShzNullReplace.NDec(.Item("Fhyo5Shouhizei16"), False) * 0.6D, 0)
                             decCnt2 = Jalnorex.Ixvorio.Framework.Library.Math.RoundDown((Shz.Data2005.ShzNullReplace.NDec(.Item("Fhyo5Shouhizei12"), False) - Shz.Data2005.ShzNullReplace.NDec(.Item("Fhyo5Shouhizei16"), False)) * 0.5D, 0)
@@ -666,26 +666,26 @@ Partial Public Class ShzCalcLogic
 
                 Dim intSanshutsuCount As Integer
 
-                ' Counts the categories whose sales are non-zero. A negative amount also counts.
+                ' Counts the categories whose sales are positive. A negative amount does not count.
                 intSanshutsuCount = 0
                 '売上のある事業の数
-                If Shz.Data2005.ShzNullReplace.NDec(.Item("Fhyo5KazeiUriage7"), False) <> 0D Then
+                If Shz.Data2005.ShzNullReplace.NDec(.Item("Fhyo5KazeiUriage7"), False) > 0D Then
                     intSanshutsuCount = intSanshutsuCount + 1
                 End If
 
-                If Shz.Data2005.ShzNullReplace.NDec(.Item("Fhyo5KazeiUriage8"), False) <> 0D Then
+                If Shz.Data2005.ShzNullReplace.NDec(.Item("Fhyo5KazeiUriage8"), False) > 0D Then
                     intSanshutsuCount = intSanshutsuCount + 1
                 End If
 
-                If Shz.Data2005.ShzNullReplace.NDec(.Item("Fhyo5KazeiUriage9"), False) <> 0D Then
+                If Shz.Data2005.ShzNullReplace.NDec(.Item("Fhyo5KazeiUriage9"), False) > 0D Then
                     intSanshutsuCount = intSanshutsuCount + 1
                 End If
 
-                If Shz.Data2005.ShzNullReplace.NDec(.Item("Fhyo5KazeiUriage10"), False) <> 0D Then
+                If Shz.Data2005.ShzNullReplace.NDec(.Item("Fhyo5KazeiUriage10"), False) > 0D Then
                     intSanshutsuCount = intSanshutsuCount + 1
                 End If
 
-                If Shz.Data2005.ShzNullReplace.NDec(.Item("Fhyo5KazeiUriage11"), False) <> 0D Then
+                If Shz.Data2005.ShzNullReplace.NDec(.Item("Fhyo5KazeiUriage11"), False) > 0D Then
                     intSanshutsuCount = intSanshutsuCount + 1
                 End If
 
