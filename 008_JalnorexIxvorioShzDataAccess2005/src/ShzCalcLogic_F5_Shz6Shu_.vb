@@ -432,17 +432,16 @@ Partial Public Class ShzCalcLogic
                     End If
 
                     '課税売上計算
-                    Dim flgKin7Non0 As Boolean = (ShzNullReplace.NDec(drKani("Fhyo5KazeiUriage7"), False) <> 0)
-                    Dim flgKin8Non0 As Boolean = (ShzNullReplace.NDec(drKani("Fhyo5KazeiUriage8"), False) <> 0)
-                    Dim flgKin9Non0 As Boolean = (ShzNullReplace.NDec(drKani("Fhyo5KazeiUriage9"), False) <> 0)
-                    Dim flgKin10Non0 As Boolean = (ShzNullReplace.NDec(drKani("Fhyo5KazeiUriage10"), False) <> 0)
-                    Dim flgKin11Non0 As Boolean = (ShzNullReplace.NDec(drKani("Fhyo5KazeiUriage11"), False) <> 0)
-                    Dim flgKin12Non0 As Boolean = (ShzNullReplace.NDec(drKani("Fhyo5KazeiUriage12"), False) <> 0)
+                    Dim flgKin7Non0 As Boolean = (ShzNullReplace.NDec(drKani("Fhyo5KazeiUriage7"), False) > 0)
+                    Dim flgKin8Non0 As Boolean = (ShzNullReplace.NDec(drKani("Fhyo5KazeiUriage8"), False) > 0)
+                    Dim flgKin9Non0 As Boolean = (ShzNullReplace.NDec(drKani("Fhyo5KazeiUriage9"), False) > 0)
+                    Dim flgKin10Non0 As Boolean = (ShzNullReplace.NDec(drKani("Fhyo5KazeiUriage10"), False) > 0)
+                    Dim flgKin11Non0 As Boolean = (ShzNullReplace.NDec(drKani("Fhyo5KazeiUriage11"), False) > 0)
+                    Dim flgKin12Non0 As Boolean = (ShzNullReplace.NDec(drKani("Fhyo5KazeiUriage12"), False) > 0)
 
-                    ' cnt counts the types whose stored sales are nonzero. The raw value is
-                    ' tested, not the floored one, so a negative amount counts as a type with
-                    ' sales. A count over 1 enables the 75% method (21), and a count over 2
-                    ' enables the pair methods (22 to 36).
+                    ' cnt counts the types whose stored sales are positive, so a negative amount
+                    ' does not count as a type with sales. A count over 1 enables the 75% method
+                    ' (21), and a count over 2 enables the pair methods (22 to 36).
                     Dim cnt As Integer = 0
                     If flgKin7Non0 = True Then cnt += 1
                     If flgKin8Non0 = True Then cnt += 1
@@ -479,7 +478,7 @@ Partial Public Class ShzCalcLogic
 
                     If cnt > 2 Then
                         ' The 15 calls below cover every pair of types 7 to 12, always as
-                        ' (higher-rate type, lower-rate type). Each call gets the two nonzero
+                        ' (higher-rate type, lower-rate type). Each call gets the two positive
                         ' flags, the method's own lock flag and current value, the two floored
                         ' sales, the floored tax of the first type, Kingaku4, the total,
                         ' Shouhizei13 and the two deemed rates. This guard keeps a zero total
