@@ -1367,8 +1367,8 @@ Partial Public Class ShzCalcLogic
 
                 ' On the D-column route, 37D is taken from the chosen D line rather than from
                 ' the column totals. That keeps it in step with 20D and 21D, which were
-                ' computed the same way.
-                If flgCheck = True Then
+                ' computed the same way. A 37D flagged by 37DKbn keeps its entered value.
+                If flgCheck = True AndAlso ShzNullReplace.NBool(dr52("Fhyo5_2Kingaku37DKbn")) = False Then
                     Dim dr52_37D As Decimal = ShzNullReplace.NDec(dr52("Fhyo5_2Keisanshiki37D"))
                     Select Case dr52_37D
                         Case 20
@@ -1406,7 +1406,7 @@ Partial Public Class ShzCalcLogic
                         Case 36
                             dr52("Fhyo5_2Kingaku37D") = ShzNullReplace.NDec(dr52("Fhyo5_2Kingaku36D"))
                     End Select
-                Else
+                ElseIf flgCheck = False AndAlso ShzNullReplace.NBool(dr52("Fhyo5_2Kingaku37DKbn")) = False Then
                     ' Without flgCheck, 37D is the sum of the transferred columns, so it
                     ' agrees with the A, B and C figures shown.
                     dr52("Fhyo5_2Kingaku37D") = ShzNullReplace.NDec(dr52("Fhyo5_2Kingaku37A")) + _
