@@ -407,6 +407,7 @@ Public Class ShzHonsokuInputHojinDac
                     .Add(New Shz8perFhyo5KaniDac)
                     .Add(New Shz8perFhyo5_2KaniDac)
                     .Add(New Shz8perShinkokushoIppanDac)
+                    .Add(New Shz8perShinkokushoKaniDac)
                     .Add(New Shz8perJigyoKazeiDac)
                     .Add(New Shz8perNogyoKazeiDac)
                     .Add(New Shz8perFudosanKazeiDac)
