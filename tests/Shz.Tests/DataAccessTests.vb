@@ -198,6 +198,29 @@ Public Class DataAccessTests
     End Sub
 
     ''' <summary>
+    ''' General method, schedules 2-1/2-2: returns exceed the standard-rate sales. By hand: 1F =
+    ''' −500,000 → 4F floored at 0; 5F is the amount of 4F, 0; 7F = 5F + non-taxable 2,000,000 =
+    ''' 2,000,000 (not 1,500,000).
+    ''' </summary>
+    <Fact>
+    Public Sub IppanAllTakesLine5FromTheFlooredLine4()
+        Dim ds As DataSet = FilledDataSet()
+        ds.Tables("T_ShzBase").Rows(0)("FuhyoYoshikiKbn") = "1"
+        With ds.Tables("T_ShzVR051Fhyo2_1Ippan").Rows(0)
+            .Item("Fhyo2_1Kingaku1E") = -500000D
+            .Item("Fhyo2_1Kingaku6F") = 2000000D
+        End With
+
+        Dim result As DataSet = New ShzCalcLogic().IppanAll(Context(1), ds)
+
+        With result.Tables("T_ShzVR051Fhyo2_1Ippan").Rows(0)
+            Assert.Equal(0D, CDec(.Item("Fhyo2_1Kingaku4F")))
+            Assert.Equal(0D, CDec(.Item("Fhyo2_1Kingaku5F")))
+            Assert.Equal(2000000D, CDec(.Item("Fhyo2_1Kingaku7F")))
+        End With
+    End Sub
+
+    ''' <summary>
     ''' Simplified method, services (deemed purchase rate 50%). By hand, standard rate only: base
     ''' 12,345,000 → 962,910; deduction 962,910 × 50% = 481,455; 481,455 → 481,400 (hundreds
     ''' cut); local 481,400 × 22/78 = 135,779.5 → 135,700. Mixed: 187,200 and 546,000 as above;
