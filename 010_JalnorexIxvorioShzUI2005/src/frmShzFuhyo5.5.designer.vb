@@ -28,7 +28,7 @@ Partial Public Class frmShzFuhyo5
         Me.txt2shuJigyoWariai.DisplayFormat = New GrapeCity.Win.Input.NumberDisplayFormat("##0.0", "", "", "-", "", "0", "")
         Me.txt2shuJigyoWariai.DropDown = New GrapeCity.Win.Input.DropDown(GrapeCity.Win.Input.ButtonPosition.Right, False, GrapeCity.Win.Input.Visibility.NotShown, System.Windows.Forms.FlatStyle.System)
         Me.txt2shuJigyoWariai.Font = New System.Drawing.Font("ＭＳ ゴシック", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-        Me.txt2shuJigyoWariai.Format = New GrapeCity.Win.Input.NumberDisplayFormat("###.0", "", "", "-", "", "0", "")
+        Me.txt2shuJigyoWariai.Format = New GrapeCity.Win.Input.NumberDisplayFormat("##0.0", "", "", "-", "", "0", "")
         Me.txt2shuJigyoWariai.ImeMode = System.Windows.Forms.ImeMode.Off
         Me.txt2shuJigyoWariai.Location = New System.Drawing.Point(431, 320)
         Me.txt2shuJigyoWariai.MaxValue = New Decimal(New Integer() {9999, 0, 0, 65536})
