@@ -229,10 +229,11 @@ Partial Public Class frmShzShireKojoMeisai
                 Dim row1 As ShzShisanJokyoData.T_ShzShisanJokyoRow = m_CommonDS.ShzShisanJokyoData.T_ShzShisanJokyo.Item(0)
                 With row1
                     txtSisanShurui1.Text = ShzNullReplace.NStr(.Item("ShisanShurui"), False)
-                    ' A null acquisition date leaves the date control as it is instead of
-                    ' clearing it, unlike the price below.
+                    ' A null acquisition date clears the date control, like the price below.
                     If .IsShutokuDateNull = False Then
                         txtShutokuNengappi1.DBValue = .Item("ShutokuDate")
+                    Else
+                        txtShutokuNengappi1.DBValue = DBNull.Value
                     End If
                     ' A null price clears the control so it shows empty rather than a number.
                     If .IsShutokuKakakuNull = True Then
@@ -253,6 +254,8 @@ Partial Public Class frmShzShireKojoMeisai
                     txtSisanShurui2.Text = ShzNullReplace.NStr(.Item("ShisanShurui"), False)
                     If .IsShutokuDateNull = False Then
                         txtShutokuNengappi2.DBValue = .Item("ShutokuDate")
+                    Else
+                        txtShutokuNengappi2.DBValue = DBNull.Value
                     End If
                     If .IsShutokuKakakuNull = True Then
                         txtShutokuKakaku2.Clear()
@@ -272,6 +275,8 @@ Partial Public Class frmShzShireKojoMeisai
                     txtSisanShurui3.Text = ShzNullReplace.NStr(.Item("ShisanShurui"), False)
                     If .IsShutokuDateNull = False Then
                         txtShutokuNengappi3.DBValue = .Item("ShutokuDate")
+                    Else
+                        txtShutokuNengappi3.DBValue = DBNull.Value
                     End If
                     If .IsShutokuKakakuNull = True Then
                         txtShutokuKakaku3.Clear()
@@ -290,6 +295,8 @@ Partial Public Class frmShzShireKojoMeisai
                     txtSisanShurui4.Text = ShzNullReplace.NStr(.Item("ShisanShurui"), False)
                     If .IsShutokuDateNull = False Then
                         txtShutokuNengappi4.DBValue = .Item("ShutokuDate")
+                    Else
+                        txtShutokuNengappi4.DBValue = DBNull.Value
                     End If
                     If .IsShutokuKakakuNull = True Then
                         txtShutokuKakaku4.Clear()
