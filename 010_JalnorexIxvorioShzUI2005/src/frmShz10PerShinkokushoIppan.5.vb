@@ -73,6 +73,7 @@ Partial Public Class frmShz10PerShinkokushoIppan
             ' Selection changes that happen while the form is still loading must not overwrite the
             ' branch and account fields.
             If Not m_isFinishedLoading Then Return
+            If cboBankName.SelectedItem Is Nothing Then Return
             Dim Datarow() As ShzKomonsakiBankData.M_CmmKomonsakiBankRow
             ' This looks up the bank by its selected BankID. Only the first matching row is used.
             ' If nothing matches, Datarow(0) throws and the Catch below reports it.
