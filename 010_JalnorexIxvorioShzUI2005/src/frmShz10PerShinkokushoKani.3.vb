@@ -224,6 +224,7 @@ Partial Public Class frmShz10PerShinkokushoKani
             ' Filling the bank list during load raises this event. Skipping it until loading
             ' ends keeps saved branch and account values from being overwritten.
             If Not m_isFinishedLoading Then Exit Sub
+            If cboBankName.SelectedItem Is Nothing Then Exit Sub
 
             ' Only the first row with a matching BankID is used. With no match, the branch,
             ' deposit type and account number keep their current values.
