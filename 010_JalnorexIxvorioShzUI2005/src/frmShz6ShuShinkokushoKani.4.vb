@@ -114,10 +114,9 @@ Partial Public Class frmShz6ShuShinkokushoKani
             ' While loading is unfinished, the handler does nothing, so filling the bank list
             ' never overwrites the branch, deposit type and account number already on screen.
             If Not m_isFinishedLoading Then Exit Sub
+            If cboBankName.SelectedItem Is Nothing Then Exit Sub
 
-            ' BankID is put into the filter without quotes, so it is compared as a number. If
-            ' nothing is selected, SelectedItem is Nothing and the error ends up in the Catch
-            ' below.
+            ' BankID is put into the filter without quotes, so it is compared as a number.
             Dim carrys As M_CmmKomonsakiBankRow() = _
                 DirectCast(CommonDS.ShzKomonsakiBankData.M_CmmKomonsakiBank.Select( _
                     String.Format("BankID={0}", cboBankName.SelectedItem.Value)), M_CmmKomonsakiBankRow())
