@@ -174,9 +174,10 @@ Partial Public Class frmShz8PerShinkokushoIppan
         If Not isFinishedLoading Then
             Exit Sub
         End If
+        If Me.cboBankName.SelectedItem Is Nothing Then Exit Sub
         Try
             ' BankID is put into the filter without quotes, so it must be a numeric value. If no
-            ' row matches, or no item is selected, an exception is raised and reported.
+            ' row matches, an exception is raised and reported.
             Dim row = CType(CommonDS.ShzKomonsakiBankData.M_CmmKomonsakiBank.Select(String.Format("BankID={0}", Me.cboBankName.SelectedItem.Value)), ShzKomonsakiBankData.M_CmmKomonsakiBankRow())(0)
             Me.txtShitenName.Text = row.ShitenName
             ' Removes the two-character "預金" ending to fit the deposit-type list, for example
