@@ -210,10 +210,11 @@ Partial Public Class frmShz8PerShinkokushoKani
         ' Selection changes made during loading are ignored. Otherwise the stored branch,
         ' deposit type and account number would be replaced by the bank row's values.
         If Not Me.isFinishedLoading Then Return
+        If Me.cboBankName.SelectedItem Is Nothing Then Return
 
         Try
             Dim bankRows() As ShzKomonsakiBankData.M_CmmKomonsakiBankRow
-            ' If nothing is selected, or no bank row has this BankID, a following line throws.
+            ' If no bank row has this BankID, a following line throws.
             ' The Catch shows that error and leaves the fields as they were.
             bankRows = DirectCast(Me.CommonDS.ShzKomonsakiBankData.M_CmmKomonsakiBank.Select(String.Format("BankID={0}", Me.cboBankName.SelectedItem.Value)), ShzKomonsakiBankData.M_CmmKomonsakiBankRow())
 
