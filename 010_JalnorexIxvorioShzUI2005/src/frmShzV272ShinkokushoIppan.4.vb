@@ -15,8 +15,9 @@ Partial Public Class frmShzV272ShinkokushoIppan
             ' While the page is still loading, this keeps the saved branch, account type and
             ' account number from being overwritten by the bank combo being filled.
             If Not m_isFinishedLoading Then Return
-            ' Select returns an array. If no bank row matches, or nothing is selected, the lines
-            ' below throw and the Catch shows the error instead.
+            If cboBankName.SelectedItem Is Nothing Then Return
+            ' Select returns an array. If no bank row matches, the lines below throw and the
+            ' Catch shows the error instead.
             Dim companyBankRow() As Jalnorex.Ixvorio.Shz.Data2005.ShzKomonsakiBankData.M_CmmKomonsakiBankRow = CommonDS.ShzKomonsakiBankData.M_CmmKomonsakiBank.Select(String.Format("BankID={0}", cboBankName.SelectedItem.Value))
             Dim companyBankRecord As Jalnorex.Ixvorio.Shz.Data2005.ShzKomonsakiBankData.M_CmmKomonsakiBankRow = companyBankRow(0)
             '支店
