@@ -170,6 +170,7 @@ Partial Public Class frmShzV272ShinkokushoKani
             If Not m_isFinishedLoading Then
                 Exit Sub
             End If
+            If cboBankName.SelectedItem Is Nothing Then Exit Sub
 
             Dim bankRows As ShzKomonsakiBankData.M_CmmKomonsakiBankRow()
             ' Looks up the bank by the selected item's value as a DataTable filter expression.
