@@ -352,9 +352,10 @@ Handles cboBankName.SelectedIndexChanged
         If Not m_isFinishedLoading Then
             Return
         End If
+        If cboBankName.SelectedItem Is Nothing Then Return
         Dim bankDataRows As Shz.Data2005.ShzKomonsakiBankData.M_CmmKomonsakiBankRow()
         ' The selected value goes into the filter without quotes, so it is read as a number. A
-        ' missing selection or a missing row throws, and the Catch shows it.
+        ' missing row throws, and the Catch shows it.
         bankDataRows = CType(CommonDS.ShzKomonsakiBankData.M_CmmKomonsakiBank.Select(String.Format("BankID={0}", cboBankName.SelectedItem.Value)), Shz.Data2005.ShzKomonsakiBankData.M_CmmKomonsakiBankRow())
 
         ' Only the first row is used if more than one bank row has this BankID.
