@@ -267,17 +267,19 @@ Partial Public Class frmShzVR030Fuhyo21
             '特例の対象は編集不可
             '事前入力された値は数字部分をクリアして無効とする
             Dim ne5 As JalnorexNumericEditor
-            ' Under the reduced-rate special rule, rows 9 to 14 are cleared and locked. These
-            ' editors are not added to m_disabledNumericEditors, which only tracks rows 16 to 20.
+            ' Under the reduced-rate special rule, rows 9 to 14 are cleared and locked. They are
+            ' added to m_disabledNumericEditors so SetData writes back their cleared value.
             For Each ne5 In enableFEditor
                 ne5.Clear()
                 UIUtil.SetEnable(ne5, False, UIUtil.TextState.None)
+                m_disabledNumericEditors.Add(ne5)
             Next
 
             Dim ne6 As JalnorexNumericEditor
             For Each ne6 In enableXEditor
                 ne6.Clear()
                 UIUtil.SetEnable(ne6, False, UIUtil.TextState.None)
+                m_disabledNumericEditors.Add(ne6)
             Next
 
             Dim ner2 As JalnorexResultNumericEditor
