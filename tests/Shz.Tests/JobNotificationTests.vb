@@ -546,6 +546,24 @@ Public Class JobNotificationTests
         Assert.Contains("Visible" & vbTab & "CORONA" & vbTab & "True", returnCopy)
     End Sub
 
+    ''' <summary>
+    ''' A client on the simplified method, whose return holds no general-method row: the e-Tax data
+    ''' control answers the deadline extension and the second form type from its simplified return.
+    ''' </summary>
+    <Fact>
+    Public Sub EtaxDataControlAnswersASimplifiedClientFromItsSimplifiedReturn()
+        Const naibu As Integer = 51302
+        StoreFilingClient(naibu, "5")
+        Exec("UPDATE M_CmmKomonsakiInfo SET KazeiKbn = '1' WHERE JimushoID = @p0 AND NaibuID = @p1", Jimusho, naibu)
+        StoreKeyRows(Jimusho, naibu, "T_Shz10PerShinkokushoKani")
+        Exec("UPDATE T_Shz10PerShinkokushoKani SET CoronaKbn = 1, ShinkokushoYoshiki2Kbn = '1' WHERE JimushoID = @p0 AND NaibuID = @p1", Jimusho, naibu)
+        Dim ctx As UserContextData = Context(naibu)
+
+        Dim control As IEtaxDataControl = DirectCast(Activator.CreateInstance(Type.GetType("Jalnorex.Ixvorio.Shz.UI2005.ShzEtaxDataControl, Jalnorex.Ixvorio.Shz.UI2005", True)), IEtaxDataControl)
+        Assert.True(control.JudgeNewCoronaKigenEncho(ctx))
+        Assert.Equal("1", control.GetShinkokushoYoshiki2Kbn(ctx))
+    End Sub
+
     <Fact>
     Public Sub GatewaysWithoutACallerHereReadAndWriteTheClientsReturn()
         Const naibu As Integer = 51401
