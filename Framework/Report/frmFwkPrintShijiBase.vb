@@ -423,14 +423,22 @@ Public Class frmFwkPrintShijiBase
         ApplyColumns()
     End Sub
 
+    ''' <summary>画面が GetReportList で渡した帳票ごとの設定（一覧を並べ直しても引き継ぐ）</summary>
+    Private manualSettings() As PrintShijiManualSettingInfo = {}
+
     ''' <summary>
     ''' 帳票グループの帳票を帳票一覧マスタから一覧に並べる（グループの指定順、グループ内は表示順）。
-    ''' 提出用・控・事務所控は１部で選ばれた状態にする。
+    ''' 画面が設定を渡した帳票はその設定で、ほかは提出用・控・事務所控を１部で選ばれた状態にする。
     ''' </summary>
     Public Sub GetReportList(ByVal ParamArray groupCodes() As String)
         Dim dt As DataTable = NewListTable()
         For Each m As ReportListMaster.Entry In ReportListMaster.GetEntries(groupCodes)
-            dt.Rows.Add(m.ClassName, DBNull.Value, m.SortNo, m.GroupCode, m.ReportName, 1, 0, DBNull.Value, 0, 1, 1)
+            Dim s As PrintShijiManualSettingInfo = Array.Find(manualSettings, Function(x) x.ClassNameOmote = m.ClassName)
+            If s Is Nothing Then
+                dt.Rows.Add(m.ClassName, DBNull.Value, m.SortNo, m.GroupCode, m.ReportName, 1, 0, DBNull.Value, 0, 1, 1)
+            Else
+                AddSetting(dt, s, m.SortNo)
+            End If
         Next
         SetList(dt)
     End Sub
@@ -439,15 +447,20 @@ Public Class frmFwkPrintShijiBase
     ''' 画面で作り直した設定で一覧を並べ直す。
     ''' </summary>
     Public Sub GetReportList(ByVal settings() As PrintShijiManualSettingInfo, ByVal isCombo As Boolean)
+        manualSettings = settings
         Dim dt As DataTable = NewListTable()
         Dim no As Integer = 0
         For Each s As PrintShijiManualSettingInfo In settings
             no += 1
-            dt.Rows.Add(s.ClassNameOmote, s.ClassNameUra, no, s.GroupCode, s.FormName, _
-                        If(s.TeishutsuUse, 1, 0), If(s.JumenUse, 1, 0), If(s.Etc1Use, 1, 0), If(s.Etc2Use, 1, 0), _
-                        If(s.HikaeUse, 1, 0), If(s.JimushoHikaeUse, 1, 0))
+            AddSetting(dt, s, no)
         Next
         SetList(dt)
+    End Sub
+
+    Private Shared Sub AddSetting(ByVal dt As DataTable, ByVal s As PrintShijiManualSettingInfo, ByVal sortNo As Integer)
+        dt.Rows.Add(s.ClassNameOmote, s.ClassNameUra, sortNo, s.GroupCode, s.FormName, _
+                    If(s.TeishutsuUse, 1, 0), If(s.JumenUse, 1, 0), If(s.Etc1Use, 1, 0), If(s.Etc2Use, 1, 0), _
+                    If(s.HikaeUse, 1, 0), If(s.JimushoHikaeUse, 1, 0))
     End Sub
 
     Private Sub btnAllSelect_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btnAllSelect.Click
