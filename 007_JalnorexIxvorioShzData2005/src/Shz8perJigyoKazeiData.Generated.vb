@@ -1476,8 +1476,8 @@ Partial Public Class Shz8perJigyoKazeiData
             Me(Me.tableT_Shz8perJigyoKazei.JigyoKazei13CColumn) = Global.System.Convert.DBNull
         End Sub
         
-        Public Sub SetJigyoKazei13ENull()
-            Me(Me.tableT_Shz8perJigyoKazei.JigyoKazei13EColumn) = Global.System.Convert.DBNull
+        Public Sub SetJigyoKazei13DNull()
+            Me(Me.tableT_Shz8perJigyoKazei.JigyoKazei13DColumn) = Global.System.Convert.DBNull
         End Sub
         
         Public Function IsJigyoKazei14ANull() As Boolean
