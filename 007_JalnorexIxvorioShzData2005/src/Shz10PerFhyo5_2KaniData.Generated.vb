@@ -2045,8 +2045,8 @@ Partial Public Class Shz10PerFhyo5_2KaniData
             Return Me.IsNull(Me.tableT_Shz10PerFhyo5_2Kani.Fhyo5_2Keisanshiki37XColumn)
         End Function
         
-        Public Sub SetFhyo5_2Keisanshiki37XKbnNull()
-            Me(Me.tableT_Shz10PerFhyo5_2Kani.Fhyo5_2Keisanshiki37XKbnColumn) = Global.System.Convert.DBNull
+        Public Sub SetFhyo5_2Keisanshiki37XNull()
+            Me(Me.tableT_Shz10PerFhyo5_2Kani.Fhyo5_2Keisanshiki37XColumn) = Global.System.Convert.DBNull
         End Sub
         
         Public Sub SetFhyo5_2Kingaku37XNull()
