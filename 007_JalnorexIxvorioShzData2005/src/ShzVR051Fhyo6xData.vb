@@ -1129,6 +1129,7 @@ Public Class ShzVR051Fhyo6xData
             Dim sequence As Global.System.Xml.Schema.XmlSchemaSequence = New Global.System.Xml.Schema.XmlSchemaSequence()
             Dim ds As ShzVR051Fhyo6xData = New ShzVR051Fhyo6xData()
             Dim any1 As Global.System.Xml.Schema.XmlSchemaAny = New Global.System.Xml.Schema.XmlSchemaAny()
+            any1.Namespace = "http://www.w3.org/2001/XMLSchema"
             ' Allows any number of elements, from none upward, validated only where a schema for
             ' them is known, because processing is Lax.
             any1.MinOccurs = New Decimal(0)
