@@ -265,6 +265,7 @@ Partial Public Class ShzVR060KazeiFudosanData
             ' live instance takes part in the schema.
             Dim ds As ShzVR060KazeiFudosanData = New ShzVR060KazeiFudosanData()
             Dim any1 As Global.System.Xml.Schema.XmlSchemaAny = New Global.System.Xml.Schema.XmlSchemaAny()
+            any1.Namespace = "http://www.w3.org/2001/XMLSchema"
             ' The first wildcard accepts any number of elements, including none. Lax processing
             ' validates them only where a matching declaration exists.
             any1.MinOccurs = New Decimal(0)
