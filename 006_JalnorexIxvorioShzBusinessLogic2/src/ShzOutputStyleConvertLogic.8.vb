@@ -131,8 +131,7 @@ Partial Public Class ShzOutputStyleConvertLogic
 
         ' The new row is detached and is only added to the table after row 0 has been removed. It
         ' is appended at the end, so afterwards index 0 holds a previously existing row rather
-        ' than this one. If the target table has no rows, RemoveAt(0) throws after this row has
-        ' been built.
+        ' than this one. If the target table has no rows, nothing is removed and this row is added.
         Dim JigyoKazeiDataRow = dataResultDs.Shz8perJigyoKazei.T_Shz8perJigyoKazei.NewT_Shz8perJigyoKazeiRow
 
         With JigyoKazeiUData
@@ -274,7 +273,7 @@ Partial Public Class ShzOutputStyleConvertLogic
         End With
 
         'select部では最初の列に処理中データが入っており、それ以降は既存データのため、削除
-        dataResultDs.Shz8perJigyoKazei.T_Shz8perJigyoKazei.Rows.RemoveAt(0)
+        If dataResultDs.Shz8perJigyoKazei.T_Shz8perJigyoKazei.Rows.Count > 0 Then dataResultDs.Shz8perJigyoKazei.T_Shz8perJigyoKazei.Rows.RemoveAt(0)
         'データの設定
         dataResultDs.Shz8perJigyoKazei.T_Shz8perJigyoKazei.AddT_Shz8perJigyoKazeiRow(JigyoKazeiDataRow)
 
