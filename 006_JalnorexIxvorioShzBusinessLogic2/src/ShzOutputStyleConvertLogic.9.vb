@@ -93,7 +93,7 @@ Partial Public Class ShzOutputStyleConvertLogic
         End With
 
         ' 既存の事業所得用データを削除
-        Me.dataResultDs.ShzJigyoKazei.T_ShzJigyoKazei.Rows.RemoveAt(0)
+        If Me.dataResultDs.ShzJigyoKazei.T_ShzJigyoKazei.Rows.Count > 0 Then Me.dataResultDs.ShzJigyoKazei.T_ShzJigyoKazei.Rows.RemoveAt(0)
 
         ' RemoveAt detaches the old row instead of marking it Deleted, so the table keeps no
         ' record of that row. Add appends, so if the table held more than one row, the converted
@@ -216,7 +216,7 @@ Partial Public Class ShzOutputStyleConvertLogic
         End With
 
         ' 既存の8表農業所得用データを削除
-        Me.dataResultDs.Shz8perNogyoKazei.T_Shz8perNogyoKazei.Rows.RemoveAt(0)
+        If Me.dataResultDs.Shz8perNogyoKazei.T_Shz8perNogyoKazei.Rows.Count > 0 Then Me.dataResultDs.Shz8perNogyoKazei.T_Shz8perNogyoKazei.Rows.RemoveAt(0)
 
         ' As in the other conversions, the old row is detached rather than marked Deleted, and the
         ' new row is appended at the end.
@@ -320,7 +320,7 @@ Partial Public Class ShzOutputStyleConvertLogic
         End With
 
         ' 既存の農業所得用データを削除
-        Me.dataResultDs.ShzNogyoKazei.T_ShzNogyoKazei.Rows.RemoveAt(0)
+        If Me.dataResultDs.ShzNogyoKazei.T_ShzNogyoKazei.Rows.Count > 0 Then Me.dataResultDs.ShzNogyoKazei.T_ShzNogyoKazei.Rows.RemoveAt(0)
 
         ' The replacement row is appended, so it sits at index 0 only when the table held a single
         ' row.
