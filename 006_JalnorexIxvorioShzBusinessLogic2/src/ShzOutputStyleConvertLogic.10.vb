@@ -97,7 +97,7 @@ Partial Public Class ShzOutputStyleConvertLogic
         End With
 
         '旧データの削除
-        dataResultDs.Shz8perFudosanKazei.T_Shz8perFudosanKazei.Rows.RemoveAt(0)
+        If dataResultDs.Shz8perFudosanKazei.T_Shz8perFudosanKazei.Rows.Count > 0 Then dataResultDs.Shz8perFudosanKazei.T_Shz8perFudosanKazei.Rows.RemoveAt(0)
 
         '新データセット
         dataResultDs.Shz8perFudosanKazei.T_Shz8perFudosanKazei.AddT_Shz8perFudosanKazeiRow(DrShz8perFudosanKazei)
@@ -177,7 +177,7 @@ Partial Public Class ShzOutputStyleConvertLogic
         End With
 
         '旧データの削除
-        dataResultDs.ShzFudosanKazei.T_ShzFudosanKazei.Rows.RemoveAt(0)
+        If dataResultDs.ShzFudosanKazei.T_ShzFudosanKazei.Rows.Count > 0 Then dataResultDs.ShzFudosanKazei.T_ShzFudosanKazei.Rows.RemoveAt(0)
 
         '新データセット
         dataResultDs.ShzFudosanKazei.T_ShzFudosanKazei.AddT_ShzFudosanKazeiRow(DrFudosanKazei)
@@ -261,7 +261,7 @@ Partial Public Class ShzOutputStyleConvertLogic
         End With
 
         '旧データの削除
-        dataResultDs.Shz8perKazeiUriage.T_Shz8perKazeiUriage.Rows.RemoveAt(0)
+        If dataResultDs.Shz8perKazeiUriage.T_Shz8perKazeiUriage.Rows.Count > 0 Then dataResultDs.Shz8perKazeiUriage.T_Shz8perKazeiUriage.Rows.RemoveAt(0)
 
         '新データセット
         dataResultDs.Shz8perKazeiUriage.T_Shz8perKazeiUriage.AddT_Shz8perKazeiUriageRow(DrShz8perKazeiUriage)
@@ -330,7 +330,7 @@ Partial Public Class ShzOutputStyleConvertLogic
         End With
 
         '旧データの削除
-        dataResultDs.ShzKazeiUriage.T_ShzKazeiUriage.Rows.RemoveAt(0)
+        If dataResultDs.ShzKazeiUriage.T_ShzKazeiUriage.Rows.Count > 0 Then dataResultDs.ShzKazeiUriage.T_ShzKazeiUriage.Rows.RemoveAt(0)
 
         '新データセット
         dataResultDs.ShzKazeiUriage.T_ShzKazeiUriage.AddT_ShzKazeiUriageRow(DrKazeiUriage)
@@ -406,14 +406,14 @@ Partial Public Class ShzOutputStyleConvertLogic
             '控除不足額還付額
             DrShz8perKazeiShiire.NKazeiShiireKaribarai14 = .NKazeiShiireKaribarai
 
-            ' Stamped with the current user before the swap. Row 0 of both tables must exist,
-            ' or the indexer and RemoveAt throw.
+            ' Stamped with the current user before the swap. Row 0 of the source table must
+            ' exist, or the indexer throws.
             DrShz8perKazeiShiire.NLastUpdateUserID = usercontext.User.UserID
 
         End With
 
         '旧データの削除
-        dataResultDs.Shz8perKazeiShiire.T_Shz8perKazeiShiire.Rows.RemoveAt(0)
+        If dataResultDs.Shz8perKazeiShiire.T_Shz8perKazeiShiire.Rows.Count > 0 Then dataResultDs.Shz8perKazeiShiire.T_Shz8perKazeiShiire.Rows.RemoveAt(0)
 
         '新データセット
         dataResultDs.Shz8perKazeiShiire.T_Shz8perKazeiShiire.AddT_Shz8perKazeiShiireRow(DrShz8perKazeiShiire)
@@ -481,7 +481,7 @@ Partial Public Class ShzOutputStyleConvertLogic
         End With
 
         '旧データの削除
-        dataResultDs.ShzKazeiShiire.T_ShzKazeiShiire.Rows.RemoveAt(0)
+        If dataResultDs.ShzKazeiShiire.T_ShzKazeiShiire.Rows.Count > 0 Then dataResultDs.ShzKazeiShiire.T_ShzKazeiShiire.Rows.RemoveAt(0)
 
         '新データセット
         dataResultDs.ShzKazeiShiire.T_ShzKazeiShiire.AddT_ShzKazeiShiireRow(DrKazeiShiire)
