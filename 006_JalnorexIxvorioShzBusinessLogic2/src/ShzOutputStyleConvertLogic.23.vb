@@ -261,8 +261,8 @@ Partial Public Class ShzOutputStyleConvertLogic
         End With
 
         '第２号様式データの置き換え
-        Me.dataResultDs.ShzV272JigyoKazei.T_ShzV272JigyoKazei.Rows.RemoveAt(0)
-        ' The RemoveAt just above throws if the form-2 table is empty. The new row is appended at
+        If Me.dataResultDs.ShzV272JigyoKazei.T_ShzV272JigyoKazei.Rows.Count > 0 Then Me.dataResultDs.ShzV272JigyoKazei.T_ShzV272JigyoKazei.Rows.RemoveAt(0)
+        ' The RemoveAt just above is skipped if the form-2 table is empty. The new row is appended at
         ' the end, so if other rows remain it no longer sits at index 0.
         Me.dataResultDs.ShzV272JigyoKazei.T_ShzV272JigyoKazei.AddT_ShzV272JigyoKazeiRow(outData)
 
