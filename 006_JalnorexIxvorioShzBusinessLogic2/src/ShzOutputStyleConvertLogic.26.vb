@@ -97,7 +97,7 @@ Partial Public Class ShzOutputStyleConvertLogic
         End With
 
         '8%課税売上内訳書Table の最初のRowをRemoveする
-        dataResultDs.ShzV272KazeiUriage.T_ShzV272KazeiUriage.Rows.RemoveAt(0)
+        If dataResultDs.ShzV272KazeiUriage.T_ShzV272KazeiUriage.Rows.Count > 0 Then dataResultDs.ShzV272KazeiUriage.T_ShzV272KazeiUriage.Rows.RemoveAt(0)
 
         'TypedDataSetに書いた値を追加する
         dataResultDs.ShzV272KazeiUriage.T_ShzV272KazeiUriage.AddT_ShzV272KazeiUriageRow(shzV272DataRow)
@@ -204,7 +204,7 @@ Partial Public Class ShzOutputStyleConvertLogic
         End With
 
         '8%課税売上内訳書Table の最初のRowをRemoveする
-        dataResultDs.Shz8perKazeiUriage.T_Shz8perKazeiUriage.Rows.RemoveAt(0)
+        If dataResultDs.Shz8perKazeiUriage.T_Shz8perKazeiUriage.Rows.Count > 0 Then dataResultDs.Shz8perKazeiUriage.T_Shz8perKazeiUriage.Rows.RemoveAt(0)
 
         'TypedDataSetに書いた値を追加する
         dataResultDs.Shz8perKazeiUriage.T_Shz8perKazeiUriage.AddT_Shz8perKazeiUriageRow(shz8PerDataRow)
@@ -289,7 +289,7 @@ Partial Public Class ShzOutputStyleConvertLogic
         End With
 
         '8%課税仕入内訳書Table の最初のRowをRemoveする
-        dataResultDs.ShzV272KazeiShiire.T_ShzV272KazeiShiire.Rows.RemoveAt(0)
+        If dataResultDs.ShzV272KazeiShiire.T_ShzV272KazeiShiire.Rows.Count > 0 Then dataResultDs.ShzV272KazeiShiire.T_ShzV272KazeiShiire.Rows.RemoveAt(0)
 
         'TypedDataSetに書いた値を追加する
         dataResultDs.ShzV272KazeiShiire.T_ShzV272KazeiShiire.AddT_ShzV272KazeiShiireRow(shzV272DataRow)
@@ -390,7 +390,7 @@ Partial Public Class ShzOutputStyleConvertLogic
         End With
 
         '8%課税仕入内訳書Table の最初のRowをRemoveする
-        dataResultDs.Shz8perKazeiShiire.T_Shz8perKazeiShiire.Rows.RemoveAt(0)
+        If dataResultDs.Shz8perKazeiShiire.T_Shz8perKazeiShiire.Rows.Count > 0 Then dataResultDs.Shz8perKazeiShiire.T_Shz8perKazeiShiire.Rows.RemoveAt(0)
 
         'TypedDataSetに書いた値を追加する
         dataResultDs.Shz8perKazeiShiire.T_Shz8perKazeiShiire.AddT_Shz8perKazeiShiireRow(shz8PerDataRow)
