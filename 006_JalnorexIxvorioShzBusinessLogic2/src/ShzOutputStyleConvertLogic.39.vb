@@ -423,7 +423,8 @@ Partial Public Class ShzOutputStyleConvertLogic
 
         ' Fills the single V272 row from the first 10% agricultural row. Here the map is built
         ' from the V272 table's own columns, so each column is copied from the source column
-        ' of the same name, with no shift between C and D.
+        ' of the same name, save that each V272 NogyoKazei C column takes the 10% D column, as
+        ' the forward map put V272 C into 10% D.
         Dim selectRow As DataRow
         Dim insertRow As ShzV272NogyoKazeiData.T_ShzV272NogyoKazeiRow
 
@@ -449,10 +450,14 @@ Partial Public Class ShzOutputStyleConvertLogic
             If {"RowVersion", "LastUpdateTime"}.Contains(temp.ColumnName) Then
                 Continue For
             End If
-            ' Key and value are the same name. DataTable column names are unique, so Add never
-            ' meets a duplicate key. A column added to the V272 schema joins the copy without
-            ' any change here.
-            columnMap.Add(temp.ColumnName, temp.ColumnName)
+            ' Key and value are the same name, but for the C columns. DataTable column names are
+            ' unique, so Add never meets a duplicate key. A column added to the V272 schema joins
+            ' the copy without any change here.
+            If temp.ColumnName.StartsWith("NogyoKazei") AndAlso temp.ColumnName.EndsWith("C") Then
+                columnMap.Add(temp.ColumnName, temp.ColumnName.Substring(0, temp.ColumnName.Length - 1) & "D")
+            Else
+                columnMap.Add(temp.ColumnName, temp.ColumnName)
+            End If
         Next
 
         ''データコピー
