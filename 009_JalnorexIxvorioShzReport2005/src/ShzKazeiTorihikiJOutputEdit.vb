@@ -49,8 +49,8 @@ Public Class ShzKazeiTorihikiJOutputEdit
         '■CORZA05Jのレイアウトの設定を行う
         Call PositionSetting(Report, info)
 
-        ' An exception raised while filling fields is caught and not rethrown, so the method
-        ' returns normally. FormClose still runs on every path through this block.
+        ' An exception raised while filling fields is passed on to the caller. FormClose still
+        ' runs on every path through this block.
         Try
 
             ' The name and the tax period are read from info.Data directly, not from the
@@ -285,6 +285,7 @@ Public Class ShzKazeiTorihikiJOutputEdit
             End If
 
         Catch ex As Exception
+            Throw
 
         Finally
             'Sysに対してエラー情報を伝達するメソッドは
