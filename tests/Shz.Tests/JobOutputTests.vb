@@ -236,6 +236,44 @@ Public Class JobOutputTests
     End Sub
 
     ''' <summary>
+    ''' Menu 21 F9 for a client whose phone number and postal code are stored as plain digits: the
+    ''' return prints the whole number in its first box and the rest of its fields, and no error
+    ''' comes up.
+    ''' </summary>
+    <Theory>
+    <InlineData("frmShzTeiOut", "0", 64110, "CorShzShinkokushoIppanHojin")>
+    <InlineData("frmShz8PerTeiOut", "1", 64111, "CorShz8PerShinkokushoIppanHojin")>
+    <InlineData("frmShzV272TeiOut", "3", 64113, "CorShzV272ShinkokushoIppanHojin")>
+    <InlineData("frmShz10PerTeiOut", "4", 64114, "CorShz10PerShinkokushoIpnHojin")>
+    <InlineData("frmShzVR051TeiOut", "6", 64116, "CorShzVR051ShinkokushoIpnHojin")>
+    Public Sub Menu21F9PrintsAPhoneStoredWithoutHyphens(ByVal formId As String, ByVal yoshikiKbn As String, ByVal naibuID As Integer, ByVal returnForm As String)
+        Dim ctx As UserContextData = StoreClient(naibuID, "出力商事" & yoshikiKbn, yoshikiKbn)
+        Using con As SqlConnection = Connect()
+            Exec(con, "UPDATE M_CmmKomonsakiInfo SET Tel1 = @p2, ZipCode = @p3 WHERE JimushoID = @p0 AND NaibuID = @p1", Jimusho, naibuID, "0312345678", "1000001")
+        End Using
+        Dim folder As String = Path.Combine(Path.GetTempPath(), "JobOutputTel" & formId)
+        Dim messages As List(Of String) = RunJob(folder, _
+            Sub()
+                Dim frm As Form = OpenFromMenu(ctx, formId)
+                Try
+                    If frm.IsDisposed Then Return
+                    PressKey(frm, 9)
+                Finally
+                    frm.Close()
+                End Try
+            End Sub)
+
+        Assert.True(messages.Count = 0, String.Join(vbLf, messages))
+        Dim files() As String = OutputFiles(folder)
+        Dim returnFile As String = Array.Find(files, Function(f) Array.IndexOf(File.ReadAllLines(f), "Form" & vbTab & returnForm) >= 0)
+        Assert.True(returnFile IsNot Nothing, String.Join(",", FormsOf(files)))
+        Dim returnCopy() As String = File.ReadAllLines(returnFile)
+        Assert.Contains("Text" & vbTab & "TEL-1" & vbTab & "0312345678", returnCopy)
+        ' The fields after the phone are printed too.
+        Assert.Contains("Text" & vbTab & "YAGO-2" & vbTab & "出力商事" & yoshikiKbn, returnCopy)
+    End Sub
+
+    ''' <summary>
     ''' Answers the client selection that a screen opens modally in its Load: selects the rows of
     ''' the given client IDs and decides them with F10.
     ''' </summary>
