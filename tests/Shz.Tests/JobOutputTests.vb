@@ -614,4 +614,29 @@ Public Class JobOutputTests
         Assert.True(f12Inside)
     End Sub
 
+    ''' <summary>
+    ''' Menu 31 for a client whose slip holds no year yet: the slip prints the era year of the
+    ''' business year's end (令和8 for 2026-03-31) on all three copies.
+    ''' </summary>
+    <Fact>
+    Public Sub Menu31PaymentSlipWithoutAYearPrintsTheBusinessYearsEraYear()
+        Dim ctx As UserContextData = StoreClient(64304, "納付 年度", "6")
+        Dim folder As String = Path.Combine(Path.GetTempPath(), "JobOutputNofushoNendo")
+        Dim messages As List(Of String) = RunJob(folder, _
+            Sub()
+                Dim frm As Form = OpenFromMenu(ctx, "frmShzNofushoOut")
+                Try
+                    PressKey(frm, 9)
+                Finally
+                    frm.Close()
+                End Try
+            End Sub)
+
+        Assert.True(messages.Count = 0, String.Join(vbLf, messages))
+        Dim lines() As String = File.ReadAllLines(OutputFiles(folder)(0))
+        For Each copy As String In New String() {"(01)", "(02)", "(03)"}
+            Assert.Contains("Text" & vbTab & "NofushoNendo" & copy & vbTab & "08", lines)
+        Next
+    End Sub
+
 End Class
