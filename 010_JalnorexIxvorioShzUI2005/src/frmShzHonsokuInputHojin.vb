@@ -71,6 +71,7 @@ Partial Public Class frmShzHonsokuInputHojin
                 Else
                     ' With no saved row, a new row is the target for the defaults below.
                     shinkokushoIppan = .T_ShzShinkokushoIppan.NewT_ShzShinkokushoIppanRow
+                    .T_ShzShinkokushoIppan.Rows.Add(shinkokushoIppan)
                 End If
             End With
 
