@@ -172,9 +172,11 @@ Partial Public Class frmShzHonsokuInputHojin
         Catch ex As Exception
             UIUtil.ShowErrorMessage("画面を閉じる時の処理でエラーが発生しました。", ex, MessageBoxButtons.OK, MessageBoxIcon.Error, False)
         Finally
-            ' Finally runs on every exit from the Try, including the cancelled closes above and
-            ' the early Return, so release is attempted even when the form stays open.
-            Me.ExclusionRelease()
+            ' Finally runs on every exit from the Try, including the early Return. A cancelled
+            ' close keeps the lock while the form stays open.
+            If Not e.Cancel Then
+                Me.ExclusionRelease()
+            End If
         End Try
 
     End Sub
