@@ -73,6 +73,7 @@ Public Class frmShzV272HonsokuInputHojin
       ' An empty table gets a new row rather than index 0.
       If m_CommonDS.ShzV272ShinkokushoIppan.T_ShzV272ShinkokushoIppan.Count() = 0 Then
         shz272Shinkokusho = m_CommonDS.ShzV272ShinkokushoIppan.T_ShzV272ShinkokushoIppan.NewT_ShzV272ShinkokushoIppanRow
+        m_CommonDS.ShzV272ShinkokushoIppan.T_ShzV272ShinkokushoIppan.Rows.Add(shz272Shinkokusho)
       Else
         shz272Shinkokusho = m_CommonDS.ShzV272ShinkokushoIppan.T_ShzV272ShinkokushoIppan(0)
       End If
