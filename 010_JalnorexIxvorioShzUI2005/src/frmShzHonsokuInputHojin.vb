@@ -12,6 +12,7 @@ Partial Public Class frmShzHonsokuInputHojin
 
     Private exParam As Framework.Data.ExclusionResultData.ExclusionParameters
     Private IsExclusionError As Boolean = False
+    Private IsLoadError As Boolean = False
 
     Private Sub frmShzHonsokuInputHojin_Load(sender As Object, e As System.EventArgs) Handles MyBase.Load
         Try
@@ -131,13 +132,16 @@ Partial Public Class frmShzHonsokuInputHojin
             Next
 
         Catch ex As Exception
+            ' The form closes without saving the partly loaded data.
+            IsLoadError = True
             UIUtil.ShowErrorMessage("画面をロードする時の処理でエラーが発生しました。", ex, MessageBoxButtons.OK, MessageBoxIcon.Error, False)
+            CloseMe()
         End Try
     End Sub
 
     Private Sub frmShzHonsokuInput_Closing(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles MyBase.Closing
         Try
-            If Me.IsExclusionError Then
+            If Me.IsExclusionError OrElse IsLoadError Then
                 Return
             End If
 
