@@ -470,6 +470,68 @@ Public Class JobNotificationTests
         Assert.True(closedAfterFix)
     End Sub
 
+    ''' <summary>
+    ''' While the screen stays open after a refused close, the client and the accounting subsystem
+    ''' stay locked; the close that goes ahead releases both.
+    ''' </summary>
+    <Fact>
+    Public Sub Menu42RefusedCloseKeepsTheClientLockedUntilTheScreenCloses()
+        Const naibu As Integer = 51203
+        StoreReviewClient(naibu)
+        Dim ctx As UserContextData = Context(naibu)
+        Dim frm As Form = Nothing
+        Dim locksWhileOpen As Integer
+
+        Dim messages As List(Of String) = WithMessages( _
+            Sub()
+                frm = OpenByMenu(ctx, "frmShzKentouInput")
+                Ctl(frm, "txtItaru3").DBValue = New Date(2026, 1, 1)
+                Find(Of Button)(frm, "btnAffirmation").PerformClick()
+            End Sub)
+        Try
+            Assert.Equal(1, messages.Count)
+            Assert.False(frm.IsDisposed)
+            locksWhileOpen = Query("SELECT DetailesFuncID FROM T_FwkExclusion WHERE JimushoID = @p0 AND NaibuID = @p1", Jimusho, naibu).Rows.Count
+        Finally
+            If Not frm.IsDisposed Then
+                messages = WithMessages(Sub()
+                                 Ctl(frm, "txtItaru3").DBValue = New Date(2025, 12, 31)
+                                 frm.Close()
+                             End Sub)
+            End If
+            If Not frm.IsDisposed Then frm.Dispose()
+        End Try
+        Assert.Equal(2, locksWhileOpen)
+        Assert.Empty(messages)
+        Assert.Equal(0, Query("SELECT DetailesFuncID FROM T_FwkExclusion WHERE JimushoID = @p0 AND NaibuID = @p1", Jimusho, naibu).Rows.Count)
+    End Sub
+
+    ''' <summary>
+    ''' A client with no period number: the screen shows the message and closes without saving, so
+    ''' the review notes stored before stay as they were and no lock is left.
+    ''' </summary>
+    <Fact>
+    Public Sub Menu42ClientWithNoPeriodNumberClosesAndKeepsTheStoredReview()
+        Const naibu As Integer = 51204
+        StoreReviewClient(naibu)
+        Exec("UPDATE M_CmmKomonsakiInfo SET Kisu = 0 WHERE JimushoID = @p0 AND NaibuID = @p1", Jimusho, naibu)
+        Exec("INSERT INTO T_ShzKentoInfo (JimushoID, NaibuID, HanteiTantosha, YohiKbn) VALUES (@p0, @p1, @p2, 1)", Jimusho, naibu, "税理 太郎")
+        Dim frm As Form = Nothing
+
+        Dim messages As List(Of String) = WithMessages(Sub() frm = OpenByMenu(Context(naibu), "frmShzKentouInput"))
+        Try
+            Assert.Equal(1, messages.Count)
+            Assert.EndsWith(": 顧問先の期数が登録されていないため、処理できません。", messages(0))
+            Assert.True(frm.IsDisposed)
+        Finally
+            If Not frm.IsDisposed Then frm.Dispose()
+        End Try
+        Dim kento As DataTable = Query("SELECT HanteiTantosha, YohiKbn FROM T_ShzKentoInfo WHERE JimushoID = @p0 AND NaibuID = @p1", Jimusho, naibu)
+        Assert.Equal("税理 太郎", CStr(kento.Rows(0)("HanteiTantosha")))
+        Assert.True(CBool(kento.Rows(0)("YohiKbn")))
+        Assert.Equal(0, Query("SELECT DetailesFuncID FROM T_FwkExclusion WHERE JimushoID = @p0 AND NaibuID = @p1", Jimusho, naibu).Rows.Count)
+    End Sub
+
 #End Region
 
 #Region "classes other programs call"
