@@ -416,6 +416,41 @@ Public Class JobHonsokuInputTests
     End Sub
 
     ''' <summary>
+    ''' The 平成9年 return with 全額控除 and a taxable-sales ratio under 95%: closing from another page
+    ''' shows the error, moves to the return and keeps the screen open with the client still locked;
+    ''' once another method is chosen there, the close goes ahead and releases the lock.
+    ''' </summary>
+    <Fact>
+    Public Sub ACloseStoppedByTheDeductionCheckKeepsTheClientLocked()
+        Const naibuID As Integer = 61177
+        StoreClient(naibuID, "0")
+        Using con As SqlConnection = Connect()
+            Exec(con, "UPDATE T_ShzShinkokushoIppan SET KoujoZeigakuCalc = N'3', FromKazeiKikan = @p2, ToKazeiKikan = @p3 WHERE JimushoID = @p0 AND NaibuID = @p1", _
+                 Jimusho, naibuID, FromNendo(naibuID), FromNendo(naibuID).AddYears(1).AddDays(-1))
+        End Using
+        Dim locksWhileOpen As Integer
+        Using watch As New MessageWatch
+            Dim frm As TreeInputBase2 = OpenScreen("frmShzHonsokuInput", naibuID)
+            Try
+                frm.Close()
+                Application.DoEvents()
+                Assert.False(frm.IsDisposed)
+                locksWhileOpen = CInt(Scalar("SELECT COUNT(*) FROM T_FwkExclusion WHERE JimushoID = @p0 AND NaibuID = @p1", Jimusho, naibuID))
+                DirectCast(frm.CurrentPage.Controls.Find("optIkkatsuHirei", True)(0), RadioButton).Checked = True
+                Application.DoEvents()
+            Finally
+                frm.Close()
+                Application.DoEvents()
+            End Try
+            Assert.True(frm.IsDisposed)
+            Assert.NotEmpty(watch.Messages)
+            Assert.All(watch.Messages, Sub(m) Assert.Contains("課税売上割合が95%未満", m))
+        End Using
+        Assert.Equal(1, locksWhileOpen)
+        Assert.Equal(0, CInt(Scalar("SELECT COUNT(*) FROM T_FwkExclusion WHERE JimushoID = @p0 AND NaibuID = @p1", Jimusho, naibuID)))
+    End Sub
+
+    ''' <summary>
     ''' The menu's button 11 targets the general-method screen of the client's form generation and
     ''' opens it as the start does (FormController, FormKbn "1").
     ''' </summary>
