@@ -194,9 +194,10 @@ Partial Public Class frmShz10PerKaniInput
             gw.SetData(Me.UserContext, m_CommonDS)
 
         Catch exp As Exception
-            ' The close is not cancelled after an error, so the form closes and the lock is
-            ' released even though the data may not have been saved.
+            ' The close is cancelled after an error, so the form stays open with the unsaved
+            ' data and keeps the lock.
             UIUtil.ShowErrorMessage("画面を閉じる時の処理でエラーが発生しました。", exp, MessageBoxButtons.OK, MessageBoxIcon.Error, False)
+            e.Cancel = True
 
         Finally
 
