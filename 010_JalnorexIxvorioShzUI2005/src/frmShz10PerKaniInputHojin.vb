@@ -154,9 +154,10 @@ Partial Public Class frmShz10PerKaniInputHojin
             gw.SetData(Me.UserContext, m_CommonDS)
 
         Catch exp As Exception
-            ' After an error the close still goes ahead and the lock is released, even though the
-            ' data may not have been saved.
+            ' After an error the close is cancelled, so the form stays open with the unsaved data
+            ' and keeps the lock.
             UIUtil.ShowErrorMessage("画面を閉じる時の処理でエラーが発生しました。", exp, MessageBoxButtons.OK, MessageBoxIcon.Error, False)
+            e.Cancel = True
 
         Finally
 
