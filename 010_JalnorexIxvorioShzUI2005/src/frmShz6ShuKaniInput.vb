@@ -156,9 +156,10 @@ Partial Public Class frmShz6ShuKaniInput
 
         Catch ex As Exception
             UIUtil.ShowErrorMessage("画面を閉じる時の処理でエラーが発生しました。", ex, MessageBoxButtons.OK, MessageBoxIcon.Hand, False)
+            e.Cancel = True
         Finally
             ' The lock is released only when the close goes ahead and the lock is held. An
-            ' exception during the save still releases it, because e.Cancel stays False.
+            ' exception during the save cancels the close, so the lock is kept.
             If (Not e.Cancel AndAlso Not Me.IsRegistExclusionError) Then
                 '排他制御解除
                 ReleaseExclusion()
