@@ -120,9 +120,10 @@ Partial Public Class frmShz6ShuKaniInputHojin
 
         Catch ex As Exception
             UIUtil.ShowErrorMessage("画面を閉じる時の処理でエラーが発生しました。", ex, MessageBoxButtons.OK, MessageBoxIcon.Hand, False)
+            e.Cancel = True
         Finally
-            ' The lock is released only when the close goes ahead and the lock is held, including
-            ' after a failed save.
+            ' The lock is released only when the close goes ahead and the lock is held; a failed
+            ' save cancels the close.
             If (Not e.Cancel AndAlso Not Me.IsRegistExclusionError) Then
                 '排他制御解除
                 ReleaseExclusion()
