@@ -127,9 +127,10 @@ Public Class frmShz8PerKaniInputHojin
             shinaCmp.SetData(MyBase.UserContext, m_CommonDS)
 
         Catch ex As Exception
-            ' An exception reaching here leaves e.Cancel False. The form therefore closes and
-            ' releases its exclusion even if the save did not finish.
+            ' An exception reaching here cancels the close. The form therefore stays open with
+            ' the unsaved data and keeps its exclusion.
             UIUtil.ShowErrorMessage("画面を閉じる時の処理でエラーが発生しました。", ex, System.Windows.Forms.MessageBoxButtons.OK, System.Windows.Forms.MessageBoxIcon.Hand, False)
+            e.Cancel = True
         Finally
             ' 排他情報の解放
             If e.Cancel = False AndAlso Not Me.IsRegistExclusionError Then
