@@ -175,9 +175,10 @@ Partial Public Class frmShzHonsokuInputHojin
 
         Catch ex As Exception
             UIUtil.ShowErrorMessage("画面を閉じる時の処理でエラーが発生しました。", ex, MessageBoxButtons.OK, MessageBoxIcon.Error, False)
+            e.Cancel = True
         Finally
             ' Finally runs on every exit from the Try, including the early Return. A cancelled
-            ' close keeps the lock while the form stays open.
+            ' close, an error included, keeps the lock while the form stays open.
             If Not e.Cancel Then
                 Me.ExclusionRelease()
             End If
