@@ -133,10 +133,11 @@ Public Class frmShzV272HonsokuInputHojin
       service.SetData(Me.UserContext, m_CommonDS)
 
     Catch ex As Exception
-      ' A save error does not cancel the close; the lock is released without saving.
+      ' A save error cancels the close; the form keeps the unsaved data and the lock.
       Framework.UI.UIUtil.ShowErrorMessage("画面を閉じる時の処理でエラーが発生しました。", ex, _
       System.Windows.Forms.MessageBoxButtons.OK, _
       System.Windows.Forms.MessageBoxIcon.Error, False)
+      e.Cancel = True
     Finally
       ' The lock is released only when it was taken and the close is not cancelled.
       If Not Me.IsRegistExclusionError Then
