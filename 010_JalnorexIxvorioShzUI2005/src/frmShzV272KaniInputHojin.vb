@@ -109,9 +109,9 @@ Public Partial Class frmShzV272KaniInputHojin
 
             End If
         Catch ex As Exception
-            ' An error here leaves e.Cancel unset, so the form still closes and the lock is
-            ' released.
+            ' An error here cancels the close, so the form stays open and keeps the lock.
             UIUtil.ShowErrorMessage("画面を閉じる時の処理でエラーが発生しました。", ex, System.Windows.Forms.MessageBoxButtons.OK, System.Windows.Forms.MessageBoxIcon.Hand, False)
+            e.Cancel = True
         Finally
             If (Not e.Cancel) AndAlso (Not IsRegistExclusionError) Then
                 ReleaseExclusion()
