@@ -83,13 +83,14 @@ Public Class frmShzVR030HonsokuInput
 
         Catch ex As Exception
             UIUtil.ShowErrorMessage("画面を閉じる時の処理でエラーが発生しました。", ex, MessageBoxButtons.OK, MessageBoxIcon.Hand, False)
+            e.Cancel = True
         Finally
 
             '排他管理中であればキャンセルされても解除
             If Not e.Cancel AndAlso Me.HasExclusion Then
-                ' This runs from Finally, so it also follows the early Returns and a save that
-                ' raised an error. The lock is kept only when the close was cancelled and the form
-                ' stays open. HasExclusion is set only after registration succeeded, so a lock
+                ' This runs from Finally, so it also follows the early Returns. The lock is kept
+                ' when the close was cancelled, by a check or a save that raised an error, and the
+                ' form stays open. HasExclusion is set only after registration succeeded, so a lock
                 ' this form never obtained is never released here.
                 Me.ReleaseExclusion()
             End If
