@@ -76,10 +76,11 @@ Public Class frmShzVR030HonsokuInputHojin
 
         Catch ex As Exception
             UIUtil.ShowErrorMessage("画面を閉じる時の処理でエラーが発生しました。", ex)
+            e.Cancel = True
         Finally
             ' The lock is kept when close is cancelled by validation, because the form stays open.
-            ' If SaveDBPageData throws, e.Cancel stays False, so the form still closes and the
-            ' lock is released after the error message.
+            ' If SaveDBPageData throws, the close is cancelled too, so the form stays open and
+            ' keeps the lock after the error message.
             If e.Cancel = False AndAlso HasExclusion Then
                 Me.ReleaseExclusion()
             End If
