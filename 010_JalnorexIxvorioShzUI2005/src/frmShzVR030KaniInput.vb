@@ -67,9 +67,10 @@ Public Class frmShzVR030KaniInput
 
         Catch ex As Exception
             UIUtil.ShowErrorMessage("画面を閉じる時の処理でエラーが発生しました。", ex)
+            e.Cancel = True
         Finally
             ' The lock is kept while a cancelled close leaves the form open. A save exception
-            ' still ends in release, because e.Cancel stays False.
+            ' cancels the close too.
             If e.Cancel = False AndAlso HasExclusion Then
                 Me.ReleaseExclusion()
             End If
