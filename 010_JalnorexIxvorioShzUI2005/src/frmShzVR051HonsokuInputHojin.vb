@@ -80,12 +80,13 @@ Public Class frmShzVR051HonsokuInputHojin
                 Exit Sub
             End If
 
-            ' An exception while saving is reported but does not cancel the close, so the
-            ' Finally block still releases the lock.
+            ' An exception while saving is reported and cancels the close, so the Finally block
+            ' keeps the lock.
             SaveDBPageData()
 
         Catch ex As Exception
             UIUtil.ShowErrorMessage("画面を閉じる時の処理でエラーが発生しました。", ex, MessageBoxButtons.OK, MessageBoxIcon.Hand, False)
+            e.Cancel = True
         Finally
             If Not e.Cancel AndAlso Me.HasExclusion Then
                 ReleaseExclusion()
