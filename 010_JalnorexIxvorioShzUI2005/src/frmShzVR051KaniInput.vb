@@ -70,9 +70,9 @@ Public Class frmShzVR051KaniInput
             SaveDBPageData()
 
         Catch ex As Exception
-            ' An exception while saving does not cancel the close, so the lock is still released
-            ' below.
+            ' An exception while saving cancels the close, so the lock is kept below.
             UIUtil.ShowErrorMessage("画面を閉じる時の処理でエラーが発生しました。", ex, MessageBoxButtons.OK, MessageBoxIcon.Hand, False)
+            e.Cancel = True
         Finally
             If Not e.Cancel AndAlso Me.HasExclusion Then
                 ReleaseExclusion()
