@@ -93,10 +93,11 @@ Public Class frmShzVR051KaniInputHojin
         Catch ex As Exception
             UIUtil.ShowErrorMessage("画面を閉じる時の処理でエラーが発生しました。", ex, _
               MessageBoxButtons.OK, MessageBoxIcon.Error, False)
+            e.Cancel = True
 
         Finally
-            ' The lock is released on every close that is not cancelled, including one where
-            ' saving threw and the error was only shown.
+            ' The lock is released on every close that is not cancelled; a save that threw
+            ' cancels the close.
             If e.Cancel = False Then
                 If Me.HasExclusion = True Then
                     ' 排他制御終了処理
