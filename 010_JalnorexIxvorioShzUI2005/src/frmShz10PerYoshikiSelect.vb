@@ -228,9 +228,10 @@ Public Class frmShz10PerYoshikiSelect
             Call (New ShzOutputStyleConvertLogicGW).ConvertStyle10Per(UserContext, kazeiKbn, beforeShinkokushoYoshikiKbn, afterShinkokushoYoshikiKbn, beforeFuhyoYoshikiKbn, afterFuhyoYoshikiKbn, beforeTokuKazeiShiireKbn, afterTokuKazeiShiireKbn, beforeKeigenTokurei5_1Kbn, optKeigenTokurei5_1kbn1.Checked, beforeKeigenTokurei5_2Kbn, optKeigenTokurei5_2Kbn1.Checked, beforeKeigenTokurei5_3Kbn, optKeigenTokurei5_3Kbn1.Checked)
 
         Catch ex As Exception
-            ' After any exception here, e.Cancel stays False. The form still closes, and Finally
-            ' releases the lock and disposes the data without the save or conversion finishing.
+            ' After any exception here the close is cancelled. The form stays open, and Finally
+            ' keeps the lock and the data, so the save and conversion can run again.
             UIUtil.ShowErrorMessage("画面を閉じる時の処理でエラーが発生しました。", ex, MessageBoxButtons.OK, MessageBoxIcon.Error, False)
+            e.Cancel = True
             Return
 
         Finally
