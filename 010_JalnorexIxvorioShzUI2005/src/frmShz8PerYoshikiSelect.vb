@@ -121,15 +121,16 @@ Partial Public Class frmShz8PerYoshikiSelect
             Call Framework.UI.UIUtil.ShowErrorMessage( _
                 "画面を閉じる時の処理でエラーが発生しました。", _
                 ex, MessageBoxButtons.OK, MessageBoxIcon.Error, False)
+            e.Cancel = True
         Finally
             '解放
-            If Not isExclusionError Then
+            If Not isExclusionError AndAlso Not e.Cancel Then
                 Call Me.ReleaseExclusion()
             End If
 
             ' dataResultDs is Nothing when the lock failed or GetData threw, so this check is
-            ' needed.
-            If dataResultDs IsNot Nothing Then
+            ' needed. A cancelled close keeps it for the form that stays open.
+            If dataResultDs IsNot Nothing AndAlso Not e.Cancel Then
                 dataResultDs.Dispose()
                 dataResultDs = Nothing
             End If
