@@ -319,6 +319,8 @@ Public Class frmShzTodokedeInput
             SaveShzTodokedeInput()
         Catch ex As Exception
             Call UIUtil.ShowErrorMessage("画面を閉じる時の処理でエラーが発生しました。", ex, MessageBoxButtons.OK, MessageBoxIcon.Hand, False)
+            ' The close is cancelled, so the input stays on screen.
+            e.Cancel = True
         Finally
             ' The lock is kept while the form stays open, and it is never released when it was
             ' never taken.
