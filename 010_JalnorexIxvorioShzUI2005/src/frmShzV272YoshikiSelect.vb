@@ -117,11 +117,13 @@ Public Class frmShzV272YoshikiSelect
 
         Catch ex As Exception
             ShowErrorMessage("画面を閉じる時の処理でエラーが発生しました。", ex, MessageBoxButtons.OK, MessageBoxIcon.Hand, False)
+            e.Cancel = True
         Finally
             ' 排他制御
-            If Not isExclusionError Then ReleaseExclusion()
+            ' A cancelled close keeps the lock and the data for the form that stays open.
+            If Not isExclusionError AndAlso Not e.Cancel Then ReleaseExclusion()
 
-            If dataResultDs IsNot Nothing Then
+            If dataResultDs IsNot Nothing AndAlso Not e.Cancel Then
                 dataResultDs.Dispose()
                 dataResultDs = Nothing
             End If
