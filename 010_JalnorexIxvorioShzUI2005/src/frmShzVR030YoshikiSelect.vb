@@ -213,9 +213,10 @@ Public Class frmShzVR030YoshikiSelect
             SaveDBData()
 
         Catch ex As Exception
-            ' An exception here leaves e.Cancel False, so the form still closes, releases the lock
-            ' and disposes the data.
+            ' An exception here cancels the close, so the form stays open and keeps the lock and
+            ' the data.
             UIUtil.ShowErrorMessage("画面を閉じる時の処理でエラーが発生しました。", ex, MessageBoxButtons.OK, MessageBoxIcon.Hand, False)
+            e.Cancel = True
         Finally
             ' Cleanup runs only when the close goes ahead. A cancelled close keeps the lock.
             If e.Cancel = False Then
