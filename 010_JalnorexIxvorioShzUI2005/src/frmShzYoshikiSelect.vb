@@ -75,13 +75,15 @@ Public Class frmShzYoshikiSelect
             UIUtil.ShowErrorMessage( _
                 "画面を閉じる時の処理でエラーが発生しました。", ex, _
                 MessageBoxButtons.OK, MessageBoxIcon.Hand, False)
+            e.Cancel = True
         Finally
-            ' Runs even when the lock was never obtained or saving failed. Release is called only
-            ' when the check returns a failed result.
-            Me.ReleaseExclusion()
+            ' Runs even when the lock was never obtained. A failed save cancels the close, and the
+            ' form that stays open keeps the lock and the data. Release is called only when the
+            ' check returns a failed result.
+            If Not e.Cancel Then Me.ReleaseExclusion()
 
             ' Nothing here when the lock failed before loading, or when GetData threw.
-            If Not DataResultDs Is Nothing Then
+            If Not DataResultDs Is Nothing AndAlso Not e.Cancel Then
                 DataResultDs.Dispose()
             End If
 
