@@ -305,6 +305,7 @@ Public Class JobMenuTests
 
         Dim run As New StartRun
         Dim seen As New HashSet(Of Form)
+        Dim shown As New HashSet(Of Form)
         Dim driver As New Timer
         driver.Interval = 300
         AddHandler driver.Tick, _
@@ -324,6 +325,9 @@ Public Class JobMenuTests
                             FunctionKeys(f).PerformKey(12, False)
                         End If
                     ElseIf TypeOf f Is MenuBase Then
+                        ' The start looks once, right after opening the menu, whether it closed itself; the
+                        ' menu is worked from the tick after the one that first shows it.
+                        If shown.Add(f) Then Continue For
                         seen.Add(f)
                         run.Menus.Add(f.GetType().Name & " " & DirectCast(f, MenuBase).UserContext.Komonsaki.NaibuID.ToString() & " " & _
                                       Find(Of JalnorexMenuButton)(f, "btnHonsokuKaniInput").FormID)
