@@ -7,7 +7,7 @@ Imports Jalnorex.Ixvorio.Framework.UI
 Imports Xunit
 
 ''' <summary>
-''' Issue 11 jobs: menu 41 notification input (frmShzTodokedeInput), menu 42 review input
+''' Jobs: menu 41 notification input (frmShzTodokedeInput), menu 42 review input
 ''' (frmShzKentouInput), and the classes other programs call (ShzEtaxDataControl, the gateways with no
 ''' caller here, ShzTopMenuConvertLogic). The screens are opened through FormController as the menu
 ''' does; message boxes are closed by a watchdog that records their text. Each test uses its own
