@@ -106,7 +106,7 @@ Partial Public Class frmShzKentouInput
                     e.Cancel = True
                 End If
             End If
-            ' Runs on every close, including when Load failed or the save was skipped. Each lock
+            ' Runs on every close that goes ahead, including when Load failed. Each lock
             ' is checked and released on its own, so the result for the client lock does not
             ' decide whether the accounting-system lock is released.
             If Not e.Cancel Then
