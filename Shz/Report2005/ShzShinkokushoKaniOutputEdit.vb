@@ -777,7 +777,7 @@ Public Class ShzShinkokushoKaniOutputEdit
 
 
         Catch ex As Exception
-
+            Throw
         Finally
             ' Runs whether the fill completes or throws, so every FormOpen above is closed
             ' exactly once.
